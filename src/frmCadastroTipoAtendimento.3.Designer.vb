@@ -1,0 +1,4 @@
+Partial Class frmCadastroTipoAtendimento
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCadastroUC
+    Inherits System.Windows.Forms.Form
+
+End Class

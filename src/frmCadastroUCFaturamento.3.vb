@@ -1,0 +1,382 @@
+Imports Modulos
+Imports Modulos.classPrincipal
+Imports Modulos.classMySQL
+Imports Cadastro.UI.modPesquisaSimples
+
+Partial Public Class frmCadastroUCFaturamento
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Salvar()
+        Dim Comando As String
+        Dim rsConsumidor As New ADODB.Recordset
+        Dim rsConsumidor2 As New ADODB.Recordset
+        Dim Novo As Boolean = False
+
+        Dim Controles() As System.Windows.Forms.Control = {txtCodigoConsumidor,
+                                                             txtCodigoEndereco,
+                                                             txtCodigoMedidor,
+                                                             cmbClasse,
+                                                             cmbConjunto}
+        Dim strMensagem As String = classPrincipal.TestarCampos(Controles)
+
+        If strMensagem.Length > 0 Then
+            MsgBox(strMensagem, MsgBoxStyle.Critical, "Erro ao salvar")
+            Exit Sub
+        End If
+
+        If txtTipoPessoa.Text = "Pessoa Física" Then
+            If IsCpfValido(txtCpfCnpj.Text) = False Then
+                MsgBox("O CPF digitado não é válido!" &
+                       vbCrLf & vbCrLf &
+                       "Por favor, digite um CPF válido.", MsgBoxStyle.Exclamation)
+                txtCpfCnpj.Select()
+                Exit Sub
+            End If
+        End If
+
+        If txtTipoPessoa.Text = "Pessoa Jurídica" Then
+            If IsCnpjValido(txtCpfCnpj.Text) = False Then
+                MsgBox("O CNPJ digitado não é válido!" &
+                       vbCrLf & vbCrLf &
+                       "Por favor, digite um CNPJ válido.", MsgBoxStyle.Exclamation)
+                txtCpfCnpj.Select()
+                Exit Sub
+            End If
+        End If
+
+        If txtCodigoUCAgrupamento.Text = "" And cmbAgrupamento.SelectedIndex = -1 Then
+            MsgBox("Por favor, selecione a forma de agrupamento da fatura!", MsgBoxStyle.Exclamation)
+            cmbAgrupamento.Select()
+            Exit Sub
+        End If
+
+        If chkEnderecoEntrega.Checked = True Then
+            If cmbAgrupamento.SelectedItem.ToString.ToLower.Contains("correio") = True Then
+                MsgBox("O agrupamento CORREIO não pode ser selecionado quando o endereço de entrega de faturas é igual ao endereço da unidade consumidora!" &
+                       vbCrLf & vbCrLf &
+                       "Por favor, selecione outra forma de agrupamento.", MsgBoxStyle.Exclamation)
+                cmbAgrupamento.Select()
+                Exit Sub
+            End If
+        End If
+
+        If txtNumero.Text <> "" Then
+            If IsNumeric(txtNumero.Text) = False Then
+                MsgBox("O campo 'Número' do endereço deve ser numérico!" &
+                       vbCrLf & vbCrLf &
+                       "Outros caracteres devem ser digitados no campo 'Complemento'.", MsgBoxStyle.Exclamation)
+                txtNumero.Select()
+                txtNumero.SelectAll()
+                Exit Sub
+            End If
+        End If
+
+        If txtNumeroEntrega.Text <> "" Then
+            If IsNumeric(txtNumeroEntrega.Text) = False Then
+                MsgBox("O campo 'Número' do endereço de entrega deve ser numérico!" &
+                       vbCrLf & vbCrLf &
+                       "Outros caracteres devem ser digitados no campo 'Complemento'.", MsgBoxStyle.Exclamation)
+                txtNumeroEntrega.Select()
+                txtNumeroEntrega.SelectAll()
+                Exit Sub
+            End If
+        End If
+
+        If txtCodigoPrincipal.Text.Length > 0 Then
+            Novo = False
+            Call SalvarAuditoria("uc",
+                                 txtCodigo.Text,
+                                 "O",
+                                 Protocolo, 0, "", "")
+        Else
+            Novo = True
+        End If
+
+        If Novo = False Then
+            Comando = "UPDATE `uc` SET "
+        Else
+            Comando = "INSERT INTO `uc` SET "
+            Comando = Comando & "`id_consumidor`             = '" & classPrincipal.SetStringMySql(txtCodigoConsumidor.Text, True) & "', "
+        End If
+        Comando = Comando & "`nome` = '" & classPrincipal.SetStringMySql(txtNome.Text, True) & "', "
+        Comando = Comando & "`id_classe`                           = " & Strings.Left(cmbClasse.SelectedItem.ToString(), 4) & ", "
+        Comando = Comando & "`descricao_classe`                    = '" & Strings.Mid(cmbClasse.SelectedItem.ToString(), 8) & "', "
+
+        If Microsoft.VisualBasic.Strings.Right(cmbGrupo.Text, 1) = "B" Then
+            Comando = Comando & "`id_classe_tarifaria`                 = '" & classPrincipal.SetStringMySql(Strings.Left(txtClasseTarifaria.Text, 5), True) & "', "
+            Comando = Comando & "`descricao_classe_tar`                = '" & classPrincipal.SetStringMySql(Strings.Mid(txtClasseTarifaria.Text, 9), True) & "', "
+        Else
+            Comando = Comando & "`id_classe_tarifaria`                 = NULL, "
+            Comando = Comando & "`descricao_classe_tar`                = NULL, "
+        End If
+
+        If cmbBanco.SelectedIndex >= 0 Then
+            Comando = Comando & "`id_banco` = " & Mid(cmbBanco.Text, 1, 5) & ", "
+            Comando = Comando & "`descricao_banco` = '" & Mid(cmbBanco.Text, 9) & "', "
+            Dim codBanco As Integer = Strings.Left(cmbBanco.SelectedItem.ToString(), 5)
+            Dim codBancoDefault As Integer = 0
+            Dim nomeBancoDefault As String = ""
+            classPrincipal.GetInfoBancoPadrao(codBancoDefault, nomeBancoDefault, "C")
+            If codBanco = codBancoDefault Then
+                txtAgencia.Clear()
+                txtContaCorrente.Clear()
+            End If
+        Else
+            Dim codBancoDefault As Integer = 0
+            Dim nomeBancoDefault As String = ""
+            classPrincipal.GetInfoBancoPadrao(codBancoDefault, nomeBancoDefault, "C")
+            Comando = Comando & "`id_banco` = " & codBancoDefault & ", "
+            Comando = Comando & "`descricao_banco` = '" & nomeBancoDefault & "', "
+            txtAgencia.Clear()
+            txtContaCorrente.Clear()
+        End If
+        Comando = Comando & "`conta_corrente` = '" & classPrincipal.SetStringMySql(txtContaCorrente.Text, True) & "', "
+        Comando = Comando & "`agencia` = '" & classPrincipal.SetStringMySql(txtAgencia.Text, True) & "', "
+        If cmbGrupo.SelectedIndex = 0 Then
+            Comando = Comando & "`grupo`='A',"
+        Else
+            Comando = Comando & "`grupo`='B',"
+        End If
+        Comando = Comando & "`perdas`                    = '" & classPrincipal.SetStringMySql(Replace(txtPerdas.Text, ",", "."), True) & "', "
+        Comando = Comando & "`data_cadastro`             = '" & Format(CDate(dtpCadastro.Text), "yyyy-MM-dd") & "',"
+        Comando = Comando & "`cpf_cnpj`                  = '" & classPrincipal.SetStringMySql(txtCpfCnpj.Text, True) & "', "
+        Comando = Comando & "`ie`                        = '" & classPrincipal.SetStringMySql(txtIE.Text, True) & "', "
+        Comando = Comando & "`rg`                        = '" & classPrincipal.SetStringMySql(txtRg.Text, True) & "', "
+
+        Dim bValidaCnaeCadastro As Boolean = True
+        If Microsoft.VisualBasic.Strings.Left(cmbClasse.Text, 1) = "9" Then
+            bValidaCnaeCadastro = False
+        End If
+
+        If bValidaCnaeCadastro And txtIdCnae.Text <> "" Then
+            Comando = Comando & "`id_cnae` = '" & classPrincipal.SetStringMySql(txtIdCnae.Text, True) & "', "
+            Comando = Comando & "`codigo_cnae` = '" & classPrincipal.SetStringMySql(txtCodigoCnae.Text, True) & "', "
+            Comando = Comando & "`descricao_cnae` = '" & SetStringMySql(txtDescricaoCnae.Text, True) & "', "
+        Else
+            Comando = Comando & "`id_cnae` = NULL, "
+            Comando = Comando & "`codigo_cnae` = NULL, "
+            Comando = Comando & "`descricao_cnae` = NULL, "
+        End If
+
+        If txtTipoPessoa.Text = "Pessoa Física" Then
+            Comando = Comando & "`tipo`='F',"
+        Else
+            Comando = Comando & "`tipo`='J',"
+        End If
+        Comando = Comando & "`id_endereco`               = '" & classPrincipal.SetStringMySql(txtCodigoEndereco.Text, True) & "', "
+        Comando = Comando & "`endereco`                  = '" & classPrincipal.SetStringMySql(txtEndereco.Text.Trim, True) & "', "
+        Comando = Comando & "`numero`                    = '" & classPrincipal.SetStringMySql(txtNumero.Text, True) & "', "
+        Comando = Comando & "`cep`                       = '" & classPrincipal.SetStringMySql(txtCep.Text, True) & "', "
+        Comando = Comando & "`complemento`               = '" & classPrincipal.SetStringMySql(txtComplemento.Text, True) & "', "
+        Comando = Comando & "`quadra`                    = '" & classPrincipal.SetStringMySql(txtQuadra.Text, True) & "', "
+        Comando = Comando & "`lote`                      = '" & classPrincipal.SetStringMySql(txtLote.Text, True) & "', "
+        Comando = Comando & "`bairro`                    = '" & classPrincipal.SetStringMySql(txtBairro.Text.Trim, True) & "', "
+        Comando = Comando & "`cidade`                    = '" & classPrincipal.SetStringMySql(txtMunicipio.Text.Trim, True) & "', "
+        Comando = Comando & "`distrito`                  = '" & classPrincipal.SetStringMySql(txtDistrito.Text.Trim, True) & "', "
+        Comando = Comando & "`uf`                        = '" & classPrincipal.SetStringMySql(txtUf.Text, True) & "',"
+
+        If txtCodigoEnderecoEntrega.Text = "" Or txtEnderecoEntrega.Text = "" Then
+            Comando = Comando & "`id_endereco_entrega`   = '" & classPrincipal.SetStringMySql(txtCodPrincipalEnd.Text, True) & "', "
+            Comando = Comando & "`endereco_entrega`      = '" & classPrincipal.SetStringMySql(txtEndereco.Text.Trim, True) & "', "
+            Comando = Comando & "`numero_entrega`        = '" & classPrincipal.SetStringMySql(txtNumero.Text, True) & "', "
+            Comando = Comando & "`cep_entrega`           = '" & classPrincipal.SetStringMySql(txtCep.Text, True) & "', "
+            Comando = Comando & "`complemento_entrega`   = '" & classPrincipal.SetStringMySql(txtComplemento.Text, True) & "', "
+            Comando = Comando & "`quadra_entrega`        = '" & classPrincipal.SetStringMySql(txtQuadra.Text, True) & "', "
+            Comando = Comando & "`lote_entrega`           = '" & classPrincipal.SetStringMySql(txtLote.Text, True) & "', "
+            Comando = Comando & "`bairro_entrega`        = '" & classPrincipal.SetStringMySql(txtBairro.Text.Trim, True) & "', "
+            Comando = Comando & "`cidade_entrega`        = '" & classPrincipal.SetStringMySql(txtMunicipio.Text.Trim, True) & "', "
+            Comando = Comando & "`distrito_entrega`      = '" & classPrincipal.SetStringMySql(txtDistrito.Text.Trim, True) & "', "
+            Comando = Comando & "`uf_entrega`            = '" & classPrincipal.SetStringMySql(txtUf.Text, True) & "',"
+        Else
+            Comando = Comando & "`id_endereco_entrega`       = '" & classPrincipal.SetStringMySql(txtCodPrincipalEndEntrega.Text, True) & "', "
+            Comando = Comando & "`endereco_entrega`          = '" & classPrincipal.SetStringMySql(txtEnderecoEntrega.Text, True) & "', "
+            Comando = Comando & "`numero_entrega`            = '" & classPrincipal.SetStringMySql(txtNumeroEntrega.Text, True) & "', "
+            Comando = Comando & "`cep_entrega`               = '" & classPrincipal.SetStringMySql(txtCepEntrega.Text, True) & "', "
+            Comando = Comando & "`complemento_entrega`       = '" & classPrincipal.SetStringMySql(txtComplementoEntrega.Text, True) & "', "
+            Comando = Comando & "`quadra_entrega`            = '" & classPrincipal.SetStringMySql(txtQuadraEntrega.Text, True) & "', "
+            Comando = Comando & "`lote_entrega`               = '" & classPrincipal.SetStringMySql(txtLoteEntrega.Text, True) & "', "
+            Comando = Comando & "`bairro_entrega`            = '" & classPrincipal.SetStringMySql(txtBairroEntrega.Text.Trim, True) & "', "
+            Comando = Comando & "`cidade_entrega`            = '" & classPrincipal.SetStringMySql(txtMunicipioEntrega.Text.Trim, True) & "', "
+            Comando = Comando & "`distrito_entrega`          = '" & classPrincipal.SetStringMySql(txtDistritoEntrega.Text.Trim, True) & "', "
+            Comando = Comando & "`uf_entrega`                = '" & classPrincipal.SetStringMySql(txtUfEntrega.Text, True) & "',"
+        End If
+
+        Comando = Comando & "`demanda_contratada`        = '" & classPrincipal.SetStringMySql(Replace(txtDemandaContratada.Text, ",", "."), True) & "', "
+        Comando = Comando & "`demanda_contratada_ponta`  = '" & classPrincipal.SetStringMySql(Replace(txtDemandaPonta.Text, ",", "."), True) & "', "
+        Comando = Comando & "`demanda_contratada_FP`     = '" & classPrincipal.SetStringMySql(Replace(txtDemandaFP.Text, ",", "."), True) & "', "
+        Comando = Comando & "`data_contrato_demanda`     = '" & Format(dtpDataContrato.Value, "yyyy-MM-dd") & "',"
+
+        Comando = Comando & "`telefone`                  = '" & classPrincipal.SetStringMySql(txtTelefone.Text, True) & "', "
+        Comando = Comando & "`fax`                       = '" & classPrincipal.SetStringMySql(txtFax.Text, True) & "', "
+        Comando = Comando & "`celular`                   = '" & classPrincipal.SetStringMySql(txtCelular.Text, True) & "', "
+        Comando = Comando & "`historico`                 = '" & classPrincipal.SetStringMySql(txtHistorico.Text, True) & "', "
+
+        If cmbTipoLigacao.SelectedIndex = 0 Then
+            Comando = Comando & "`tipo_ligacao`='A',"
+        Else
+            Comando = Comando & "`tipo_ligacao`='S',"
+        End If
+        If cmbTipoFase.SelectedIndex = 0 Then
+            Comando = Comando & "`tipo_fase`='M',"
+        ElseIf cmbTipoFase.SelectedIndex = 1 Then
+            Comando = Comando & "`tipo_fase`='B',"
+        ElseIf cmbTipoFase.SelectedIndex = 2 Then
+            Comando = Comando & "`tipo_fase`='T',"
+        End If
+        If cmbRegiao.SelectedIndex = 0 Then
+            Comando = Comando & "`regiao`='U',"
+        Else
+            Comando = Comando & "`regiao`='R',"
+        End If
+
+        Comando = Comando & "`conjunto`                  = '" & classPrincipal.SetStringMySql(cmbConjunto.Text, True) & "', "
+        Comando = Comando & "`fase_ligacao`              = '" & classPrincipal.SetStringMySql(cmbFaseLigacao.Text, True) & "', "
+        Comando = Comando & "`tensao`                    = '" & classPrincipal.SetStringMySql(cmbTensao.Text, True) & "', "
+
+        If txtCodigoUCAgrupamento.Text = "" Then
+            Comando = Comando & "`id_agrupamento`            = " & Strings.Left(cmbAgrupamento.SelectedItem.ToString(), 5) & ", "
+            Comando = Comando & "`id_uc_agrupamento`         = NULL, "
+        Else
+            Comando = Comando & "`id_agrupamento`            = 1, "
+            Comando = Comando & "`id_uc_agrupamento`         = '" & classPrincipal.SetStringMySql(txtCodigoUCAgrupamento.Text, True) & "', "
+        End If
+
+        Comando = Comando & "`aparelho_saude`            = '" & IIf(chkAparelhoSaude.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`pagamento_governo`         = '" & IIf(chkPagamentoGoverno.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`vip_comercial`             = '" & IIf(chkVipComercial.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`vip_tecnico`               = '" & IIf(chkVipTecnico.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`qh`                        = '" & IIf(chkQH.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`vencimento_prox_mes`       = '" & IIf(chkVencimentoProxMes.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`pagamento_duvidoso`        = '" & IIf(chkPagamentoDuvidoso.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`isento_iluminacao`         = '" & IIf(chkIsentoIluminacao.Checked = True, 1, 0) & "',"
+        Comando = Comando & "`aliquota_diferente`        = '" & IIf(chkAliquotaDiferente.Checked = True, 1, 0) & "', "
+
+
+        Comando = Comando & "`data_hora_usuario` = '" & Format(classPrincipal.GetDataHoraMySQL, "yyyy-MM-dd HH:mm:ss") & "',"
+        Comando = Comando & "`id_usuario` = '" & classPrincipal.usuario.id & "' "
+        If Novo = False Then Comando = Comando & " where id='" & classPrincipal.SetStringMySql(txtCodigoPrincipal.Text, True) & "'"
+        If classMySQL.Executar(Comando, True, True, 0) Then
+            If Me.Owner.Name = "frmCadastroConsumidor" Then
+                Dim ChaveOS As Integer = AbrirOS(Protocolo, txtCodigoConsumidor.Text, "30.04", txtNomeConsumidor.Text, "ALTERAÇÃO CADASTRAL", txtCodigo.Text, "", 0, "", 0, "", 0, 0, classPrincipal.usuario.id_posto_atendimento, classPrincipal.usuario.ds_posto_atendimento, "")
+                Call classPrincipal.ConcluirOS(Protocolo, "Concluída", "Aprovada", ChaveOS)
+            End If
+
+            tsbCancelar.Text = "Fechar"
+        End If
+        If Novo = True Then
+            txtCodigo.Text = classPrincipal.GetLastInsertID("uc")
+            txtCodigoPrincipal.Text = txtCodigo.Text
+            MsgBox("Unidade Consumidora gravada com Sucesso!", MsgBoxStyle.Information)
+            LocalizarUC(txtCodigo.Text, "")
+            classPrincipal.SalvarAuditoria("uc",
+                                           txtCodigo.Text,
+                                           "I",
+                                           Me.Protocolo, 0, "", "")
+        Else
+            GravarHistorico(txtCodigoPrincipal.Text)
+            MsgBox("Unidade Consumidora Atualizado com Sucesso!", MsgBoxStyle.Information)
+            LocalizarUC(txtCodigo.Text, "")
+            classPrincipal.SalvarAuditoria("uc",
+                                           txtCodigo.Text,
+                                           "U",
+                                           Me.Protocolo, 0, "", "")
+        End If
+
+        If Me.FormQueChamou Is Nothing = False Then
+            Select Case FormQueChamou.Name
+                Case "frmCadastroConsumidor", "frmNovaLigacao"
+                Case Else
+                    Exit Sub
+            End Select
+        Else
+            Exit Sub
+        End If
+
+        If txtAgencia.Text.Length > 0 And txtContaCorrente.Text.Length > 0 And classPrincipal.GetConfig("sistema.rpt.AutorizacaoDebitoCC", Nothing, "", "") <> "" Then
+            If MsgBox("Deseja imprimir a autorização para débito em conta corrente?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Imprimir") = MsgBoxResult.Yes Then
+                Relatorio.UI.modImpressao.ImprimirAutorizacaoDebito("uc", txtCodigo.Text, Me, False)
+            Else
+                Me.Close()
+            End If
+        Else
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub VerificaSequencia()
+        Dim sSQL As String
+        Dim sSQL2 As String
+        Dim rC As New ADODB.Recordset
+        sSQL = "SELECT * "
+        sSQL = sSQL & "FROM `uc` "
+        sSQL = sSQL & "WHERE `sequencia` = '" & classPrincipal.SetStringMySql(txtSequencia.Text, True) & "' "
+        sSQL = sSQL & "AND `id` <> '" & classPrincipal.SetStringMySql(txtCodigoPrincipal.Text, True) & "' "
+        sSQL = sSQL & "AND `rota` = " & cmbRota.SelectedItem & " "
+        If classMySQL.Consultar(sSQL, rC, True, True) Then
+            If rC.RecordCount > 0 Then
+                sSQL2 = "UPDATE `uc` SET "
+                sSQL2 = sSQL2 & "`sequencia` = `sequencia` + 1 "
+                sSQL2 = sSQL2 & "WHERE `rota` = " & cmbRota.SelectedItem & " "
+                sSQL2 = sSQL2 & "AND `id` <> '" & classPrincipal.SetStringMySql(txtCodigoPrincipal.Text, True) & "' "
+                sSQL2 = sSQL2 & "AND `sequencia` >= '" & classPrincipal.SetStringMySql(txtSequencia.Text, True) & "' "
+                classMySQL.Executar(sSQL2, True, True, 0)
+            End If
+        End If
+    End Sub
+
+    Private Sub btPesquisarConsumidor_Click(sender As System.Object, e As System.EventArgs) Handles btnPesquisarConsumidor.Click
+        Call modPesquisaSimples.PesquisarConsumidor(Me, "LocalizarConsumidor", "consumidor", "", Nothing)
+    End Sub
+
+    Public Sub LocalizarConsumidor(ByVal pIdConsumidor As Integer)
+        Dim strLWQ As String = ""
+        Dim rsLocalizar As New ADODB.Recordset
+
+        strLWQ = "SELECT * "
+        strLWQ &= "FROM `consumidor` "
+        strLWQ &= "WHERE `id` = " & pIdConsumidor & " "
+
+        If classMySQL.Consultar(strLWQ, rsLocalizar, True, True) Then
+            If rsLocalizar.RecordCount > 0 Then
+                txtCodigoConsumidor.Text = pIdConsumidor
+                txtNomeConsumidor.Text = rsLocalizar!nome.Value.ToString
+            End If
+        End If
+    End Sub
+
+    Private Sub btLocalizaEndereco_Click(sender As System.Object, e As System.EventArgs) Handles btnLocalizaEndereco.Click
+
+        Dim Pesquisa As New Apoio.UI.frmPesquisaSimples
+        Pesquisa.p0TituloJanelaPesquisa = "Pesquisar Endereços"
+        Pesquisa.p1FormOrigem = Me
+        Pesquisa.p2MetodoOrigem = "LocalizarEndereco"
+        Pesquisa.p3Tabela = "`logra_rua`"
+        Pesquisa.p4CriterioOpcional = ""
+        Pesquisa.p5OrdemListagem = ""
+        Pesquisa.p6Colunas = p6_logra_rua_colunas
+        Pesquisa.p7ColunasLista = p7_logra_rua_colunasLista
+        Pesquisa.p8ColunasFiltro = p8_logra_rua_colunasFiltro
+        Pesquisa.p9RetornarResultado = True
+        Pesquisa.p12ParamOpcional = 0
+        Pesquisa.Show(Me)
+
+    End Sub
+    Private Sub btLocalizaEnderecoEntrega_Click(sender As System.Object, e As System.EventArgs) Handles btnLocalizaEnderecoEntrega.Click
+
+        Dim Pesquisa As New Apoio.UI.frmPesquisaSimples
+        Pesquisa.p0TituloJanelaPesquisa = "Pesquisar Endereços"
+        Pesquisa.p1FormOrigem = Me
+        Pesquisa.p2MetodoOrigem = "LocalizarEndereco"
+        Pesquisa.p3Tabela = "`logra_rua`"
+        Pesquisa.p4CriterioOpcional = ""
+        Pesquisa.p5OrdemListagem = ""
+        Pesquisa.p6Colunas = p6_logra_rua_colunas
+        Pesquisa.p7ColunasLista = p7_logra_rua_colunasLista
+        Pesquisa.p8ColunasFiltro = p8_logra_rua_colunasFiltro
+        Pesquisa.p9RetornarResultado = True
+        Pesquisa.p12ParamOpcional = 1
+        Pesquisa.Show(Me)
+
+    End Sub
+
+End Class
