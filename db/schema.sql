@@ -68,6 +68,7 @@ CREATE TABLE `auditoria` (
   `sub_protocolo`                  INT          NULL,
   `codigo_classificacao_comercial` VARCHAR(20)  NULL,
   `banco_dados`                    VARCHAR(64)  NULL,
+  `dados`                          TEXT         NULL,   -- the row as it stood: one column=value a line
   `id_usuario`                     INT          NULL,
   `data_hora_usuario`              DATETIME     NULL,
   PRIMARY KEY (`id`)
@@ -338,6 +339,14 @@ CREATE TABLE `atendimento_comercial` (
   `id_consumidor`                  INT          NULL,
   `codigo_classificacao_comercial` VARCHAR(20)  NULL,  -- classificacao_comercial.id
   `observacao`                     TEXT         NULL,
+  `nome`                           VARCHAR(255) NULL,  -- written by classPrincipal.AbrirOS/ConcluirOS
+  `id_posto_atendimento`           INT          NULL,
+  `ds_posto_atendimento`           VARCHAR(255) NULL,
+  `situacao`                       VARCHAR(50)  NULL,
+  `parecer`                        VARCHAR(255) NULL,
+  `id_usuario`                     INT          NULL,
+  `data_hora_usuario`              DATETIME     NULL,
+  `data_hora_conclusao`            DATETIME     NULL,
   PRIMARY KEY (`id`),
   KEY (`protocolo`), KEY (`id_uc`), KEY (`id_consumidor`), KEY (`codigo_classificacao_comercial`)
 ) ENGINE=InnoDB;
@@ -350,6 +359,22 @@ CREATE TABLE `tarifa_social` (
   `cpf`           VARCHAR(20)  NULL,
   `rg`            VARCHAR(20)  NULL,
   `status`        VARCHAR(50)  NULL,
+  PRIMARY KEY (`id`)
+) ENGINE=InnoDB;
+
+-- Consumer classes (combo items "NNNN - descricao"), each with the tariff class a group B
+-- unit gets; tariff classes by group 'A'/'B' (items "NNNNN - descricao").
+CREATE TABLE `classe` (
+  `id`                  INT NOT NULL,
+  `descricao`           VARCHAR(255) NULL,
+  `id_classe_tarifaria` INT          NULL,
+  PRIMARY KEY (`id`)
+) ENGINE=InnoDB;
+
+CREATE TABLE `classe_tarifaria` (
+  `id`        INT NOT NULL AUTO_INCREMENT,
+  `descricao` VARCHAR(255) NULL,
+  `grupo`     CHAR(1)      NULL,
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB;
 
@@ -485,10 +510,11 @@ CREATE TABLE `ocorrencia_causa` (
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB;
 
--- Saved by the generic modPrincipal routines (controls txtId/txtDescricao/chkAtivo).
+-- Saved by the generic modPrincipal routines (controls txtId/txtDescricao/chkAtivo); NOT NULL
+-- with no default marks a column the form must fill.
 CREATE TABLE `fx_dan_ele_eq_familia` (
   `id`        INT NOT NULL AUTO_INCREMENT,
-  `descricao` VARCHAR(255) NULL,
+  `descricao` VARCHAR(255) NOT NULL,
   `ativo`     TINYINT NULL DEFAULT 1,
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB;
