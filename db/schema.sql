@@ -203,8 +203,8 @@ CREATE TABLE `logra_bairro` (
   KEY (`id_municipio`), KEY (`id_distrito`)
 ) ENGINE=InnoDB;
 
--- Streets. Only read in this source (writer frmCadastroLograRua is not in src/); a plain
--- table with denormalised copies, like logra_bairro/logra_distrito, serves every read.
+-- Streets, written by frmCadastroLograRua; a plain table with denormalised copies of its
+-- neighbourhood's, like logra_bairro/logra_distrito, serves every read.
 CREATE TABLE `logra_rua` (
   `id`                  INT NOT NULL AUTO_INCREMENT,
   `descricao`           VARCHAR(255) NULL,
@@ -218,6 +218,8 @@ CREATE TABLE `logra_rua` (
   `descricao_uf`        VARCHAR(50)  NULL,
   `regiao_urbana`       TINYINT      NULL DEFAULT 0,
   `regiao_rural`        TINYINT      NULL DEFAULT 0,
+  `id_usuario`          INT          NULL,
+  `data_hora_usuario`   DATETIME     NULL,
   PRIMARY KEY (`id`),
   KEY (`id_bairro`), KEY (`id_distrito`), KEY (`id_municipio`)
 ) ENGINE=InnoDB;

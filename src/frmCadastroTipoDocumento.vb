@@ -168,9 +168,9 @@ Public Class frmCadastroTipoDocumento
 
         Try
             If Not txtCodigoPrincipal.Text = "" Then
-                dbConnection.Execute("START TRANSACTION")
 
                 If MsgBox("Tem certeza de que deseja excluir o registro da " & istrTitulo.ToLower() & ": " & txtDescricao.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
+                    dbConnection.Execute("START TRANSACTION")
                     dbConnection.Execute("DELETE FROM " & istrTabela & " WHERE `id` = " & txtCodigoPrincipal.Text)
                     LimparForm(Me)
                     dbConnection.Execute("COMMIT")

@@ -1,0 +1,109 @@
+Public Class frmCadastroLograRua
+
+    ' The screen that asked for a new street and the Public method of it that gets the street's id
+    ' and pParametro back, as the search dialog calls its owner. Empty when opened from the menu.
+    Private pMetodoOrigem As String
+    Private pFormOrigem As Form
+    Private pParametro As Object
+
+    Public Sub New(ByVal MetodoOrigem As String, ByVal FormOrigem As Form, ByVal Parametro As Object)
+        InitializeComponent()
+        pMetodoOrigem = MetodoOrigem
+        pFormOrigem = FormOrigem
+        pParametro = Parametro
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Fechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Fechar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
+        Salvar()
+    End Sub
+
+    Private Sub Btn_Limpar_Bairro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Limpar_Bairro.Click
+        For Each txt As TextBox In Gbx_Bairro.Controls.OfType(Of TextBox)()
+            txt.Text = ""
+        Next
+    End Sub
+
+    Private Sub Txt_Id_Bairro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id_Bairro.KeyPress
+        SomenteInteger(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub Txt_Id_Bairro_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id_Bairro.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            LocalizarBairro(Val(Txt_Id_Bairro.Text))
+        ElseIf e.KeyCode = Keys.F3 Then
+            Btn_Pesq_Bairro.PerformClick()
+        End If
+    End Sub
+
+    Private Sub Btn_Pesq_Bairro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Pesq_Bairro.Click
+        With New Apoio.UI.frmPesquisaSimples
+            .p1FormOrigem = Me
+            .p2MetodoOrigem = "LocalizarBairro"
+            .p3Tabela = strBD_MelreLia & ".`logra_bairro`"
+            .p4CriterioOpcional = ""
+            .p5OrdemListagem = "`descricao_uf` ASC, `descricao_municipio` ASC, `descricao_distrito` ASC, `descricao` ASC"
+            .p6Colunas = p6_logra_bairro_colunas
+            .p7ColunasLista = p7_logra_bairro_colunasLista
+            .p8ColunasFiltro = p8_logra_bairro_colunasFiltro
+            .p9RetornarResultado = True
+            .Show(Me)
+        End With
+    End Sub
+
+    Public Sub LocalizarBairro(ByVal Id As Double)
+        Dim rsConsulta As New ADODB.Recordset
+
+        ' Cleared first, so a code that matches no row leaves the neighbourhood empty.
+        Btn_Limpar_Bairro.PerformClick()
+        If classMySQL.Consultar("SELECT * FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = " & CStr(Id), rsConsulta, True, True) Then
+            With rsConsulta
+                If .RecordCount > 0 Then
+                    Txt_Id_Bairro.Text = .Fields("id").Value
+                    Txt_Descricao_Bairro.Text = .Fields("descricao").Value.ToString
+                    Txt_Descricao_Distrito.Text = .Fields("descricao_distrito").Value.ToString
+                    Txt_Descricao_Municipio.Text = .Fields("descricao_municipio").Value.ToString
+                    Txt_Descricao_Uf.Text = .Fields("descricao_uf").Value.ToString
+                End If
+                .Close()
+            End With
+        End If
+    End Sub
+
+    Private Sub Salvar()
+        Dim msgErro As String = TestarCampos(New Control() {Txt_Descricao, Txt_Descricao_Bairro})
+        Dim intId As Integer
+
+        If msgErro.Trim.Length > 0 Then
+            MessageBox.Show(msgErro, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        Try
+            ' The neighbourhood's district, municipality and state are copied from its own row.
+            classMySQL.dbConnection.Execute("START TRANSACTION")
+            classMySQL.dbConnection.Execute("INSERT INTO " & strBD_MelreLia & ".`logra_rua` " & _
+                "(`descricao`, `cep`, `id_bairro`, `descricao_bairro`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`, `id_usuario`, `data_hora_usuario`) " & _
+                "SELECT '" & SetStringMySql(Txt_Descricao.Text, False) & "', '" & SetStringMySql(Txt_Cep.Text, False) & "', " & _
+                "`id`, `descricao`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`, " & usuario.id & ", CURRENT_TIMESTAMP() " & _
+                "FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = " & CStr(Val(Txt_Id_Bairro.Text)))
+            intId = GetLastInsertID(strBD_MelreLia & ".`logra_rua`")
+            classMySQL.dbConnection.Execute("COMMIT")
+        Catch ex As Exception
+            MessageBox.Show("Erro: " & ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            classMySQL.dbConnection.Execute("ROLLBACK")
+            Exit Sub
+        End Try
+
+        MessageBox.Show("Rua salva com sucesso! Código: " & intId, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If pFormOrigem Is Nothing OrElse pMetodoOrigem = "" Then
+            LimparForm(Me)
+        Else
+            CallByName(pFormOrigem, pMetodoOrigem, CallType.Method, intId, pParametro)
+            Me.Close()
+        End If
+    End Sub
+End Class
