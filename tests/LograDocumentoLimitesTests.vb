@@ -1,0 +1,348 @@
+Imports System.Reflection
+Imports Cadastro.UI
+
+''' <summary>
+''' The city, district, neighbourhood, street, document-type and DEC/FEC and DIC/FIC limit screens,
+''' opened from the main window's menu and driven through their controls on the real database.
+''' </summary>
+Public Class LograDocumentoLimitesTests
+
+    Public Sub New()
+        BancoDeTeste.Conectar()
+    End Sub
+
+    ''' <summary>A screen that asks for a new street and gets it back, as frmCadastroUC does.</summary>
+    Public Class TelaQuePedeRua
+        Inherits Form
+        Public Recebido As Object()
+        Public Sub LocalizarEndereco(ByVal Id_Endereco As Integer, ByVal Tipo_Endereco As Integer)
+            Recebido = {Id_Endereco, Tipo_Endereco}
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub Cidade_SalvaLocalizaPesquisaRecusaDuplicadaEEmUsoEExclui()
+        Dim nome = "CIDADE " & Unico()
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLograCidade)()
+                         Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDescricao = Ctl(Of TextBox)(tela, "Txt_Descricao")
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("Descrição do Município", closer.Message)
+                         End Using
+                         txtDescricao.Text = nome
+                         Ctl(Of TextBox)(tela, "Txt_Descricao_Uf").Text = "MG"
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salvo com sucesso", closer.Message)
+                         End Using
+                         Dim id = txtId.Text
+                         Assert.Equal(nome, Valor("SELECT `descricao` FROM `logra_municipio` WHERE `id` = " & id))
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         Assert.Equal("", txtDescricao.Text)
+                         txtId.Text = id
+                         Tecla(txtId, Keys.Enter)
+                         Assert.Equal(nome, txtDescricao.Text)
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
+                         Escolher(nome)
+                         Assert.Equal(id, txtId.Text)
+                         ' Saving the unchanged name finds it registered.
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("já está cadastrado", closer.Message)
+                         End Using
+                         Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`) VALUES ('D', " & id & ")"))
+                         txtDescricao.Text = nome & " B"
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Excluir")
+                             Assert.Contains("em uso", closer.Messages(0))
+                             Assert.Contains("sendo utilizado", closer.Messages(1))
+                         End Using
+                         Assert.True(Executar("DELETE FROM `logra_distrito` WHERE `id_municipio` = " & id))
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Excluir")
+                             Assert.Contains("excluído", closer.Message)
+                         End Using
+                         Assert.Null(Valor("SELECT `id` FROM `logra_municipio` WHERE `id` = " & id))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Distrito_AchaMunicipioSalvaLocalizaPesquisaExcluiEAbreCidade()
+        Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u)
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLograDistrito)()
+                         Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtMunicipio = Ctl(Of TextBox)(tela, "Txt_Id_Municipio")
+                         Using closer As New DialogCloser("OK")
+                             Tecla(txtMunicipio, Keys.Enter)
+                             Assert.Contains("Informe o município", closer.Message)
+                         End Using
+                         txtMunicipio.Text = idMunicipio
+                         Tecla(txtMunicipio, Keys.Enter)
+                         Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
+                         Ctl(Of Button)(tela, "Btn_Limpar_Municipio").PerformClick()
+                         Ctl(Of Button)(tela, "Btn_Pesq_Muncipio").PerformClick()
+                         Escolher("MUN " & u)
+                         Assert.Equal("SP", Ctl(Of TextBox)(tela, "Txt_Descricao_Uf").Text)
+                         Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "DIST " & u
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salvo com sucesso", closer.Message)
+                         End Using
+                         Dim id = txtId.Text
+                         Assert.Equal(CInt(idMunicipio), CInt(Valor("SELECT `id_municipio` FROM `logra_distrito` WHERE `descricao` = 'DIST " & u & "'")))
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         txtId.Text = id
+                         Tecla(txtId, Keys.Enter)
+                         Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
+                         Escolher("DIST " & u)
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Excluir")
+                             Assert.Contains("excluído", closer.Message)
+                         End Using
+                         Assert.Null(Valor("SELECT `id` FROM `logra_distrito` WHERE `id` = " & id))
+                         Ctl(Of Button)(tela, "Btn_Chama_Cidade").PerformClick()
+                         Assert.Same(tela, Application.OpenForms.OfType(Of frmCadastroLograCidade)().Single().Owner)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bairro_MunicipioTrazPrimeiroDistritoSalvaLocalizaPesquisaEAbreCidadeEDistrito()
+        Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u)
+        Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`, `descricao_uf`) VALUES ('DIST " & u & "', " & idMunicipio & ", 'SP'), ('DIST2 " & u & "', " & idMunicipio & ", 'SP')"))
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLograBairro)()
+                         Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDistrito = Ctl(Of TextBox)(tela, "Txt_Descricao_Distrito")
+                         Using closer As New DialogCloser("OK")
+                             Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Distrito"), Keys.F3)
+                             Assert.Contains("Informe o município", closer.Message)
+                         End Using
+                         Ctl(Of Button)(tela, "Btn_Pesq_Muncipio").PerformClick()
+                         Escolher("MUN " & u)
+                         Assert.Equal("DIST " & u, txtDistrito.Text)
+                         Ctl(Of Button)(tela, "Btn_Pesq_Distrito").PerformClick()
+                         Escolher("DIST2 " & u)
+                         Assert.Equal("DIST2 " & u, txtDistrito.Text)
+                         Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "BAIRRO " & u
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salvo com sucesso", closer.Message)
+                         End Using
+                         Dim id = txtId.Text
+                         Assert.Equal("DIST2 " & u, Valor("SELECT `descricao_distrito` FROM `logra_bairro` WHERE `id` = " & id))
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         txtId.Text = id
+                         Tecla(txtId, Keys.Enter)
+                         Assert.Equal("BAIRRO " & u, Ctl(Of TextBox)(tela, "Txt_Descricao").Text)
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
+                         Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
+                         Escolher("BAIRRO " & u)
+                         Assert.Equal("DIST2 " & u, txtDistrito.Text)
+                         Ctl(Of Button)(tela, "Btn_Chama_Cidade").PerformClick()
+                         Ctl(Of Button)(tela, "Btn_Chama_Distrito").PerformClick()
+                         Assert.Same(tela, Application.OpenForms.OfType(Of frmCadastroLograCidade)().Single().Owner)
+                         Assert.Same(tela, Application.OpenForms.OfType(Of frmCadastroLograDistrito)().Single().Owner)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rua_PeloMenu_AchaOuPesquisaBairroEGravaRuaComAsCopias()
+        Dim u = Unico(), idBairro = NovoBairro(u)
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLograRua)()
+                         Dim txtBairro = Ctl(Of TextBox)(tela, "Txt_Id_Bairro")
+                         txtBairro.Text = idBairro
+                         Tecla(txtBairro, Keys.Enter)
+                         Assert.Equal("DIST " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Distrito").Text)
+                         Ctl(Of Button)(tela, "Btn_Limpar_Bairro").PerformClick()
+                         Tecla(txtBairro, Keys.F3)
+                         Escolher("BAIRRO " & u)
+                         Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("Descrição da Rua", closer.Message)
+                         End Using
+                         Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
+                         Ctl(Of TextBox)(tela, "Txt_Cep").Text = "35500-000"
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salva com sucesso", closer.Message)
+                         End Using
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "Txt_Descricao_Bairro").Text)
+                         Assert.False(tela.IsDisposed)
+                     End Sub)
+        Assert.Equal("35500-000|BAIRRO " & u & "|DIST " & u & "|MUN " & u & "|SP", Valor("SELECT CONCAT_WS('|', `cep`, `descricao_bairro`, `descricao_distrito`, `descricao_municipio`, `descricao_uf`) FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "' AND `id_bairro` = " & idBairro & " AND `id_distrito` > 0 AND `id_municipio` > 0"))
+    End Sub
+
+    <Fact>
+    Public Sub Rua_PedidaPorOutraTela_DevolveIdEParametroEFecha()
+        Dim u = Unico(), idBairro = NovoBairro(u)
+        UiThread.Run(Sub()
+                         Dim dono As New TelaQuePedeRua()
+                         dono.Show()
+                         Dim tela As New frmCadastroLograRua("LocalizarEndereco", dono, 1)
+                         tela.Show(dono)
+                         Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
+                         Ctl(Of TextBox)(tela, "Txt_Id_Bairro").Text = idBairro
+                         Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Bairro"), Keys.Enter)
+                         Using New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                         End Using
+                         Assert.True(tela.IsDisposed)
+                         Assert.Equal(New Object() {CInt(Valor("SELECT `id` FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "'")), 1}, dono.Recebido)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TipoDocumento_AtalhosSalvamLocalizamPesquisamEExcluem_NaoNaoDeixaTransacaoAberta()
+        Dim nome = "DOC " & Unico()
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroTipoDocumento)()
+                         Dim txtCodigo = Ctl(Of TextBox)(tela, "txtCodigo"), txtDescricao = Ctl(Of TextBox)(tela, "txtDescricao")
+                         Using closer As New DialogCloser("OK")
+                             Tecla(tela, Keys.Control Or Keys.S)
+                             Assert.Contains("Descrição", closer.Message)
+                         End Using
+                         txtDescricao.Text = nome
+                         Using closer As New DialogCloser("OK")
+                             Tecla(tela, Keys.Control Or Keys.S)
+                             Assert.Contains("gravada com sucesso", closer.Message)
+                         End Using
+                         Dim id = txtCodigo.Text
+                         Assert.Equal(nome, Valor("SELECT `descricao` FROM `tipo_documento` WHERE `id` = " & id))
+                         Tecla(tela, Keys.Control Or Keys.N)
+                         Assert.Equal("", txtDescricao.Text)
+                         txtCodigo.Text = id
+                         Tecla(txtCodigo, Keys.Enter)
+                         Assert.Equal(nome, txtDescricao.Text)
+                         Tecla(tela, Keys.Control Or Keys.N)
+                         Tecla(tela, Keys.Control Or Keys.L)
+                         Escolher(nome)
+                         Assert.Equal(id, txtCodigo.Text)
+                         Using New DialogCloser("No")
+                             Tecla(tela, Keys.Control Or Keys.E)
+                         End Using
+                         Assert.Equal(0, CInt(Valor("SELECT @@in_transaction")))
+                         Using closer As New DialogCloser("Yes")
+                             Tecla(tela, Keys.Control Or Keys.E)
+                             Assert.Contains("excluído com sucesso", closer.Message)
+                         End Using
+                         Assert.Null(Valor("SELECT `id` FROM `tipo_documento` WHERE `id` = " & id))
+                         Tecla(tela, Keys.Escape)
+                         Assert.True(tela.IsDisposed)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LimitesDecFec_ConjuntoSalvaPesquisaEExclui()
+        Dim u = Unico()
+        Assert.True(Executar("INSERT INTO `falcon`.`conjunto_eletrico` (`sigla`, `descricao`) VALUES ('" & u & "', 'CONJ " & u & "')"))
+        Dim idConjunto = CInt(Valor("SELECT `id` FROM `falcon`.`conjunto_eletrico` WHERE `sigla` = '" & u & "'"))
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLimitesDecFec)()
+                         Dim txtConjunto = Ctl(Of TextBox)(tela, "txtcodconjunto"), txtNome = Ctl(Of TextBox)(tela, "txtnomeconjunto")
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "btSalvar")
+                             Assert.Contains("digite o conjunto", closer.Message)
+                         End Using
+                         txtConjunto.Text = idConjunto
+                         Tecla(txtConjunto, Keys.Enter)
+                         Assert.Equal("CONJ " & u, txtNome.Text)
+                         Ctl(Of Button)(tela, "btRemoverContato").PerformClick()
+                         Assert.Equal("", txtNome.Text)
+                         Ctl(Of Button)(tela, "btProcurarConjunto").PerformClick()
+                         Escolher("CONJ " & u)
+                         Assert.Equal(Format(idConjunto, "00000"), txtConjunto.Text)
+                         Ctl(Of ComboBox)(tela, "cmbperiodo").Text = "Mensal"
+                         Ctl(Of TextBox)(tela, "txtDec").Text = "1,5"
+                         Ctl(Of TextBox)(tela, "txtfec").Text = "2,25"
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "btSalvar")
+                             Assert.Contains("gravado com sucesso", closer.Message)
+                         End Using
+                         Dim id = Ctl(Of TextBox)(tela, "txtCodigoControle").Text
+                         Assert.Equal("1.50|2.25|Mensal", Valor("SELECT CONCAT_WS('|', `dec`, `fec`, `periodo`) FROM `dec_fec_limites` WHERE `id` = " & CInt(id)))
+                         Clicar(tela, "btNovo")
+                         Clicar(tela, "btPesquisar")
+                         Escolher("CONJ " & u)
+                         Assert.Equal(id, Ctl(Of TextBox)(tela, "txtCodigoControle").Text)
+                         Assert.Equal("CONJ " & u, txtNome.Text)
+                         Using New DialogCloser("Yes")
+                             Clicar(tela, "btExcluir")
+                         End Using
+                         Assert.Null(Valor("SELECT `id` FROM `dec_fec_limites` WHERE `id` = " & CInt(id)))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LimitesDicFic_NovoLimpaEFecharFecha()
+        UiThread.Run(Sub()
+                         Dim tela = Abrir(Of frmCadastroLimitesDicFic)()
+                         Ctl(Of TextBox)(tela, "txtcodconjunto").Text = "00001"
+                         Ctl(Of TextBox)(tela, "txtDic").Text = "1,00"
+                         Clicar(tela, "btNovo")
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtcodconjunto").Text)
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtDic").Text)
+                         Clicar(tela, "btFechar")
+                         Assert.True(tela.IsDisposed)
+                     End Sub)
+    End Sub
+
+    ''' <summary>Opens the screen from the main window's Cadastros menu; the main window owns it.</summary>
+    Private Shared Function Abrir(Of T As Form)() As T
+        Dim principal As New frmPrincipal()
+        principal.Show()
+        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
+        Dim tela = Application.OpenForms.OfType(Of T)().Single()
+        Assert.Same(principal, tela.Owner)
+        Return tela
+    End Function
+
+    Private Shared Sub Clicar(ByVal tela As Form, ByVal nome As String)
+        tela.Controls.OfType(Of ToolStrip)().Select(Function(t) t.Items(nome)).First(Function(i) i IsNot Nothing).PerformClick()
+    End Sub
+
+    ''' <summary>A key pressed on the control (or on the form, for its KeyPreview handler).</summary>
+    Private Shared Sub Tecla(ByVal controle As Control, ByVal teclas As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {New KeyEventArgs(teclas)})
+    End Sub
+
+    ''' <summary>In the open search dialog: filters by the text, and picks the one row with Enter.</summary>
+    Private Shared Sub Escolher(ByVal filtro As String)
+        Dim dialogo = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
+        Ctl(Of TextBox)(dialogo, "txtFiltro").Text = filtro
+        Ctl(Of Button)(dialogo, "btPesquisar").PerformClick()
+        Dim grade = Ctl(Of DataGridView)(dialogo, "dgvResultado")
+        Assert.Equal(1, grade.Rows.Count)
+        dialogo.ActiveControl = grade
+        Tecla(dialogo, Keys.Enter)
+        Assert.True(dialogo.IsDisposed)
+    End Sub
+
+    Private Shared Function Valor(ByVal sql As String) As Object
+        Dim rs As New ADODB.Recordset
+        Assert.True(Consultar(sql, rs, True, True))
+        Return If(rs.EOF OrElse IsDBNull(rs.Fields(0).Value), Nothing, rs.Fields(0).Value)
+    End Function
+
+    Private Shared Function Unico() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    Private Shared Function NovoMunicipio(ByVal nome As String) As String
+        Assert.True(Executar("INSERT INTO `logra_municipio` (`descricao`, `descricao_uf`) VALUES ('" & nome & "', 'SP')"))
+        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+    End Function
+
+    ''' <summary>A neighbourhood "BAIRRO u" of district "DIST u" of municipality "MUN u" (SP).</summary>
+    Private Shared Function NovoBairro(ByVal u As String) As String
+        Dim idMunicipio = NovoMunicipio("MUN " & u)
+        Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`, `descricao_municipio`, `descricao_uf`) VALUES ('DIST " & u & "', " & idMunicipio & ", 'MUN " & u & "', 'SP')"))
+        Assert.True(Executar("INSERT INTO `logra_bairro` (`descricao`, `id_municipio`, `descricao_municipio`, `id_distrito`, `descricao_distrito`, `descricao_uf`) SELECT 'BAIRRO " & u & "', " & idMunicipio & ", 'MUN " & u & "', LAST_INSERT_ID(), 'DIST " & u & "', 'SP'"))
+        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+    End Function
+End Class
