@@ -255,6 +255,14 @@ CREATE TABLE `uc` (
   `rota`                     INT          NULL,
   `sequencia`                INT          NULL,
   `zlc`                      VARCHAR(50)  NULL,
+  `situacao`                 VARCHAR(50)  NULL,   -- read only (LocalizarUC): 'D…'/'I…' waive the meter
+  `unid_id_fatwin`           INT          NULL,   -- fatwin.uc_faturamento.id
+  `id_medidor`               INT          NULL,   -- the meter columns are read only (LocalizarUC)
+  `numero_medidor`           VARCHAR(50)  NULL,
+  `constante_medidor`        DECIMAL(12,2) NULL,
+  `modelo_medidor`           VARCHAR(255) NULL,
+  `data_instalacao_medidor`  DATE         NULL,
+  `leitura_kwh`              INT          NULL,
   `id_banco`                 INT          NULL,
   `descricao_banco`          VARCHAR(255) NULL,
   `conta_corrente`           VARCHAR(50)  NULL,

@@ -17,7 +17,7 @@ Partial Public Class frmCadastroUC
         Else
             ' A class whose first two characters are "64" also skips the meter requirement. Every
             ' other class requires Txt_Id_Medidor.
-            If Strings.Left(Cmb_Classe.SelectedItem.ToString, 2) <> "64" Then
+            If Strings.Left(Cmb_Classe.Text, 2) <> "64" Then
                 Campos = New Control() {Txt_Id_Consumidor, Txt_Id_Endereco, Txt_Id_Medidor, Cmb_Classe, Cmb_Conjunto}
             Else
                 Campos = New Control() {Txt_Id_Consumidor, Txt_Id_Endereco, Cmb_Classe, Cmb_Conjunto}
@@ -47,9 +47,8 @@ Partial Public Class frmCadastroUC
                 End If
             End If
 
-            ' A grouping method is required only when no grouping UC is given. Non-numeric text in
-            ' Txt_Id_Uc_Agrupamento counts as 0.
-            If IIf(IsNumeric(Txt_Id_Uc_Agrupamento.Text), Txt_Id_Uc_Agrupamento.Text, 0) = 0 And Cmb_Agrupamento.SelectedIndex = -1 Then
+            ' A grouping method is required, with or without a grouping UC.
+            If Cmb_Agrupamento.SelectedIndex = -1 Then
                 MessageBox.Show("Por favor, selecione a forma de agrupamento da fatura!", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Cmb_Agrupamento.Select()
                 Return
@@ -143,7 +142,7 @@ Partial Public Class frmCadastroUC
             ' filter.
             e.SuppressKeyPress = True
             If IIf(IsNumeric(Txt_Id_Endereco.Text), Txt_Id_Endereco.Text, 0) > 0 Then
-                LocalizarEndereco(Txt_Id_Endereco.Text, TipoEndereco.Consumidor)
+                LocalizarEndereco(Txt_Id_Endereco.Text, TipoEndereco.Principal)
             End If
         End If
 
@@ -275,8 +274,8 @@ Partial Public Class frmCadastroUC
     Private Sub Txt_Id_Cnae_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id_Cnae.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
-            If IIf(IsNumeric(Txt_Codigo_Cnae.Text), Txt_Codigo_Cnae.Text, 0) > 0 Then
-                LocalizarCnae(Txt_Codigo_Cnae.Text)
+            If IIf(IsNumeric(Txt_Id_Cnae.Text), Txt_Id_Cnae.Text, 0) > 0 Then
+                LocalizarCnae(Txt_Id_Cnae.Text)
             End If
         End If
 
@@ -286,7 +285,7 @@ Partial Public Class frmCadastroUC
         End If
     End Sub
     Private Sub Txt_Id_Cnae_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id_Cnae.KeyPress
-        SomenteInteger(e.KeyChar, Txt_Codigo_Cnae, False)
+        SomenteInteger(e.KeyChar, Txt_Id_Cnae, False)
     End Sub
 
     Private Sub TextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles _

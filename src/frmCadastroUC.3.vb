@@ -91,11 +91,11 @@ Partial Public Class frmCadastroUC
             sSql = sSql & "  `nome` = '" & SetStringMySql(Txt_Nome.Text, True) & "'"
             sSql = sSql & ", `conjuge_fatura` = " & IIf(Chk_Conjuge_Fatura.Checked, 1, 0)
             ' Class items hold the id in their first 4 characters and the description from
-            ' character 8. Tariff class items use 5 and 10. SelectedItem must not be Nothing here.
+            ' character 8. Tariff class items use 5 and 9. SelectedItem must not be Nothing here.
             sSql = sSql & ", `id_classe` = " & CLng(Microsoft.VisualBasic.Left(Cmb_Classe.SelectedItem.ToString, 4)).ToString()
             sSql = sSql & ", `descricao_classe` = '" & SetStringMySql(Mid(Cmb_Classe.SelectedItem.ToString, 8)) & "'"
             sSql = sSql & ", `id_classe_tarifaria` = " & CLng(Microsoft.VisualBasic.Left(cmb_Classe_Tarifaria.SelectedItem.ToString, 5)).ToString()
-            sSql = sSql & ", `descricao_classe_tar` = '" & SetStringMySql(Mid(cmb_Classe_Tarifaria.SelectedItem.ToString, 10)) & "'"
+            sSql = sSql & ", `descricao_classe_tar` = '" & SetStringMySql(Mid(cmb_Classe_Tarifaria.SelectedItem.ToString, 9)) & "'"
             sSql = sSql & ", `rota` = " & ValorNumericoSql(Txt_Rota.Text, "NULL")
 
             sSql = sSql & ", `sequencia` = " & ValorNumericoSql(Txt_Sequencia.Text, "NULL")
