@@ -341,6 +341,22 @@ CREATE TABLE `uc` (
   KEY (`rota`, `sequencia`)
 ) ENGINE=InnoDB;
 
+-- Meters: the meter search's columns (modPesquisaSimples p7_medidor) and those the UC screens
+-- show; uc.id_medidor names the unit's meter.
+CREATE TABLE `medidor` (
+  `id`              INT NOT NULL AUTO_INCREMENT,
+  `descricao`       VARCHAR(255)  NULL,
+  `numero`          VARCHAR(50)   NULL,
+  `data_fabricacao` DATE          NULL,
+  `marca`           VARCHAR(100)  NULL,
+  `tipo`            VARCHAR(50)   NULL,
+  `modelo`          VARCHAR(255)  NULL,
+  `constante`       DECIMAL(12,2) NULL,
+  `data_instalacao` DATE          NULL,
+  `leitura_kwh`     INT           NULL,   -- last reading
+  PRIMARY KEY (`id`)
+) ENGINE=InnoDB;
+
 CREATE TABLE `atendimento_comercial` (
   `id`                             INT NOT NULL AUTO_INCREMENT,
   `protocolo`                      BIGINT       NULL,

@@ -51,7 +51,7 @@ Partial Public Class frmCadastroUCFaturamento
         End If
 
         If chkEnderecoEntrega.Checked = True Then
-            If cmbAgrupamento.SelectedItem.ToString.ToLower.Contains("correio") = True Then
+            If cmbAgrupamento.Text.ToLower.Contains("correio") = True Then
                 MsgBox("O agrupamento CORREIO não pode ser selecionado quando o endereço de entrega de faturas é igual ao endereço da unidade consumidora!" &
                        vbCrLf & vbCrLf &
                        "Por favor, selecione outra forma de agrupamento.", MsgBoxStyle.Exclamation)
@@ -97,10 +97,11 @@ Partial Public Class frmCadastroUCFaturamento
         Else
             Comando = "INSERT INTO `uc` SET "
             Comando = Comando & "`id_consumidor`             = '" & classPrincipal.SetStringMySql(txtCodigoConsumidor.Text, True) & "', "
+            Comando = Comando & "`id_medidor`                = '" & classPrincipal.SetStringMySql(txtCodigoMedidor.Text, True) & "', "
         End If
         Comando = Comando & "`nome` = '" & classPrincipal.SetStringMySql(txtNome.Text, True) & "', "
         Comando = Comando & "`id_classe`                           = " & Strings.Left(cmbClasse.SelectedItem.ToString(), 4) & ", "
-        Comando = Comando & "`descricao_classe`                    = '" & Strings.Mid(cmbClasse.SelectedItem.ToString(), 8) & "', "
+        Comando = Comando & "`descricao_classe`                    = '" & classPrincipal.SetStringMySql(Strings.Mid(cmbClasse.SelectedItem.ToString(), 8), True) & "', "
 
         If Microsoft.VisualBasic.Strings.Right(cmbGrupo.Text, 1) = "B" Then
             Comando = Comando & "`id_classe_tarifaria`                 = '" & classPrincipal.SetStringMySql(Strings.Left(txtClasseTarifaria.Text, 5), True) & "', "
@@ -112,7 +113,7 @@ Partial Public Class frmCadastroUCFaturamento
 
         If cmbBanco.SelectedIndex >= 0 Then
             Comando = Comando & "`id_banco` = " & Mid(cmbBanco.Text, 1, 5) & ", "
-            Comando = Comando & "`descricao_banco` = '" & Mid(cmbBanco.Text, 9) & "', "
+            Comando = Comando & "`descricao_banco` = '" & classPrincipal.SetStringMySql(Mid(cmbBanco.Text, 9), True) & "', "
             Dim codBanco As Integer = Strings.Left(cmbBanco.SelectedItem.ToString(), 5)
             Dim codBancoDefault As Integer = 0
             Dim nomeBancoDefault As String = ""
@@ -262,6 +263,8 @@ Partial Public Class frmCadastroUCFaturamento
             End If
 
             tsbCancelar.Text = "Fechar"
+        Else
+            Exit Sub
         End If
         If Novo = True Then
             txtCodigo.Text = classPrincipal.GetLastInsertID("uc")
@@ -377,6 +380,159 @@ Partial Public Class frmCadastroUCFaturamento
         Pesquisa.p12ParamOpcional = 1
         Pesquisa.Show(Me)
 
+    End Sub
+
+    ''' <summary>The row of `uc` as LocalizarUC read it, column by column, for the change history.</summary>
+    Private RegistroAnterior As New Dictionary(Of String, String)
+
+    ''' <summary>
+    ''' Loads the unit into the screen, the inverse of Salvar: each column goes to the box named
+    ''' after it (txt or chk and the column, or its alias below) and the combos find their items.
+    ''' The search dialog calls it with the id alone.
+    ''' </summary>
+    Public Sub LocalizarUC(ByVal Id As Double, Optional ByVal pParam As String = "")
+        Dim rs As New ADODB.Recordset
+        Dim strSql As String = "SELECT *, `id` AS `Codigo`, `id` AS `CodigoPrincipal`, `conta_corrente` AS `ContaCorrente`, `cpf_cnpj` AS `CpfCnpj`, " &
+            "CONCAT(LPAD(`id_classe_tarifaria`, 5, '0'), ' - ', `descricao_classe_tar`) AS `ClasseTarifaria`, " &
+            "`id_cnae` AS `IdCnae`, `codigo_cnae` AS `CodigoCnae`, `descricao_cnae` AS `DescricaoCnae`, " &
+            "`id_endereco` AS `CodigoEndereco`, `id_endereco` AS `CodPrincipalEnd`, `cidade` AS `Municipio`, " &
+            "`id_endereco_entrega` AS `CodigoEnderecoEntrega`, `id_endereco_entrega` AS `CodPrincipalEndEntrega`, `endereco_entrega` AS `EnderecoEntrega`, " &
+            "`numero_entrega` AS `NumeroEntrega`, `cep_entrega` AS `CepEntrega`, `complemento_entrega` AS `ComplementoEntrega`, `quadra_entrega` AS `QuadraEntrega`, " &
+            "`lote_entrega` AS `LoteEntrega`, `bairro_entrega` AS `BairroEntrega`, `cidade_entrega` AS `MunicipioEntrega`, `distrito_entrega` AS `DistritoEntrega`, `uf_entrega` AS `UfEntrega`, " &
+            "`demanda_contratada` AS `DemandaContratada`, `demanda_contratada_ponta` AS `DemandaPonta`, `demanda_contratada_fp` AS `DemandaFP`, `unid_id_fatwin` AS `UnidIdFatwin`, " &
+            "`aparelho_saude` AS `AparelhoSaude`, `pagamento_governo` AS `PagamentoGoverno`, `vip_comercial` AS `VipComercial`, `vip_tecnico` AS `VipTecnico`, " &
+            "`vencimento_prox_mes` AS `VencimentoProxMes`, `pagamento_duvidoso` AS `PagamentoDuvidoso`, `isento_iluminacao` AS `IsentoIluminacao`, `aliquota_diferente` AS `AliquotaDiferente` " &
+            "FROM `uc` WHERE `id` = " & Id
+        If Not classMySQL.Consultar(strSql, rs, True, True) OrElse rs.EOF Then Exit Sub
+        Dim Texto = Function(Campo As String) Convert.ToString(rs.Fields(Campo).Value)
+        ' A one-letter code is the index of its item: "AB" for Grupo A and Grupo B.
+        Dim Indice = Function(Letras As String, Campo As String) If(Texto(Campo) = "", -1, Letras.IndexOf(Texto(Campo)))
+
+        LimparForm(Me)
+        ' The person type sets the CPF/CNPJ mask before the number is written.
+        txtTipoPessoa.Text = If(Texto("tipo") = "F", "Pessoa Física", "Pessoa Jurídica")
+        lblCpfCnpj.Text = If(Texto("tipo") = "F", "CPF:", "CNPJ:")
+        txtCpfCnpj.Mask = If(Texto("tipo") = "F", "###,###,###-##", "##,###,###/####-##")
+        ' The class and the bank come before the boxes, whose values their handlers would replace.
+        cmbGrupo.SelectedIndex = Indice("AB", "grupo")
+        cmbClasse.SelectedIndex = cmbClasse.FindString(Format(Val(Texto("id_classe")), "0000") & " - ")
+        cmbBanco.SelectedIndex = cmbBanco.FindString(Format(Val(Texto("id_banco")), "00000") & " - ")
+        modPrincipal.PreencheCamposCadastro(Me, rs)
+        If Not IsDBNull(rs.Fields("data_cadastro").Value) Then dtpCadastro.Value = rs.Fields("data_cadastro").Value
+        If Not IsDBNull(rs.Fields("data_contrato_demanda").Value) Then dtpDataContrato.Value = rs.Fields("data_contrato_demanda").Value
+        cmbTipoLigacao.SelectedIndex = Indice("AS", "tipo_ligacao")
+        cmbTipoFase.SelectedIndex = Indice("MBT", "tipo_fase")
+        cmbRegiao.SelectedIndex = Indice("UR", "regiao")
+        cmbConjunto.SelectedIndex = cmbConjunto.FindStringExact(Texto("conjunto"))
+        cmbFaseLigacao.SelectedIndex = cmbFaseLigacao.FindStringExact(Texto("fase_ligacao"))
+        cmbTensao.SelectedIndex = cmbTensao.FindStringExact(Texto("tensao"))
+        cmbAgrupamento.SelectedIndex = cmbAgrupamento.FindString(Format(Val(Texto("id_agrupamento")), "00000") & " - ")
+        LocalizarConsumidor(Val(Texto("id_consumidor")))
+        LocalizarUCAgrupamento(Val(Texto("id_uc_agrupamento")))
+        LocalizarMedidor(Val(Texto("id_medidor")))
+
+        RegistroAnterior = Enumerable.Range(0, rs.Fields.Count).ToDictionary(Function(i) rs.Fields(i).Name, Function(i) Convert.ToString(rs.Fields(i).Value))
+        ModoNovo(False)
+    End Sub
+
+    ''' <summary>
+    ''' Appends to the unit's history who changed it and when, and each column that differs from
+    ''' the row LocalizarUC read, as "`campo` de: `antes` para: `depois`|".
+    ''' </summary>
+    Private Sub GravarHistorico(ByVal Id As Integer)
+        Dim rs As New ADODB.Recordset
+        Dim strAlteracoes As String = ""
+        If Not classMySQL.Consultar("SELECT * FROM `uc` WHERE `id` = " & Id, rs, True, True) OrElse rs.EOF Then Exit Sub
+        For i As Integer = 0 To rs.Fields.Count - 1
+            Dim Campo As String = rs.Fields(i).Name, Valor As String = Convert.ToString(rs.Fields(i).Value)
+            If Campo <> "data_hora_usuario" And Campo <> "historico" AndAlso RegistroAnterior.ContainsKey(Campo) AndAlso RegistroAnterior(Campo) <> Valor Then
+                strAlteracoes &= "`" & Campo & "` de: `" & RegistroAnterior(Campo) & "` para: `" & Valor & "`|"
+            End If
+        Next
+        If strAlteracoes = "" Then Exit Sub
+        strAlteracoes = txtHistorico.Text & vbNewLine & "Alterado por: `" & Format(usuario.id, "000000") & " - " & usuario.nome & "` em: `" & Format(GetDataHoraMySQL, "dd/MM/yyyy HH:mm:ss") & "`" & vbNewLine & strAlteracoes
+        classMySQL.Executar("UPDATE `uc` SET `historico` = '" & SetStringMySql(strAlteracoes) & "' WHERE `id` = " & Id, True, True, 0)
+    End Sub
+
+    ''' <summary>
+    ''' A new unit takes its consumer and meter here (Salvar writes them on insert only); a
+    ''' loaded one keeps them.
+    ''' </summary>
+    Private Sub ModoNovo(ByVal blnNovo As Boolean)
+        For Each Botao As Button In {btnPesquisarConsumidor, btnLimpaConsumidor, btnLocalizarMedidor, btnLimparFormMedidor}
+            Botao.Enabled = blnNovo
+        Next
+        btnLocalizarMedidor.Visible = blnNovo
+        btnLimparFormMedidor.Visible = blnNovo
+        txtCodigoConsumidor.ReadOnly = Not blnNovo
+        txtCodigoMedidor.ReadOnly = Not blnNovo
+    End Sub
+
+    ''' <summary>Puts the row of strSql into the boxes named after its columns; False when there is none.</summary>
+    Private Function Preencher(ByVal strSql As String) As Boolean
+        Dim rs As New ADODB.Recordset
+        If Not classMySQL.Consultar(strSql, rs, True, True) OrElse rs.EOF Then Return False
+        modPrincipal.PreencheCamposCadastro(Me, rs)
+        Return True
+    End Function
+
+    ''' <summary>The street of the unit's address (0) or of the bills' (1), as the searches hand it back.</summary>
+    Public Sub LocalizarEndereco(ByVal Id As Integer, ByVal Tipo As TipoEndereco)
+        Dim s As String = If(Tipo = TipoEndereco.Entrega, "Entrega", "")
+        Preencher("SELECT `id` AS `CodigoEndereco" & s & "`, `id` AS `CodPrincipalEnd" & s & "`, `descricao` AS `Endereco" & s & "`, `descricao_municipio` AS `Municipio" & s & "`, " &
+                  "`descricao_bairro` AS `Bairro" & s & "`, `descricao_distrito` AS `Distrito" & s & "`, `descricao_uf` AS `Uf" & s & "`, `cep` AS `Cep" & s & "` FROM `logra_rua` WHERE `id` = " & Id)
+    End Sub
+
+    ''' <summary>Only the CNAE rows whose controle is 'Usuario'; another code leaves the boxes empty.</summary>
+    Public Sub LocalizarCnae(ByVal Id As Integer)
+        txtIdCnae.Clear()
+        txtCodigoCnae.Clear()
+        txtDescricaoCnae.Clear()
+        Preencher("SELECT `id` AS `IdCnae`, `codigo` AS `CodigoCnae`, `descricao` AS `DescricaoCnae` FROM `cnae` WHERE `controle` = 'Usuario' AND `id` = " & Id)
+    End Sub
+
+    Public Sub LocalizarMedidor(ByVal Id As Integer)
+        LimparForm(gbxMedidor)
+        txtDataInstalacaoMedidor.Clear()
+        Preencher("SELECT `id` AS `CodigoMedidor`, `numero` AS `NumeroMedidor`, `constante` AS `ConstanteMedidor`, `modelo` AS `ModeloMedidor`, " &
+                  "DATE_FORMAT(`data_instalacao`, '%d/%m/%Y') AS `DataInstalacaoMedidor`, `leitura_kwh` AS `LeiturakWh` FROM `medidor` WHERE `id` = " & Id)
+    End Sub
+
+    ''' <summary>The unit whose bill takes this one's; an unknown code leaves the boxes empty.</summary>
+    Public Sub LocalizarUCAgrupamento(ByVal Id As Integer)
+        LimparForm(gbxAgrupamento)
+        Preencher("SELECT `id` AS `CodigoUCAgrupamento`, `id` AS `CodPrincipalAgrupa`, `nome` AS `NomeUCAgrupamento`, " &
+                  "IFNULL(`rota`, 0) AS `RotaUCAgrupamento`, IFNULL(`sequencia`, 0) AS `SequenciaUCAgrupamento` FROM `uc` WHERE `id` = " & Id)
+    End Sub
+
+    ''' <summary>The route's unit whose place in the route this one takes.</summary>
+    Public Sub LocalizarSequencia(ByVal Id As Double)
+        txtSequencia.Text = Convert.ToString(GetValorCampoTabela("`sequencia`", "`uc`", "`id` = " & Id, "", False, ""))
+    End Sub
+
+    ''' <summary>Fills the combo with the first column of the rows of strSql.</summary>
+    Private Sub CarregaLista(ByVal cmb As ComboBox, ByVal strSql As String)
+        Dim rs As New ADODB.Recordset
+        cmb.Items.Clear()
+        If Not classMySQL.Consultar(strSql, rs, True, True) Then Exit Sub
+        Do Until rs.EOF
+            cmb.Items.Add(Convert.ToString(rs.Fields(0).Value))
+            rs.MoveNext()
+        Loop
+    End Sub
+
+    Private Sub CarregaComboConjunto()
+        CarregaLista(cmbConjunto, "SELECT `codigo` FROM `conjunto` ORDER BY `id`")
+        If cmbConjunto.Items.Count > 0 Then cmbConjunto.SelectedIndex = 0
+    End Sub
+
+    Private Sub CarregaComboTensao()
+        CarregaLista(cmbTensao, "SELECT `tensao` FROM `tensao` ORDER BY `id`")
+    End Sub
+
+    ''' <summary>"NNNNN - descrição", as Salvar reads the grouping; none is chosen.</summary>
+    Private Sub CarregaComboAgrupamento()
+        CarregaLista(cmbAgrupamento, "SELECT CONCAT(LPAD(`id`, 5, '0'), ' - ', IFNULL(`descricao`, '')) FROM `agrupamento` ORDER BY `id`")
     End Sub
 
 End Class
