@@ -30,6 +30,7 @@ Partial Public Class frmCadastroUC
 
         If strMensagem.Length > 0 Then
             MessageBox.Show(strMensagem, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
         Else
             ' The tax ID is validated only for these two exact type texts. Any other value in
             ' Txt_Tipo skips both checks.
@@ -90,7 +91,6 @@ Partial Public Class frmCadastroUC
             End If
         End If
 
-        ' Salvar is called after the whole If block, outside both of its branches.
         Salvar()
     End Sub
 
