@@ -12,8 +12,8 @@ Public Class frmAguarde
         lblMensagem.Text = mensagem
     End Sub
 
-    Protected Overrides Sub OnVisibleChanged(ByVal e As System.EventArgs)
-        MyBase.OnVisibleChanged(e)
-        If Me.Visible Then Me.Refresh()
+    Public Shadows Sub Show(ByVal owner As IWin32Window)
+        MyBase.Show(owner)
+        Application.DoEvents()
     End Sub
 End Class

@@ -32,7 +32,7 @@ if ! mariadb-admin --no-defaults --socket="$SOCK" -uroot ping >/dev/null 2>&1; t
     sleep 0.1
   done
 fi
-SQL="mariadb --no-defaults --socket=$SOCK -uroot"
+SQL="mariadb --no-defaults --default-character-set=utf8mb4 --socket=$SOCK -uroot"
 $SQL -e "CREATE USER IF NOT EXISTS 'cadastro'@'127.0.0.1' IDENTIFIED BY 'cadastro';
   CREATE USER IF NOT EXISTS 'cadastro'@'localhost' IDENTIFIED BY 'cadastro';
   GRANT ALL PRIVILEGES ON *.* TO 'cadastro'@'127.0.0.1';
