@@ -128,6 +128,20 @@ Public Class UCFaturamentoTests
     End Sub
 
     <Fact>
+    Public Sub Imprimir_MostraOContratoDaUC_SemUCAvisa()
+        UiThread.Run(Sub()
+                         Dim tela = AbrirComAUC()
+                         Using closer As New DialogCloser("OK")
+                             Tecla(tela, Keys.Control Or Keys.P)
+                             Clicar(tela, "tsbNovo")
+                             Clicar(tela, "tsbImprimir")
+                             Assert.Equal({"Contrato de Ligação", strTituloMensagem}, closer.Captions)
+                             Assert.Contains("Selecione uma UC", closer.Messages(1))
+                         End Using
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SalvarSemCamposObrigatorios_AvisaENaoGrava()
         UiThread.Run(Sub()
                          Dim tela = Abrir()
