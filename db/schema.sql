@@ -415,6 +415,26 @@ CREATE TABLE `carga_equipamento` (
   PRIMARY KEY (`id`)
 ) ENGINE=InnoDB;
 
+-- The load surveys of a UC and the equipment each found, read by the installed-load report
+-- (Relatorio.UI.modImpressao.ImprimeCargaInstalada); potencia of carga_equipamento is in W.
+CREATE TABLE `carga` (
+  `id`          INT NOT NULL AUTO_INCREMENT,
+  `id_uc`       INT          NULL,
+  `data`        DATE         NULL,
+  `responsavel` VARCHAR(255) NULL,
+  PRIMARY KEY (`id`),
+  KEY (`id_uc`)
+) ENGINE=InnoDB;
+
+CREATE TABLE `carga_item` (
+  `id`                   INT NOT NULL AUTO_INCREMENT,
+  `id_carga`             INT NULL,
+  `id_carga_equipamento` INT NULL,
+  `quantidade`           INT NOT NULL DEFAULT 1,
+  PRIMARY KEY (`id`),
+  KEY (`id_carga`)
+) ENGINE=InnoDB;
+
 CREATE TABLE `carga_motivo` (
   `id`        INT NOT NULL AUTO_INCREMENT,
   `descricao` VARCHAR(255) NULL,

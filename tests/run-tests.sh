@@ -24,6 +24,7 @@ for i in $(seq 1 50); do [ -S "/tmp/.X11-unix/X$DISPLAY_NUM" ] && break; sleep 0
 export DISPLAY=":$DISPLAY_NUM"
 
 db/start-mariadb.sh "$DBDIR" "$CADASTRO_DB_PORTA" || exit 3
+Relatorio.UI/start-printer.sh || exit 4
 
 RUNNER=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 mono --debug "$RUNNER" tests/bin/Release/net48/CadastroTests.dll -parallel none -noshadow -xml "$DBDIR/results.xml" "$@"
