@@ -11,7 +11,7 @@ Public Module modImpressao
     ''' </summary>
     Public Sub ImprimirContratoNovaLigacao(ByVal pFormulario As Form, ByVal pImprimirDireto As Boolean, ByVal pIdUc As Integer, ByVal pTabelaUc As String, ByVal pTabelaConsumidor As String)
         Dim rs As ADODB.Recordset = Ler("SELECT LPAD(u.`id`, 5, '0') AS `uc`, c.`nome`, c.`cpf_cnpj`, c.`rg`, " &
-                                        "CONCAT_WS(', ', c.`endereco`, c.`numero`, c.`bairro`, c.`municipio`, c.`uf`, c.`cep`) AS `endereco_consumidor`, " &
+                                        "CONCAT_WS(', ', c.`endereco`, c.`numero`, c.`bairro`, c.`municipio`, c.`uf`, c.`cep`) AS `endereco`, " &
                                         "CONCAT_WS(', ', u.`endereco`, u.`numero`, u.`complemento`, u.`bairro`, u.`cidade`, u.`uf`, u.`cep`) AS `endereco_uc`, " &
                                         "u.`descricao_classe`, u.`grupo`, u.`tensao`, u.`cidade` " &
                                         "FROM `" & pTabelaUc & "` u INNER JOIN `" & pTabelaConsumidor & "` c ON c.`id` = u.`id_consumidor` " &
@@ -20,10 +20,8 @@ Public Module modImpressao
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Contrato de Ligação")
-        doc.Linhas.AddRange({"Consumidor: " & rs!nome.ToString,
-                             "CPF/CNPJ: " & rs!cpf_cnpj.ToString & "    RG: " & rs!rg.ToString,
-                             "Endereço: " & rs!endereco_consumidor.ToString,
-                             "",
+        doc.Linhas.AddRange(Identificacao("Consumidor", rs))
+        doc.Linhas.AddRange({"",
                              "Unidade consumidora: " & rs!uc.ToString,
                              "Endereço da ligação: " & rs!endereco_uc.ToString,
                              "Classe: " & rs!descricao_classe.ToString & "    Grupo: " & rs!grupo.ToString & "    Tensão: " & rs!tensao.ToString,
@@ -41,15 +39,15 @@ Public Module modImpressao
     ''' saved on the UC. pImprimirDireto: every caller passes False, the preview.
     ''' </summary>
     Public Sub ImprimirAutorizacaoDebito(ByVal pTabelaUc As String, ByVal pIdUc As String, ByVal pFormulario As Form, ByVal pImprimirDireto As Boolean)
-        Dim rs As ADODB.Recordset = Ler("SELECT LPAD(`id`, 5, '0') AS `uc`, `nome`, `cpf_cnpj`, `id_banco`, `descricao_banco`, `agencia`, `conta_corrente`, `cidade` " &
+        Dim rs As ADODB.Recordset = Ler("SELECT LPAD(`id`, 5, '0') AS `uc`, `nome`, `cpf_cnpj`, `rg`, " &
+                                        "CONCAT_WS(', ', `endereco`, `numero`, `complemento`, `bairro`, `cidade`, `uf`, `cep`) AS `endereco`, `id_banco`, `descricao_banco`, `agencia`, `conta_corrente`, `cidade` " &
                                         "FROM `" & pTabelaUc & "` WHERE `id` = " & Val(pIdUc),
                                         "Unidade consumidora " & pIdUc & " não encontrada!")
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Autorização para Débito em Conta Corrente")
-        doc.Linhas.AddRange({"Titular: " & rs!nome.ToString,
-                             "CPF/CNPJ: " & rs!cpf_cnpj.ToString,
-                             "Unidade consumidora: " & rs!uc.ToString,
+        doc.Linhas.AddRange(Identificacao("Titular", rs))
+        doc.Linhas.AddRange({"Unidade consumidora: " & rs!uc.ToString,
                              "Banco: " & rs!id_banco.ToString & " - " & rs!descricao_banco.ToString,
                              "Agência: " & rs!agencia.ToString & "    Conta corrente: " & rs!conta_corrente.ToString,
                              "",
@@ -98,17 +96,15 @@ Public Module modImpressao
     ''' <summary>The consumer's term of adhesion to receiving the UC's bills and documents by e-mail.</summary>
     Public Sub ImprimirTermoAdesaoRecebimentoDocumentoMeioEletronico(ByVal pFormulario As Form, ByVal pIdConsumidor As String, ByVal pIdUc As String)
         Dim rs As ADODB.Recordset = Ler("SELECT c.`nome`, c.`cpf_cnpj`, c.`rg`, LPAD(u.`id`, 5, '0') AS `uc`, " &
-                                        "CONCAT_WS(', ', u.`endereco`, u.`numero`, u.`complemento`, u.`bairro`, u.`cidade`, u.`uf`) AS `endereco`, " &
+                                        "CONCAT_WS(', ', c.`endereco`, c.`numero`, c.`bairro`, c.`municipio`, c.`uf`, c.`cep`) AS `endereco`, " &
                                         "u.`email_alternativo`, u.`cidade` " &
                                         "FROM `consumidor` c INNER JOIN `uc` u ON u.`id` = " & Val(pIdUc) & " WHERE c.`id` = " & Val(pIdConsumidor),
                                         "Consumidor " & pIdConsumidor & " ou unidade consumidora " & pIdUc & " não encontrados!")
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Termo de Adesão ao Recebimento de Documentos por Meio Eletrônico")
-        doc.Linhas.AddRange({"Consumidor: " & rs!nome.ToString,
-                             "CPF/CNPJ: " & rs!cpf_cnpj.ToString & "    RG: " & rs!rg.ToString,
-                             "Unidade consumidora: " & rs!uc.ToString,
-                             "Endereço: " & rs!endereco.ToString,
+        doc.Linhas.AddRange(Identificacao("Consumidor", rs))
+        doc.Linhas.AddRange({"Unidade consumidora: " & rs!uc.ToString,
                              "E-mail: " & rs!email_alternativo.ToString,
                              "",
                              "O consumidor acima identificado adere ao recebimento da fatura de energia elétrica e dos " &
@@ -127,10 +123,8 @@ Public Module modImpressao
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Termo de Consentimento para Tratamento de Dados Pessoais (LGPD)")
-        doc.Linhas.AddRange({"Titular dos dados: " & rs!nome.ToString,
-                             "CPF/CNPJ: " & rs!cpf_cnpj.ToString & "    RG: " & rs!rg.ToString,
-                             "Endereço: " & rs!endereco.ToString,
-                             "",
+        doc.Linhas.AddRange(Identificacao("Titular dos dados", rs))
+        doc.Linhas.AddRange({"",
                              "Nos termos da Lei nº 13.709/2018 (Lei Geral de Proteção de Dados Pessoais), o titular acima " &
                              "identificado consente que a distribuidora trate os dados pessoais deste cadastro para a " &
                              "prestação do serviço de energia elétrica, o faturamento, a cobrança e o cumprimento das " &
@@ -151,6 +145,11 @@ Public Module modImpressao
             Return Nothing
         End If
         Return rs
+    End Function
+
+    ''' <summary>The lines that name the person of the row: strQuem, CPF/CNPJ and RG, address.</summary>
+    Private Function Identificacao(ByVal strQuem As String, ByVal rs As ADODB.Recordset) As String()
+        Return {strQuem & ": " & rs!nome.ToString, "CPF/CNPJ: " & rs!cpf_cnpj.ToString & "    RG: " & rs!rg.ToString, "Endereço: " & rs!endereco.ToString}
     End Function
 
     ''' <summary>The place and date and the signature line of strQuem.</summary>
