@@ -19,143 +19,74 @@ Partial Public Class frmCadastroUC
         Dim rsLocalizar = New ADODB.Recordset
 
         Try
-            If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = " & Id_Uc, rsLocalizar, True, True) Then
-                With rsLocalizar
-                    If .State = 1 Then
-                        If .RecordCount > 0 Then
-                            ' A NULL column reads as an empty text; a flag box is ticked only by 1.
-                            Dim Texto = Function(campo As String) CStr(IIf(IsDBNull(rsLocalizar.Fields(campo).Value), "", rsLocalizar.Fields(campo).Value))
-                            Dim Numero = Function(campo As String) CLng(Val(Texto(campo)))
+            ' An id with no row leaves the screen as it was.
+            If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = " & Id_Uc, rsLocalizar, True, True) AndAlso rsLocalizar.RecordCount > 0 Then
+                ' A NULL column reads as an empty text; a flag box is ticked only by 1.
+                Dim Texto = Function(campo As String) CStr(IIf(IsDBNull(rsLocalizar.Fields(campo).Value), "", rsLocalizar.Fields(campo).Value))
+                Dim Numero = Function(campo As String) CLng(Val(Texto(campo)))
 
-                            Txt_Id.Text = Id_Uc
-                            Txt_Principal_Id.Text = Txt_Id.Text
-                            LocalizarConsumidor(Numero("id_consumidor"))
-                            Txt_Nome.Text = Texto("nome")
-                            Txt_Situacao.Text = Texto("situacao")
-                            Txt_Zlc.Text = Texto("zlc")
+                Txt_Id.Text = Id_Uc
+                Txt_Principal_Id.Text = Txt_Id.Text
+                LocalizarConsumidor(Numero("id_consumidor"))
 
-                            ' The group comes first: it loads the tariff classes that the class then picks from.
-                            Cmb_Grupo.SelectedIndex = IIf(Texto("grupo") = "A", 0, 1)
-                            Cmb_Classe.SelectedIndex = Cmb_Classe.FindString(Format(Numero("id_classe"), "0000") & " - ")
-                            cmb_Classe_Tarifaria.SelectedIndex = cmb_Classe_Tarifaria.FindString(Format(Numero("id_classe_tarifaria"), "00000") & " - ")
-                            Txt_Rota.Text = Texto("rota")
-                            Txt_Sequencia.Text = Texto("sequencia")
+                ' The group comes first: it loads the tariff classes that the class then picks from.
+                ' The bank clears agency and account when it is the default one, so they come after.
+                Cmb_Grupo.SelectedIndex = IIf(Texto("grupo") = "A", 0, 1)
+                Cmb_Classe.SelectedIndex = Cmb_Classe.FindString(Format(Numero("id_classe"), "0000") & " - ")
+                cmb_Classe_Tarifaria.SelectedIndex = cmb_Classe_Tarifaria.FindString(Format(Numero("id_classe_tarifaria"), "00000") & " - ")
+                Cmb_Banco.SelectedIndex = Cmb_Banco.FindString(Format(Numero("id_banco"), "00000") & " - ")
+                Cmb_Tipo_Ligacao.SelectedIndex = IIf(Texto("tipo_ligacao") = "A", 0, 1)
+                Cmb_Tipo_Fase.SelectedIndex = IIf(Texto("tipo_fase") = "M", 0, IIf(Texto("tipo_fase") = "B", 1, 2))
+                Cmb_Regiao.SelectedIndex = IIf(Texto("regiao") = "U", 0, 1)
+                Cmb_Conjunto.SelectedIndex = Cmb_Conjunto.FindStringExact(Texto("conjunto"))
+                Cmb_Fase_Ligacao.SelectedIndex = Cmb_Fase_Ligacao.FindStringExact(Texto("fase_ligacao"))
+                Cmb_Tensao.SelectedIndex = Cmb_Tensao.FindStringExact(Texto("tensao"))
+                Cmb_Agrupamento.SelectedIndex = Cmb_Agrupamento.FindString(Format(Numero("id_agrupamento"), "00000") & " - ")
+                ' The person type sets the CPF/CNPJ mask before the number is written.
+                Campos_Pessoa_Fisica_Juridica(Texto("tipo"))
 
-                            Cmb_Banco.SelectedIndex = Cmb_Banco.FindString(Format(Numero("id_banco"), "00000") & " - ")
-                            Txt_Agencia.Text = Texto("agencia")
-                            Txt_Conta_Corrente.Text = Texto("conta_corrente")
-                            Txt_Perdas.Text = Texto("perdas")
-                            If Not IsDBNull(.Fields("data_cadastro").Value) Then Dtp_Data_Cadastro.Value = .Fields("data_cadastro").Value
+                ' Each of these columns shows in the box named Txt_ and the column (any case).
+                For Each coluna In {"nome", "situacao", "zlc", "rota", "sequencia", "agencia", "conta_corrente", "perdas", "cpf_cnpj", "ie", "rg",
+                                    "id_cnae", "codigo_cnae", "descricao_cnae", "registro_imovel", "numero_caixa",
+                                    "id_endereco", "endereco", "numero", "cep", "complemento", "quadra", "lote", "bairro", "cidade", "distrito", "uf",
+                                    "id_endereco_entrega", "endereco_entrega", "numero_entrega", "cep_entrega", "complemento_entrega", "quadra_entrega",
+                                    "lote_entrega", "bairro_entrega", "cidade_entrega", "distrito_entrega", "uf_entrega",
+                                    "demanda_contratada", "demanda_contratada_ponta", "demanda_contratada_fp", "telefone", "fax", "celular",
+                                    "id_medidor", "numero_medidor", "constante_medidor", "modelo_medidor", "data_instalacao_medidor", "leitura_kwh",
+                                    "historico", "unid_id_fatwin"}
+                    Controls.Find("Txt_" & coluna, True)(0).Text = Texto(coluna)
+                Next
+                Txt_Principal_Id_Endereco.Text = Texto("id_endereco")
+                Txt_Principal_Id_Endereco_Entrega.Text = Texto("id_endereco_entrega")
+                If Not IsDBNull(rsLocalizar.Fields("data_cadastro").Value) Then Dtp_Data_Cadastro.Value = rsLocalizar.Fields("data_cadastro").Value
+                If Not IsDBNull(rsLocalizar.Fields("data_contrato_demanda").Value) Then Dtp_Data_Contrato_Demanda.Value = rsLocalizar.Fields("data_contrato_demanda").Value
 
-                            ' The person type sets the mask before the CPF/CNPJ is written.
-                            Campos_Pessoa_Fisica_Juridica(Texto("tipo"))
-                            Chk_Conjuge_Fatura.Checked = Texto("conjuge_fatura") = "1"
-                            Txt_Cpf_Cnpj.Text = Texto("cpf_cnpj")
-                            Txt_Ie.Text = Texto("ie")
-                            Txt_Rg.Text = Texto("rg")
+                If Numero("id_uc_agrupamento") > 0 Then
+                    LocalizarUCagrupa(Numero("id_uc_agrupamento"))
+                Else
+                    LimpaAgrupamento()
+                End If
 
-                            Txt_Id_Cnae.Text = Texto("id_cnae")
-                            Txt_Codigo_Cnae.Text = Texto("codigo_cnae")
-                            Txt_Descricao_Cnae.Text = Texto("descricao_cnae")
+                ' Each of these boxes stands for the column of its name (Chk_Vip_Tecnico: vip_tecnico).
+                For Each chk In {Chk_Conjuge_Fatura, Chk_Aparelho_Saude, Chk_Pagamento_Governo, Chk_Vip_Comercial, Chk_Vip_Tecnico, Chk_QH, Chk_Vencimento_Prox_Mes, Chk_Pagamento_Duvidoso, Chk_Isento_Iluminacao, Chk_Aliquota_Diferente}
+                    chk.Checked = Texto(chk.Name.Substring(4).ToLower) = "1"
+                Next
+                Chk_Bloqueo_Transferencia.Checked = Texto("bloquear_transferencia") = "1"
+                chkIsentoCorrerio.Checked = Texto("isento_taxa_correio") = "1"
+                ' The boxes enable their fields first; the measurement type is stored as index + 1.
+                chkSorteioAneel.Checked = Texto("sorteio_aneel") = "1"
+                Cmb_TipoMedicao.SelectedIndex = IIf(chkSorteioAneel.Checked, Numero("id_tipo_medicao_aparelho") - 1, -1)
+                chkEmailAlternativo.Checked = Not IsDBNull(rsLocalizar.Fields("email_alternativo").Value)
+                Txt_EmailAlternativo.Text = Texto("email_alternativo")
+                If Utilizar_fatwin = "S" Then Parametros_Faturamento(Numero("unid_id_fatwin"))
 
-                            Txt_Principal_Id_Endereco.Text = Texto("id_endereco")
-                            Txt_Id_Endereco.Text = Txt_Principal_Id_Endereco.Text
-                            Txt_Endereco.Text = Texto("endereco")
-                            Txt_Numero.Text = Texto("numero")
-                            Txt_Cep.Text = Texto("cep")
-                            Txt_Complemento.Text = Texto("complemento")
-                            Txt_Quadra.Text = Texto("quadra")
-                            Txt_Lote.Text = Texto("lote")
-                            Txt_Bairro.Text = Texto("bairro")
-                            Txt_Cidade.Text = Texto("cidade")
-                            Txt_Distrito.Text = Texto("distrito")
-                            Txt_Uf.Text = Texto("uf")
-                            Txt_Registro_Imovel.Text = Texto("registro_imovel")
-                            Txt_Numero_Caixa.Text = Texto("numero_caixa")
-
-                            Txt_Principal_Id_Endereco_Entrega.Text = Texto("id_endereco_entrega")
-                            Txt_Id_Endereco_Entrega.Text = Txt_Principal_Id_Endereco_Entrega.Text
-                            Txt_Endereco_Entrega.Text = Texto("endereco_entrega")
-                            Txt_Numero_Entrega.Text = Texto("numero_entrega")
-                            Txt_Cep_Entrega.Text = Texto("cep_entrega")
-                            Txt_Complemento_Entrega.Text = Texto("complemento_entrega")
-                            Txt_Quadra_Entrega.Text = Texto("quadra_entrega")
-                            Txt_Lote_Entrega.Text = Texto("lote_entrega")
-                            Txt_Bairro_Entrega.Text = Texto("bairro_entrega")
-                            Txt_Cidade_Entrega.Text = Texto("cidade_entrega")
-                            Txt_Distrito_Entrega.Text = Texto("distrito_entrega")
-                            Txt_Uf_Entrega.Text = Texto("uf_entrega")
-
-                            Txt_Demanda_Contratada.Text = Texto("demanda_contratada")
-                            Txt_Demanda_Contratada_Ponta.Text = Texto("demanda_contratada_ponta")
-                            Txt_Demanda_Contratada_Fp.Text = Texto("demanda_contratada_fp")
-                            If Not IsDBNull(.Fields("data_contrato_demanda").Value) Then Dtp_Data_Contrato_Demanda.Value = .Fields("data_contrato_demanda").Value
-                            Txt_Telefone.Text = Texto("telefone")
-                            Txt_Fax.Text = Texto("fax")
-                            Txt_Celular.Text = Texto("celular")
-
-                            Cmb_Tipo_Ligacao.SelectedIndex = IIf(Texto("tipo_ligacao") = "A", 0, 1)
-                            Cmb_Tipo_Fase.SelectedIndex = IIf(Texto("tipo_fase") = "M", 0, IIf(Texto("tipo_fase") = "B", 1, 2))
-                            Cmb_Regiao.SelectedIndex = IIf(Texto("regiao") = "U", 0, 1)
-                            Cmb_Conjunto.SelectedIndex = Cmb_Conjunto.FindStringExact(Texto("conjunto"))
-                            Cmb_Fase_Ligacao.SelectedIndex = Cmb_Fase_Ligacao.FindStringExact(Texto("fase_ligacao"))
-                            Cmb_Tensao.SelectedIndex = Cmb_Tensao.FindStringExact(Texto("tensao"))
-
-                            Cmb_Agrupamento.SelectedIndex = Cmb_Agrupamento.FindString(Format(Numero("id_agrupamento"), "00000") & " - ")
-                            If Numero("id_uc_agrupamento") > 0 Then
-                                LocalizarUCagrupa(Numero("id_uc_agrupamento"))
-                            Else
-                                LimpaAgrupamento()
-                            End If
-
-                            Chk_Aparelho_Saude.Checked = Texto("aparelho_saude") = "1"
-                            Chk_Pagamento_Governo.Checked = Texto("pagamento_governo") = "1"
-                            Chk_Vip_Comercial.Checked = Texto("vip_comercial") = "1"
-                            Chk_Vip_Tecnico.Checked = Texto("vip_tecnico") = "1"
-                            Chk_QH.Checked = Texto("qh") = "1"
-                            Chk_Vencimento_Prox_Mes.Checked = Texto("vencimento_prox_mes") = "1"
-                            Chk_Pagamento_Duvidoso.Checked = Texto("pagamento_duvidoso") = "1"
-                            Chk_Isento_Iluminacao.Checked = Texto("isento_iluminacao") = "1"
-                            Chk_Aliquota_Diferente.Checked = Texto("aliquota_diferente") = "1"
-                            Chk_Bloqueo_Transferencia.Checked = Texto("bloquear_transferencia") = "1"
-                            chkIsentoCorrerio.Checked = Texto("isento_taxa_correio") = "1"
-                            ' The boxes enable their fields first; the measurement type is stored as index + 1.
-                            chkSorteioAneel.Checked = Texto("sorteio_aneel") = "1"
-                            Cmb_TipoMedicao.SelectedIndex = IIf(chkSorteioAneel.Checked, Numero("id_tipo_medicao_aparelho") - 1, -1)
-                            chkEmailAlternativo.Checked = Not IsDBNull(.Fields("email_alternativo").Value)
-                            Txt_EmailAlternativo.Text = Texto("email_alternativo")
-
-                            Txt_Id_Medidor.Text = Texto("id_medidor")
-                            Txt_Numero_Medidor.Text = Texto("numero_medidor")
-                            Txt_Constante_Medidor.Text = Texto("constante_medidor")
-                            Txt_Modelo_Medidor.Text = Texto("modelo_medidor")
-                            Txt_Data_Instalacao_Medidor.Text = Texto("data_instalacao_medidor")
-                            Txt_Leitura_kWh.Text = Texto("leitura_kwh")
-
-                            Txt_Historico.Text = Texto("historico")
-                            Txt_Unid_Id_Fatwin.Text = Texto("unid_id_fatwin")
-                            If Utilizar_fatwin = "S" Then Parametros_Faturamento(Numero("unid_id_fatwin"))
-
-                            IniciarHistorico()
-                        End If
-                        .Close()
-                    End If
-                End With
+                IniciarHistorico()
+                rsLocalizar.Close()
             End If
 
         Catch ex As Exception
-            With dbConnection
-                If .Errors.Count > 0 Then
-                    MessageBox.Show("Erro: " & dbConnection.Errors(dbConnection.Errors.Count - 1).Description.ToString, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Else
-                    MessageBox.Show("Erro: " & ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
-                End If
-            End With
-
-        Finally
-
-            rsLocalizar = Nothing
-
+            ' Consultar reports the database's errors itself: what lands here comes from filling the screen.
+            MessageBox.Show("Erro: " & ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

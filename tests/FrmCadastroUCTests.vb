@@ -54,12 +54,20 @@ Public Class FrmCadastroUCTests
         Return String.Join("|", nomes.Select(Function(n) Ctl(Of Control)(frm, n).Text))
     End Function
 
+    ''' <summary>Raises the control's event through its protected On… method, as the window system does.</summary>
     Private Shared Sub Evento(ByVal ctl As Control, ByVal metodo As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
+        ctl.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
     End Sub
 
     Private Shared Sub Tecla(ByVal ctl As Control, ByVal tecla As Keys)
         Evento(ctl, "OnKeyDown", New KeyEventArgs(tecla))
+    End Sub
+
+    ''' <summary>Types the text into the box and presses Enter.</summary>
+    Private Shared Sub DigitarEnter(ByVal frm As Form, ByVal nome As String, ByVal texto As String)
+        Dim txt = Ctl(Of TextBox)(frm, nome)
+        txt.Text = texto
+        Tecla(txt, Keys.Enter)
     End Sub
 
     ''' <summary>Clicks the toolbar item or the button of that name, first showing the tab the button is on.</summary>
@@ -87,14 +95,26 @@ Public Class FrmCadastroUCTests
         cmb.SelectedIndex = cmb.FindString(prefixo)
     End Sub
 
-    ''' <summary>In the search dialog now open: filters by the text and double-clicks the first row.</summary>
+    ''' <summary>In the search dialog now open: filters by the text (Enter) and double-clicks the first row.</summary>
     Private Shared Sub Escolher(ByVal filtro As String)
         Dim f = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Last()
         Ctl(Of TextBox)(f, "txtFiltro").Text = filtro
-        Ctl(Of Button)(f, "btPesquisar").PerformClick()
-        Dim grade = Ctl(Of DataGridView)(f, "dgvResultado")
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(0, 0)})
+        Tecla(f, Keys.Enter)
+        Evento(Ctl(Of DataGridView)(f, "dgvResultado"), "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
     End Sub
+
+    ''' <summary>The audit records of the unit, in order: "OU" is the row before and after an update.</summary>
+    Private Shared Function Auditoria(ByVal id As Object) As String
+        Return GetValorCampoTabela("GROUP_CONCAT(`tipo` ORDER BY `id` SEPARATOR '')", "`auditoria`", "`tabela` = 'uc' AND `id_registro` = '" & id & "'", "")
+    End Function
+
+    ''' <summary>Clicks Save, answering each message with the button named; gives the messages.</summary>
+    Private Shared Function Salvar(ByVal frm As Form, Optional ByVal resposta As String = "OK") As List(Of String)
+        Using closer As New DialogCloser(resposta)
+            Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
+            Return closer.Messages
+        End Using
+    End Function
 
     <Fact>
     Public Sub CtrlL_PesquisaECarregaAUC_ComoSalvarAGravou()
@@ -138,19 +158,15 @@ Public Class FrmCadastroUCTests
                          Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
                          Ctl(Of TextBox)(frm, "Txt_Agencia").Text = "1234"
                          Ctl(Of TextBox)(frm, "Txt_Conta_Corrente").Text = "99-1"
-                         Ctl(Of TextBox)(frm, "Txt_Id_Endereco").Text = c.idRua
-                         Tecla(Ctl(Of TextBox)(frm, "Txt_Id_Endereco"), Keys.Enter)
-                         Using closer As New DialogCloser("No")
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Equal({"Unidade Consumidora gravada com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?"}, closer.Messages)
-                         End Using
+                         DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
+                         Assert.Equal({"Unidade Consumidora gravada com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?"}, Salvar(frm, "No"))
                          Assert.True(frm.IsDisposed)
                      End Sub)
         Dim id = GetValorCampoTabela("`id`", "`uc`", "`nome` = 'N" & c.d & "'", 0)
         Assert.Equal(c.idConsumidor & "|R" & c.d & "|T" & c.d & "|" & c.idBanco & "|1234",
                      GetValorCampoTabela("CONCAT_WS('|', `id_consumidor`, `endereco_entrega`, `descricao_classe_tar`, `id_banco`, `agencia`)", "`uc`", "`id` = " & id))
         Assert.Equal("Concluída Aprovada", GetValorCampoTabela("CONCAT_WS(' ', `situacao`, `parecer`)", "`atendimento_comercial`", "`protocolo` = " & protocolo))
-        Assert.Equal("I", GetValorCampoTabela("GROUP_CONCAT(`tipo`)", "`auditoria`", "`tabela` = 'uc' AND `id_registro` = '" & id & "'"))
+        Assert.Equal("I", Auditoria(id))
     End Sub
 
     <Fact>
@@ -160,37 +176,28 @@ Public Class FrmCadastroUCTests
                          Dim frm = Abrir()
                          frm.LocalizarUC(id)
                          Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
-                         Using closer As New DialogCloser("OK")
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, closer.Messages)
-                         End Using
+                         Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, Salvar(frm))
                          Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
                      End Sub)
         Assert.Equal("M" & c.d, GetValorCampoTabela("`nome`", "`uc`", "`id` = " & id))
-        Assert.Equal("OU", GetValorCampoTabela("GROUP_CONCAT(`tipo` ORDER BY `id` SEPARATOR '')", "`auditoria`", "`tabela` = 'uc' AND `id_registro` = '" & id & "'"))
+        Assert.Equal("OU", Auditoria(id))
     End Sub
 
     <Fact>
     Public Sub Salvar_ErrosDoUsuario_AvisamENaoGravam()
-        Dim c As New Cenario, id = c.UC()
+        Dim id = New Cenario().UC()
         UiThread.Run(Sub()
                          Dim frm = Abrir()
-                         Using closer As New DialogCloser("OK")
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             frm.LocalizarUC(id)
-                             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
-                             Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
-                             Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Equal(3, closer.Messages.Count)
-                             Assert.StartsWith("Preencha os campos obrigatórios", closer.Messages(0))
-                             Assert.StartsWith("O CPF digitado não é válido", closer.Messages(1))
-                             Assert.StartsWith("Por favor, selecione a forma de agrupamento", closer.Messages(2))
-                         End Using
+                         Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm).Single())
+                         frm.LocalizarUC(id)
+                         Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
+                         Assert.StartsWith("O CPF digitado não é válido", Salvar(frm).Single())
+                         Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
+                         Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
+                         Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
+                         Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm).Single())
                      End Sub)
-        Assert.Equal(0, CInt(GetValorCampoTabela("COUNT(*)", "`auditoria`", "`tabela` = 'uc' AND `id_registro` = '" & id & "'")))
+        Assert.Equal("", Auditoria(id))
     End Sub
 
     <Fact>
@@ -198,8 +205,7 @@ Public Class FrmCadastroUCTests
         Dim c As New Cenario
         UiThread.Run(Sub()
                          Dim frm = Abrir()
-                         Ctl(Of TextBox)(frm, "Txt_Id_Endereco").Text = c.idRua
-                         Tecla(Ctl(Of TextBox)(frm, "Txt_Id_Endereco"), Keys.Enter)
+                         DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
                          Assert.Equal(c.idRua & "|R" & c.d & "|M" & c.d & "|B" & c.d & "|SC|88000-000", Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro", "Txt_Uf", "Txt_Cep"))
                          Botao(frm, "Btn_Localiza_Endereco_Entrega")
                          Escolher("E" & c.d)
@@ -223,11 +229,8 @@ Public Class FrmCadastroUCTests
                          Botao(frm, "Btn_Cadastro_Endereco")
                          Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
                          Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "S" & c.d
-                         Ctl(Of TextBox)(rua, "Txt_Id_Bairro").Text = idBairro
-                         Tecla(Ctl(Of TextBox)(rua, "Txt_Id_Bairro"), Keys.Enter)
-                         Using closer As New DialogCloser("OK")
-                             Botao(rua, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                         End Using
+                         DigitarEnter(rua, "Txt_Id_Bairro", idBairro)
+                         Salvar(rua)
                          Assert.Equal(GetLastInsertID("`logra_rua`") & "|S" & c.d & "|M" & c.d & "|B" & c.d, Textos(frm, "Txt_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro"))
                      End Sub)
     End Sub
@@ -238,8 +241,7 @@ Public Class FrmCadastroUCTests
         Dim idCnae2 = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'X" & c.d & "', 'Y" & c.d & "', 'Usuario'")
         UiThread.Run(Sub()
                          Dim frm = Abrir()
-                         Ctl(Of TextBox)(frm, "Txt_Id_Cnae").Text = c.idCnae
-                         Tecla(Ctl(Of TextBox)(frm, "Txt_Id_Cnae"), Keys.Enter)
+                         DigitarEnter(frm, "Txt_Id_Cnae", c.idCnae)
                          Assert.Equal(c.idCnae & "|" & c.d & "|D" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
                          Botao(frm, "Btn_Pesquisar_Cnae")
                          Escolher("Y" & c.d)
@@ -252,8 +254,7 @@ Public Class FrmCadastroUCTests
         Dim c As New Cenario, id = c.UC(", `rota`, `sequencia`", ", 5, 12")
         UiThread.Run(Sub()
                          Dim frm = Abrir()
-                         Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
-                         Tecla(Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento"), Keys.Enter)
+                         DigitarEnter(frm, "Txt_Id_Uc_Agrupamento", id)
                          Assert.Equal(id & "|N" & c.d & "|5|12", Textos(frm, "Txt_Principal_Id_Agrupa", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
                          Botao(frm, "Btn_Limpa_Uc_Agrupamento")
                          Assert.Equal("|||", Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
