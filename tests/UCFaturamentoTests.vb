@@ -154,14 +154,12 @@ Public Class UCFaturamentoTests
                      End Sub)
     End Sub
 
-    ''' <summary>Opens the screen from the main window's Cadastros menu; the main window owns it.</summary>
+    ''' <summary>Opens the screen from the Cadastros menu of a new main window, which owns it.</summary>
     Private Shared Function Abrir() As frmCadastroUCFaturamento
         Dim principal As New frmPrincipal()
         principal.Show()
         CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnufrmCadastroUCFaturamento").PerformClick()
-        Dim tela = Application.OpenForms.OfType(Of frmCadastroUCFaturamento)().Single()
-        Assert.Same(principal, tela.Owner)
-        Return tela
+        Return principal.OwnedForms.OfType(Of frmCadastroUCFaturamento)().Single()
     End Function
 
     ''' <summary>The screen from the menu, with the test's unit loaded through its search (Ctrl+L).</summary>
