@@ -237,8 +237,7 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Cnae_PorCodigoEPorPesquisa()
-        Dim c As New Cenario
-        Dim idCnae2 = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'X" & c.d & "', 'Y" & c.d & "', 'Usuario'")
+        Dim c As New Cenario, idCnae2 = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'X" & c.d & "', 'Y" & c.d & "', 'Usuario'")
         UiThread.Run(Sub()
                          Dim frm = Abrir()
                          DigitarEnter(frm, "Txt_Id_Cnae", c.idCnae)
