@@ -140,7 +140,7 @@ Public Class FrmCadastroUCTests
     End Sub
 
     <Fact>
-    Public Sub Salvar_UCNovaPelaTelaDoConsumidor_GravaAbreEConcluiAOSAuditaEOfereceAAutorizacaoDeDebito()
+    Public Sub Salvar_UCNovaPelaTelaDoConsumidor_GravaAbreEConcluiAOSAuditaEImprimeAAutorizacaoDeDebito()
         Dim c As New Cenario, protocolo As Double = CDbl(DateTime.Now.Ticks Mod 1000000000000L)
         Dim classe64 = 6400 + New Random().Next(0, 99)
         Executar("REPLACE INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) VALUES (" & classe64 & ", 'K" & c.d & "', " & c.idTarifa & ")")
@@ -159,8 +159,11 @@ Public Class FrmCadastroUCTests
                          Ctl(Of TextBox)(frm, "Txt_Agencia").Text = "1234"
                          Ctl(Of TextBox)(frm, "Txt_Conta_Corrente").Text = "99-1"
                          DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
-                         Assert.Equal({"Unidade Consumidora gravada com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?"}, Salvar(frm, "No"))
-                         Assert.True(frm.IsDisposed)
+                         Using closer As New DialogCloser("Yes")
+                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Equal({"Unidade Consumidora gravada com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?", ""}, closer.Messages)
+                             Assert.Equal("Autorização para Débito em Conta Corrente", closer.Captions.Last())
+                         End Using
                      End Sub)
         Dim id = GetValorCampoTabela("`id`", "`uc`", "`nome` = 'N" & c.d & "'", 0)
         Assert.Equal(c.idConsumidor & "|R" & c.d & "|T" & c.d & "|" & c.idBanco & "|1234",
@@ -342,6 +345,22 @@ Public Class FrmCadastroUCTests
                          fone.Text = "32221234"
                          Evento(fone, "OnLostFocus", EventArgs.Empty)
                          Assert.Equal("(48) 3222-1234", fone.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Imprimir_ContratoDeLigacaoECargaInstaladaDaUCCarregada()
+        Dim id = New Cenario().UC()
+        UiThread.Run(Sub()
+                         Dim frm = Abrir()
+                         Using closer As New DialogCloser()
+                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+                             frm.LocalizarUC(id)
+                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+                             Botao(frm, "btnImprimeCarga")
+                             Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Messages(0))
+                             Assert.Equal({strTituloMensagem, "Contrato de Ligação", "Consulta de Carga"}, closer.Captions)
+                         End Using
                      End Sub)
     End Sub
 
