@@ -49,6 +49,11 @@ Public Class FrmCadastroUCTests
         Return frm
     End Function
 
+    ''' <summary>Runs the body on the UI thread with the screen opened from the main window.</summary>
+    Private Shared Sub NaTela(ByVal corpo As Action(Of frmCadastroUC))
+        UiThread.Run(Sub() corpo(Abrir()))
+    End Sub
+
     ''' <summary>The texts of the named controls, joined by "|".</summary>
     Private Shared Function Textos(ByVal frm As Control, ByVal ParamArray nomes() As String) As String
         Return String.Join("|", nomes.Select(Function(n) Ctl(Of Control)(frm, n).Text))
@@ -121,22 +126,21 @@ Public Class FrmCadastroUCTests
         Dim c As New Cenario
         Dim id = c.UC()
         Executar("INSERT INTO " & strBD_FatWin & ".`uc_faturamento` (`id`, `micro_geracao`) VALUES (" & c.idTarifa & ", 1)")
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Tecla(frm, Keys.Control Or Keys.L)
-                         Escolher("N" & c.d)
-                         Assert.Equal(id & "|C" & c.d & "|N" & c.d & "|LIGADA|Grupo B|" & Format(c.idClasse, "0000") & " - K" & c.d & "|" & Format(c.idTarifa, "00000") & " - T" & c.d,
-                                      Textos(frm, "Txt_Id", "Txt_Nome_Consumidor", "Txt_Nome", "Txt_Situacao", "Cmb_Grupo", "Cmb_Classe", "cmb_Classe_Tarifaria"))
-                         Assert.Equal(Format(c.idBanco, "00000") & " - " & c.d & "|1234|99-1|Pessoa Física|529.982.247-25|" & c.idCnae & "|" & c.d & "|D" & c.d,
-                                      Textos(frm, "Cmb_Banco", "Txt_Agencia", "Txt_Conta_Corrente", "Txt_Tipo", "Txt_Cpf_Cnpj", "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
-                         Assert.Equal(c.idRua & "|" & c.idRua & "|R" & c.d & "|10|" & c.idRua2 & "|E" & c.d & "|Bifásico|Rural|Subterrânea|J" & c.d & "|ABN|V" & c.d,
-                                      Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Id_Endereco", "Txt_Endereco", "Txt_Numero", "Txt_Principal_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Cmb_Tipo_Fase", "Cmb_Regiao", "Cmb_Tipo_Ligacao", "Cmb_Conjunto", "Cmb_Fase_Ligacao", "Cmb_Tensao"))
-                         Assert.Equal(Format(c.idAgrupamento, "00000") & " - A" & c.d & "|x@" & c.d & "|H" & c.d & "|77",
-                                      Textos(frm, "Cmb_Agrupamento", "Txt_EmailAlternativo", "Txt_Historico", "Txt_Id_Medidor"))
-                         Assert.Equal({True, False, True, True, True, False, False},
-                                      {"Chk_QH", "Chk_Vip_Tecnico", "chkSorteioAneel", "chkEmailAlternativo", "Chk_Micro_Geracao", "Chk_Conjuge_Fatura", "Chk_Irrigante"}.Select(Function(n) Ctl(Of CheckBox)(frm, n).Checked))
-                         Assert.Equal(1, Ctl(Of ComboBox)(frm, "Cmb_TipoMedicao").SelectedIndex)
-                     End Sub)
+        NaTela(Sub(frm)
+            Tecla(frm, Keys.Control Or Keys.L)
+            Escolher("N" & c.d)
+            Assert.Equal(id & "|C" & c.d & "|N" & c.d & "|LIGADA|Grupo B|" & Format(c.idClasse, "0000") & " - K" & c.d & "|" & Format(c.idTarifa, "00000") & " - T" & c.d,
+                         Textos(frm, "Txt_Id", "Txt_Nome_Consumidor", "Txt_Nome", "Txt_Situacao", "Cmb_Grupo", "Cmb_Classe", "cmb_Classe_Tarifaria"))
+            Assert.Equal(Format(c.idBanco, "00000") & " - " & c.d & "|1234|99-1|Pessoa Física|529.982.247-25|" & c.idCnae & "|" & c.d & "|D" & c.d,
+                         Textos(frm, "Cmb_Banco", "Txt_Agencia", "Txt_Conta_Corrente", "Txt_Tipo", "Txt_Cpf_Cnpj", "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
+            Assert.Equal(c.idRua & "|" & c.idRua & "|R" & c.d & "|10|" & c.idRua2 & "|E" & c.d & "|Bifásico|Rural|Subterrânea|J" & c.d & "|ABN|V" & c.d,
+                         Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Id_Endereco", "Txt_Endereco", "Txt_Numero", "Txt_Principal_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Cmb_Tipo_Fase", "Cmb_Regiao", "Cmb_Tipo_Ligacao", "Cmb_Conjunto", "Cmb_Fase_Ligacao", "Cmb_Tensao"))
+            Assert.Equal(Format(c.idAgrupamento, "00000") & " - A" & c.d & "|x@" & c.d & "|H" & c.d & "|77",
+                         Textos(frm, "Cmb_Agrupamento", "Txt_EmailAlternativo", "Txt_Historico", "Txt_Id_Medidor"))
+            Assert.Equal({True, False, True, True, True, False, False},
+                         {"Chk_QH", "Chk_Vip_Tecnico", "chkSorteioAneel", "chkEmailAlternativo", "Chk_Micro_Geracao", "Chk_Conjuge_Fatura", "Chk_Irrigante"}.Select(Function(n) Ctl(Of CheckBox)(frm, n).Checked))
+            Assert.Equal(1, Ctl(Of ComboBox)(frm, "Cmb_TipoMedicao").SelectedIndex)
+        End Sub)
     End Sub
 
     <Fact>
@@ -175,13 +179,12 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Salvar_UCExistente_GravaAMudancaNoHistoricoENaAuditoria()
         Dim c As New Cenario, id = c.UC()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         frm.LocalizarUC(id)
-                         Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
-                         Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, Salvar(frm))
-                         Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
-                     End Sub)
+        NaTela(Sub(frm)
+            frm.LocalizarUC(id)
+            Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
+            Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, Salvar(frm))
+            Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
+        End Sub)
         Assert.Equal("M" & c.d, GetValorCampoTabela("`nome`", "`uc`", "`id` = " & id))
         Assert.Equal("OU", Auditoria(id))
     End Sub
@@ -189,107 +192,100 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Salvar_ErrosDoUsuario_AvisamENaoGravam()
         Dim id = New Cenario().UC()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm).Single())
-                         frm.LocalizarUC(id)
-                         Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
-                         Assert.StartsWith("O CPF digitado não é válido", Salvar(frm).Single())
-                         Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
-                         Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
-                         Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
-                         Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm).Single())
-                     End Sub)
+        NaTela(Sub(frm)
+            Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm).Single())
+            frm.LocalizarUC(id)
+            Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
+            Assert.StartsWith("O CPF digitado não é válido", Salvar(frm).Single())
+            Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
+            Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
+            Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
+            Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm).Single())
+        End Sub)
         Assert.Equal("", Auditoria(id))
     End Sub
 
     <Fact>
     Public Sub Enderecos_PorCodigoPorPesquisaIgualAoDaUnidadeELimpar()
         Dim c As New Cenario
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
-                         Assert.Equal(c.idRua & "|R" & c.d & "|M" & c.d & "|B" & c.d & "|SC|88000-000", Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro", "Txt_Uf", "Txt_Cep"))
-                         Botao(frm, "Btn_Localiza_Endereco_Entrega")
-                         Escolher("E" & c.d)
-                         Assert.Equal(c.idRua2 & "|E" & c.d & "|N" & c.d, Textos(frm, "Txt_Principal_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Cidade_Entrega"))
-                         Ctl(Of TextBox)(frm, "Txt_Numero").Text = "10"
-                         Dim igual = Ctl(Of CheckBox)(frm, "Chk_Endereco_Entrega")
-                         igual.Checked = True
-                         Assert.Equal(c.idRua & "|R" & c.d & "|10|False", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Numero_Entrega") & "|" & Ctl(Of TextBox)(frm, "Txt_Endereco_Entrega").Enabled)
-                         igual.Checked = False
-                         Botao(frm, "Btn_Limpar_Campos_Endereco")
-                         Assert.Equal("||||", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Id_Endereco", "Txt_Endereco", "Txt_Numero"))
-                     End Sub)
+        NaTela(Sub(frm)
+            DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
+            Assert.Equal(c.idRua & "|R" & c.d & "|M" & c.d & "|B" & c.d & "|SC|88000-000", Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro", "Txt_Uf", "Txt_Cep"))
+            Botao(frm, "Btn_Localiza_Endereco_Entrega")
+            Escolher("E" & c.d)
+            Assert.Equal(c.idRua2 & "|E" & c.d & "|N" & c.d, Textos(frm, "Txt_Principal_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Cidade_Entrega"))
+            Ctl(Of TextBox)(frm, "Txt_Numero").Text = "10"
+            Dim igual = Ctl(Of CheckBox)(frm, "Chk_Endereco_Entrega")
+            igual.Checked = True
+            Assert.Equal(c.idRua & "|R" & c.d & "|10|False", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Numero_Entrega") & "|" & Ctl(Of TextBox)(frm, "Txt_Endereco_Entrega").Enabled)
+            igual.Checked = False
+            Botao(frm, "Btn_Limpar_Campos_Endereco")
+            Assert.Equal("||||", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Id_Endereco", "Txt_Endereco", "Txt_Numero"))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub NovaRua_CadastradaVoltaComoEnderecoDaUnidade()
         Dim c As New Cenario
         Dim idBairro = Inserir("logra_bairro", "`descricao`, `descricao_municipio`, `descricao_uf`", "'B" & c.d & "', 'M" & c.d & "', 'SC'")
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Botao(frm, "Btn_Cadastro_Endereco")
-                         Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
-                         Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "S" & c.d
-                         DigitarEnter(rua, "Txt_Id_Bairro", idBairro)
-                         Salvar(rua)
-                         Assert.Equal(GetLastInsertID("`logra_rua`") & "|S" & c.d & "|M" & c.d & "|B" & c.d, Textos(frm, "Txt_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro"))
-                     End Sub)
+        NaTela(Sub(frm)
+            Botao(frm, "Btn_Cadastro_Endereco")
+            Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
+            Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "S" & c.d
+            DigitarEnter(rua, "Txt_Id_Bairro", idBairro)
+            Salvar(rua)
+            Assert.Equal(GetLastInsertID("`logra_rua`") & "|S" & c.d & "|M" & c.d & "|B" & c.d, Textos(frm, "Txt_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro"))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Cnae_PorCodigoEPorPesquisa()
         Dim c As New Cenario, idCnae2 = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'X" & c.d & "', 'Y" & c.d & "', 'Usuario'")
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         DigitarEnter(frm, "Txt_Id_Cnae", c.idCnae)
-                         Assert.Equal(c.idCnae & "|" & c.d & "|D" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
-                         Botao(frm, "Btn_Pesquisar_Cnae")
-                         Escolher("Y" & c.d)
-                         Assert.Equal(idCnae2 & "|X" & c.d & "|Y" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
-                     End Sub)
+        NaTela(Sub(frm)
+            DigitarEnter(frm, "Txt_Id_Cnae", c.idCnae)
+            Assert.Equal(c.idCnae & "|" & c.d & "|D" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
+            Botao(frm, "Btn_Pesquisar_Cnae")
+            Escolher("Y" & c.d)
+            Assert.Equal(idCnae2 & "|X" & c.d & "|Y" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub UCDeAgrupamento_PorCodigoPorPesquisaELimpar()
         Dim c As New Cenario, id = c.UC(", `rota`, `sequencia`", ", 5, 12")
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         DigitarEnter(frm, "Txt_Id_Uc_Agrupamento", id)
-                         Assert.Equal(id & "|N" & c.d & "|5|12", Textos(frm, "Txt_Principal_Id_Agrupa", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
-                         Botao(frm, "Btn_Limpa_Uc_Agrupamento")
-                         Assert.Equal("|||", Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
-                         Botao(frm, "Btn_Localizar_Uc_Agrupamento")
-                         Escolher("N" & c.d)
-                         Assert.Equal(id & "|N" & c.d, Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento"))
-                     End Sub)
+        NaTela(Sub(frm)
+            DigitarEnter(frm, "Txt_Id_Uc_Agrupamento", id)
+            Assert.Equal(id & "|N" & c.d & "|5|12", Textos(frm, "Txt_Principal_Id_Agrupa", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
+            Botao(frm, "Btn_Limpa_Uc_Agrupamento")
+            Assert.Equal("|||", Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
+            Botao(frm, "Btn_Localizar_Uc_Agrupamento")
+            Escolher("N" & c.d)
+            Assert.Equal(id & "|N" & c.d, Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento"))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Historico_AnotacaoPorEnterEPeloBotao()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Dim nota = Mostrar(Ctl(Of TextBox)(frm, "Txt_Descricao_Historico"))
-                         nota.Text = "PRIMEIRA"
-                         Tecla(nota, Keys.Enter)
-                         nota.Text = "SEGUNDA"
-                         Botao(frm, "Btn_Adiciona_Historico")
-                         Assert.Equal(vbCrLf & "PRIMEIRA" & vbCrLf & "SEGUNDA|", Textos(frm, "Txt_Historico", "Txt_Descricao_Historico"))
-                     End Sub)
+        NaTela(Sub(frm)
+            Dim nota = Mostrar(Ctl(Of TextBox)(frm, "Txt_Descricao_Historico"))
+            nota.Text = "PRIMEIRA"
+            Tecla(nota, Keys.Enter)
+            nota.Text = "SEGUNDA"
+            Botao(frm, "Btn_Adiciona_Historico")
+            Assert.Equal(vbCrLf & "PRIMEIRA" & vbCrLf & "SEGUNDA|", Textos(frm, "Txt_Historico", "Txt_Descricao_Historico"))
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub HistoricoFatwin_MostraOHistoricoDoFaturamentoDaUC()
         Dim c As New Cenario, id = c.UC()
         Executar("INSERT INTO " & strBD_FatWin & ".`uc_faturamento` (`id`, `historico`) VALUES (" & c.idTarifa & ", 'F" & c.d & "')")
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         frm.LocalizarUC(id)
-                         Botao(frm, "Btn_Historico_Fatwin")
-                         Dim resultado = Application.OpenForms.OfType(Of Apoio.UI.frmResultado)().Single()
-                         Assert.Equal("F" & c.d, Ctl(Of TabControl)(resultado, "tabConsultas").TabPages(0).Controls.OfType(Of DataGridView)().Single().Rows(0).Cells(0).Value)
-                     End Sub)
+        NaTela(Sub(frm)
+            frm.LocalizarUC(id)
+            Botao(frm, "Btn_Historico_Fatwin")
+            Dim resultado = Application.OpenForms.OfType(Of Apoio.UI.frmResultado)().Single()
+            Assert.Equal("F" & c.d, Ctl(Of TabControl)(resultado, "tabConsultas").TabPages(0).Controls.OfType(Of DataGridView)().Single().Rows(0).Cells(0).Value)
+        End Sub)
     End Sub
 
     <Fact>
@@ -298,70 +294,66 @@ Public Class FrmCadastroUCTests
         GetInfoBancoPadrao(idPadrao, descricao, "C")
         If idPadrao = 0 Then idPadrao = Inserir("banco", "`descricao`, `tipo`, `conta_padrao`", "'P" & c.d & "', 'C', 1")
         Executar("UPDATE `banco` SET `usa_cad_cons_uc` = 1 WHERE `id` = " & idPadrao)
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Dim agencia = Ctl(Of TextBox)(frm, "Txt_Agencia")
-                         agencia.Text = "1234"
-                         Selecionar(frm, "Cmb_Banco", Format(idPadrao, "00000"))
-                         Assert.Equal("False|", agencia.Enabled & "|" & agencia.Text)
-                         Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
-                         Assert.True(agencia.Enabled)
-                         Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
-                         Selecionar(frm, "Cmb_Classe", Format(c.idClasse, "0000"))
-                         Dim tarifa = Ctl(Of ComboBox)(frm, "cmb_Classe_Tarifaria")
-                         Assert.Equal(Format(c.idTarifa, "00000") & " - T" & c.d & "|False", tarifa.Text & "|" & tarifa.Enabled)
-                     End Sub)
+        NaTela(Sub(frm)
+            Dim agencia = Ctl(Of TextBox)(frm, "Txt_Agencia")
+            agencia.Text = "1234"
+            Selecionar(frm, "Cmb_Banco", Format(idPadrao, "00000"))
+            Assert.Equal("False|", agencia.Enabled & "|" & agencia.Text)
+            Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
+            Assert.True(agencia.Enabled)
+            Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
+            Selecionar(frm, "Cmb_Classe", Format(c.idClasse, "0000"))
+            Dim tarifa = Ctl(Of ComboBox)(frm, "cmb_Classe_Tarifaria")
+            Assert.Equal(Format(c.idTarifa, "00000") & " - T" & c.d & "|False", tarifa.Text & "|" & tarifa.Enabled)
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub SorteioAneelEEmailAlternativo_LiberamELimpamSeusCampos()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Dim sorteio = Ctl(Of CheckBox)(frm, "chkSorteioAneel"), medicao = Ctl(Of ComboBox)(frm, "Cmb_TipoMedicao")
-                         Dim email = Ctl(Of CheckBox)(frm, "chkEmailAlternativo"), txtEmail = Ctl(Of TextBox)(frm, "Txt_EmailAlternativo")
-                         Assert.Equal("False|False", medicao.Enabled & "|" & txtEmail.Enabled)
-                         sorteio.Checked = True
-                         email.Checked = True
-                         medicao.SelectedIndex = 0
-                         txtEmail.Text = "a@b.c"
-                         Assert.Equal("True|True", medicao.Enabled & "|" & txtEmail.Enabled)
-                         sorteio.Checked = False
-                         email.Checked = False
-                         Assert.Equal("False|-1|False|", medicao.Enabled & "|" & medicao.SelectedIndex & "|" & txtEmail.Enabled & "|" & txtEmail.Text)
-                     End Sub)
+        NaTela(Sub(frm)
+            Dim sorteio = Ctl(Of CheckBox)(frm, "chkSorteioAneel"), medicao = Ctl(Of ComboBox)(frm, "Cmb_TipoMedicao")
+            Dim email = Ctl(Of CheckBox)(frm, "chkEmailAlternativo"), txtEmail = Ctl(Of TextBox)(frm, "Txt_EmailAlternativo")
+            Assert.Equal("False|False", medicao.Enabled & "|" & txtEmail.Enabled)
+            sorteio.Checked = True
+            email.Checked = True
+            medicao.SelectedIndex = 0
+            txtEmail.Text = "a@b.c"
+            Assert.Equal("True|True", medicao.Enabled & "|" & txtEmail.Enabled)
+            sorteio.Checked = False
+            email.Checked = False
+            Assert.Equal("False|-1|False|", medicao.Enabled & "|" & medicao.SelectedIndex & "|" & txtEmail.Enabled & "|" & txtEmail.Text)
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Telefones_SoDigitosNaEdicaoEFormatadosAoSair()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Dim fone = Ctl(Of TextBox)(frm, "Txt_Celular")
-                         fone.Text = "(48) 99999-1234"
-                         Evento(fone, "OnGotFocus", EventArgs.Empty)
-                         Assert.Equal("48999991234", fone.Text)
-                         Dim letra As New KeyPressEventArgs("a"c)
-                         Evento(fone, "OnKeyPress", letra)
-                         Assert.Equal(ChrW(0), letra.KeyChar)
-                         fone.Text = "32221234"
-                         Evento(fone, "OnLostFocus", EventArgs.Empty)
-                         Assert.Equal("(48) 3222-1234", fone.Text)
-                     End Sub)
+        NaTela(Sub(frm)
+            Dim fone = Ctl(Of TextBox)(frm, "Txt_Celular")
+            fone.Text = "(48) 99999-1234"
+            Evento(fone, "OnGotFocus", EventArgs.Empty)
+            Assert.Equal("48999991234", fone.Text)
+            Dim letra As New KeyPressEventArgs("a"c)
+            Evento(fone, "OnKeyPress", letra)
+            Assert.Equal(ChrW(0), letra.KeyChar)
+            fone.Text = "32221234"
+            Evento(fone, "OnLostFocus", EventArgs.Empty)
+            Assert.Equal("(48) 3222-1234", fone.Text)
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Imprimir_ContratoDeLigacaoECargaInstaladaDaUCCarregada()
         Dim id = New Cenario().UC()
-        UiThread.Run(Sub()
-                         Dim frm = Abrir()
-                         Using closer As New DialogCloser()
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
-                             frm.LocalizarUC(id)
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
-                             Botao(frm, "btnImprimeCarga")
-                             Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Messages(0))
-                             Assert.Equal({strTituloMensagem, "Contrato de Ligação", "Consulta de Carga"}, closer.Captions)
-                         End Using
-                     End Sub)
+        NaTela(Sub(frm)
+            Using closer As New DialogCloser()
+                Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+                frm.LocalizarUC(id)
+                Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+                Botao(frm, "btnImprimeCarga")
+                Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Messages(0))
+                Assert.Equal({strTituloMensagem, "Contrato de Ligação", "Consulta de Carga"}, closer.Captions)
+            End Using
+        End Sub)
     End Sub
 
 End Class
