@@ -162,7 +162,7 @@ Partial Class frmCadastroBanco
         '
         'txtAgencia
         '
-        Me.txtAgencia.AccessibleDescription = "Código Febraban"
+        Me.txtAgencia.AccessibleDescription = "Agência"
         Me.txtAgencia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAgencia.Location = New System.Drawing.Point(85, 80)
         Me.txtAgencia.MaxLength = 5
@@ -215,7 +215,7 @@ Partial Class frmCadastroBanco
         '
         'txtConvenio
         '
-        Me.txtConvenio.AccessibleDescription = "Código Febraban"
+        Me.txtConvenio.AccessibleDescription = "Convênio"
         Me.txtConvenio.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtConvenio.Location = New System.Drawing.Point(268, 80)
         Me.txtConvenio.MaxLength = 20

@@ -224,6 +224,7 @@ Public Class frmCadastroDanEleEqFamilia
                             dbConnection.Execute("START TRANSACTION")
                             dbConnection.Execute(strSQLGrava)
                             dbConnection.Execute("COMMIT")
+                            If Not blnExisteCadastro Then Me.txtId.Text = GetLastInsertID(istrTabela)
                             MsgBox("O registro da " & Me.istrTitulo.ToLower & " gravada com sucesso!", MsgBoxStyle.Information)
                         End If
                     Catch ex As Exception
@@ -247,6 +248,8 @@ Public Class frmCadastroDanEleEqFamilia
         Try
             strChaveEstrangeira = VerificaResgistroChaveEstrangeira(Me.txtId.Text, istrTabela)
             If strChaveEstrangeira.Trim = "" Then 'não está sendo usado
+                dbConnection.Execute("DELETE FROM " & istrTabela & " WHERE `id` = " & CInt(Me.txtId.Text))
+                LimparForm(Me)
             Else
                 ' A family still in use is refused with the names of the places that use it.
                 MsgBox("Este registro esta sendo usado em " & strChaveEstrangeira & ". Não pode ser excluído!", MsgBoxStyle.Information, strTituloMensagem)

@@ -122,7 +122,7 @@ Public Class frmCadastroFeriado
         End If
     End Sub
 
-    Private Sub txtCodigo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCodigo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdMunicipio.KeyPress
         SomenteInteger(e.KeyChar, txtIdMunicipio, False)
     End Sub
 
