@@ -78,6 +78,7 @@ Public Module Tela
     End Sub
 
     Public Function Valor(ByVal sql As String) As Object
+        BancoDeTeste.Conectar()
         Dim rs As New ADODB.Recordset
         Assert.True(Consultar(sql, rs, False, False), sql)
         Return If(rs.EOF, Nothing, rs.Fields(0).Value)
@@ -184,5 +185,330 @@ Public Class CadastroCaminhoHtmlTests
                 Assert.Equal(arquivo, linha.SubItems(2).Text)
                 Assert.Equal(arquivo, Valor("SELECT `caminho_html` FROM `classificacao_comercial` WHERE `id` = '" & id & "'"))
             End Sub, Nothing)
+    End Sub
+End Class
+
+Public Class CadastroDanEleEqFamiliaTests
+    <Fact>
+    Public Sub NovoSalvar_MostraONovoIdESalvarDeNovoAtualiza()
+        Dim nome = Unico("Família dano")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanEleEqFamilia)(
+            Sub(frm, closer)
+                Clicar(frm, "tsbNovo")
+                Assert.True(Item(Of CheckBox)(frm, "chkAtivo").Checked)
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Clicar(frm, "tsbSalvar")
+                Dim id = CInt(Item(Of TextBox)(frm, "txtId").Text)
+                Assert.Equal(1, CInt(Valor("SELECT `ativo` FROM `fx_dan_ele_eq_familia` WHERE `id` = " & id & " AND `descricao` = '" & nome & "'")))
+                Item(Of CheckBox)(frm, "chkAtivo").Checked = False
+                Clicar(frm, "tsbSalvar")
+                Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
+                Assert.Contains("gravada com sucesso", closer.Message)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EnterCarregaPeloCodigo_F3PesquisaEExcluirApagaELimpa()
+        Dim nome = Unico("Família dano")
+        Dim id = Inserir("fx_dan_ele_eq_familia", "`descricao` = '" & nome & "', `ativo` = 0")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanEleEqFamilia)(
+            Sub(frm, closer)
+                Dim txtId = Item(Of TextBox)(frm, "txtId")
+                txtId.Text = CStr(id)
+                Tecla(txtId, Keys.Enter)
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
+                Clicar(frm, "tsbNovo")
+                Tecla(txtId, Keys.F3)
+                Escolher(nome)
+                Assert.Equal(CStr(id), txtId.Text)
+                Clicar(frm, "tsbExcluir")
+                Assert.Null(Valor("SELECT `id` FROM `fx_dan_ele_eq_familia` WHERE `id` = " & id))
+                Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
+        Dim antes = Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia`")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanEleEqFamilia)(
+            Sub(frm, closer)
+                Clicar(frm, "tsbNovo")
+                Clicar(frm, "tsbSalvar")
+                Assert.Contains("Descrição", closer.Message)
+                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia`"))
+            End Sub)
+    End Sub
+End Class
+
+Public Class CadastroCausaPerturbacaoTests
+    <Fact>
+    Public Sub NovoSalvar_InsereEAtualiza_EnterCarregaPeloCodigo()
+        Dim nome = Unico("Causa")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)(
+            Sub(frm, closer)
+                Clicar(frm, "btNovo")
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Clicar(frm, "btSalvar")
+                Dim txtCodigo = Item(Of TextBox)(frm, "txtCodigo")
+                Dim id = CInt(txtCodigo.Text)
+                Item(Of CheckBox)(frm, "chkAtivo").Checked = False
+                Clicar(frm, "btSalvar")
+                Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `ocorrencia_causa` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
+                Clicar(frm, "btNovo")
+                txtCodigo.Text = CStr(id)
+                Tecla(txtCodigo, Keys.Enter)
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
+                Assert.Contains("Causa de perturbação gravada com sucesso!", closer.Message)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CtrlLPesquisaECarregaOEscolhido()
+        Dim nome = Unico("Causa")
+        Dim id = Inserir("ocorrencia_causa", "`descricao` = '" & nome & "'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)(
+            Sub(frm, closer)
+                Tecla(frm, Keys.Control Or Keys.L)
+                Escolher(nome)
+                Assert.Equal(Format(id, "00000"), Item(Of TextBox)(frm, "txtCodigo").Text)
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
+        Dim antes = Valor("SELECT COUNT(*) FROM `ocorrencia_causa`")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)(
+            Sub(frm, closer)
+                Clicar(frm, "btSalvar")
+                Assert.Contains("Ocorrência", closer.Message)
+                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `ocorrencia_causa`"))
+            End Sub)
+    End Sub
+End Class
+
+Public Class CadastroEquipamentoTests
+    <Fact>
+    Public Sub NovoSalvar_InsereEAtualiza_EnterCarregaPeloCodigo()
+        Dim nome = Unico("Equipamento")
+        Dim familia = Inserir("familia", "`descricao` = 'Motores'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
+            Sub(frm, closer)
+                Clicar(frm, "btNovo")
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Item(Of TextBox)(frm, "txtPotencia").Text = "1500"
+                Item(Of TextBox)(frm, "txtCodigoFamilia").Text = CStr(familia)
+                Item(Of TextBox)(frm, "txtDescricaoFamilia").Text = "Motores"
+                Clicar(frm, "btSalvar")
+                Dim txtCodigo = Item(Of TextBox)(frm, "txtCodigo")
+                Dim id = CInt(txtCodigo.Text)
+                Item(Of TextBox)(frm, "txtPotencia").Text = "2.000,50"
+                Clicar(frm, "btSalvar")
+                Assert.Equal(2000.5D, CDec(Valor("SELECT `potencia` FROM `carga_equipamento` WHERE `descricao` = '" & nome & "' AND `id_familia` = " & familia & " AND `id` = " & id)))
+                Assert.Contains("Equipamento atualizado com sucesso!", closer.Message)
+                Clicar(frm, "btNovo")
+                txtCodigo.Text = CStr(id)
+                Tecla(txtCodigo, Keys.Enter)
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                Assert.Equal(Format(familia, "000000"), Item(Of TextBox)(frm, "txtCodigoFamilia").Text)
+                Assert.Equal("2000,50", Item(Of TextBox)(frm, "txtPotencia").Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F3PesquisaOEquipamento_EAFamiliaSeAchaPesquisaELimpa()
+        Dim nome = Unico("Equipamento")
+        Dim id = Inserir("carga_equipamento", "`descricao` = '" & nome & "', `potencia` = 10")
+        Dim familia = Unico("Família")
+        Dim idFamilia = Inserir("familia", "`descricao` = '" & familia & "'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
+            Sub(frm, closer)
+                Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
+                Escolher(nome)
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                Dim txtCodigoFamilia = Item(Of TextBox)(frm, "txtCodigoFamilia")
+                Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
+                txtCodigoFamilia.Text = CStr(idFamilia)
+                Tecla(txtCodigoFamilia, Keys.Enter)
+                Assert.Equal(familia, txtDescricaoFamilia.Text)
+                Clicar(frm, "btExcluirFamilia")
+                Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
+                Clicar(frm, "btLocalizarFamilia")
+                Escolher(familia)
+                Assert.Equal(Format(idFamilia, "00000"), txtCodigoFamilia.Text)
+                Assert.Equal(familia, txtDescricaoFamilia.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Potencia_AceitaSoNumeroEFormata_ZeroNaoGrava()
+        Dim nome = Unico("Equipamento")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
+            Sub(frm, closer)
+                Dim txtPotencia = Item(Of TextBox)(frm, "txtPotencia")
+                Assert.False(Aceita(txtPotencia, "x"c))
+                txtPotencia.Text = "1234,5"
+                Evento(txtPotencia, "OnLostFocus", EventArgs.Empty)
+                Assert.Equal("1.234,50", txtPotencia.Text)
+                txtPotencia.Text = ""
+                Evento(txtPotencia, "OnLostFocus", EventArgs.Empty)
+                Assert.Equal("0,00", txtPotencia.Text)
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Clicar(frm, "btSalvar")
+                Assert.Contains("A potência não pode ser zero!", closer.Message)
+                Assert.Null(Valor("SELECT `id` FROM `carga_equipamento` WHERE `descricao` = '" & nome & "'"))
+            End Sub)
+    End Sub
+End Class
+
+Public Class CadastroFamiliaTests
+    <Fact>
+    Public Sub NovoSalvar_PerecivelComPrazo_DepoisNaoPerecivel_EnterCarrega()
+        Dim nome = Unico("Família")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFamilia)(
+            Sub(frm, closer)
+                Dim chkPerecivel = Item(Of CheckBox)(frm, "chkPerecivel")
+                Dim txtPrazo = Item(Of TextBox)(frm, "txtPrazo")
+                Clicar(frm, "btNovo")
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                chkPerecivel.Checked = True
+                Assert.True(txtPrazo.Enabled)
+                txtPrazo.Text = "30"
+                Clicar(frm, "btSalvar")
+                Dim txtCodigo = Item(Of TextBox)(frm, "txtCodigo")
+                Dim id = CInt(txtCodigo.Text)
+                Assert.Equal(30, CInt(Valor("SELECT `prazo_perecivel` FROM `familia` WHERE `perecivel` = 1 AND `id` = " & id)))
+                Clicar(frm, "btNovo")
+                txtCodigo.Text = CStr(id)
+                Tecla(txtCodigo, Keys.Enter)
+                Assert.True(chkPerecivel.Checked)
+                Assert.Equal("30", txtPrazo.Text)
+                chkPerecivel.Checked = False
+                Assert.False(txtPrazo.Enabled)
+                Clicar(frm, "btSalvar")
+                Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `familia` WHERE `descricao` = '" & nome & "' AND `perecivel` = 0"))
+                Tecla(txtCodigo, Keys.Enter)
+                Assert.Equal("", txtPrazo.Text)
+                Assert.Contains("Família gravada com sucesso!", closer.Message)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F3PesquisaEExcluirConfirmadoApaga()
+        Dim nome = Unico("Família")
+        Dim id = Inserir("familia", "`descricao` = '" & nome & "'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFamilia)(
+            Sub(frm, closer)
+                Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
+                Escolher(nome)
+                Assert.Equal(Format(id, "00000"), Item(Of TextBox)(frm, "txtCodigo").Text)
+                Clicar(frm, "btExcluir")
+                Assert.Contains("excluir a família `" & nome & "`", closer.Message)
+                Assert.Null(Valor("SELECT `id` FROM `familia` WHERE `id` = " & id))
+                Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
+        Dim antes = Valor("SELECT COUNT(*) FROM `familia`")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFamilia)(
+            Sub(frm, closer)
+                Clicar(frm, "btSalvar")
+                Assert.Contains("Descrição", closer.Message)
+                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `familia`"))
+            End Sub)
+    End Sub
+End Class
+
+Public Class CadastroFeriadoTests
+    <Fact>
+    Public Sub NovoSalvar_PesquisaCarregaEAtualizaAMesmaLinha()
+        Dim nome = Unico("Feriado")
+        Dim municipio = Inserir("logra_municipio", "`descricao` = 'Tubarão', `descricao_uf` = 'SC'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
+            Sub(frm, closer)
+                Clicar(frm, "btNovo")
+                Item(Of DateTimePicker)(frm, "dtpData").Value = New Date(2031, 5, 27)
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Item(Of ComboBox)(frm, "cbxTipo").SelectedIndex = 2
+                Item(Of TextBox)(frm, "txtIdMunicipio").Text = CStr(municipio)
+                Clicar(frm, "btSalvar")
+                Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
+                Clicar(frm, "btPesquisar")
+                Escolher(nome)
+                Assert.Equal(New Date(2031, 5, 27), Item(Of DateTimePicker)(frm, "dtpData").Value.Date)
+                Assert.Equal("MUNICIPAL", Item(Of ComboBox)(frm, "cbxTipo").Text)
+                Assert.Equal("Tubarão", Item(Of TextBox)(frm, "txtDescricaoMunicipio").Text)
+                Item(Of ComboBox)(frm, "cbxTipo").SelectedIndex = 1
+                Clicar(frm, "btSalvar")
+                Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `feriados` WHERE `descricao` = '" & nome & "' AND `data` = '2031-05-27' AND `tipo` = 'E' AND `id_municipio` = " & municipio))
+                Assert.Contains("Feriado gravado com sucesso!", closer.Message)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Municipio_SoDigitos_CodigoDesconhecidoAvisa_PesquisaELimpa()
+        Dim municipio = Unico("Município")
+        Dim id = Inserir("logra_municipio", "`descricao` = '" & municipio & "', `descricao_uf` = 'SC'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
+            Sub(frm, closer)
+                Dim txtIdMunicipio = Item(Of TextBox)(frm, "txtIdMunicipio")
+                Dim txtDescricaoMunicipio = Item(Of TextBox)(frm, "txtDescricaoMunicipio")
+                Assert.False(Aceita(txtIdMunicipio, "a"c))
+                Assert.True(Aceita(txtIdMunicipio, "7"c))
+                txtIdMunicipio.Text = CStr(id + 1000000)
+                Tecla(txtIdMunicipio, Keys.Enter)
+                Assert.Contains("Município não encontrado!", closer.Message)
+                Assert.Equal("", txtIdMunicipio.Text)
+                Clicar(frm, "btLocalizarMunicipio")
+                Escolher(municipio)
+                Assert.Equal(Format(id, "00000"), txtIdMunicipio.Text)
+                Assert.Equal(municipio, txtDescricaoMunicipio.Text)
+                Clicar(frm, "btExcluirMunicipio")
+                Assert.Equal("", txtIdMunicipio.Text & txtDescricaoMunicipio.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PesquisaEExcluirConfirmadoApaga()
+        Dim nome = Unico("Feriado")
+        Dim id = Inserir("feriados", "`descricao` = '" & nome & "', `data` = '2032-01-02', `tipo` = 'F'")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
+            Sub(frm, closer)
+                Clicar(frm, "btPesquisar")
+                Escolher(nome)
+                Clicar(frm, "btExcluir")
+                Assert.Contains("excluir o feriado `" & nome & "`", closer.Message)
+                Assert.Null(Valor("SELECT `id` FROM `feriados` WHERE `id` = " & id))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopiarDoFatWin_InsereAsDatasQueFaltam_FederalSemMunicipio()
+        Dim ano = 2100 + New Random().Next(800)
+        Sql("INSERT INTO `fatwin`.`feriados` (`data`, `descricao`, `tipo`, `municipio`) VALUES ('" & ano & "-03-01', 'Federal', 'F', 5), ('" & ano & "-03-02', 'Municipal', 'M', 7), ('" & ano & "-03-03', 'Repetido', 'F', NULL)")
+        Sql("INSERT INTO `feriados` (`data`, `descricao`, `tipo`) VALUES ('" & ano & "-03-03', 'Já existe', 'F')")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
+            Sub(frm, closer)
+                Clicar(frm, "btCopiarFw")
+                Assert.Equal(DBNull.Value, Valor("SELECT `id_municipio` FROM `feriados` WHERE `data` = '" & ano & "-03-01' AND `descricao` = 'Federal' AND `tipo` = 'F'"))
+                Assert.Equal(7, CInt(Valor("SELECT `id_municipio` FROM `feriados` WHERE `data` = '" & ano & "-03-02' AND `descricao` = 'Municipal'")))
+                Assert.Equal("Já existe", Valor("SELECT GROUP_CONCAT(`descricao`) FROM `feriados` WHERE `data` = '" & ano & "-03-03'"))
+                Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
+        Dim antes = Valor("SELECT COUNT(*) FROM `feriados`")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
+            Sub(frm, closer)
+                Clicar(frm, "btSalvar")
+                Assert.Contains("Descrição", closer.Message)
+                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `feriados`"))
+            End Sub)
     End Sub
 End Class
