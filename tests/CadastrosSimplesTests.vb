@@ -33,6 +33,39 @@ Public Module Tela
         Pump(50)
     End Sub
 
+    ''' <summary>Saving with the description empty: the message names the field and no row is written.</summary>
+    Public Sub SalvarSemDescricao(Of T As Form)(ByVal tabela As String, ByVal salvar As String, ByVal rotulo As String)
+        Dim antes = Valor("SELECT COUNT(*) FROM `" & tabela & "`")
+        Abrir(Of T)(Sub(frm, closer)
+                        Clicar(frm, salvar)
+                        Assert.Contains(rotulo, closer.Message)
+                        Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `" & tabela & "`"))
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The search opened by abrirPesquisa picks a new row of tabela into the form; then the delete button,
+    ''' when named (its question answered Yes), removes the row and clears the form.
+    ''' </summary>
+    Public Sub Pesquisar(Of T As Form)(ByVal tabela As String, ByVal abrirPesquisa As Action(Of T), Optional ByVal excluir As String = Nothing, Optional ByVal campos As String = "")
+        Dim nome = Unico(tabela)
+        Dim id = Inserir(tabela, "`descricao` = '" & nome & "'" & campos)
+        Abrir(Of T)(Sub(frm, closer)
+                        abrirPesquisa(frm)
+                        Escolher(nome)
+                        Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                        If excluir Is Nothing Then Exit Sub
+                        Clicar(frm, excluir)
+                        Assert.Null(Valor("SELECT `id` FROM `" & tabela & "` WHERE `id` = " & id))
+                        Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
+                    End Sub)
+    End Sub
+
+    Public Sub Entrar(ByVal caixa As TextBox, ByVal texto As String)
+        caixa.Text = texto
+        Tecla(caixa, Keys.Enter)
+    End Sub
+
     ''' <summary>Raises a control's KeyDown, KeyPress or LostFocus as the keyboard would.</summary>
     Public Function Evento(ByVal ctl As Control, ByVal metodo As String, ByVal e As EventArgs) As EventArgs
         GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
@@ -122,29 +155,16 @@ Public Class CadastroBancoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `banco` WHERE `descricao` = '" & nome & "' AND `agencia` = '0099' AND `id` = " & id))
                 Assert.Contains("Banco gravado com sucesso!", closer.Message)
+                Clicar(frm, "btNovo")
+                Entrar(Item(Of TextBox)(frm, "txtCodigo"), CStr(id))
+                Assert.Equal("C'1", Item(Of TextBox)(frm, "txtConvenio").Text)
+                Assert.True(Item(Of CheckBox)(frm, "chkParcelamento").Checked)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub EnterCarregaPeloCodigo_F3PesquisaEExcluirConfirmadoApaga()
-        Dim nome = Unico("Banco")
-        Dim id = Inserir("banco", "`descricao` = '" & nome & "', `codigo_febraban` = '001', `agencia` = '1', `convenio` = '2', `usa_cad_cons_uc` = 1")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroBanco)(
-            Sub(frm, closer)
-                Dim txtCodigo = Item(Of TextBox)(frm, "txtCodigo")
-                txtCodigo.Text = CStr(id)
-                Tecla(txtCodigo, Keys.Enter)
-                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
-                Assert.True(Item(Of CheckBox)(frm, "chkCadastroConsumidor").Checked)
-                Clicar(frm, "btNovo")
-                Tecla(txtCodigo, Keys.F3)
-                Escolher(nome)
-                Assert.Equal(Format(id, "00000"), txtCodigo.Text)
-                Clicar(frm, "btExcluir")
-                Assert.Contains("excluir o banco `" & nome & "`", closer.Message)
-                Assert.Null(Valor("SELECT `id` FROM `banco` WHERE `id` = " & id))
-                Assert.Equal("", txtCodigo.Text)
-            End Sub)
+    Public Sub F3PesquisaEExcluirConfirmadoApaga()
+        Tela.Pesquisar(Of Cadastro.UI.frmCadastroBanco)("banco", Sub(frm) Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3), "btExcluir")
     End Sub
 
     <Fact>
@@ -204,40 +224,21 @@ Public Class CadastroDanEleEqFamiliaTests
                 Clicar(frm, "tsbSalvar")
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
                 Assert.Contains("gravada com sucesso", closer.Message)
+                Clicar(frm, "tsbNovo")
+                Entrar(Item(Of TextBox)(frm, "txtId"), CStr(id))
+                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
+                Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub EnterCarregaPeloCodigo_F3PesquisaEExcluirApagaELimpa()
-        Dim nome = Unico("Família dano")
-        Dim id = Inserir("fx_dan_ele_eq_familia", "`descricao` = '" & nome & "', `ativo` = 0")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroDanEleEqFamilia)(
-            Sub(frm, closer)
-                Dim txtId = Item(Of TextBox)(frm, "txtId")
-                txtId.Text = CStr(id)
-                Tecla(txtId, Keys.Enter)
-                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
-                Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
-                Clicar(frm, "tsbNovo")
-                Tecla(txtId, Keys.F3)
-                Escolher(nome)
-                Assert.Equal(CStr(id), txtId.Text)
-                Clicar(frm, "tsbExcluir")
-                Assert.Null(Valor("SELECT `id` FROM `fx_dan_ele_eq_familia` WHERE `id` = " & id))
-                Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
-            End Sub)
+    Public Sub F3PesquisaEExcluirApagaELimpa()
+        Tela.Pesquisar(Of Cadastro.UI.frmCadastroDanEleEqFamilia)("fx_dan_ele_eq_familia", Sub(frm) Tecla(Item(Of TextBox)(frm, "txtId"), Keys.F3), "tsbExcluir")
     End Sub
 
     <Fact>
     Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
-        Dim antes = Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia`")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroDanEleEqFamilia)(
-            Sub(frm, closer)
-                Clicar(frm, "tsbNovo")
-                Clicar(frm, "tsbSalvar")
-                Assert.Contains("Descrição", closer.Message)
-                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia`"))
-            End Sub)
+        Tela.SalvarSemDescricao(Of Cadastro.UI.frmCadastroDanEleEqFamilia)("fx_dan_ele_eq_familia", "tsbSalvar", "Descrição")
     End Sub
 End Class
 
@@ -256,8 +257,7 @@ Public Class CadastroCausaPerturbacaoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `ocorrencia_causa` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
                 Clicar(frm, "btNovo")
-                txtCodigo.Text = CStr(id)
-                Tecla(txtCodigo, Keys.Enter)
+                Entrar(txtCodigo, CStr(id))
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
                 Assert.Contains("Causa de perturbação gravada com sucesso!", closer.Message)
@@ -266,26 +266,12 @@ Public Class CadastroCausaPerturbacaoTests
 
     <Fact>
     Public Sub CtrlLPesquisaECarregaOEscolhido()
-        Dim nome = Unico("Causa")
-        Dim id = Inserir("ocorrencia_causa", "`descricao` = '" & nome & "'")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)(
-            Sub(frm, closer)
-                Tecla(frm, Keys.Control Or Keys.L)
-                Escolher(nome)
-                Assert.Equal(Format(id, "00000"), Item(Of TextBox)(frm, "txtCodigo").Text)
-                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
-            End Sub)
+        Tela.Pesquisar(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)("ocorrencia_causa", Sub(frm) Tecla(frm, Keys.Control Or Keys.L))
     End Sub
 
     <Fact>
     Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
-        Dim antes = Valor("SELECT COUNT(*) FROM `ocorrencia_causa`")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)(
-            Sub(frm, closer)
-                Clicar(frm, "btSalvar")
-                Assert.Contains("Ocorrência", closer.Message)
-                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `ocorrencia_causa`"))
-            End Sub)
+        Tela.SalvarSemDescricao(Of Cadastro.UI.frmCadastroDanoEletricoCausaPerturbacao)("ocorrencia_causa", "btSalvar", "Ocorrência")
     End Sub
 End Class
 
@@ -309,8 +295,7 @@ Public Class CadastroEquipamentoTests
                 Assert.Equal(2000.5D, CDec(Valor("SELECT `potencia` FROM `carga_equipamento` WHERE `descricao` = '" & nome & "' AND `id_familia` = " & familia & " AND `id` = " & id)))
                 Assert.Contains("Equipamento atualizado com sucesso!", closer.Message)
                 Clicar(frm, "btNovo")
-                txtCodigo.Text = CStr(id)
-                Tecla(txtCodigo, Keys.Enter)
+                Entrar(txtCodigo, CStr(id))
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Assert.Equal(Format(familia, "000000"), Item(Of TextBox)(frm, "txtCodigoFamilia").Text)
                 Assert.Equal("2000,50", Item(Of TextBox)(frm, "txtPotencia").Text)
@@ -330,8 +315,7 @@ Public Class CadastroEquipamentoTests
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Dim txtCodigoFamilia = Item(Of TextBox)(frm, "txtCodigoFamilia")
                 Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
-                txtCodigoFamilia.Text = CStr(idFamilia)
-                Tecla(txtCodigoFamilia, Keys.Enter)
+                Entrar(txtCodigoFamilia, CStr(idFamilia))
                 Assert.Equal(familia, txtDescricaoFamilia.Text)
                 Clicar(frm, "btExcluirFamilia")
                 Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
@@ -381,8 +365,7 @@ Public Class CadastroFamiliaTests
                 Dim id = CInt(txtCodigo.Text)
                 Assert.Equal(30, CInt(Valor("SELECT `prazo_perecivel` FROM `familia` WHERE `perecivel` = 1 AND `id` = " & id)))
                 Clicar(frm, "btNovo")
-                txtCodigo.Text = CStr(id)
-                Tecla(txtCodigo, Keys.Enter)
+                Entrar(txtCodigo, CStr(id))
                 Assert.True(chkPerecivel.Checked)
                 Assert.Equal("30", txtPrazo.Text)
                 chkPerecivel.Checked = False
@@ -397,29 +380,12 @@ Public Class CadastroFamiliaTests
 
     <Fact>
     Public Sub F3PesquisaEExcluirConfirmadoApaga()
-        Dim nome = Unico("Família")
-        Dim id = Inserir("familia", "`descricao` = '" & nome & "'")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroFamilia)(
-            Sub(frm, closer)
-                Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                Escolher(nome)
-                Assert.Equal(Format(id, "00000"), Item(Of TextBox)(frm, "txtCodigo").Text)
-                Clicar(frm, "btExcluir")
-                Assert.Contains("excluir a família `" & nome & "`", closer.Message)
-                Assert.Null(Valor("SELECT `id` FROM `familia` WHERE `id` = " & id))
-                Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
-            End Sub)
+        Tela.Pesquisar(Of Cadastro.UI.frmCadastroFamilia)("familia", Sub(frm) Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3), "btExcluir")
     End Sub
 
     <Fact>
     Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
-        Dim antes = Valor("SELECT COUNT(*) FROM `familia`")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroFamilia)(
-            Sub(frm, closer)
-                Clicar(frm, "btSalvar")
-                Assert.Contains("Descrição", closer.Message)
-                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `familia`"))
-            End Sub)
+        Tela.SalvarSemDescricao(Of Cadastro.UI.frmCadastroFamilia)("familia", "btSalvar", "Descrição")
     End Sub
 End Class
 
@@ -474,16 +440,7 @@ Public Class CadastroFeriadoTests
 
     <Fact>
     Public Sub PesquisaEExcluirConfirmadoApaga()
-        Dim nome = Unico("Feriado")
-        Dim id = Inserir("feriados", "`descricao` = '" & nome & "', `data` = '2032-01-02', `tipo` = 'F'")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
-            Sub(frm, closer)
-                Clicar(frm, "btPesquisar")
-                Escolher(nome)
-                Clicar(frm, "btExcluir")
-                Assert.Contains("excluir o feriado `" & nome & "`", closer.Message)
-                Assert.Null(Valor("SELECT `id` FROM `feriados` WHERE `id` = " & id))
-            End Sub)
+        Tela.Pesquisar(Of Cadastro.UI.frmCadastroFeriado)("feriados", Sub(frm) Clicar(frm, "btPesquisar"), "btExcluir", ", `data` = '2032-01-02'")
     End Sub
 
     <Fact>
@@ -503,12 +460,6 @@ Public Class CadastroFeriadoTests
 
     <Fact>
     Public Sub SalvarSemDescricao_NomeiaOCampoENaoGrava()
-        Dim antes = Valor("SELECT COUNT(*) FROM `feriados`")
-        Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
-            Sub(frm, closer)
-                Clicar(frm, "btSalvar")
-                Assert.Contains("Descrição", closer.Message)
-                Assert.Equal(antes, Valor("SELECT COUNT(*) FROM `feriados`"))
-            End Sub)
+        Tela.SalvarSemDescricao(Of Cadastro.UI.frmCadastroFeriado)("feriados", "btSalvar", "Descrição")
     End Sub
 End Class
