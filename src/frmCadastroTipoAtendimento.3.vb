@@ -182,11 +182,9 @@ Partial Public Class frmCadastroTipoAtendimento
 
                                     For i As Integer = 0 To Cmb_Abre_Os_Vinculada.Items.Count - 1
 
-                                        ' Items are matched by the start of their text. The loop
-                                        ' does not stop at a hit, so the last matching item is
-                                        ' selected: a stored "1" matches both "1..." and "12...",
-                                        ' and the later one wins.
-                                        If Strings.Left(Cmb_Abre_Os_Vinculada.Items(i), Len(strOS_Vinculada)) = strOS_Vinculada Then
+                                        ' Items are matched by their code and the " - " after it,
+                                        ' so a stored "30.01" does not select "30.01.01 - ...".
+                                        If Strings.Left(Cmb_Abre_Os_Vinculada.Items(i), Len(strOS_Vinculada) + 3) = strOS_Vinculada & " - " Then
 
                                             Cmb_Abre_Os_Vinculada.SelectedIndex = i
                                         End If

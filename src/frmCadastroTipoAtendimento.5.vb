@@ -135,9 +135,9 @@ Partial Public Class frmCadastroTipoAtendimento
             ' These fields default to 0 when nothing assigns them, and 0 is written as is.
             strSQL &= ", `id_grupo` = " & iintIdGrupo
             strSQL &= ", `id_subgrupo` = " & iintIdSubGrupo
-            ' id_subgruposeq is saved only when iintIncluiSubgrupo is exactly 1; any other value
-            ' writes NULL.
-            If iintIncluiSubgrupo = 1 Then
+            ' id_subgruposeq is saved when iintIncluiSubgrupo is 1 or the code has a sequence (a
+            ' new code from Novo, or a loaded child); otherwise it writes NULL.
+            If iintIncluiSubgrupo = 1 OrElse iintIdSubGrupoSeq > 0 Then
                 strSQL &= ", `id_subgruposeq` = " & iintIdSubGrupoSeq
             Else
                 strSQL &= ", `id_subgruposeq` = NULL"
