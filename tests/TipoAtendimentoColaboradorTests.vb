@@ -1,0 +1,279 @@
+Imports System.Reflection
+
+''' <summary>How the tests of the service-type and staff screens drive the program.</summary>
+Public Module TelasPeloMenu
+    ''' <summary>Opens the screen of class T from the main window's Cadastros menu (the newest of its class).</summary>
+    Public Function AbrirPeloMenu(Of T As Form)(ByVal principal As Cadastro.UI.frmPrincipal) As T
+        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>The toolbar button of that name.</summary>
+    Public Function Botao(ByVal frm As Form, ByVal nome As String) As ToolStripItem
+        Return frm.Controls.OfType(Of ToolStrip)().Select(Function(b) b.Items(nome)).First(Function(i) i IsNot Nothing)
+    End Function
+
+    ''' <summary>A key pressed in the control, as Windows hands it on (the form sees it first when KeyPreview).</summary>
+    Public Sub Tecla(ByVal ctl As Control, ByVal tecla As Keys)
+        Dim m As Message = Message.Create(ctl.Handle, &H100, New IntPtr(CInt(tecla)), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {m})
+    End Sub
+
+    ''' <summary>In the open search dialog: filters by the text, then Enter on the first row found.</summary>
+    Public Sub EscolherNaPesquisa(ByVal filtro As String)
+        Dim dlg = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
+        Ctl(Of TextBox)(dlg, "txtFiltro").Text = filtro
+        Ctl(Of Button)(dlg, "btPesquisar").PerformClick()
+        Tecla(Ctl(Of DataGridView)(dlg, "dgvResultado"), Keys.Enter)
+    End Sub
+
+    Public Function Ler(ByVal campo As String, ByVal tabela As String, ByVal criterio As String) As Object
+        Return GetValorCampoTabela(campo, tabela, criterio, Nothing, False, "")
+    End Function
+End Module
+
+''' <summary>frmCadastroTipoAtendimento, opened from the main window, on the real database.</summary>
+Public Class TipoAtendimentoTests
+    Private Shared ReadOnly sorteio As New Random()
+    ''' <summary>A group code of this test alone (never starting with 30, the linked-OS group).</summary>
+    Private ReadOnly g As String = CStr(sorteio.Next(40000, 89999))
+
+    Public Sub New()
+        BancoDeTeste.Conectar()
+    End Sub
+
+    ''' <summary>Rows of classificacao_comercial: "id|descricao|more columns = values".</summary>
+    Private Sub Classificacoes(ByVal ParamArray linhas() As String)
+        For Each l In linhas
+            Dim p = l.Split("|"c)
+            Assert.True(Executar("INSERT IGNORE INTO `classificacao_comercial` SET `id` = '" & p(0) & "', `descricao` = '" & p(1) & "'" & If(p.Length > 2, ", " & p(2), ""), True, True, 0))
+        Next
+    End Sub
+
+    ''' <summary>Selects the node of that code and double-clicks it.</summary>
+    Private Sub Carregar(ByVal frm As Form, ByVal id As String)
+        Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
+        tvw.SelectedNode = tvw.Nodes.Find(id, True).Single()
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tvw, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub Abrir_CarregaArvoreECombos_DuploCliqueCarregaClassificacao_EscFecha()
+        Assert.True(Executar("INSERT INTO `setor_clas_comercial` (`descricao`) VALUES ('Setor " & g & "')", True, True, 0))
+        Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`setor_clas_comercial`", "`descricao` = 'Setor " & g & "'")), "00")
+        Classificacoes("30|Serviços", "30." & g & "|OS " & g, "30." & g & ".01|OS filha " & g,
+                       g & "|Tipo " & g & "|`abre_os_vinculada` = '30." & g & "', `id_setor` = " & setor & ", `empresa` = 1")
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
+                         Assert.Same(principal, frm.Owner)
+                         Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
+                         Assert.Contains(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Items.Cast(Of String)())
+                         Carregar(frm, g)
+                         Assert.Equal(g, Ctl(Of TextBox)(frm, "txtId").Text)
+                         Assert.Equal("Tipo " & g, Ctl(Of TextBox)(frm, "txtDescricao").Text)
+                         ' The stored "30.g" selects its own item, not "30.g.01" after it.
+                         Assert.Equal("30." & g & " - OS " & g, Ctl(Of ComboBox)(frm, "Cmb_Abre_Os_Vinculada").Text)
+                         Assert.Equal(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Text)
+                         Tecla(Ctl(Of TextBox)(frm, "txtDescricao"), Keys.Escape)
+                         Assert.True(frm.IsDisposed)
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NovoESalvar_InsereEAtualiza_OProximoNovoTomaOCodigoSeguinte()
+        Classificacoes(g & "|Grupo " & g, g & ".01|Subgrupo " & g & "|`inclui_subgrupo` = 1, `id_grupo` = " & g & ", `id_subgrupo` = 1")
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
+                         Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
+                         Using closer As New DialogCloser("OK")
+                             tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
+                             Botao(frm, "tsbNovo").PerformClick()
+                             Assert.Equal(g & ".01.01", Ctl(Of TextBox)(frm, "txtId").Text)
+                             Ctl(Of TextBox)(frm, "txtDescricao").Text = "Primeiro"
+                             Botao(frm, "tsbSalvar").PerformClick()
+                             Ctl(Of TextBox)(frm, "txtDescricao").Text = "Alterado"
+                             Botao(frm, "tsbSalvar").PerformClick()
+                             Assert.Equal({"Registro adicionado com sucesso!", "Registro atualizado com sucesso!"}, closer.Messages)
+                             Assert.Equal("Alterado", Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & ".01.01'"))
+                             ' The new code kept its sequence, so the next one under the subgroup is 02.
+                             tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
+                             Botao(frm, "tsbNovo").PerformClick()
+                             Assert.Equal(g & ".01.02", Ctl(Of TextBox)(frm, "txtId").Text)
+                         End Using
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NovoEmCodigoSemSubgrupo_ESalvarSemDescricao_Avisam()
+        Classificacoes(g & "|Grupo " & g)
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
+                         Using closer As New DialogCloser("OK")
+                             Carregar(frm, g)
+                             Botao(frm, "tsbNovo").PerformClick()
+                             Ctl(Of TextBox)(frm, "txtDescricao").Text = ""
+                             Botao(frm, "tsbSalvar").PerformClick()
+                             Assert.Equal({"Você não pode cadastrar código com esse nível!", "Descrição da classificação comercial é um campo obrigatório, favor informar!"}, closer.Messages)
+                         End Using
+                         Assert.Equal("Grupo " & g, Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & "'"))
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Excluir_RecusaCodigosDaAneelDoSistemaEEmUso_EApagaOLivre()
+        Classificacoes(g & "|Grupo " & g, g & ".01|Aneel|`aneel` = 1", g & ".02|Sistema|`sistema` = 1", g & ".03|Em uso|`empresa` = 1", g & ".04|Livre|`empresa` = 1")
+        Assert.True(Executar("INSERT INTO `atendimento_comercial` (`codigo_classificacao_comercial`) VALUES ('" & g & ".03')", True, True, 0))
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
+                         Using closer As New DialogCloser("Yes")
+                             For Each n In {"01", "02", "03", "04"}
+                                 Carregar(frm, g & "." & n)
+                                 Botao(frm, "tsbExcluir").PerformClick()
+                             Next
+                             Assert.Equal({"Você não pode excluir este código de domínio da ANEEL!", "Você não pode excluir este código de domínio do sistema!",
+                                           "Não será possível excluir este código pois existe registros o utilizando!",
+                                           "Tem certeza de que deseja excluir este registro?", "Registro excluído com sucesso!"}, closer.Messages)
+                         End Using
+                         Assert.Equal(3L, CLng(Ler("COUNT(*)", "`classificacao_comercial`", "`id` LIKE '" & g & ".%'")))
+                         Assert.Empty(Ctl(Of TreeView)(frm, "tvwTiposAnexoI").Nodes.Find(g & ".04", True))
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LocalizarTaxa_CadaBotaoPreencheSuaTaxaComOCodigoEscolhidoNoFatWin()
+        Dim codigo As String = "9040" & g
+        Assert.True(Executar("INSERT INTO `fatwin`.`codigos` (`num`, `descri`, `valor`) VALUES ('" & codigo & "', 'Taxa " & g & "', 12.5)", True, True, 0))
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
+                         For Each taxa In {"Monofasico", "Bifasico", "Trifasico", "Grupo_A"}
+                             Ctl(Of Button)(frm, "btnLocaliza_Id_Taxa_" & taxa).PerformClick()
+                             EscolherNaPesquisa(codigo)
+                             Assert.Equal(codigo, Ctl(Of TextBox)(frm, "txtId_Taxa_" & taxa).Text)
+                             Assert.Equal("Taxa " & g, Ctl(Of TextBox)(frm, "txtDescricao_Taxa_" & taxa).Text)
+                             Assert.Equal(12.5, CDbl(Ctl(Of TextBox)(frm, "txtValor_" & taxa).Text))
+                         Next
+                         Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)())
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+End Class
+
+''' <summary>frmCadastroColaborador, opened from the main window, on the real database.</summary>
+Public Class ColaboradorTests
+    Private ReadOnly nome As String = "Colaborador " & Guid.NewGuid().ToString("N").Substring(0, 10)
+
+    Public Sub New()
+        BancoDeTeste.Conectar()
+    End Sub
+
+    Private Function NovoColaborador() As Integer
+        Assert.True(Executar("INSERT INTO `veiculos`.`colaborador` (`nome`, `cpf`) VALUES ('" & nome & "', '123')", True, True, 0))
+        Return CInt(Ler("MAX(`id`)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "'"))
+    End Function
+
+    <Fact>
+    Public Sub Abrir_Novo_SalvarInsereEAtualizaAMesmaLinha_EnterCarregaPeloCodigo()
+        Assert.True(Executar("INSERT INTO `almox`.`setor` (`descricao`) VALUES ('" & nome & "')", True, True, 0))
+        Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`almox`.`setor`", "`descricao` = '" & nome & "'")), "000") & " - " & nome
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
+                         Dim cmbSetor = Ctl(Of ComboBox)(frm, "cmbSetor")
+                         Assert.Contains(setor, cmbSetor.Items.Cast(Of String)())
+                         Using closer As New DialogCloser("OK")
+                             Botao(frm, "btNovo").PerformClick()
+                             Ctl(Of TextBox)(frm, "txtNome").Text = nome
+                             Botao(frm, "btSalvar").PerformClick()
+                             Dim id As String = Ctl(Of TextBox)(frm, "txtCodigo").Text
+                             Assert.Equal(nome, Ler("`nome`", "`veiculos`.`colaborador`", "`id` = " & id))
+                             cmbSetor.SelectedItem = setor
+                             Ctl(Of TextBox)(frm, "txtProfissão").Text = "Eletricista"
+                             Botao(frm, "btSalvar").PerformClick()
+                             Assert.Equal({"Colaborador gravado com sucesso!", "Colaborador gravado com sucesso!"}, closer.Messages)
+                             Assert.Equal(1L, CLng(Ler("COUNT(*)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "' AND `profissao` = 'Eletricista' AND `descricao_setor` = '" & nome & "'")))
+                             Botao(frm, "btNovo").PerformClick()
+                             Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(CInt(id))
+                             Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
+                             Assert.Equal(id, Ctl(Of TextBox)(frm, "txtCodigo").Text)
+                             Assert.Equal("Eletricista", Ctl(Of TextBox)(frm, "txtProfissão").Text)
+                             Assert.Equal(setor, cmbSetor.Text)
+                         End Using
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F3NoCodigo_PesquisaECarregaOEscolhido()
+        Dim id = NovoColaborador()
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
+                         Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.F3)
+                         EscolherNaPesquisa(nome)
+                         Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(frm, "txtCodigo").Text)
+                         Assert.Equal(nome, Ctl(Of TextBox)(frm, "txtNome").Text)
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Excluir_ConfirmadoApagaALinhaELimpaATela()
+        Dim id = NovoColaborador()
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
+                         Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(id)
+                         Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
+                         Using closer As New DialogCloser("Yes")
+                             Botao(frm, "btExcluir").PerformClick()
+                             Assert.Equal({"Deseja excluir o registro selecionado?", "Colaborador excluído com sucesso!"}, closer.Messages)
+                         End Using
+                         Assert.Null(Ler("`id`", "`veiculos`.`colaborador`", "`id` = " & id))
+                         Assert.Equal("", Ctl(Of TextBox)(frm, "txtNome").Text)
+                         frm.Close()
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Abrir_SemOBancoDoAlmoxarifado_AvisaEFecha()
+        Dim almox = classPrincipal.strBD_Almox
+        Try
+            classPrincipal.strBD_Almox = "almox_inexistente"
+            UiThread.Run(Sub()
+                             Dim principal As New Cadastro.UI.frmPrincipal()
+                             principal.Show()
+                             Using closer As New DialogCloser("OK")
+                                 Assert.True(AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal).IsDisposed)
+                                 Assert.StartsWith("Não existe o banco de dados almox_inexistente!", closer.Message)
+                             End Using
+                             principal.Close()
+                         End Sub)
+        Finally
+            classPrincipal.strBD_Almox = almox
+        End Try
+    End Sub
+End Class
