@@ -2,11 +2,24 @@ Imports System.Reflection
 
 ''' <summary>How the tests of the service-type and staff screens drive the program.</summary>
 Public Module TelasPeloMenu
-    ''' <summary>Opens the screen of class T from the main window's Cadastros menu (the newest of its class).</summary>
-    Public Function AbrirPeloMenu(Of T As Form)(ByVal principal As Cadastro.UI.frmPrincipal) As T
-        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
+    ''' <summary>
+    ''' Inside UiThread.Run: the main window, the screen of class T opened from its Cadastros menu
+    ''' (the newest of its class), the body, then both closed; a DialogCloser clicking resposta
+    ''' answers every message meanwhile.
+    ''' </summary>
+    Public Sub NaTela(Of T As Form)(ByVal corpo As Action(Of T, DialogCloser), Optional ByVal resposta As String = "OK")
+        UiThread.Run(Sub()
+                         Using closer As New DialogCloser(resposta)
+                             Dim principal As New Cadastro.UI.frmPrincipal()
+                             principal.Show()
+                             CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
+                             Dim frm = Application.OpenForms.OfType(Of T)().Last()
+                             corpo(frm, closer)
+                             If Not frm.IsDisposed Then frm.Close()
+                             principal.Close()
+                         End Using
+                     End Sub)
+    End Sub
 
     ''' <summary>The toolbar button of that name.</summary>
     Public Function Botao(ByVal frm As Form, ByVal nome As String) As ToolStripItem
@@ -63,116 +76,91 @@ Public Class TipoAtendimentoTests
         Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`setor_clas_comercial`", "`descricao` = 'Setor " & g & "'")), "00")
         Classificacoes("30|Serviços", "30." & g & "|OS " & g, "30." & g & ".01|OS filha " & g,
                        g & "|Tipo " & g & "|`abre_os_vinculada` = '30." & g & "', `id_setor` = " & setor & ", `empresa` = 1")
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
-                         Assert.Same(principal, frm.Owner)
-                         Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
-                         Assert.Contains(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Items.Cast(Of String)())
-                         Carregar(frm, g)
-                         Assert.Equal(g, Ctl(Of TextBox)(frm, "txtId").Text)
-                         Assert.Equal("Tipo " & g, Ctl(Of TextBox)(frm, "txtDescricao").Text)
-                         ' The stored "30.g" selects its own item, not "30.g.01" after it.
-                         Assert.Equal("30." & g & " - OS " & g, Ctl(Of ComboBox)(frm, "Cmb_Abre_Os_Vinculada").Text)
-                         Assert.Equal(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Text)
-                         Tecla(Ctl(Of TextBox)(frm, "txtDescricao"), Keys.Escape)
-                         Assert.True(frm.IsDisposed)
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
+            Sub(frm, closer)
+                Assert.IsType(Of Cadastro.UI.frmPrincipal)(frm.Owner)
+                Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
+                Assert.Contains(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Items.Cast(Of String)())
+                Carregar(frm, g)
+                Assert.Equal(g, Ctl(Of TextBox)(frm, "txtId").Text)
+                Assert.Equal("Tipo " & g, Ctl(Of TextBox)(frm, "txtDescricao").Text)
+                ' The stored "30.g" selects its own item, not "30.g.01" after it.
+                Assert.Equal("30." & g & " - OS " & g, Ctl(Of ComboBox)(frm, "Cmb_Abre_Os_Vinculada").Text)
+                Assert.Equal(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Text)
+                Tecla(Ctl(Of TextBox)(frm, "txtDescricao"), Keys.Escape)
+                Assert.True(frm.IsDisposed)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub NovoESalvar_InsereEAtualiza_OProximoNovoTomaOCodigoSeguinte()
         Classificacoes(g & "|Grupo " & g, g & ".01|Subgrupo " & g & "|`inclui_subgrupo` = 1, `id_grupo` = " & g & ", `id_subgrupo` = 1")
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
-                         Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
-                         Using closer As New DialogCloser("OK")
-                             tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
-                             Botao(frm, "tsbNovo").PerformClick()
-                             Assert.Equal(g & ".01.01", Ctl(Of TextBox)(frm, "txtId").Text)
-                             Ctl(Of TextBox)(frm, "txtDescricao").Text = "Primeiro"
-                             Botao(frm, "tsbSalvar").PerformClick()
-                             Ctl(Of TextBox)(frm, "txtDescricao").Text = "Alterado"
-                             Botao(frm, "tsbSalvar").PerformClick()
-                             Assert.Equal({"Registro adicionado com sucesso!", "Registro atualizado com sucesso!"}, closer.Messages)
-                             Assert.Equal("Alterado", Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & ".01.01'"))
-                             ' The new code kept its sequence, so the next one under the subgroup is 02.
-                             tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
-                             Botao(frm, "tsbNovo").PerformClick()
-                             Assert.Equal(g & ".01.02", Ctl(Of TextBox)(frm, "txtId").Text)
-                         End Using
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
+            Sub(frm, closer)
+                Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
+                tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
+                Botao(frm, "tsbNovo").PerformClick()
+                Assert.Equal(g & ".01.01", Ctl(Of TextBox)(frm, "txtId").Text)
+                Ctl(Of TextBox)(frm, "txtDescricao").Text = "Primeiro"
+                Botao(frm, "tsbSalvar").PerformClick()
+                Ctl(Of TextBox)(frm, "txtDescricao").Text = "Alterado"
+                Botao(frm, "tsbSalvar").PerformClick()
+                Assert.Equal({"Registro adicionado com sucesso!", "Registro atualizado com sucesso!"}, closer.Messages)
+                Assert.Equal("Alterado", Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & ".01.01'"))
+                ' The new code kept its sequence, so the next one under the subgroup is 02.
+                tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
+                Botao(frm, "tsbNovo").PerformClick()
+                Assert.Equal(g & ".01.02", Ctl(Of TextBox)(frm, "txtId").Text)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub NovoEmCodigoSemSubgrupo_ESalvarSemDescricao_Avisam()
         Classificacoes(g & "|Grupo " & g)
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
-                         Using closer As New DialogCloser("OK")
-                             Carregar(frm, g)
-                             Botao(frm, "tsbNovo").PerformClick()
-                             Ctl(Of TextBox)(frm, "txtDescricao").Text = ""
-                             Botao(frm, "tsbSalvar").PerformClick()
-                             Assert.Equal({"Você não pode cadastrar código com esse nível!", "Descrição da classificação comercial é um campo obrigatório, favor informar!"}, closer.Messages)
-                         End Using
-                         Assert.Equal("Grupo " & g, Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & "'"))
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
+            Sub(frm, closer)
+                Carregar(frm, g)
+                Botao(frm, "tsbNovo").PerformClick()
+                Ctl(Of TextBox)(frm, "txtDescricao").Text = ""
+                Botao(frm, "tsbSalvar").PerformClick()
+                Assert.Equal({"Você não pode cadastrar código com esse nível!", "Descrição da classificação comercial é um campo obrigatório, favor informar!"}, closer.Messages)
+                Assert.Equal("Grupo " & g, Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & "'"))
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Excluir_RecusaCodigosDaAneelDoSistemaEEmUso_EApagaOLivre()
         Classificacoes(g & "|Grupo " & g, g & ".01|Aneel|`aneel` = 1", g & ".02|Sistema|`sistema` = 1", g & ".03|Em uso|`empresa` = 1", g & ".04|Livre|`empresa` = 1")
         Assert.True(Executar("INSERT INTO `atendimento_comercial` (`codigo_classificacao_comercial`) VALUES ('" & g & ".03')", True, True, 0))
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
-                         Using closer As New DialogCloser("Yes")
-                             For Each n In {"01", "02", "03", "04"}
-                                 Carregar(frm, g & "." & n)
-                                 Botao(frm, "tsbExcluir").PerformClick()
-                             Next
-                             Assert.Equal({"Você não pode excluir este código de domínio da ANEEL!", "Você não pode excluir este código de domínio do sistema!",
-                                           "Não será possível excluir este código pois existe registros o utilizando!",
-                                           "Tem certeza de que deseja excluir este registro?", "Registro excluído com sucesso!"}, closer.Messages)
-                         End Using
-                         Assert.Equal(3L, CLng(Ler("COUNT(*)", "`classificacao_comercial`", "`id` LIKE '" & g & ".%'")))
-                         Assert.Empty(Ctl(Of TreeView)(frm, "tvwTiposAnexoI").Nodes.Find(g & ".04", True))
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
+            Sub(frm, closer)
+                For Each n In {"01", "02", "03", "04"}
+                    Carregar(frm, g & "." & n)
+                    Botao(frm, "tsbExcluir").PerformClick()
+                Next
+                Assert.Equal({"Você não pode excluir este código de domínio da ANEEL!", "Você não pode excluir este código de domínio do sistema!",
+                              "Não será possível excluir este código pois existe registros o utilizando!",
+                              "Tem certeza de que deseja excluir este registro?", "Registro excluído com sucesso!"}, closer.Messages)
+                Assert.Equal(3L, CLng(Ler("COUNT(*)", "`classificacao_comercial`", "`id` LIKE '" & g & ".%'")))
+                Assert.Empty(Ctl(Of TreeView)(frm, "tvwTiposAnexoI").Nodes.Find(g & ".04", True))
+            End Sub, "Yes")
     End Sub
 
     <Fact>
     Public Sub LocalizarTaxa_CadaBotaoPreencheSuaTaxaComOCodigoEscolhidoNoFatWin()
         Dim codigo As String = "9040" & g
         Assert.True(Executar("INSERT INTO `fatwin`.`codigos` (`num`, `descri`, `valor`) VALUES ('" & codigo & "', 'Taxa " & g & "', 12.5)", True, True, 0))
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroTipoAtendimento)(principal)
-                         For Each taxa In {"Monofasico", "Bifasico", "Trifasico", "Grupo_A"}
-                             Ctl(Of Button)(frm, "btnLocaliza_Id_Taxa_" & taxa).PerformClick()
-                             EscolherNaPesquisa(codigo)
-                             Assert.Equal(codigo, Ctl(Of TextBox)(frm, "txtId_Taxa_" & taxa).Text)
-                             Assert.Equal("Taxa " & g, Ctl(Of TextBox)(frm, "txtDescricao_Taxa_" & taxa).Text)
-                             Assert.Equal(12.5, CDbl(Ctl(Of TextBox)(frm, "txtValor_" & taxa).Text))
-                         Next
-                         Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)())
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
+            Sub(frm, closer)
+                For Each taxa In {"Monofasico", "Bifasico", "Trifasico", "Grupo_A"}
+                    Ctl(Of Button)(frm, "btnLocaliza_Id_Taxa_" & taxa).PerformClick()
+                    EscolherNaPesquisa(codigo)
+                    Assert.Equal(codigo, Ctl(Of TextBox)(frm, "txtId_Taxa_" & taxa).Text)
+                    Assert.Equal("Taxa " & g, Ctl(Of TextBox)(frm, "txtDescricao_Taxa_" & taxa).Text)
+                    Assert.Equal(12.5, CDbl(Ctl(Of TextBox)(frm, "txtValor_" & taxa).Text))
+                Next
+                Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)())
+            End Sub)
     End Sub
 End Class
 
@@ -184,78 +172,66 @@ Public Class ColaboradorTests
         BancoDeTeste.Conectar()
     End Sub
 
-    Private Function NovoColaborador() As Integer
-        Assert.True(Executar("INSERT INTO `veiculos`.`colaborador` (`nome`, `cpf`) VALUES ('" & nome & "', '123')", True, True, 0))
-        Return CInt(Ler("MAX(`id`)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "'"))
+    ''' <summary>A staff row of this test, with no sector; its code typed in and Enter pressed when the screen is given.</summary>
+    Private Function NovoColaborador(Optional ByVal frm As Form = Nothing) As Integer
+        If frm Is Nothing Then Assert.True(Executar("INSERT INTO `veiculos`.`colaborador` (`nome`, `cpf`) VALUES ('" & nome & "', '123')", True, True, 0))
+        Dim id = CInt(Ler("MAX(`id`)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "'"))
+        If frm IsNot Nothing Then
+            Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(id)
+            Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
+        End If
+        Return id
     End Function
 
     <Fact>
     Public Sub Abrir_Novo_SalvarInsereEAtualizaAMesmaLinha_EnterCarregaPeloCodigo()
         Assert.True(Executar("INSERT INTO `almox`.`setor` (`descricao`) VALUES ('" & nome & "')", True, True, 0))
         Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`almox`.`setor`", "`descricao` = '" & nome & "'")), "000") & " - " & nome
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
-                         Dim cmbSetor = Ctl(Of ComboBox)(frm, "cmbSetor")
-                         Assert.Contains(setor, cmbSetor.Items.Cast(Of String)())
-                         Using closer As New DialogCloser("OK")
-                             Botao(frm, "btNovo").PerformClick()
-                             Ctl(Of TextBox)(frm, "txtNome").Text = nome
-                             Botao(frm, "btSalvar").PerformClick()
-                             Dim id As String = Ctl(Of TextBox)(frm, "txtCodigo").Text
-                             Assert.Equal(nome, Ler("`nome`", "`veiculos`.`colaborador`", "`id` = " & id))
-                             cmbSetor.SelectedItem = setor
-                             Ctl(Of TextBox)(frm, "txtProfissão").Text = "Eletricista"
-                             Botao(frm, "btSalvar").PerformClick()
-                             Assert.Equal({"Colaborador gravado com sucesso!", "Colaborador gravado com sucesso!"}, closer.Messages)
-                             Assert.Equal(1L, CLng(Ler("COUNT(*)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "' AND `profissao` = 'Eletricista' AND `descricao_setor` = '" & nome & "'")))
-                             Botao(frm, "btNovo").PerformClick()
-                             Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(CInt(id))
-                             Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
-                             Assert.Equal(id, Ctl(Of TextBox)(frm, "txtCodigo").Text)
-                             Assert.Equal("Eletricista", Ctl(Of TextBox)(frm, "txtProfissão").Text)
-                             Assert.Equal(setor, cmbSetor.Text)
-                         End Using
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroColaborador)(
+            Sub(frm, closer)
+                Dim cmbSetor = Ctl(Of ComboBox)(frm, "cmbSetor")
+                Assert.Contains(setor, cmbSetor.Items.Cast(Of String)())
+                Botao(frm, "btNovo").PerformClick()
+                Ctl(Of TextBox)(frm, "txtNome").Text = nome
+                Botao(frm, "btSalvar").PerformClick()
+                Dim id As String = Ctl(Of TextBox)(frm, "txtCodigo").Text
+                Assert.Equal(nome, Ler("`nome`", "`veiculos`.`colaborador`", "`id` = " & id))
+                cmbSetor.SelectedItem = setor
+                Ctl(Of TextBox)(frm, "txtProfissão").Text = "Eletricista"
+                Botao(frm, "btSalvar").PerformClick()
+                Assert.Equal({"Colaborador gravado com sucesso!", "Colaborador gravado com sucesso!"}, closer.Messages)
+                Assert.Equal(1L, CLng(Ler("COUNT(*)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "' AND `profissao` = 'Eletricista' AND `descricao_setor` = '" & nome & "'")))
+                Botao(frm, "btNovo").PerformClick()
+                NovoColaborador(frm)
+                Assert.Equal(id, Ctl(Of TextBox)(frm, "txtCodigo").Text)
+                Assert.Equal("Eletricista", Ctl(Of TextBox)(frm, "txtProfissão").Text)
+                Assert.Equal(setor, cmbSetor.Text)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub F3NoCodigo_PesquisaECarregaOEscolhido()
         Dim id = NovoColaborador()
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
-                         Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                         EscolherNaPesquisa(nome)
-                         Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(frm, "txtCodigo").Text)
-                         Assert.Equal(nome, Ctl(Of TextBox)(frm, "txtNome").Text)
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NaTela(Of Cadastro.UI.frmCadastroColaborador)(
+            Sub(frm, closer)
+                Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.F3)
+                EscolherNaPesquisa(nome)
+                Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(frm, "txtCodigo").Text)
+                Assert.Equal(nome, Ctl(Of TextBox)(frm, "txtNome").Text)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub Excluir_ConfirmadoApagaALinhaELimpaATela()
-        Dim id = NovoColaborador()
-        UiThread.Run(Sub()
-                         Dim principal As New Cadastro.UI.frmPrincipal()
-                         principal.Show()
-                         Dim frm = AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal)
-                         Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(id)
-                         Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
-                         Using closer As New DialogCloser("Yes")
-                             Botao(frm, "btExcluir").PerformClick()
-                             Assert.Equal({"Deseja excluir o registro selecionado?", "Colaborador excluído com sucesso!"}, closer.Messages)
-                         End Using
-                         Assert.Null(Ler("`id`", "`veiculos`.`colaborador`", "`id` = " & id))
-                         Assert.Equal("", Ctl(Of TextBox)(frm, "txtNome").Text)
-                         frm.Close()
-                         principal.Close()
-                     End Sub)
+        NovoColaborador()
+        NaTela(Of Cadastro.UI.frmCadastroColaborador)(
+            Sub(frm, closer)
+                Dim id = NovoColaborador(frm)
+                Botao(frm, "btExcluir").PerformClick()
+                Assert.Equal({"Deseja excluir o registro selecionado?", "Colaborador excluído com sucesso!"}, closer.Messages)
+                Assert.Null(Ler("`id`", "`veiculos`.`colaborador`", "`id` = " & id))
+                Assert.Equal("", Ctl(Of TextBox)(frm, "txtNome").Text)
+            End Sub, "Yes")
     End Sub
 
     <Fact>
@@ -263,15 +239,11 @@ Public Class ColaboradorTests
         Dim almox = classPrincipal.strBD_Almox
         Try
             classPrincipal.strBD_Almox = "almox_inexistente"
-            UiThread.Run(Sub()
-                             Dim principal As New Cadastro.UI.frmPrincipal()
-                             principal.Show()
-                             Using closer As New DialogCloser("OK")
-                                 Assert.True(AbrirPeloMenu(Of Cadastro.UI.frmCadastroColaborador)(principal).IsDisposed)
-                                 Assert.StartsWith("Não existe o banco de dados almox_inexistente!", closer.Message)
-                             End Using
-                             principal.Close()
-                         End Sub)
+            NaTela(Of Cadastro.UI.frmCadastroColaborador)(
+                Sub(frm, closer)
+                    Assert.True(frm.IsDisposed)
+                    Assert.StartsWith("Não existe o banco de dados almox_inexistente!", closer.Message)
+                End Sub)
         Finally
             classPrincipal.strBD_Almox = almox
         End Try
