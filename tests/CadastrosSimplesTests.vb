@@ -1,26 +1,14 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Drives issue 6's screens as a user would: opened from the main window's Cadastros menu,
-''' toolbar clicks, typed text, keys and the search dialog's pick.
+''' Drives issue 6's screens as a user would, through TelasPeloMenu: opened from the main window's
+''' Cadastros menu, clicks, typed text, keys and the search dialog's pick.
 ''' </summary>
 Public Module Tela
-    ''' <summary>Shows a main window, opens the screen from its menu and runs corpo with every MsgBox answered by botao (Nothing: none expected).</summary>
+    ''' <summary>TelasPeloMenu.NaTela on the test database, every message answered by botao.</summary>
     Public Sub Abrir(Of T As Form)(ByVal corpo As Action(Of T, DialogCloser), Optional ByVal botao As String = "Yes")
         BancoDeTeste.Conectar()
-        UiThread.Run(Sub()
-                         Using closer As DialogCloser = If(botao Is Nothing, Nothing, New DialogCloser(botao))
-                             Dim principal As New Cadastro.UI.frmPrincipal()
-                             principal.Show()
-                             CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
-                             Dim frm = Application.OpenForms.OfType(Of T)().Single()
-                             Assert.Same(principal, frm.Owner)
-                             Pump(100)
-                             corpo(frm, closer)
-                             If Not frm.IsDisposed Then frm.Close()
-                             principal.Close()
-                         End Using
-                     End Sub)
+        NaTela(corpo, botao)
     End Sub
 
     ''' <summary>A control or toolbar button of the form, by its designer name.</summary>
@@ -52,7 +40,7 @@ Public Module Tela
         Dim id = Inserir(tabela, "`descricao` = '" & nome & "'" & campos)
         Abrir(Of T)(Sub(frm, closer)
                         abrirPesquisa(frm)
-                        Escolher(nome)
+                        EscolherNaPesquisa(nome)
                         Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                         If excluir Is Nothing Then Exit Sub
                         Clicar(frm, excluir)
@@ -66,49 +54,18 @@ Public Module Tela
         Tecla(caixa, Keys.Enter)
     End Sub
 
-    ''' <summary>Raises a control's KeyDown, KeyPress or LostFocus as the keyboard would.</summary>
+    ''' <summary>Raises a control's KeyPress or LostFocus as the keyboard would.</summary>
     Public Function Evento(ByVal ctl As Control, ByVal metodo As String, ByVal e As EventArgs) As EventArgs
         GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
         Pump(50)
         Return e
     End Function
 
-    Public Sub Tecla(ByVal ctl As Control, ByVal k As Keys)
-        Evento(ctl, "OnKeyDown", New KeyEventArgs(k))
-    End Sub
-
     ''' <summary>True when the control's KeyPress handler lets the character through.</summary>
     Public Function Aceita(ByVal ctl As Control, ByVal c As Char) As Boolean
         Dim e = CType(Evento(ctl, "OnKeyPress", New KeyPressEventArgs(c)), KeyPressEventArgs)
         Return Not e.Handled AndAlso e.KeyChar = c
     End Function
-
-    ''' <summary>In the open search dialog: filters by texto and picks the first row found.</summary>
-    Public Sub Escolher(ByVal texto As String)
-        Dim p = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
-        Pump(50)
-        Ctl(Of TextBox)(p, "txtFiltro").Text = texto
-        Ctl(Of Button)(p, "btPesquisar").PerformClick()
-        Dim g = Ctl(Of DataGridView)(p, "dgvResultado")
-        Assert.True(g.Rows.Count > 0, "nothing found for " & texto)
-        g.CurrentCell = g.Rows(0).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
-        Pump(50)
-    End Sub
-
-    ''' <summary>Answers the next file dialog with that file (Mono's dialog takes the name in its editable combo).</summary>
-    Public Sub ResponderArquivo(ByVal arquivo As String)
-        Dim t As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Text = "Open")
-                               If f Is Nothing Then Exit Sub
-                               t.Stop()
-                               Dim todos = f.Controls.Cast(Of Control)().ToList()
-                               todos.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = arquivo
-                               todos.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                           End Sub
-        t.Start()
-    End Sub
 
     Public Function Valor(ByVal sql As String) As Object
         BancoDeTeste.Conectar()
@@ -200,11 +157,12 @@ Public Class CadastroCaminhoHtmlTests
                 Evento(lv, "OnDoubleClick", EventArgs.Empty)
                 linha.Selected = True
                 Item(Of OpenFileDialog)(frm, "OpenFileDialog1").InitialDirectory = pasta
-                ResponderArquivo(arquivo)
+                ' The dialog opens in that folder with the name typed in; the closer clicks Open.
+                Item(Of OpenFileDialog)(frm, "OpenFileDialog1").FileName = arquivo
                 Evento(lv, "OnDoubleClick", EventArgs.Empty)
                 Assert.Equal(arquivo, linha.SubItems(2).Text)
                 Assert.Equal(arquivo, Valor("SELECT `caminho_html` FROM `classificacao_comercial` WHERE `id` = '" & id & "'"))
-            End Sub, Nothing)
+            End Sub, "Open")
     End Sub
 End Class
 
@@ -311,7 +269,7 @@ Public Class CadastroEquipamentoTests
         Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
             Sub(frm, closer)
                 Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                Escolher(nome)
+                EscolherNaPesquisa(nome)
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Dim txtCodigoFamilia = Item(Of TextBox)(frm, "txtCodigoFamilia")
                 Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
@@ -320,7 +278,7 @@ Public Class CadastroEquipamentoTests
                 Clicar(frm, "btExcluirFamilia")
                 Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
                 Clicar(frm, "btLocalizarFamilia")
-                Escolher(familia)
+                EscolherNaPesquisa(familia)
                 Assert.Equal(Format(idFamilia, "00000"), txtCodigoFamilia.Text)
                 Assert.Equal(familia, txtDescricaoFamilia.Text)
             End Sub)
@@ -404,7 +362,7 @@ Public Class CadastroFeriadoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
                 Clicar(frm, "btPesquisar")
-                Escolher(nome)
+                EscolherNaPesquisa(nome)
                 Assert.Equal(New Date(2031, 5, 27), Item(Of DateTimePicker)(frm, "dtpData").Value.Date)
                 Assert.Equal("MUNICIPAL", Item(Of ComboBox)(frm, "cbxTipo").Text)
                 Assert.Equal("Tubarão", Item(Of TextBox)(frm, "txtDescricaoMunicipio").Text)
@@ -430,7 +388,7 @@ Public Class CadastroFeriadoTests
                 Assert.Contains("Município não encontrado!", closer.Message)
                 Assert.Equal("", txtIdMunicipio.Text)
                 Clicar(frm, "btLocalizarMunicipio")
-                Escolher(municipio)
+                EscolherNaPesquisa(municipio)
                 Assert.Equal(Format(id, "00000"), txtIdMunicipio.Text)
                 Assert.Equal(municipio, txtDescricaoMunicipio.Text)
                 Clicar(frm, "btExcluirMunicipio")
