@@ -143,17 +143,17 @@ End Class
 Public Class CadastroCaminhoHtmlTests
     <Fact>
     Public Sub ListaAsClassificacoesDe10_EDuploCliqueGravaOCaminhoEscolhido()
-        Dim id = "10." & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = "10." & New Random().Next(100000, 999999)
         Dim pasta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), id)).FullName
         Dim arquivo = IO.Path.Combine(pasta, "info'1.html")
         IO.File.WriteAllText(arquivo, "<html/>")
-        Sql("INSERT INTO `classificacao_comercial` (`id`, `descricao`) VALUES ('" & id & "', 'Informação'), ('2" & id & "', 'Outra')")
+        Sql("INSERT IGNORE INTO `classificacao_comercial` (`id`, `descricao`) VALUES ('10', 'Informações'), ('" & id & "', 'Informação')")
         Tela.Abrir(Of Cadastro.UI.frmCadastroCaminhoHtmlInformacao)(
             Sub(frm, closer)
                 Dim lv = Item(Of ListView)(frm, "lvInfo")
                 Dim linha = lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = id)
                 Assert.Equal("Informação", linha.SubItems(1).Text)
-                Assert.DoesNotContain(lv.Items.Cast(Of ListViewItem)(), Function(i) i.Text = "2" & id)
+                Assert.DoesNotContain(lv.Items.Cast(Of ListViewItem)(), Function(i) i.Text = "10")
                 Evento(lv, "OnDoubleClick", EventArgs.Empty)
                 linha.Selected = True
                 Item(Of OpenFileDialog)(frm, "OpenFileDialog1").InitialDirectory = pasta
