@@ -118,7 +118,7 @@ Public Class frmCadastroFeriado
     Private Sub txtCodigo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtIdMunicipio.KeyDown
         If e.KeyCode = Keys.F3 Then
             e.SuppressKeyPress = True
-            btPesquisar.PerformClick()
+            btLocalizarMunicipio.PerformClick()
         End If
     End Sub
 

@@ -387,7 +387,7 @@ Public Class CadastroFeriadoTests
                 Tecla(txtIdMunicipio, Keys.Enter)
                 Assert.Contains("Município não encontrado!", closer.Message)
                 Assert.Equal("", txtIdMunicipio.Text)
-                Clicar(frm, "btLocalizarMunicipio")
+                Tecla(txtIdMunicipio, Keys.F3)
                 EscolherNaPesquisa(municipio)
                 Assert.Equal(Format(id, "00000"), txtIdMunicipio.Text)
                 Assert.Equal(municipio, txtDescricaoMunicipio.Text)
