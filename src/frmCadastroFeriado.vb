@@ -118,11 +118,11 @@ Public Class frmCadastroFeriado
     Private Sub txtCodigo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtIdMunicipio.KeyDown
         If e.KeyCode = Keys.F3 Then
             e.SuppressKeyPress = True
-            btPesquisar.PerformClick()
+            btLocalizarMunicipio.PerformClick()
         End If
     End Sub
 
-    Private Sub txtCodigo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtCodigo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdMunicipio.KeyPress
         SomenteInteger(e.KeyChar, txtIdMunicipio, False)
     End Sub
 
