@@ -356,10 +356,9 @@ End Class
 
 ''' <summary>
 ''' Which address of the unit a search fills: the address searches hand back 0 (main) or 1
-''' (delivery). The main address is also asked for as Consumidor.
+''' (delivery).
 ''' </summary>
 Public Enum TipoEndereco
     Principal = 0
-    Consumidor = 0
     Entrega = 1
 End Enum
