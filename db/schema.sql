@@ -260,7 +260,7 @@ CREATE TABLE `uc` (
   `zlc`                      VARCHAR(50)  NULL,
   `situacao`                 VARCHAR(50)  NULL,   -- read only (LocalizarUC): 'D…'/'I…' waive the meter
   `unid_id_fatwin`           INT          NULL,   -- fatwin.uc_faturamento.id
-  `id_medidor`               INT          NULL,   -- the meter columns are read only (LocalizarUC)
+  `id_medidor`               INT          NULL,   -- written on insert by frmCadastroUCFaturamento; the other meter columns are read only (frmCadastroUC.LocalizarUC)
   `numero_medidor`           VARCHAR(50)  NULL,
   `constante_medidor`        DECIMAL(12,2) NULL,
   `modelo_medidor`           VARCHAR(255) NULL,
