@@ -235,9 +235,41 @@ CREATE TABLE `consumidor` (
   `distrito`  VARCHAR(255) NULL,
   `municipio` VARCHAR(255) NULL,
   `uf`        VARCHAR(50)  NULL,
+  `tipo`               CHAR(1)      NULL,   -- 'F' fisica / 'J' juridica
+  `ie`                 VARCHAR(30)  NULL,
+  `emissor_rg`         VARCHAR(20)  NULL,
+  `data_cadastro`      DATE         NULL,
+  `data_nascimento`    DATE         NULL,
+  `uf_nascimento`      VARCHAR(2)   NULL,
+  `estado_civil`       VARCHAR(20)  NULL,   -- the combo's text
+  `conjuge`            VARCHAR(50)  NULL,
+  `sexo`               VARCHAR(20)  NULL,   -- the combo's text
+  `profissao`          VARCHAR(100) NULL,
+  `id_nacionalidade`   INT          NULL,
+  `observacao`         VARCHAR(255) NULL,
+  `associado`          TINYINT      NULL DEFAULT 0,
+  `data_associacao`    DATE         NULL,
+  `id_endereco`        INT          NULL,   -- logra_rua.id; endereco..uf are its copies
+  `complemento`        VARCHAR(255) NULL,
+  `email`              VARCHAR(255) NULL,
+  `telefone`           VARCHAR(30)  NULL,
+  `celular`            VARCHAR(30)  NULL,
+  `fax`                VARCHAR(30)  NULL,
+  `nome_mae`           VARCHAR(255) NULL,
+  `nome_pai`           VARCHAR(255) NULL,
+  `id_banco`           INT          NULL,
+  `agencia`            VARCHAR(50)  NULL,
+  `conta_corrente`     VARCHAR(50)  NULL,
+  `id_usuario`         INT          NULL,
+  `data_hora_usuario`  DATETIME     NULL,
   PRIMARY KEY (`id`),
   KEY (`nome`)
 ) ENGINE=InnoDB;
+
+-- Read by frmCadastroConsumidor: the CPF lookup page and the folder of the consumers' documents.
+INSERT INTO `config` (`chave`, `valor`) VALUES
+  ('sistema.link.consulta.cpf', 'https://servicos.receita.fazenda.gov.br/servicos/cpf/consultasituacao/consultapublica.asp'),
+  ('sistema.caminho.documentos', '/var/tmp/cadastro-documentos');
 
 -- Only named as a PesquisarConsumidor/PesquisarConsumidorReclamante table argument; same
 -- column set as consumidor (the union search needs all 12).

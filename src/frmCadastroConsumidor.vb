@@ -85,13 +85,6 @@ Partial Public Class frmCadastroConsumidor
     Friend WithEvents btImprimirLGPD As ToolStripButton
 
     ''' <summary>
-    ''' Each string field starts as Nothing, not "". VB's = operator treats Nothing and "" as equal,
-    ''' but calls made on the value itself, such as .Length or .Trim, throw until the field is
-    ''' assigned.
-    ''' </summary>
-    Private protocolo As String
-    Private codigoClassificacaoComercial As String
-    ''' <summary>
     ''' IdConsumidor and IdUc start at 0 until assigned, so any check for "no record loaded" has to
     ''' treat 0 as that state.
     ''' </summary>
