@@ -203,8 +203,8 @@ CREATE TABLE `logra_bairro` (
   KEY (`id_municipio`), KEY (`id_distrito`)
 ) ENGINE=InnoDB;
 
--- Streets. Only read in this source (writer frmCadastroLograRua is not in src/); a plain
--- table with denormalised copies, like logra_bairro/logra_distrito, serves every read.
+-- Streets, written by frmCadastroLograRua; a plain table with denormalised copies of its
+-- neighbourhood's, like logra_bairro/logra_distrito, serves every read.
 CREATE TABLE `logra_rua` (
   `id`                  INT NOT NULL AUTO_INCREMENT,
   `descricao`           VARCHAR(255) NULL,
@@ -218,6 +218,8 @@ CREATE TABLE `logra_rua` (
   `descricao_uf`        VARCHAR(50)  NULL,
   `regiao_urbana`       TINYINT      NULL DEFAULT 0,
   `regiao_rural`        TINYINT      NULL DEFAULT 0,
+  `id_usuario`          INT          NULL,
+  `data_hora_usuario`   DATETIME     NULL,
   PRIMARY KEY (`id`),
   KEY (`id_bairro`), KEY (`id_distrito`), KEY (`id_municipio`)
 ) ENGINE=InnoDB;
@@ -287,6 +289,14 @@ CREATE TABLE `uc` (
   `rota`                     INT          NULL,
   `sequencia`                INT          NULL,
   `zlc`                      VARCHAR(50)  NULL,
+  `situacao`                 VARCHAR(50)  NULL,   -- read only (LocalizarUC): 'D…'/'I…' waive the meter
+  `unid_id_fatwin`           INT          NULL,   -- fatwin.uc_faturamento.id
+  `id_medidor`               INT          NULL,   -- the meter columns are read only (LocalizarUC)
+  `numero_medidor`           VARCHAR(50)  NULL,
+  `constante_medidor`        DECIMAL(12,2) NULL,
+  `modelo_medidor`           VARCHAR(255) NULL,
+  `data_instalacao_medidor`  DATE         NULL,
+  `leitura_kwh`              INT          NULL,
   `id_banco`                 INT          NULL,
   `descricao_banco`          VARCHAR(255) NULL,
   `conta_corrente`           VARCHAR(50)  NULL,
