@@ -16,7 +16,7 @@ Partial Public Class frmCadastroConsumidor
         bolUnidadeConsumidoraSelecionada = IIf(listUC.SelectedItems.Count >= 1, True, False)
 
         If bolConsumidorSelecionado = True Then
-            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
+            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo termo de adesão...")
             AguardeForm.Show(Me)
 
 
@@ -57,7 +57,7 @@ Partial Public Class frmCadastroConsumidor
         bolConsumidorSelecionado = IIf(String.IsNullOrEmpty(txtCodigo.Text), False, True)
 
         If bolConsumidorSelecionado = True Then
-            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
+            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo termo LGPD...")
             AguardeForm.Show(Me)
 
             Relatorio.UI.modImpressao.ImprimirLGPD(Me, txtCodigo.Text)
@@ -67,11 +67,22 @@ Partial Public Class frmCadastroConsumidor
 
         Else
 
-            strMessage = "Por favor, selecione um consumidor ou reclamante antes de imprimir o termo de adesão!"
+            strMessage = "Por favor, selecione um consumidor ou reclamante antes de imprimir o termo LGPD!"
             MessageBox.Show(Me, strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End If
 
+    End Sub
+
+    Private Sub btImprimirFichaMatricula_Click(sender As Object, e As EventArgs) Handles btImprimirFichaMatricula.Click
+        If String.IsNullOrEmpty(txtCodigo.Text) Then
+            MessageBox.Show(Me, "Por favor, selecione um consumidor antes de imprimir a ficha de matrícula!", "Aviso!!!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
+        AguardeForm.Show(Me)
+        Relatorio.UI.modImpressao.ImprimirFichaMatricula(Me, txtCodigo.Text)
+        AguardeForm.Close()
     End Sub
 
 

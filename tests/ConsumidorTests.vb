@@ -1,0 +1,182 @@
+Imports System.Reflection
+Imports Cadastro.UI
+
+''' <summary>The consumer screen, opened as the main window opens it, on the real database.</summary>
+Public Class ConsumidorTests
+
+    Public Sub New()
+        BancoDeTeste.Conectar()
+    End Sub
+
+    ''' <summary>Runs the statement and gives the id it inserted.</summary>
+    Private Shared Function Inserir(ByVal strSql As String) As Integer
+        Dim rs As New ADODB.Recordset
+        Assert.True(Executar(strSql))
+        Consultar("SELECT LAST_INSERT_ID()", rs)
+        Return CInt(rs.Fields(0).Value)
+    End Function
+
+    Private Shared Function NovaRua() As Integer
+        Return Inserir("INSERT INTO `logra_rua` SET `descricao` = 'RUA TESTE " & Now.Ticks & "', `cep` = '88000000', `descricao_bairro` = 'CENTRO', `descricao_distrito` = 'SEDE', `descricao_municipio` = 'LAGUNA', `descricao_uf` = 'SC'")
+    End Function
+
+    ''' <summary>The main window, and the consumer screen opened from its menu.</summary>
+    Private Shared Function AbrirTela(ByRef principal As frmPrincipal) As frmCadastroConsumidor
+        principal = New frmPrincipal()
+        principal.Show()
+        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnufrmCadastroConsumidor").PerformClick()
+        Dim tela = Application.OpenForms.OfType(Of frmCadastroConsumidor)().Single()
+        Assert.Same(principal, tela.Owner)
+        Return tela
+    End Function
+
+    Private Shared Function Botao(ByVal tela As Form, ByVal nome As String) As ToolStripItem
+        Return Ctl(Of ToolStrip)(tela, "tsMenuPrincipal").Items(nome)
+    End Function
+
+    Private Shared Sub Tecla(ByVal c As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    <Fact>
+    Public Sub Codigo_ComEnter_CarregaConsumidorEListaSuasUCs()
+        Dim idNacionalidade = Inserir("INSERT INTO `nacionalidade` SET `descricao` = 'NAC " & Now.Ticks & "'")
+        Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = 'EMPRESA TESTE', `tipo` = 'J', `cpf_cnpj` = '11.222.333/0001-81', `ie` = '255', `estado_civil` = 'Casado', `conjuge` = 'MARIA', `id_nacionalidade` = " & idNacionalidade & ", `associado` = 1, `bairro` = 'CENTRO'")
+        Dim uc1 = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `descricao_classe` = 'RESIDENCIAL', `endereco` = 'RUA A'")
+        Dim uc2 = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `descricao_classe` = 'COMERCIAL', `endereco` = 'RUA B'")
+        UiThread.Run(Sub()
+                         Dim principal As frmPrincipal = Nothing
+                         Dim tela = AbrirTela(principal)
+                         Ctl(Of TextBox)(tela, "txtCodigo").Text = id
+                         Tecla(Ctl(Of TextBox)(tela, "txtCodigo"), Keys.Enter)
+
+                         Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(tela, "txtCodigo").Text)
+                         Assert.Equal("EMPRESA TESTE", Ctl(Of TextBox)(tela, "txtNome").Text)
+                         Assert.Equal("CNPJ:", Ctl(Of Label)(tela, "lblTipo").Text)
+                         Assert.Equal("11.222.333/0001-81", Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text)
+                         Assert.Equal("255", Ctl(Of TextBox)(tela, "txtIE").Text)
+                         Assert.Equal("MARIA", Ctl(Of TextBox)(tela, "txtConjuge").Text)
+                         Assert.StartsWith(Format(idNacionalidade, "00000") & " - NAC", Ctl(Of ComboBox)(tela, "cmbNacionalidade").Text)
+                         Assert.True(Ctl(Of DateTimePicker)(tela, "dtpAssociacao").Enabled)
+                         Dim lista = Ctl(Of ListView)(tela, "listUC")
+                         Assert.Equal({CStr(uc1), CStr(uc2)}, lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+                         Assert.Equal("COMERCIAL", lista.Items(1).SubItems(1).Text)
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Salvar_InsereEDepoisAtualizaAMesmaLinha()
+        Dim rua = NovaRua()
+        Dim nome = "CONSUMIDOR " & Now.Ticks
+        UiThread.Run(Sub()
+                         Dim principal As frmPrincipal = Nothing
+                         Dim tela = AbrirTela(principal)
+                         Botao(tela, "btNovo").PerformClick()
+                         Ctl(Of TextBox)(tela, "txtNome").Text = nome
+                         Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
+                         Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
+                         Ctl(Of ComboBox)(tela, "cmbEstadoCivil").SelectedIndex = 1
+                         Ctl(Of TextBox)(tela, "txtCodigoEndereco").Text = rua
+                         Tecla(Ctl(Of TextBox)(tela, "txtCodigoEndereco"), Keys.Enter)
+                         Using closer As New DialogCloser("OK")
+                             Botao(tela, "btSalvar").PerformClick()
+                             Assert.Contains("gravado com sucesso", closer.Message)
+                         End Using
+                         Dim id = CInt(Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
+                         Assert.Equal(nome, GetValorCampoTabela("`nome`", "`consumidor`", "`id` = " & id, ""))
+                         Assert.Equal("LAGUNA", GetValorCampoTabela("`municipio`", "`consumidor`", "`id` = " & id, ""))
+                         Assert.Equal("Casado", GetValorCampoTabela("`estado_civil`", "`consumidor`", "`id` = " & id, ""))
+
+                         Ctl(Of TextBox)(tela, "txtNome").Text = nome & " ALTERADO"
+                         Using closer As New DialogCloser("OK")
+                             Botao(tela, "btSalvar").PerformClick()
+                         End Using
+                         Assert.Equal(CStr(id), Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
+                         Assert.Equal(1, CInt(GetValorCampoTabela("COUNT(*)", "`consumidor`", "`nome` LIKE '" & nome & "%'", 0)))
+                         Assert.Equal(nome & " ALTERADO", GetValorCampoTabela("`nome`", "`consumidor`", "`id` = " & id, ""))
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Salvar_SemCamposOuComCpfCnpjInvalido_RecusaENaoGrava()
+        Dim rua = NovaRua()
+        UiThread.Run(Sub()
+                         Dim principal As frmPrincipal = Nothing
+                         Dim tela = AbrirTela(principal)
+                         Using closer As New DialogCloser("OK")
+                             Botao(tela, "btSalvar").PerformClick()
+                             Assert.Contains("Nome", closer.Message)
+                             Assert.Contains("Código Endereço", closer.Message)
+
+                             Ctl(Of TextBox)(tela, "txtNome").Text = "CPF INVALIDO"
+                             Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
+                             Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224724"
+                             tela.LocalizarEndereco(rua)
+                             Botao(tela, "btSalvar").PerformClick()
+                             Assert.Contains("O CPF digitado não é válido!", closer.Messages.Last())
+
+                             ' A company is checked as a CNPJ: a valid CPF is not one.
+                             Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 1
+                             Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
+                             Botao(tela, "btSalvar").PerformClick()
+                             Assert.Contains("O CNPJ digitado não é válido!", closer.Messages.Last())
+                             Assert.Equal(3, closer.Messages.Count)
+                         End Using
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Endereco_PorCodigo_PreencheEDesconhecidoEsvazia()
+        Dim rua = NovaRua()
+        UiThread.Run(Sub()
+                         Dim principal As frmPrincipal = Nothing
+                         Dim tela = AbrirTela(principal)
+                         Dim codigo = Ctl(Of TextBox)(tela, "txtCodigoEndereco")
+                         codigo.Text = rua
+                         Tecla(codigo, Keys.Enter)
+                         Assert.StartsWith("RUA TESTE", Ctl(Of TextBox)(tela, "txtEndereco").Text)
+                         Assert.Equal("CENTRO", Ctl(Of TextBox)(tela, "txtBairro").Text)
+                         Assert.Equal("SC", Ctl(Of TextBox)(tela, "txtUf").Text)
+                         Assert.Equal("88000-000", Ctl(Of MaskedTextBox)(tela, "txtCep").Text)
+
+                         codigo.Text = "999999"
+                         Tecla(codigo, Keys.Enter)
+                         Assert.Equal("", codigo.Text)
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtEndereco").Text)
+                         principal.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditarUC_AbreATelaDaUCCarregadaESemSelecaoAvisa()
+        Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = 'DONO DA UC', `tipo` = 'F'")
+        Dim uc = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `nome` = 'UC PARA EDITAR', `id_classe` = 1")
+        UiThread.Run(Sub()
+                         Dim principal As New frmPrincipal()
+                         principal.Show()
+                         ' Opened for a consumer and one of its UCs, as another screen opens it.
+                         Dim tela As New frmCadastroConsumidor(id, uc)
+                         tela.Show(principal)
+                         Dim lista = Ctl(Of ListView)(tela, "listUC")
+                         Assert.Equal(CStr(uc), lista.SelectedItems(0).Text)
+
+                         Ctl(Of Button)(tela, "btEditaUC").PerformClick()
+                         Dim telaUC = Application.OpenForms.OfType(Of frmCadastroUC)().Single()
+                         Assert.Same(tela, telaUC.Owner)
+                         Assert.Same(tela, telaUC.FormQueChamou)
+                         Assert.Equal("UC PARA EDITAR", Ctl(Of TextBox)(telaUC, "Txt_Nome").Text)
+                         telaUC.Close()
+
+                         lista.SelectedItems.Clear()
+                         Using closer As New DialogCloser("OK")
+                             lista.ContextMenuStrip.Items("EditarToolStripMenuItem").PerformClick()
+                             Assert.Equal("Selecione uma UC para editar", closer.Message)
+                         End Using
+                         principal.Close()
+                     End Sub)
+    End Sub
+End Class
