@@ -34,8 +34,13 @@ Public Class ConsumidorTests
         Return Ctl(Of ToolStrip)(tela, "tsMenuPrincipal").Items(nome)
     End Function
 
+    ''' <summary>Raises an event of the control as the user would (OnKeyDown, OnLostFocus, OnClick...).</summary>
+    Private Shared Sub Evento(ByVal c As Control, ByVal metodo As String, Optional ByVal args As EventArgs = Nothing)
+        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(args, EventArgs.Empty)})
+    End Sub
+
     Private Shared Sub Tecla(ByVal c As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        Evento(c, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
     <Fact>
@@ -61,6 +66,8 @@ Public Class ConsumidorTests
                          Dim lista = Ctl(Of ListView)(tela, "listUC")
                          Assert.Equal({CStr(uc1), CStr(uc2)}, lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
                          Assert.Equal("COMERCIAL", lista.Items(1).SubItems(1).Text)
+                         Tecla(tela, Keys.Escape)
+                         Assert.True(tela.IsDisposed)
                          principal.Close()
                      End Sub)
     End Sub
@@ -77,6 +84,12 @@ Public Class ConsumidorTests
                          Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
                          Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
                          Ctl(Of ComboBox)(tela, "cmbEstadoCivil").SelectedIndex = 1
+                         Ctl(Of TextBox)(tela, "txtTelefone").Text = "33334444"
+                         Evento(Ctl(Of TextBox)(tela, "txtTelefone"), "OnLostFocus")
+                         Assert.Equal("(48) 3333-4444", Ctl(Of TextBox)(tela, "txtTelefone").Text)
+                         Dim matricula = CInt(GetValorCampoTabela("IFNULL(MAX(`matricula`), 0) + 1", "`consumidor`", "1", 1))
+                         Evento(Ctl(Of Button)(tela, "btGerarMatricula"), "OnClick")
+                         Assert.Equal(CStr(matricula), Ctl(Of TextBox)(tela, "txtMatricula").Text)
                          Ctl(Of TextBox)(tela, "txtCodigoEndereco").Text = rua
                          Tecla(Ctl(Of TextBox)(tela, "txtCodigoEndereco"), Keys.Enter)
                          Using closer As New DialogCloser("OK")
@@ -87,6 +100,7 @@ Public Class ConsumidorTests
                          Assert.Equal(nome, GetValorCampoTabela("`nome`", "`consumidor`", "`id` = " & id, ""))
                          Assert.Equal("LAGUNA", GetValorCampoTabela("`municipio`", "`consumidor`", "`id` = " & id, ""))
                          Assert.Equal("Casado", GetValorCampoTabela("`estado_civil`", "`consumidor`", "`id` = " & id, ""))
+                         Assert.Equal(matricula, CInt(GetValorCampoTabela("`matricula`", "`consumidor`", "`id` = " & id, 0)))
 
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome & " ALTERADO"
                          Using closer As New DialogCloser("OK")
@@ -106,7 +120,7 @@ Public Class ConsumidorTests
                          Dim principal As frmPrincipal = Nothing
                          Dim tela = AbrirTela(principal)
                          Using closer As New DialogCloser("OK")
-                             Botao(tela, "btSalvar").PerformClick()
+                             Tecla(tela, Keys.Control Or Keys.S)
                              Assert.Contains("Nome", closer.Message)
                              Assert.Contains("Código Endereço", closer.Message)
 
@@ -149,6 +163,25 @@ Public Class ConsumidorTests
                          Assert.Equal("", Ctl(Of TextBox)(tela, "txtEndereco").Text)
                          principal.Close()
                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Documentos_SemConsumidorAvisaECarregadoCriaSuaPasta()
+        Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = 'COM DOCUMENTOS', `tipo` = 'F'")
+        Dim pasta = IO.Path.Combine(GetConfig("sistema.caminho.documentos"), Format(id, "00000"))
+        UiThread.Run(Sub()
+                         Dim principal As frmPrincipal = Nothing
+                         Dim tela = AbrirTela(principal)
+                         Using closer As New DialogCloser("OK")
+                             Botao(tela, "btDocumentos").PerformClick()
+                             Assert.Contains("Selecione um consumidor", closer.Message)
+                             tela.Localizar(id)
+                             Botao(tela, "btDocumentos").PerformClick()
+                         End Using
+                         principal.Close()
+                     End Sub)
+        Assert.True(IO.Directory.Exists(pasta))
+        IO.Directory.Delete(pasta)
     End Sub
 
     <Fact>
