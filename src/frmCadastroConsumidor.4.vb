@@ -225,7 +225,7 @@ Partial Public Class frmCadastroConsumidor
 #Region "Localizar e Salvar"
 
     ''' <summary>
-    ''' The text boxes stored as typed, each with its column of `consumidor`.
+    ''' The fields stored as their text, each with its column of `consumidor`.
     ''' </summary>
     Private Function CamposTexto() As Dictionary(Of String, Control)
         Return New Dictionary(Of String, Control) From {
