@@ -136,6 +136,32 @@ Public Module modImpressao
         Mostrar(doc, pFormulario)
     End Sub
 
+    ''' <summary>The consumer's registration sheet: the data of its record, to be signed.</summary>
+    Public Sub ImprimirFichaMatricula(ByVal pFormulario As Form, ByVal pIdConsumidor As String)
+        Dim rs As ADODB.Recordset = Ler("SELECT LPAD(c.`id`, 5, '0') AS `codigo`, c.`matricula`, c.`nome`, c.`cpf_cnpj`, c.`rg`, " &
+                                        "CONCAT_WS(', ', c.`endereco`, c.`numero`, c.`complemento`, c.`bairro`, c.`municipio`, c.`uf`, c.`cep`) AS `endereco`, " &
+                                        "DATE_FORMAT(c.`data_cadastro`, '%d/%m/%Y') AS `data_cadastro`, DATE_FORMAT(c.`data_nascimento`, '%d/%m/%Y') AS `data_nascimento`, " &
+                                        "c.`uf_nascimento`, c.`sexo`, c.`estado_civil`, c.`conjuge`, n.`descricao` AS `nacionalidade`, c.`profissao`, " &
+                                        "c.`nome_pai`, c.`nome_mae`, c.`telefone`, c.`celular`, c.`email`, c.`municipio` " &
+                                        "FROM `consumidor` c LEFT JOIN `nacionalidade` n ON n.`id` = c.`id_nacionalidade` WHERE c.`id` = " & Val(pIdConsumidor),
+                                        "Consumidor " & pIdConsumidor & " não encontrado!")
+        If rs Is Nothing Then Exit Sub
+
+        Dim doc As New Documento("Ficha de Matrícula")
+        doc.Linhas.AddRange({"Matrícula: " & rs!matricula.ToString & "    Código: " & rs!codigo.ToString & "    Data do cadastro: " & rs!data_cadastro.ToString, ""})
+        doc.Linhas.AddRange(Identificacao("Consumidor", rs))
+        doc.Linhas.AddRange({"Nascimento: " & rs!data_nascimento.ToString & "    UF: " & rs!uf_nascimento.ToString & "    Sexo: " & rs!sexo.ToString,
+                             "Estado civil: " & rs!estado_civil.ToString & "    Cônjuge: " & rs!conjuge.ToString,
+                             "Nacionalidade: " & rs!nacionalidade.ToString & "    Profissão: " & rs!profissao.ToString,
+                             "Pai: " & rs!nome_pai.ToString & "    Mãe: " & rs!nome_mae.ToString,
+                             "Telefone: " & rs!telefone.ToString & "    Celular: " & rs!celular.ToString & "    E-mail: " & rs!email.ToString,
+                             "",
+                             "O consumidor acima identificado declara que são verdadeiros os dados desta ficha e se " &
+                             "compromete a mantê-los atualizados junto à distribuidora."})
+        Assinar(doc, rs!municipio.ToString, "Consumidor")
+        Mostrar(doc, pFormulario)
+    End Sub
+
     ''' <summary>The first row of strSql; Nothing, after saying strNaoEncontrado, when there is none.</summary>
     Private Function Ler(ByVal strSql As String, ByVal strNaoEncontrado As String) As ADODB.Recordset
         Dim rs As New ADODB.Recordset

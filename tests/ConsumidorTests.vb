@@ -34,6 +34,25 @@ Public Class ConsumidorTests
         Return Ctl(Of ToolStrip)(tela, "tsMenuPrincipal").Items(nome)
     End Function
 
+    ''' <summary>Clicks a print button; gives the preview's document, after checking the screen owns it.</summary>
+    Private Shared Function Previa(ByVal tela As Form, ByVal strBotao As String) As Relatorio.UI.Documento
+        Dim dlg As PrintPreviewDialog = Nothing
+        Dim dono As Form = Nothing
+        Using relogio As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler relogio.Tick, Sub()
+                                         dlg = Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault()
+                                         If dlg Is Nothing Then Exit Sub
+                                         relogio.Stop()
+                                         dono = dlg.Owner
+                                         dlg.Close()
+                                     End Sub
+            relogio.Start()
+            Botao(tela, strBotao).PerformClick()
+        End Using
+        Assert.Same(tela, dono)
+        Return CType(dlg.Document, Relatorio.UI.Documento)
+    End Function
+
     ''' <summary>Raises an event of the control as the user would (OnKeyDown, OnLostFocus, OnClick...).</summary>
     Private Shared Sub Evento(ByVal c As Control, ByVal metodo As String, Optional ByVal args As EventArgs = Nothing)
         GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(args, EventArgs.Empty)})
@@ -190,6 +209,34 @@ Public Class ConsumidorTests
                      End Sub)
         Assert.True(IO.Directory.Exists(pasta))
         IO.Directory.Delete(pasta)
+    End Sub
+
+    <Fact>
+    Public Sub Impressoes_FichaTermoELGPD_MostramOsDocumentosDoConsumidor()
+        Dim nome = "FICHA " & Now.Ticks
+        Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = '" & nome & "', `matricula` = 77, `tipo` = 'F', `estado_civil` = 'Casado', `conjuge` = 'ANA', `municipio` = 'LAGUNA'")
+        Dim uc = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `email_alternativo` = 'ficha@teste.br'")
+        UiThread.Run(Sub()
+                         Dim principal As New frmPrincipal()
+                         principal.Show()
+                         Dim tela As New frmCadastroConsumidor(id, uc)
+                         tela.Show(principal)
+                         Dim ficha = Previa(tela, "btImprimirFichaMatricula")
+                         Assert.Equal("Ficha de Matrícula", ficha.DocumentName)
+                         Assert.Contains("Matrícula: 77    Código: " & Format(id, "00000") & "    Data do cadastro: ", ficha.Linhas)
+                         Assert.Contains("Consumidor: " & nome, ficha.Linhas)
+                         Assert.Contains("Estado civil: Casado    Cônjuge: ANA", ficha.Linhas)
+                         Assert.Contains("LAGUNA, " & Format(Today, "dd/MM/yyyy"), ficha.Linhas)
+                         Assert.Contains("E-mail: ficha@teste.br", Previa(tela, "btImprimirTermoAdesao").Linhas)
+                         Assert.Contains("Titular dos dados: " & nome, Previa(tela, "btImprimirLGPD").Linhas)
+
+                         Botao(tela, "btNovo").PerformClick()
+                         Using closer As New DialogCloser("OK")
+                             Botao(tela, "btImprimirFichaMatricula").PerformClick()
+                             Assert.Contains("selecione um consumidor antes de imprimir a ficha", closer.Message)
+                         End Using
+                         principal.Close()
+                     End Sub)
     End Sub
 
     <Fact>
