@@ -95,7 +95,7 @@ Public Class frmPesquisaSimples
         Dim condicoes As New List(Of String)
         If criterio <> "" Then condicoes.Add("(" & criterio & ")")
         If filtro <> "" Then
-            Dim valor As String = "'%" & filtro.Replace("\", "\\").Replace("'", "''") & "%'"
+            Dim valor As String = "'%" & SetStringMySql(filtro) & "%'"
             condicoes.Add("(" & String.Join(" OR ", colunasFiltro.Select(Function(c) c & " LIKE " & valor)) & ")")
         End If
         Dim strSql As String = "SELECT " & String.Join(", ", colunas) & " FROM " & tabela
