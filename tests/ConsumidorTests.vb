@@ -20,16 +20,6 @@ Public Class ConsumidorTests
         Return Inserir("INSERT INTO `logra_rua` SET `descricao` = 'RUA TESTE " & Now.Ticks & "', `cep` = '88000000', `descricao_bairro` = 'CENTRO', `descricao_distrito` = 'SEDE', `descricao_municipio` = 'LAGUNA', `descricao_uf` = 'SC'")
     End Function
 
-    ''' <summary>The main window, and the consumer screen opened from its menu.</summary>
-    Private Shared Function AbrirTela(ByRef principal As frmPrincipal) As frmCadastroConsumidor
-        principal = New frmPrincipal()
-        principal.Show()
-        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnufrmCadastroConsumidor").PerformClick()
-        Dim tela = Application.OpenForms.OfType(Of frmCadastroConsumidor)().Single()
-        Assert.Same(principal, tela.Owner)
-        Return tela
-    End Function
-
     Private Shared Function Botao(ByVal tela As Form, ByVal nome As String) As ToolStripItem
         Return Ctl(Of ToolStrip)(tela, "tsMenuPrincipal").Items(nome)
     End Function
@@ -70,8 +60,7 @@ Public Class ConsumidorTests
         Dim uc1 = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `descricao_classe` = 'RESIDENCIAL', `endereco` = 'RUA A'")
         Dim uc2 = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `descricao_classe` = 'COMERCIAL', `endereco` = 'RUA B'")
         UiThread.Run(Sub()
-                         Dim principal As frmPrincipal = Nothing
-                         Dim tela = AbrirTela(principal)
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Ctl(Of TextBox)(tela, "txtCodigo").Text = id
                          Tecla(Ctl(Of TextBox)(tela, "txtCodigo"), Keys.Enter)
 
@@ -95,7 +84,6 @@ Public Class ConsumidorTests
                          Assert.Equal("COMERCIAL", lista.Items(1).SubItems(1).Text)
                          Tecla(tela, Keys.Escape)
                          Assert.True(tela.IsDisposed)
-                         principal.Close()
                      End Sub)
     End Sub
 
@@ -104,8 +92,7 @@ Public Class ConsumidorTests
         Dim rua = NovaRua()
         Dim nome = "CONSUMIDOR " & Now.Ticks
         UiThread.Run(Sub()
-                         Dim principal As frmPrincipal = Nothing
-                         Dim tela = AbrirTela(principal)
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Botao(tela, "btNovo").PerformClick()
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome
                          Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
@@ -136,7 +123,6 @@ Public Class ConsumidorTests
                          Assert.Equal(CStr(id), Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
                          Assert.Equal(1, CInt(GetValorCampoTabela("COUNT(*)", "`consumidor`", "`nome` LIKE '" & nome & "%'", 0)))
                          Assert.Equal(nome & " ALTERADO", GetValorCampoTabela("`nome`", "`consumidor`", "`id` = " & id, ""))
-                         principal.Close()
                      End Sub)
     End Sub
 
@@ -144,8 +130,7 @@ Public Class ConsumidorTests
     Public Sub Salvar_SemCamposOuComCpfCnpjInvalido_RecusaENaoGrava()
         Dim rua = NovaRua()
         UiThread.Run(Sub()
-                         Dim principal As frmPrincipal = Nothing
-                         Dim tela = AbrirTela(principal)
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Using closer As New DialogCloser("OK")
                              Tecla(tela, Keys.Control Or Keys.S)
                              Assert.Contains("Nome", closer.Message)
@@ -166,7 +151,6 @@ Public Class ConsumidorTests
                              Assert.Equal(3, closer.Messages.Count)
                          End Using
                          Assert.Equal("", Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
-                         principal.Close()
                      End Sub)
     End Sub
 
@@ -174,8 +158,7 @@ Public Class ConsumidorTests
     Public Sub Endereco_PorCodigo_PreencheEDesconhecidoEsvazia()
         Dim rua = NovaRua()
         UiThread.Run(Sub()
-                         Dim principal As frmPrincipal = Nothing
-                         Dim tela = AbrirTela(principal)
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Dim codigo = Ctl(Of TextBox)(tela, "txtCodigoEndereco")
                          codigo.Text = rua
                          Tecla(codigo, Keys.Enter)
@@ -188,7 +171,6 @@ Public Class ConsumidorTests
                          Tecla(codigo, Keys.Enter)
                          Assert.Equal("", codigo.Text)
                          Assert.Equal("", Ctl(Of TextBox)(tela, "txtEndereco").Text)
-                         principal.Close()
                      End Sub)
     End Sub
 
@@ -197,15 +179,13 @@ Public Class ConsumidorTests
         Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = 'COM DOCUMENTOS', `tipo` = 'F'")
         Dim pasta = IO.Path.Combine(GetConfig("sistema.caminho.documentos"), Format(id, "00000"))
         UiThread.Run(Sub()
-                         Dim principal As frmPrincipal = Nothing
-                         Dim tela = AbrirTela(principal)
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Using closer As New DialogCloser("OK")
                              Botao(tela, "btDocumentos").PerformClick()
                              Assert.Contains("Selecione um consumidor", closer.Message)
                              tela.Localizar(id)
                              Botao(tela, "btDocumentos").PerformClick()
                          End Using
-                         principal.Close()
                      End Sub)
         Assert.True(IO.Directory.Exists(pasta))
         IO.Directory.Delete(pasta)

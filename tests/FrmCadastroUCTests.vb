@@ -39,19 +39,9 @@ Public Class FrmCadastroUCTests
         Return GetLastInsertID("`" & tabela & "`")
     End Function
 
-    ''' <summary>Opens the screen from the main window's Cadastros menu.</summary>
-    Private Shared Function Abrir() As frmCadastroUC
-        Dim principal As New frmPrincipal()
-        principal.Show()
-        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnufrmCadastroUC").PerformClick()
-        Dim frm = Application.OpenForms.OfType(Of frmCadastroUC)().Single()
-        Assert.Same(principal, frm.Owner)
-        Return frm
-    End Function
-
     ''' <summary>Runs the body on the UI thread with the screen opened from the main window.</summary>
     Private Shared Sub NaTela(ByVal corpo As Action(Of frmCadastroUC))
-        UiThread.Run(Sub() corpo(Abrir()))
+        UiThread.Run(Sub() corpo(AbrirPeloMenu(Of frmCadastroUC)()))
     End Sub
 
     ''' <summary>The texts of the named controls, joined by "|".</summary>

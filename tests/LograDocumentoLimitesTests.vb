@@ -24,7 +24,7 @@ Public Class LograDocumentoLimitesTests
     Public Sub Cidade_SalvaLocalizaPesquisaRecusaDuplicadaEEmUsoEExclui()
         Dim nome = "CIDADE " & Unico()
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLograCidade)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLograCidade)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDescricao = Ctl(Of TextBox)(tela, "Txt_Descricao")
                          Using closer As New DialogCloser("OK")
                              Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
@@ -73,7 +73,7 @@ Public Class LograDocumentoLimitesTests
     Public Sub Distrito_AchaMunicipioSalvaLocalizaPesquisaExcluiEAbreCidade()
         Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u)
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLograDistrito)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLograDistrito)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtMunicipio = Ctl(Of TextBox)(tela, "Txt_Id_Municipio")
                          Using closer As New DialogCloser("OK")
                              Tecla(txtMunicipio, Keys.Enter)
@@ -115,7 +115,7 @@ Public Class LograDocumentoLimitesTests
         Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u)
         Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`, `descricao_uf`) VALUES ('DIST " & u & "', " & idMunicipio & ", 'SP'), ('DIST2 " & u & "', " & idMunicipio & ", 'SP')"))
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLograBairro)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLograBairro)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDistrito = Ctl(Of TextBox)(tela, "Txt_Descricao_Distrito")
                          Using closer As New DialogCloser("OK")
                              Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Distrito"), Keys.F3)
@@ -153,7 +153,7 @@ Public Class LograDocumentoLimitesTests
     Public Sub Rua_PeloMenu_AchaOuPesquisaBairroEGravaRuaComAsCopias()
         Dim u = Unico(), idBairro = NovoBairro(u)
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLograRua)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLograRua)()
                          Dim txtBairro = Ctl(Of TextBox)(tela, "Txt_Id_Bairro")
                          txtBairro.Text = idBairro
                          Tecla(txtBairro, Keys.Enter)
@@ -201,7 +201,7 @@ Public Class LograDocumentoLimitesTests
     Public Sub TipoDocumento_AtalhosSalvamLocalizamPesquisamEExcluem_NaoNaoDeixaTransacaoAberta()
         Dim nome = "DOC " & Unico()
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroTipoDocumento)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroTipoDocumento)()
                          Dim txtCodigo = Ctl(Of TextBox)(tela, "txtCodigo"), txtDescricao = Ctl(Of TextBox)(tela, "txtDescricao")
                          Using closer As New DialogCloser("OK")
                              Tecla(tela, Keys.Control Or Keys.S)
@@ -243,7 +243,7 @@ Public Class LograDocumentoLimitesTests
         Assert.True(Executar("INSERT INTO `falcon`.`conjunto_eletrico` (`sigla`, `descricao`) VALUES ('" & u & "', 'CONJ " & u & "')"))
         Dim idConjunto = CInt(Valor("SELECT `id` FROM `falcon`.`conjunto_eletrico` WHERE `sigla` = '" & u & "'"))
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLimitesDecFec)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLimitesDecFec)()
                          Dim txtConjunto = Ctl(Of TextBox)(tela, "txtcodconjunto"), txtNome = Ctl(Of TextBox)(tela, "txtnomeconjunto")
                          Using closer As New DialogCloser("OK")
                              Clicar(tela, "btSalvar")
@@ -281,7 +281,7 @@ Public Class LograDocumentoLimitesTests
     <Fact>
     Public Sub LimitesDicFic_NovoLimpaEFecharFecha()
         UiThread.Run(Sub()
-                         Dim tela = Abrir(Of frmCadastroLimitesDicFic)()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroLimitesDicFic)()
                          Ctl(Of TextBox)(tela, "txtcodconjunto").Text = "00001"
                          Ctl(Of TextBox)(tela, "txtDic").Text = "1,00"
                          Clicar(tela, "btNovo")
@@ -291,16 +291,6 @@ Public Class LograDocumentoLimitesTests
                          Assert.True(tela.IsDisposed)
                      End Sub)
     End Sub
-
-    ''' <summary>Opens the screen from the main window's Cadastros menu; the main window owns it.</summary>
-    Private Shared Function Abrir(Of T As Form)() As T
-        Dim principal As New frmPrincipal()
-        principal.Show()
-        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
-        Dim tela = Application.OpenForms.OfType(Of T)().Single()
-        Assert.Same(principal, tela.Owner)
-        Return tela
-    End Function
 
     Private Shared Sub Clicar(ByVal tela As Form, ByVal nome As String)
         tela.Controls.OfType(Of ToolStrip)().Select(Function(t) t.Items(nome)).First(Function(i) i IsNot Nothing).PerformClick()

@@ -47,7 +47,7 @@ Public Class UCFaturamentoTests
     <Fact>
     Public Sub Novo_CodigosComEnter_GravaERecarregaComMedidor()
         UiThread.Run(Sub()
-                         Dim tela = Abrir()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Tecla(tela, Keys.Control Or Keys.N)
                          Digitar(tela, "txtCodigoConsumidor", idConsumidor)
                          Digitar(tela, "txtCodigoEndereco", idRua)
@@ -91,7 +91,7 @@ Public Class UCFaturamentoTests
     Public Sub Pesquisas_PreenchemConsumidorEnderecosMedidorCnaeEUCAgrupadora()
         Dim idCnaeSistema = Inserir("INSERT INTO `cnae` (`codigo`, `descricao`, `controle`) VALUES ('S', 'SISTEMA', 'Sistema')")
         UiThread.Run(Sub()
-                         Dim tela = Abrir()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Clicar(tela, "tsbNovo")
                          Pesquisar(tela, "tpgDados", "btnPesquisarConsumidor", "CONS " & u)
                          Pesquisar(tela, "tpgEnderecos", "btnLocalizaEndereco", "RUA " & u)
@@ -114,7 +114,7 @@ Public Class UCFaturamentoTests
     <Fact>
     Public Sub IsencaoDeTributo_DesmarcaETravaSoAsBasesDaqueleTributo()
         UiThread.Run(Sub()
-                         Dim tela = Abrir()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Ctl(Of TabControl)(tela, "tclDadosUC").SelectedTab = Ctl(Of TabPage)(tela, "tpgParametros")
                          Dim pisTE = Ctl(Of CheckBox)(tela, "chkPisTE"), cofinsTE = Ctl(Of CheckBox)(tela, "chkCofinsTE"), pisIsento = Ctl(Of CheckBox)(tela, "chkPisIsento")
                          pisTE.Checked = True
@@ -144,7 +144,7 @@ Public Class UCFaturamentoTests
     <Fact>
     Public Sub SalvarSemCamposObrigatorios_AvisaENaoGrava()
         UiThread.Run(Sub()
-                         Dim tela = Abrir()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Clicar(tela, "tsbNovo")
                          Using closer As New DialogCloser("OK")
                              Clicar(tela, "tsbSalvar")
@@ -154,17 +154,9 @@ Public Class UCFaturamentoTests
                      End Sub)
     End Sub
 
-    ''' <summary>Opens the screen from the Cadastros menu of a new main window, which owns it.</summary>
-    Private Shared Function Abrir() As frmCadastroUCFaturamento
-        Dim principal As New frmPrincipal()
-        principal.Show()
-        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnufrmCadastroUCFaturamento").PerformClick()
-        Return principal.OwnedForms.OfType(Of frmCadastroUCFaturamento)().Single()
-    End Function
-
     ''' <summary>The screen from the menu, with the test's unit loaded through its search (Ctrl+L).</summary>
     Private Function AbrirComAUC() As frmCadastroUCFaturamento
-        Dim tela = Abrir()
+        Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
         Tecla(tela, Keys.Control Or Keys.L)
         Escolher("UC " & u)
         Return tela

@@ -47,6 +47,14 @@ Public Module UiThread
         End While
     End Sub
 
+    ''' <summary>A new main window, shown, and the screen of class T opened from its Cadastros menu, owned by it.</summary>
+    Public Function AbrirPeloMenu(Of T As Form)() As T
+        Dim principal As New Cadastro.UI.frmPrincipal()
+        principal.Show()
+        CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
+        Return principal.OwnedForms.OfType(Of T)().Single()
+    End Function
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Public Function Ctl(Of T As Control)(ByVal frm As Control, ByVal nome As String) As T
         Return CType(frm.Controls.Find(nome, True).Single(), T)
