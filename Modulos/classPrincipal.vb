@@ -121,7 +121,7 @@ Public Module classPrincipal
     End Function
 
     ''' <summary>Runs strSql on the shared session, each ? taking the next value; throws on error.</summary>
-    Friend Function ExecutarComando(ByVal strSql As String, ByVal ParamArray valores() As Object) As ADODB.Recordset
+    Public Function ExecutarComando(ByVal strSql As String, ByVal ParamArray valores() As Object) As ADODB.Recordset
         Dim cmd As New ADODB.Command
         cmd.ActiveConnection = classMySQL.dbConnection
         cmd.CommandText = strSql
@@ -132,7 +132,7 @@ Public Module classPrincipal
     End Function
 
     ''' <summary>The first value of ExecutarComando's first row; Nothing when there is no row.</summary>
-    Friend Function PrimeiroValor(ByVal strSql As String, ByVal ParamArray valores() As Object) As Object
+    Public Function PrimeiroValor(ByVal strSql As String, ByVal ParamArray valores() As Object) As Object
         Dim rs = ExecutarComando(strSql, valores)
         Return If(rs.EOF, Nothing, rs.Fields(0).Value)
     End Function
@@ -208,14 +208,14 @@ Public Module classPrincipal
         End Try
     End Sub
 
-    ''' <summary>The banks of that type ('C' crédito, 'D' débito).</summary>
+    ''' <summary>The banks of that type ('C' crédito, 'D' débito) and those with none (the bank screen sets no type).</summary>
     Public Sub CarregaBanco(ByVal cmb As ComboBox, ByVal strTipo As String)
-        CarregarCombo(cmb, "00000", "SELECT `id`, `descricao` FROM `banco` WHERE `tipo` = ? ORDER BY `descricao`", strTipo)
+        CarregarCombo(cmb, "00000", "SELECT `id`, `descricao` FROM `banco` WHERE IFNULL(`tipo`, '') IN (?, '') ORDER BY `descricao`", strTipo)
     End Sub
 
-    ''' <summary>The banks of that type marked for use in the consumer and UC registry.</summary>
+    ''' <summary>The banks of that type or none marked for use in the consumer and UC registry.</summary>
     Public Sub CarregaBancoNovo(ByVal cmb As ComboBox, ByVal strTipo As String)
-        CarregarCombo(cmb, "00000", "SELECT `id`, `descricao` FROM `banco` WHERE `tipo` = ? AND `usa_cad_cons_uc` = 1 ORDER BY `descricao`", strTipo)
+        CarregarCombo(cmb, "00000", "SELECT `id`, `descricao` FROM `banco` WHERE IFNULL(`tipo`, '') IN (?, '') AND `usa_cad_cons_uc` = 1 ORDER BY `descricao`", strTipo)
     End Sub
 
     ''' <summary>The consumer classes, "NNNN - descrição". The 2nd argument's use is not known: callers pass True.</summary>
@@ -238,12 +238,12 @@ Public Module classPrincipal
         Return ""
     End Function
 
-    ''' <summary>The default bank of that type (id and description); 0 and "" when there is none.</summary>
+    ''' <summary>The default bank of that type or none (id and description); 0 and "" when there is none.</summary>
     Public Sub GetInfoBancoPadrao(ByRef intId As Integer, ByRef strDescricao As String, ByVal strTipo As String)
         intId = 0
         strDescricao = ""
         Try
-            Dim rs = ExecutarComando("SELECT `id`, `descricao` FROM `banco` WHERE `conta_padrao` = 1 AND `tipo` = ? LIMIT 1", strTipo)
+            Dim rs = ExecutarComando("SELECT `id`, `descricao` FROM `banco` WHERE `conta_padrao` = 1 AND IFNULL(`tipo`, '') IN (?, '') LIMIT 1", strTipo)
             If rs.EOF Then Exit Sub
             intId = CInt(rs.Fields(0).Value)
             strDescricao = Convert.ToString(rs.Fields(1).Value)

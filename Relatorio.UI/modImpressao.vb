@@ -83,15 +83,19 @@ Public Module modImpressao
         If Not classMySQL.Consultar("SELECT e.`descricao`, i.`quantidade`, e.`potencia`, i.`quantidade` * e.`potencia` AS `total` " &
                                     "FROM `carga_item` i INNER JOIN `carga_equipamento` e ON e.`id` = i.`id_carga_equipamento` " &
                                     "WHERE i.`id_carga` = " & rs!id_carga.Value & " ORDER BY e.`descricao`", rsItens) Then Exit Sub
-        Dim decCarga As Decimal = 0
         Do While Not rsItens.EOF
             doc.Linhas.Add(rsItens!descricao.ToString & vbTab & rsItens!quantidade.ToString & vbTab & Format(rsItens!potencia.Value, "#,##0.00") & vbTab & Format(rsItens!total.Value, "#,##0.00"))
-            decCarga += CDec(rsItens!total.Value)
             rsItens.MoveNext()
         Loop
-        doc.Linhas.AddRange({"", "Carga instalada (W): " & Format(decCarga, "#,##0.00")})
+        doc.Linhas.AddRange({"", "Carga instalada (W): " & Format(CargaInstalada(pIdUc), "#,##0.00")})
         Mostrar(doc, pFormulario)
     End Sub
+
+    ''' <summary>The installed load of the UC in W: the total power of its latest load survey's equipment; 0 when it has none.</summary>
+    Public Function CargaInstalada(ByVal pIdUc As Integer) As Decimal
+        Return CDec(classPrincipal.PrimeiroValor("SELECT IFNULL(SUM(i.`quantidade` * e.`potencia`), 0) FROM `carga_item` i INNER JOIN `carga_equipamento` e ON e.`id` = i.`id_carga_equipamento` " &
+                                                 "WHERE i.`id_carga` = (SELECT MAX(`id`) FROM `carga` WHERE `id_uc` = ?)", pIdUc))
+    End Function
 
     ''' <summary>The consumer's term of adhesion to receiving the UC's bills and documents by e-mail.</summary>
     Public Sub ImprimirTermoAdesaoRecebimentoDocumentoMeioEletronico(ByVal pFormulario As Form, ByVal pIdConsumidor As String, ByVal pIdUc As String)

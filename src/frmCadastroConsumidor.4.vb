@@ -137,6 +137,10 @@ Partial Public Class frmCadastroConsumidor
         frm.Show(Me)
     End Sub
 
+    Private Sub btLimparFormEndereco_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLimparFormEndereco.Click
+        LimparForm(gbxEndereco)
+    End Sub
+
     ''' <summary>
     ''' Opens the selected UC in the UC screen, which knows this screen as Owner and FormQueChamou:
     ''' after a save there it records the change and offers the debit authorization.

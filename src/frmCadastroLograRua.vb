@@ -1,7 +1,7 @@
 Public Class frmCadastroLograRua
 
     ' The screen that asked for a new street and the Public method of it that gets the street's id
-    ' and pParametro back, as the search dialog calls its owner. Empty when opened from the menu.
+    ' and pParametro back, as the search dialog calls its owner.
     Private pMetodoOrigem As String
     Private pFormOrigem As Form
     Private pParametro As Object
@@ -22,9 +22,15 @@ Public Class frmCadastroLograRua
     End Sub
 
     Private Sub Btn_Limpar_Bairro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Limpar_Bairro.Click
-        For Each txt As TextBox In Gbx_Bairro.Controls.OfType(Of TextBox)()
-            txt.Text = ""
-        Next
+        LimparForm(Gbx_Bairro)
+    End Sub
+
+    ''' <summary>The neighbourhood shown is that of the code only once Enter or the search has found it.</summary>
+    Private Sub Txt_Id_Bairro_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id_Bairro.TextChanged
+        Txt_Descricao_Bairro.Clear()
+        Txt_Descricao_Distrito.Clear()
+        Txt_Descricao_Municipio.Clear()
+        Txt_Descricao_Uf.Clear()
     End Sub
 
     Private Sub Txt_Id_Bairro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id_Bairro.KeyPress
@@ -84,26 +90,23 @@ Public Class frmCadastroLograRua
 
         Try
             ' The neighbourhood's district, municipality and state are copied from its own row.
-            classMySQL.dbConnection.Execute("START TRANSACTION")
-            classMySQL.dbConnection.Execute("INSERT INTO " & strBD_MelreLia & ".`logra_rua` " & _
+            ExecutarComando("INSERT INTO " & strBD_MelreLia & ".`logra_rua` " & _
                 "(`descricao`, `cep`, `id_bairro`, `descricao_bairro`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`, `id_usuario`, `data_hora_usuario`) " & _
-                "SELECT '" & SetStringMySql(Txt_Descricao.Text, False) & "', '" & SetStringMySql(Txt_Cep.Text, False) & "', " & _
-                "`id`, `descricao`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`, " & usuario.id & ", CURRENT_TIMESTAMP() " & _
-                "FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = " & CStr(Val(Txt_Id_Bairro.Text)))
-            intId = GetLastInsertID(strBD_MelreLia & ".`logra_rua`")
-            classMySQL.dbConnection.Execute("COMMIT")
+                "SELECT ?, ?, `id`, `descricao`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`, ?, CURRENT_TIMESTAMP() " & _
+                "FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = ?", Txt_Descricao.Text, Txt_Cep.Text, usuario.id, Val(Txt_Id_Bairro.Text))
+            ' 0 when no row was inserted: LAST_INSERT_ID still holds an earlier insert's id then.
+            intId = PrimeiroValor("SELECT IF(ROW_COUNT() > 0, LAST_INSERT_ID(), 0)")
         Catch ex As Exception
             MessageBox.Show("Erro: " & ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            classMySQL.dbConnection.Execute("ROLLBACK")
             Exit Sub
         End Try
 
-        MessageBox.Show("Rua salva com sucesso! Código: " & intId, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        If pFormOrigem Is Nothing OrElse pMetodoOrigem = "" Then
-            LimparForm(Me)
-        Else
-            CallByName(pFormOrigem, pMetodoOrigem, CallType.Method, intId, pParametro)
-            Me.Close()
+        If intId = 0 Then
+            MessageBox.Show("Bairro " & Txt_Id_Bairro.Text & " não encontrado! A rua não foi salva.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End If
+        MessageBox.Show("Rua salva com sucesso! Código: " & intId, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        CallByName(pFormOrigem, pMetodoOrigem, CallType.Method, intId, pParametro)
+        Me.Close()
     End Sub
 End Class

@@ -60,6 +60,7 @@ Partial Public Class frmCadastroUC
                 Txt_Principal_Id_Endereco_Entrega.Text = Texto("id_endereco_entrega")
                 If Not IsDBNull(rsLocalizar.Fields("data_cadastro").Value) Then Dtp_Data_Cadastro.Value = rsLocalizar.Fields("data_cadastro").Value
                 If Not IsDBNull(rsLocalizar.Fields("data_contrato_demanda").Value) Then Dtp_Data_Contrato_Demanda.Value = rsLocalizar.Fields("data_contrato_demanda").Value
+                lblCargaValor.Text = Format(Relatorio.UI.modImpressao.CargaInstalada(Id_Uc), "#,##0.00")
 
                 If Numero("id_uc_agrupamento") > 0 Then
                     LocalizarUCagrupa(Numero("id_uc_agrupamento"))

@@ -335,6 +335,8 @@ Partial Public Class frmCadastroUCFaturamento
         Dim strLWQ As String = ""
         Dim rsLocalizar As New ADODB.Recordset
 
+        txtCodigoConsumidor.Clear()
+        txtNomeConsumidor.Clear()
         strLWQ = "SELECT * "
         strLWQ &= "FROM `consumidor` "
         strLWQ &= "WHERE `id` = " & pIdConsumidor & " "
@@ -343,6 +345,11 @@ Partial Public Class frmCadastroUCFaturamento
             If rsLocalizar.RecordCount > 0 Then
                 txtCodigoConsumidor.Text = pIdConsumidor
                 txtNomeConsumidor.Text = rsLocalizar!nome.Value.ToString
+                ' A new unit takes the consumer's identification; LocalizarUC then puts the unit's own.
+                MostrarTipoPessoa(rsLocalizar!tipo.Value.ToString)
+                txtCpfCnpj.Text = rsLocalizar!cpf_cnpj.Value.ToString
+                txtRg.Text = rsLocalizar!rg.Value.ToString
+                txtIE.Text = rsLocalizar!ie.Value.ToString
             End If
         End If
     End Sub
@@ -409,10 +416,9 @@ Partial Public Class frmCadastroUCFaturamento
         Dim Indice = Function(Letras As String, Campo As String) If(Texto(Campo) = "", -1, Letras.IndexOf(Texto(Campo)))
 
         LimparForm(Me)
+        LocalizarConsumidor(Val(Texto("id_consumidor")))
         ' The person type sets the CPF/CNPJ mask before the number is written.
-        txtTipoPessoa.Text = If(Texto("tipo") = "F", "Pessoa Física", "Pessoa Jurídica")
-        lblCpfCnpj.Text = If(Texto("tipo") = "F", "CPF:", "CNPJ:")
-        txtCpfCnpj.Mask = If(Texto("tipo") = "F", "###,###,###-##", "##,###,###/####-##")
+        MostrarTipoPessoa(Texto("tipo"))
         ' The class and the bank come before the boxes, whose values their handlers would replace.
         cmbGrupo.SelectedIndex = Indice("AB", "grupo")
         cmbClasse.SelectedIndex = cmbClasse.FindString(Format(Val(Texto("id_classe")), "0000") & " - ")
@@ -427,12 +433,24 @@ Partial Public Class frmCadastroUCFaturamento
         cmbFaseLigacao.SelectedIndex = cmbFaseLigacao.FindStringExact(Texto("fase_ligacao"))
         cmbTensao.SelectedIndex = cmbTensao.FindStringExact(Texto("tensao"))
         cmbAgrupamento.SelectedIndex = cmbAgrupamento.FindString(Format(Val(Texto("id_agrupamento")), "00000") & " - ")
-        LocalizarConsumidor(Val(Texto("id_consumidor")))
         LocalizarUCAgrupamento(Val(Texto("id_uc_agrupamento")))
         LocalizarMedidor(Val(Texto("id_medidor")))
 
         RegistroAnterior = Enumerable.Range(0, rs.Fields.Count).ToDictionary(Function(i) rs.Fields(i).Name, Function(i) Convert.ToString(rs.Fields(i).Value))
         ModoNovo(False)
+    End Sub
+
+    ''' <summary>The person type ('F' or 'J') in its box, with the CPF or CNPJ label and mask.</summary>
+    Private Sub MostrarTipoPessoa(ByVal strTipo As String)
+        If strTipo = "F" Then
+            txtTipoPessoa.Text = "Pessoa Física"
+            lblCpfCnpj.Text = "CPF:"
+            txtCpfCnpj.Mask = "###,###,###-##"
+        Else
+            txtTipoPessoa.Text = "Pessoa Jurídica"
+            lblCpfCnpj.Text = "CNPJ:"
+            txtCpfCnpj.Mask = "##,###,###/####-##"
+        End If
     End Sub
 
     ''' <summary>
@@ -479,6 +497,10 @@ Partial Public Class frmCadastroUCFaturamento
     ''' <summary>The street of the unit's address (0) or of the bills' (1), as the searches hand it back.</summary>
     Public Sub LocalizarEndereco(ByVal Id As Integer, ByVal Tipo As TipoEndereco)
         Dim s As String = If(Tipo = TipoEndereco.Entrega, "Entrega", "")
+        ' An unknown code leaves the street's boxes empty, so Salvar asks for it.
+        For Each Campo As String In {"CodigoEndereco", "CodPrincipalEnd", "Endereco", "Municipio", "Bairro", "Distrito", "Uf", "Cep"}
+            Me.Controls.Find("txt" & Campo & s, True)(0).Text = ""
+        Next
         Preencher("SELECT `id` AS `CodigoEndereco" & s & "`, `id` AS `CodPrincipalEnd" & s & "`, `descricao` AS `Endereco" & s & "`, `descricao_municipio` AS `Municipio" & s & "`, " &
                   "`descricao_bairro` AS `Bairro" & s & "`, `descricao_distrito` AS `Distrito" & s & "`, `descricao_uf` AS `Uf" & s & "`, `cep` AS `Cep" & s & "` FROM `logra_rua` WHERE `id` = " & Id)
     End Sub

@@ -16,7 +16,6 @@ Public Class frmPrincipal
         {"Cidades", "frmCadastroLograCidade"},
         {"Distritos", "frmCadastroLograDistrito"},
         {"Bairros", "frmCadastroLograBairro"},
-        {"Ruas", "frmCadastroLograRua"},
         {"Tipos de documento", "frmCadastroTipoDocumento"},
         {"Limites DEC/FEC", "frmCadastroLimitesDecFec"},
         {"Limites DIC/FIC", "frmCadastroLimitesDicFic"},

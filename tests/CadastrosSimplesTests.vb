@@ -120,6 +120,24 @@ Public Class CadastroBancoTests
     End Sub
 
     <Fact>
+    Public Sub BancoCadastradoSemTipo_ChegaATelaDaUCEOPadraoValeLa()
+        Dim nome = Unico("Banco")
+        Tela.Abrir(Of Cadastro.UI.frmCadastroBanco)(
+            Sub(frm, closer)
+                Item(Of TextBox)(frm, "txtCodigoFebraban").Text = "1"
+                Item(Of TextBox)(frm, "txtDescricao").Text = nome
+                Item(Of TextBox)(frm, "txtAgencia").Text = "1"
+                Item(Of TextBox)(frm, "txtConvenio").Text = "1"
+                Item(Of CheckBox)(frm, "chkBancoPadrao").Checked = True
+                Clicar(frm, "btSalvar")
+                Dim uc = AbrirPeloMenu(Of Cadastro.UI.frmCadastroUCFaturamento)()
+                Dim banco = Ctl(Of ComboBox)(uc, "cmbBanco")
+                banco.SelectedIndex = banco.FindString(Format(CInt(Item(Of TextBox)(frm, "txtCodigo").Text), "00000") & " - " & nome)
+                Assert.False(Ctl(Of TextBox)(uc, "txtAgencia").Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub F3PesquisaEExcluirConfirmadoApaga()
         Tela.Pesquisar(Of Cadastro.UI.frmCadastroBanco)("banco", Sub(frm) Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3), "btExcluir")
     End Sub

@@ -66,7 +66,7 @@ Public Class ClassPrincipalTests
 
     <Fact>
     Public Sub CombosDeClasseEBanco_TrazemOsItensQueAsTelasLeemPeloPrefixo()
-        Dim d = Unico(), idClasse = New Random().Next(1000, 9999), intId As Integer, strDescricao As String = ""
+        Dim d = Unico(), idClasse = New Random().Next(1000, 9999)
         Executar("INSERT INTO `classe_tarifaria` (`descricao`, `grupo`) VALUES ('" & d & "', 'B')")
         Dim idTarifa = GetLastInsertID("classe_tarifaria")
         Executar("REPLACE INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) VALUES (" & idClasse & ", '" & d & "', " & idTarifa & ")")
@@ -79,11 +79,10 @@ Public Class ClassPrincipalTests
         CarregaComboClasse(cmb, True)
         Assert.Contains(Format(idClasse, "0000") & " - " & d, cmb.Items.Cast(Of String))
         CarregaBancoNovo(cmb, "Z")
-        Assert.Equal({Format(idBanco, "00000") & " - " & d}, cmb.Items.Cast(Of String))
+        Assert.Contains(Format(idBanco, "00000") & " - " & d, cmb.Items.Cast(Of String))
+        Assert.DoesNotContain(Format(idBanco + 1, "00000") & " - " & d & "x", cmb.Items.Cast(Of String))
         CarregaBanco(cmb, "Z")
-        Assert.Equal(2, cmb.Items.Count)
-        GetInfoBancoPadrao(intId, strDescricao, "Z")
-        Assert.Equal(idBanco & d, intId & strDescricao)
+        Assert.Contains(Format(idBanco + 1, "00000") & " - " & d & "x", cmb.Items.Cast(Of String))
     End Sub
 
     <Fact>

@@ -171,7 +171,47 @@ Public Class ConsumidorTests
                          Tecla(codigo, Keys.Enter)
                          Assert.Equal("", codigo.Text)
                          Assert.Equal("", Ctl(Of TextBox)(tela, "txtEndereco").Text)
+
+                         codigo.Text = rua
+                         Tecla(codigo, Keys.Enter)
+                         Ctl(Of TextBox)(tela, "txtNumero").Text = "12"
+                         Ctl(Of Button)(tela, "btLimparFormEndereco").PerformClick()
+                         Assert.Equal("|||", codigo.Text & "|" & Ctl(Of TextBox)(tela, "txtEndereco").Text & "|" & Ctl(Of TextBox)(tela, "txtBairro").Text & "|" & Ctl(Of TextBox)(tela, "txtNumero").Text)
                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NovaRua_GravaSoComOBairroDoCodigoEVoltaComoEndereco()
+        Dim u = Now.Ticks
+        Dim idBairro = Inserir("INSERT INTO `logra_bairro` SET `descricao` = 'BAIRRO " & u & "', `id_distrito` = 3, `descricao_distrito` = 'DIST', `id_municipio` = 4, `descricao_municipio` = 'MUN', `descricao_uf` = 'SP'")
+        Dim idRua As Integer = 0
+        UiThread.Run(Sub()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
+                         Ctl(Of Button)(tela, "btAddLogra").PerformClick()
+                         Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
+                         Dim salvar = Ctl(Of ToolStrip)(rua, "Tsp_Barra_Opcoes").Items("Tsp_Barra_Opcoes_Tsb_Salvar")
+                         Dim bairro = Ctl(Of TextBox)(rua, "Txt_Id_Bairro")
+                         Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "RUA " & u
+                         bairro.Text = idBairro
+                         Tecla(bairro, Keys.Enter)
+                         Assert.Equal("MUN", Ctl(Of TextBox)(rua, "Txt_Descricao_Municipio").Text)
+                         ' Another code, not looked up: the neighbourhood is asked for, nothing is written.
+                         bairro.Text = idBairro + 1000000
+                         Using closer As New DialogCloser("OK")
+                             salvar.PerformClick()
+                             Assert.Equal("Preencha os campos obrigatórios:" & vbCrLf & "- Bairro", closer.Message)
+                         End Using
+                         bairro.Text = idBairro
+                         Tecla(bairro, Keys.Enter)
+                         Using closer As New DialogCloser("OK")
+                             salvar.PerformClick()
+                             idRua = CInt(Ctl(Of TextBox)(tela, "txtCodigoEndereco").Text)
+                             Assert.Equal("Rua salva com sucesso! Código: " & idRua, closer.Message)
+                         End Using
+                         Assert.True(rua.IsDisposed)
+                         Assert.Equal("RUA " & u, Ctl(Of TextBox)(tela, "txtEndereco").Text)
+                     End Sub)
+        Assert.Equal("RUA " & u & "|" & idBairro & "|BAIRRO " & u & "|3|DIST|4|MUN|SP", GetValorCampoTabela("CONCAT_WS('|', `descricao`, `id_bairro`, `descricao_bairro`, `id_distrito`, `descricao_distrito`, `id_municipio`, `descricao_municipio`, `descricao_uf`)", "`logra_rua`", "`descricao` LIKE 'RUA " & u & "'"))
     End Sub
 
     <Fact>

@@ -150,35 +150,6 @@ Public Class LograDocumentoLimitesTests
     End Sub
 
     <Fact>
-    Public Sub Rua_PeloMenu_AchaOuPesquisaBairroEGravaRuaComAsCopias()
-        Dim u = Unico(), idBairro = NovoBairro(u)
-        UiThread.Run(Sub()
-                         Dim tela = AbrirPeloMenu(Of frmCadastroLograRua)()
-                         Dim txtBairro = Ctl(Of TextBox)(tela, "Txt_Id_Bairro")
-                         txtBairro.Text = idBairro
-                         Tecla(txtBairro, Keys.Enter)
-                         Assert.Equal("DIST " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Distrito").Text)
-                         Ctl(Of Button)(tela, "Btn_Limpar_Bairro").PerformClick()
-                         Tecla(txtBairro, Keys.F3)
-                         Escolher("BAIRRO " & u)
-                         Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
-                         Using closer As New DialogCloser("OK")
-                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Contains("Descrição da Rua", closer.Message)
-                         End Using
-                         Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
-                         Ctl(Of TextBox)(tela, "Txt_Cep").Text = "35500-000"
-                         Using closer As New DialogCloser("OK")
-                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Contains("salva com sucesso", closer.Message)
-                         End Using
-                         Assert.Equal("", Ctl(Of TextBox)(tela, "Txt_Descricao_Bairro").Text)
-                         Assert.False(tela.IsDisposed)
-                     End Sub)
-        Assert.Equal("35500-000|BAIRRO " & u & "|DIST " & u & "|MUN " & u & "|SP", Valor("SELECT CONCAT_WS('|', `cep`, `descricao_bairro`, `descricao_distrito`, `descricao_municipio`, `descricao_uf`) FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "' AND `id_bairro` = " & idBairro & " AND `id_distrito` > 0 AND `id_municipio` > 0"))
-    End Sub
-
-    <Fact>
     Public Sub Rua_PedidaPorOutraTela_DevolveIdEParametroEFecha()
         Dim u = Unico(), idBairro = NovoBairro(u)
         UiThread.Run(Sub()

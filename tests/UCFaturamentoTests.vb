@@ -12,7 +12,7 @@ Public Class UCFaturamentoTests
     ''' <summary>A consumer, two streets, a meter, a group-B class, a grouping, a set, a CNAE and a unit using them.</summary>
     Public Sub New()
         BancoDeTeste.Conectar()
-        idConsumidor = Inserir("INSERT INTO `consumidor` (`nome`) VALUES ('CONS " & u & "')")
+        idConsumidor = Inserir("INSERT INTO `consumidor` (`nome`, `tipo`, `cpf_cnpj`, `rg`) VALUES ('CONS " & u & "', 'F', '529.982.247-25', 'RG" & u & "')")
         idRua = Inserir("INSERT INTO `logra_rua` (`descricao`, `cep`, `descricao_bairro`, `descricao_municipio`, `descricao_uf`) VALUES ('RUA " & u & "', '88000-000', 'BAIRRO', 'CIDADE " & u & "', 'SC')")
         idRuaEntrega = Inserir("INSERT INTO `logra_rua` (`descricao`, `descricao_municipio`) VALUES ('ENTREGA " & u & "', 'OUTRA " & u & "')")
         idMedidor = Inserir("INSERT INTO `medidor` (`numero`, `modelo`, `constante`, `data_instalacao`, `leitura_kwh`) VALUES ('M" & u & "', 'MOD', 1.5, '2024-02-03', 1234)")
@@ -49,7 +49,10 @@ Public Class UCFaturamentoTests
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Tecla(tela, Keys.Control Or Keys.N)
+                         Digitar(tela, "txtCodigoConsumidor", 99999999)
+                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtCodigoConsumidor").Text)
                          Digitar(tela, "txtCodigoConsumidor", idConsumidor)
+                         Assert.Equal("Pessoa Física|CPF:|529.982.247-25|RG" & u, Textos(tela, "txtTipoPessoa", "lblCpfCnpj", "txtCpfCnpj", "txtRg"))
                          Digitar(tela, "txtCodigoEndereco", idRua)
                          Digitar(tela, "txtCodigoMedidor", idMedidor)
                          Assert.Equal("CONS " & u & "|RUA " & u & "|MOD", Textos(tela, "txtNomeConsumidor", "txtEndereco", "txtModeloMedidor"))
@@ -63,8 +66,8 @@ Public Class UCFaturamentoTests
                              Assert.Contains("gravada com Sucesso", closer.Message)
                          End Using
                          ' Reloaded from the new row: the class description kept its apostrophe.
-                         Assert.Equal(idConsumidor & "|" & idMedidor & "|CLASSE D'" & u & "|" & idTarifa & "|" & idRua & "|RUA " & u,
-                                      GetValorCampoTabela("CONCAT_WS('|', `id_consumidor`, `id_medidor`, `descricao_classe`, `id_classe_tarifaria`, `id_endereco_entrega`, `endereco_entrega`)",
+                         Assert.Equal(idConsumidor & "|" & idMedidor & "|CLASSE D'" & u & "|" & idTarifa & "|" & idRua & "|RUA " & u & "|F|529.982.247-25",
+                                      GetValorCampoTabela("CONCAT_WS('|', `id_consumidor`, `id_medidor`, `descricao_classe`, `id_classe_tarifaria`, `id_endereco_entrega`, `endereco_entrega`, `tipo`, `cpf_cnpj`)",
                                                           "`uc`", "`id` = " & Val(Ctl(Of TextBox)(tela, "txtCodigo").Text)))
                          Assert.Equal("M" & u, Ctl(Of TextBox)(tela, "txtNumeroMedidor").Text)
                          Assert.True(Ctl(Of TextBox)(tela, "txtCodigoConsumidor").ReadOnly)
@@ -85,6 +88,20 @@ Public Class UCFaturamentoTests
                          Assert.Contains("`nome` de: `UC " & u & "` para: `NOVO " & u & "`|", historico)
                          Assert.Equal(historico, Ctl(Of TextBox)(tela, "txtHistorico").Text)
                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EnderecoDesconhecido_EsvaziaORuaESalvarPedeOEndereco()
+        UiThread.Run(Sub()
+                         Dim tela = AbrirComAUC()
+                         Digitar(tela, "txtCodigoEndereco", 99999999)
+                         Assert.Equal("|||OUTRA " & u, Textos(tela, "txtCodigoEndereco", "txtEndereco", "txtMunicipio", "txtMunicipioEntrega"))
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "tsbSalvar")
+                             Assert.Contains("Preencha os campos obrigatórios", closer.Message)
+                         End Using
+                     End Sub)
+        Assert.Equal(CStr(idRua), CStr(GetValorCampoTabela("`id_endereco`", "`uc`", "`id` = " & idUc)))
     End Sub
 
     <Fact>
