@@ -36,6 +36,17 @@ Public Module classMySQL
         End Try
     End Function
 
+    ''' <summary>As Consultar (for a statement that returns no rows too), each ? of strSql taking the next value.</summary>
+    Public Function ConsultarComando(ByVal strSql As String, ByRef rs As ADODB.Recordset, ByVal ParamArray valores() As Object) As Boolean
+        Try
+            rs = classPrincipal.ExecutarComando(strSql, valores)
+            Return True
+        Catch ex As Exception
+            MostrarErro(True, ex)
+            Return False
+        End Try
+    End Function
+
     ''' <summary>Runs a statement; intRegistrosAfetados gets the rows it changed.</summary>
     Public Function Executar(ByVal strSql As String, Optional ByVal blnMostrarErro As Boolean = True, Optional ByVal blnMostrarAviso As Boolean = True, Optional ByRef intRegistrosAfetados As Integer = 0) As Boolean
         Try

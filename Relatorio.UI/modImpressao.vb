@@ -15,8 +15,8 @@ Public Module modImpressao
                                         "CONCAT_WS(', ', u.`endereco`, u.`numero`, u.`complemento`, u.`bairro`, u.`cidade`, u.`uf`, u.`cep`) AS `endereco_uc`, " &
                                         "u.`descricao_classe`, u.`grupo`, u.`tensao`, u.`cidade` " &
                                         "FROM `" & pTabelaUc & "` u INNER JOIN `" & pTabelaConsumidor & "` c ON c.`id` = u.`id_consumidor` " &
-                                        "WHERE u.`id` = " & pIdUc,
-                                        "Unidade consumidora " & pIdUc & " não encontrada ou sem consumidor!")
+                                        "WHERE u.`id` = ?",
+                                        "Unidade consumidora " & pIdUc & " não encontrada ou sem consumidor!", pIdUc)
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Contrato de Ligação")
@@ -41,8 +41,8 @@ Public Module modImpressao
     Public Sub ImprimirAutorizacaoDebito(ByVal pTabelaUc As String, ByVal pIdUc As String, ByVal pFormulario As Form, ByVal pImprimirDireto As Boolean)
         Dim rs As ADODB.Recordset = Ler("SELECT LPAD(`id`, 5, '0') AS `uc`, `nome`, `cpf_cnpj`, `rg`, " &
                                         "CONCAT_WS(', ', `endereco`, `numero`, `complemento`, `bairro`, `cidade`, `uf`, `cep`) AS `endereco`, `id_banco`, `descricao_banco`, `agencia`, `conta_corrente`, `cidade` " &
-                                        "FROM `" & pTabelaUc & "` WHERE `id` = " & Val(pIdUc),
-                                        "Unidade consumidora " & pIdUc & " não encontrada!")
+                                        "FROM `" & pTabelaUc & "` WHERE `id` = ?",
+                                        "Unidade consumidora " & pIdUc & " não encontrada!", Val(pIdUc))
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Autorização para Débito em Conta Corrente")
@@ -69,8 +69,8 @@ Public Module modImpressao
                                         "CONCAT_WS(', ', u.`endereco`, u.`numero`, u.`complemento`, u.`bairro`, u.`cidade`, u.`uf`) AS `endereco`, " &
                                         "IFNULL(c.`id`, 0) AS `id_carga`, DATE_FORMAT(c.`data`, '%d/%m/%Y') AS `data`, c.`responsavel` " &
                                         "FROM `" & pTabelaUc & "` u LEFT JOIN `carga` c ON c.`id` = (SELECT MAX(k.`id`) FROM `carga` k WHERE k.`id_uc` = u.`id`) " &
-                                        "WHERE u.`id` = " & pIdUc,
-                                        "Unidade consumidora " & pIdUc & " não encontrada!")
+                                        "WHERE u.`id` = ?",
+                                        "Unidade consumidora " & pIdUc & " não encontrada!", pIdUc)
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento(pTitulo)
@@ -80,9 +80,9 @@ Public Module modImpressao
                              "",
                              "Equipamento" & vbTab & "Quantidade" & vbTab & "Potência (W)" & vbTab & "Total (W)"})
         Dim rsItens As New ADODB.Recordset
-        If Not classMySQL.Consultar("SELECT e.`descricao`, i.`quantidade`, e.`potencia`, i.`quantidade` * e.`potencia` AS `total` " &
-                                    "FROM `carga_item` i INNER JOIN `carga_equipamento` e ON e.`id` = i.`id_carga_equipamento` " &
-                                    "WHERE i.`id_carga` = " & rs!id_carga.Value & " ORDER BY e.`descricao`", rsItens) Then Exit Sub
+        If Not classMySQL.ConsultarComando("SELECT e.`descricao`, i.`quantidade`, e.`potencia`, i.`quantidade` * e.`potencia` AS `total` " &
+                                           "FROM `carga_item` i INNER JOIN `carga_equipamento` e ON e.`id` = i.`id_carga_equipamento` " &
+                                           "WHERE i.`id_carga` = ? ORDER BY e.`descricao`", rsItens, rs!id_carga.Value) Then Exit Sub
         Do While Not rsItens.EOF
             doc.Linhas.Add(rsItens!descricao.ToString & vbTab & rsItens!quantidade.ToString & vbTab & Format(rsItens!potencia.Value, "#,##0.00") & vbTab & Format(rsItens!total.Value, "#,##0.00"))
             rsItens.MoveNext()
@@ -102,8 +102,8 @@ Public Module modImpressao
         Dim rs As ADODB.Recordset = Ler("SELECT c.`nome`, c.`cpf_cnpj`, c.`rg`, LPAD(u.`id`, 5, '0') AS `uc`, " &
                                         "CONCAT_WS(', ', c.`endereco`, c.`numero`, c.`bairro`, c.`municipio`, c.`uf`, c.`cep`) AS `endereco`, " &
                                         "u.`email_alternativo`, u.`cidade` " &
-                                        "FROM `consumidor` c INNER JOIN `uc` u ON u.`id` = " & Val(pIdUc) & " WHERE c.`id` = " & Val(pIdConsumidor),
-                                        "Consumidor " & pIdConsumidor & " ou unidade consumidora " & pIdUc & " não encontrados!")
+                                        "FROM `consumidor` c INNER JOIN `uc` u ON u.`id` = ? WHERE c.`id` = ?",
+                                        "Consumidor " & pIdConsumidor & " ou unidade consumidora " & pIdUc & " não encontrados!", Val(pIdUc), Val(pIdConsumidor))
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Termo de Adesão ao Recebimento de Documentos por Meio Eletrônico")
@@ -122,8 +122,8 @@ Public Module modImpressao
     ''' <summary>The consumer's consent term under the data-protection law (LGPD).</summary>
     Public Sub ImprimirLGPD(ByVal pFormulario As Form, ByVal pIdConsumidor As String)
         Dim rs As ADODB.Recordset = Ler("SELECT `nome`, `cpf_cnpj`, `rg`, CONCAT_WS(', ', `endereco`, `numero`, `bairro`, `municipio`, `uf`, `cep`) AS `endereco`, `municipio` " &
-                                        "FROM `consumidor` WHERE `id` = " & Val(pIdConsumidor),
-                                        "Consumidor " & pIdConsumidor & " não encontrado!")
+                                        "FROM `consumidor` WHERE `id` = ?",
+                                        "Consumidor " & pIdConsumidor & " não encontrado!", Val(pIdConsumidor))
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Termo de Consentimento para Tratamento de Dados Pessoais (LGPD)")
@@ -147,8 +147,8 @@ Public Module modImpressao
                                         "DATE_FORMAT(c.`data_cadastro`, '%d/%m/%Y') AS `data_cadastro`, DATE_FORMAT(c.`data_nascimento`, '%d/%m/%Y') AS `data_nascimento`, " &
                                         "c.`uf_nascimento`, c.`sexo`, c.`estado_civil`, c.`conjuge`, n.`descricao` AS `nacionalidade`, c.`profissao`, " &
                                         "c.`nome_pai`, c.`nome_mae`, c.`telefone`, c.`celular`, c.`email`, c.`municipio` " &
-                                        "FROM `consumidor` c LEFT JOIN `nacionalidade` n ON n.`id` = c.`id_nacionalidade` WHERE c.`id` = " & Val(pIdConsumidor),
-                                        "Consumidor " & pIdConsumidor & " não encontrado!")
+                                        "FROM `consumidor` c LEFT JOIN `nacionalidade` n ON n.`id` = c.`id_nacionalidade` WHERE c.`id` = ?",
+                                        "Consumidor " & pIdConsumidor & " não encontrado!", Val(pIdConsumidor))
         If rs Is Nothing Then Exit Sub
 
         Dim doc As New Documento("Ficha de Matrícula")
@@ -166,10 +166,10 @@ Public Module modImpressao
         Mostrar(doc, pFormulario)
     End Sub
 
-    ''' <summary>The first row of strSql; Nothing, after saying strNaoEncontrado, when there is none.</summary>
-    Private Function Ler(ByVal strSql As String, ByVal strNaoEncontrado As String) As ADODB.Recordset
+    ''' <summary>The first row of strSql, each ? taking the next value; Nothing, after saying strNaoEncontrado, when there is none.</summary>
+    Private Function Ler(ByVal strSql As String, ByVal strNaoEncontrado As String, ByVal ParamArray valores() As Object) As ADODB.Recordset
         Dim rs As New ADODB.Recordset
-        If Not classMySQL.Consultar(strSql, rs) Then Return Nothing
+        If Not classMySQL.ConsultarComando(strSql, rs, valores) Then Return Nothing
         If rs.EOF Then
             MsgBox(strNaoEncontrado, MsgBoxStyle.Exclamation, classPrincipal.strTituloMensagem)
             Return Nothing

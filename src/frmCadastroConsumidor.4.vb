@@ -252,7 +252,7 @@ Partial Public Class frmCadastroConsumidor
         LimparForm(Me)
         listUC.Items.Clear()
         dtpAssociacao.Enabled = False
-        If Not Consultar("SELECT * FROM `consumidor` WHERE `id` = " & pIdConsumidor, rs) OrElse rs.RecordCount = 0 Then Return
+        If Not ConsultarComando("SELECT * FROM `consumidor` WHERE `id` = ?", rs, pIdConsumidor) OrElse rs.RecordCount = 0 Then Return
 
         With rs
             txtCodigoPrincipal.Text = pIdConsumidor
@@ -275,9 +275,13 @@ Partial Public Class frmCadastroConsumidor
             .Close()
         End With
 
-        If Consultar("SELECT `id`, `descricao_classe`, `endereco`, `bairro`, `numero`, `zlc` FROM `uc` WHERE `id_consumidor` = " & pIdConsumidor & " ORDER BY `id`", rs) Then
+        If ConsultarComando("SELECT `id`, `descricao_classe`, `endereco`, `bairro`, `numero`, `zlc` FROM `uc` WHERE `id_consumidor` = ? ORDER BY `id`", rs, pIdConsumidor) Then
             While Not rs.EOF
-                listUC.Items.Add(New ListViewItem(Enumerable.Range(0, 6).Select(Function(i) rs.Fields(i).Value.ToString).ToArray()))
+                Dim item As New ListViewItem(rs.Fields(0).Value.ToString)
+                For i As Integer = 1 To 5
+                    item.SubItems.Add(rs.Fields(i).Value.ToString)
+                Next
+                listUC.Items.Add(item)
                 rs.MoveNext()
             End While
             rs.Close()
@@ -291,7 +295,7 @@ Partial Public Class frmCadastroConsumidor
     Public Sub LocalizarEndereco(ByVal Id_Endereco As Integer, Optional ByVal Parametro As Object = Nothing)
         Dim rs As New ADODB.Recordset
         ' An unknown code empties the address, code included, so the save asks for it.
-        Dim blnAchou As Boolean = Consultar("SELECT * FROM " & strBD_LinkCenter & ".`logra_rua` WHERE `id` = " & Id_Endereco, rs) AndAlso rs.RecordCount > 0
+        Dim blnAchou As Boolean = ConsultarComando("SELECT * FROM " & strBD_LinkCenter & ".`logra_rua` WHERE `id` = ?", rs, Id_Endereco) AndAlso rs.RecordCount > 0
         Dim colunas As New Dictionary(Of String, Control) From {
             {"descricao", txtEndereco}, {"cep", txtCep}, {"descricao_bairro", txtBairro},
             {"descricao_distrito", txtDistrito}, {"descricao_municipio", txtMunicipio}, {"descricao_uf", txtUf}}
@@ -311,6 +315,7 @@ Partial Public Class frmCadastroConsumidor
         Dim blnNovo As Boolean = Val(txtCodigoPrincipal.Text) = 0
         Dim valores As New Dictionary(Of String, Object)
         Dim cmd As New ADODB.Command
+        Dim strCampos As String = ""
 
         For Each campo In CamposTexto()
             valores(campo.Key) = campo.Value.Text
@@ -328,12 +333,12 @@ Partial Public Class frmCadastroConsumidor
 
         cmd.ActiveConnection = dbConnection
         cmd.CommandType = ADODB.CommandTypeEnum.adCmdText
-        cmd.CommandText = IIf(blnNovo, "INSERT INTO `consumidor` SET ", "UPDATE `consumidor` SET ") &
-            String.Join(", ", valores.Keys.Select(Function(c) "`" & c & "` = ?")) & ", `data_hora_usuario` = CURRENT_TIMESTAMP()" &
-            IIf(blnNovo, "", " WHERE `id` = " & Val(txtCodigoPrincipal.Text))
         For Each valor In valores
+            strCampos &= "`" & valor.Key & "` = ?, "
             cmd.Parameters.Append(cmd.CreateParameter(valor.Key, ADODB.DataTypeEnum.adLongVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Convert.ToString(valor.Value).Length, 1), valor.Value))
         Next
+        cmd.CommandText = IIf(blnNovo, "INSERT INTO `consumidor` SET ", "UPDATE `consumidor` SET ") & strCampos & "`data_hora_usuario` = CURRENT_TIMESTAMP()" & IIf(blnNovo, "", " WHERE `id` = ?")
+        If Not blnNovo Then cmd.Parameters.Append(cmd.CreateParameter("id", ADODB.DataTypeEnum.adLongVarWChar, ADODB.ParameterDirectionEnum.adParamInput, -1, Val(txtCodigoPrincipal.Text)))
 
         Try
             cmd.Execute()

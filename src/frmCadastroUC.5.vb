@@ -20,66 +20,65 @@ Partial Public Class frmCadastroUC
 
         Try
             ' An id with no row leaves the screen as it was.
-            If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = " & Id_Uc, rsLocalizar, True, True) AndAlso rsLocalizar.RecordCount > 0 Then
+            If ConsultarComando("SELECT * FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = ?", rsLocalizar, Id_Uc) AndAlso rsLocalizar.RecordCount > 0 Then
                 ' A NULL column reads as an empty text; a flag box is ticked only by 1.
-                Dim Texto = Function(campo As String) CStr(IIf(IsDBNull(rsLocalizar.Fields(campo).Value), "", rsLocalizar.Fields(campo).Value))
-                Dim Numero = Function(campo As String) CLng(Val(Texto(campo)))
+                With rsLocalizar
+                    Txt_Id.Text = Id_Uc
+                    Txt_Principal_Id.Text = Txt_Id.Text
+                    LocalizarConsumidor(Val(.Fields("id_consumidor").Value.ToString))
 
-                Txt_Id.Text = Id_Uc
-                Txt_Principal_Id.Text = Txt_Id.Text
-                LocalizarConsumidor(Numero("id_consumidor"))
+                    ' The group comes first: it loads the tariff classes that the class then picks from.
+                    ' The bank clears agency and account when it is the default one, so they come after.
+                    Cmb_Grupo.SelectedIndex = IIf(.Fields("grupo").Value.ToString = "A", 0, 1)
+                    Cmb_Classe.SelectedIndex = Cmb_Classe.FindString(Format(Val(.Fields("id_classe").Value.ToString), "0000") & " - ")
+                    cmb_Classe_Tarifaria.SelectedIndex = cmb_Classe_Tarifaria.FindString(Format(Val(.Fields("id_classe_tarifaria").Value.ToString), "00000") & " - ")
+                    Cmb_Banco.SelectedIndex = Cmb_Banco.FindString(Format(Val(.Fields("id_banco").Value.ToString), "00000") & " - ")
+                    Cmb_Tipo_Ligacao.SelectedIndex = IIf(.Fields("tipo_ligacao").Value.ToString = "A", 0, 1)
+                    Cmb_Tipo_Fase.SelectedIndex = IIf(.Fields("tipo_fase").Value.ToString = "M", 0, IIf(.Fields("tipo_fase").Value.ToString = "B", 1, 2))
+                    Cmb_Regiao.SelectedIndex = IIf(.Fields("regiao").Value.ToString = "U", 0, 1)
+                    Cmb_Conjunto.SelectedIndex = Cmb_Conjunto.FindStringExact(.Fields("conjunto").Value.ToString)
+                    Cmb_Fase_Ligacao.SelectedIndex = Cmb_Fase_Ligacao.FindStringExact(.Fields("fase_ligacao").Value.ToString)
+                    Cmb_Tensao.SelectedIndex = Cmb_Tensao.FindStringExact(.Fields("tensao").Value.ToString)
+                    Cmb_Agrupamento.SelectedIndex = Cmb_Agrupamento.FindString(Format(Val(.Fields("id_agrupamento").Value.ToString), "00000") & " - ")
+                    ' The person type sets the CPF/CNPJ mask before the number is written.
+                    Campos_Pessoa_Fisica_Juridica(.Fields("tipo").Value.ToString)
 
-                ' The group comes first: it loads the tariff classes that the class then picks from.
-                ' The bank clears agency and account when it is the default one, so they come after.
-                Cmb_Grupo.SelectedIndex = IIf(Texto("grupo") = "A", 0, 1)
-                Cmb_Classe.SelectedIndex = Cmb_Classe.FindString(Format(Numero("id_classe"), "0000") & " - ")
-                cmb_Classe_Tarifaria.SelectedIndex = cmb_Classe_Tarifaria.FindString(Format(Numero("id_classe_tarifaria"), "00000") & " - ")
-                Cmb_Banco.SelectedIndex = Cmb_Banco.FindString(Format(Numero("id_banco"), "00000") & " - ")
-                Cmb_Tipo_Ligacao.SelectedIndex = IIf(Texto("tipo_ligacao") = "A", 0, 1)
-                Cmb_Tipo_Fase.SelectedIndex = IIf(Texto("tipo_fase") = "M", 0, IIf(Texto("tipo_fase") = "B", 1, 2))
-                Cmb_Regiao.SelectedIndex = IIf(Texto("regiao") = "U", 0, 1)
-                Cmb_Conjunto.SelectedIndex = Cmb_Conjunto.FindStringExact(Texto("conjunto"))
-                Cmb_Fase_Ligacao.SelectedIndex = Cmb_Fase_Ligacao.FindStringExact(Texto("fase_ligacao"))
-                Cmb_Tensao.SelectedIndex = Cmb_Tensao.FindStringExact(Texto("tensao"))
-                Cmb_Agrupamento.SelectedIndex = Cmb_Agrupamento.FindString(Format(Numero("id_agrupamento"), "00000") & " - ")
-                ' The person type sets the CPF/CNPJ mask before the number is written.
-                Campos_Pessoa_Fisica_Juridica(Texto("tipo"))
+                    ' Each of these columns shows in the box named Txt_ and the column (any case).
+                    For Each coluna In {"nome", "situacao", "zlc", "rota", "sequencia", "agencia", "conta_corrente", "perdas", "cpf_cnpj", "ie", "rg",
+                                        "id_cnae", "codigo_cnae", "descricao_cnae", "registro_imovel", "numero_caixa",
+                                        "id_endereco", "endereco", "numero", "cep", "complemento", "quadra", "lote", "bairro", "cidade", "distrito", "uf",
+                                        "id_endereco_entrega", "endereco_entrega", "numero_entrega", "cep_entrega", "complemento_entrega", "quadra_entrega",
+                                        "lote_entrega", "bairro_entrega", "cidade_entrega", "distrito_entrega", "uf_entrega",
+                                        "demanda_contratada", "demanda_contratada_ponta", "demanda_contratada_fp", "telefone", "fax", "celular",
+                                        "id_medidor", "numero_medidor", "constante_medidor", "modelo_medidor", "data_instalacao_medidor", "leitura_kwh",
+                                        "historico", "unid_id_fatwin"}
+                        Controls.Find("Txt_" & coluna, True)(0).Text = .Fields(coluna).Value.ToString
+                    Next
+                    Txt_Principal_Id_Endereco.Text = .Fields("id_endereco").Value.ToString
+                    Txt_Principal_Id_Endereco_Entrega.Text = .Fields("id_endereco_entrega").Value.ToString
+                    If Not IsDBNull(.Fields("data_cadastro").Value) Then Dtp_Data_Cadastro.Value = .Fields("data_cadastro").Value
+                    If Not IsDBNull(.Fields("data_contrato_demanda").Value) Then Dtp_Data_Contrato_Demanda.Value = .Fields("data_contrato_demanda").Value
+                    lblCargaValor.Text = Format(Relatorio.UI.modImpressao.CargaInstalada(Id_Uc), "#,##0.00")
 
-                ' Each of these columns shows in the box named Txt_ and the column (any case).
-                For Each coluna In {"nome", "situacao", "zlc", "rota", "sequencia", "agencia", "conta_corrente", "perdas", "cpf_cnpj", "ie", "rg",
-                                    "id_cnae", "codigo_cnae", "descricao_cnae", "registro_imovel", "numero_caixa",
-                                    "id_endereco", "endereco", "numero", "cep", "complemento", "quadra", "lote", "bairro", "cidade", "distrito", "uf",
-                                    "id_endereco_entrega", "endereco_entrega", "numero_entrega", "cep_entrega", "complemento_entrega", "quadra_entrega",
-                                    "lote_entrega", "bairro_entrega", "cidade_entrega", "distrito_entrega", "uf_entrega",
-                                    "demanda_contratada", "demanda_contratada_ponta", "demanda_contratada_fp", "telefone", "fax", "celular",
-                                    "id_medidor", "numero_medidor", "constante_medidor", "modelo_medidor", "data_instalacao_medidor", "leitura_kwh",
-                                    "historico", "unid_id_fatwin"}
-                    Controls.Find("Txt_" & coluna, True)(0).Text = Texto(coluna)
-                Next
-                Txt_Principal_Id_Endereco.Text = Texto("id_endereco")
-                Txt_Principal_Id_Endereco_Entrega.Text = Texto("id_endereco_entrega")
-                If Not IsDBNull(rsLocalizar.Fields("data_cadastro").Value) Then Dtp_Data_Cadastro.Value = rsLocalizar.Fields("data_cadastro").Value
-                If Not IsDBNull(rsLocalizar.Fields("data_contrato_demanda").Value) Then Dtp_Data_Contrato_Demanda.Value = rsLocalizar.Fields("data_contrato_demanda").Value
-                lblCargaValor.Text = Format(Relatorio.UI.modImpressao.CargaInstalada(Id_Uc), "#,##0.00")
+                    If Val(.Fields("id_uc_agrupamento").Value.ToString) > 0 Then
+                        LocalizarUCagrupa(Val(.Fields("id_uc_agrupamento").Value.ToString))
+                    Else
+                        LimpaAgrupamento()
+                    End If
 
-                If Numero("id_uc_agrupamento") > 0 Then
-                    LocalizarUCagrupa(Numero("id_uc_agrupamento"))
-                Else
-                    LimpaAgrupamento()
-                End If
-
-                ' Each of these boxes stands for the column of its name (Chk_Vip_Tecnico: vip_tecnico).
-                For Each chk In {Chk_Conjuge_Fatura, Chk_Aparelho_Saude, Chk_Pagamento_Governo, Chk_Vip_Comercial, Chk_Vip_Tecnico, Chk_QH, Chk_Vencimento_Prox_Mes, Chk_Pagamento_Duvidoso, Chk_Isento_Iluminacao, Chk_Aliquota_Diferente}
-                    chk.Checked = Texto(chk.Name.Substring(4).ToLower) = "1"
-                Next
-                Chk_Bloqueo_Transferencia.Checked = Texto("bloquear_transferencia") = "1"
-                chkIsentoCorrerio.Checked = Texto("isento_taxa_correio") = "1"
-                ' The boxes enable their fields first; the measurement type is stored as index + 1.
-                chkSorteioAneel.Checked = Texto("sorteio_aneel") = "1"
-                Cmb_TipoMedicao.SelectedIndex = IIf(chkSorteioAneel.Checked, Numero("id_tipo_medicao_aparelho") - 1, -1)
-                chkEmailAlternativo.Checked = Not IsDBNull(rsLocalizar.Fields("email_alternativo").Value)
-                Txt_EmailAlternativo.Text = Texto("email_alternativo")
-                If Utilizar_fatwin = "S" Then Parametros_Faturamento(Numero("unid_id_fatwin"))
+                    ' Each of these boxes stands for the column of its name (Chk_Vip_Tecnico: vip_tecnico).
+                    For Each chk In {Chk_Conjuge_Fatura, Chk_Aparelho_Saude, Chk_Pagamento_Governo, Chk_Vip_Comercial, Chk_Vip_Tecnico, Chk_QH, Chk_Vencimento_Prox_Mes, Chk_Pagamento_Duvidoso, Chk_Isento_Iluminacao, Chk_Aliquota_Diferente}
+                        chk.Checked = .Fields(chk.Name.Substring(4).ToLower).Value.ToString = "1"
+                    Next
+                    Chk_Bloqueo_Transferencia.Checked = .Fields("bloquear_transferencia").Value.ToString = "1"
+                    chkIsentoCorrerio.Checked = .Fields("isento_taxa_correio").Value.ToString = "1"
+                    ' The boxes enable their fields first; the measurement type is stored as index + 1.
+                    chkSorteioAneel.Checked = .Fields("sorteio_aneel").Value.ToString = "1"
+                    Cmb_TipoMedicao.SelectedIndex = IIf(chkSorteioAneel.Checked, Val(.Fields("id_tipo_medicao_aparelho").Value.ToString) - 1, -1)
+                    chkEmailAlternativo.Checked = Not IsDBNull(.Fields("email_alternativo").Value)
+                    Txt_EmailAlternativo.Text = .Fields("email_alternativo").Value.ToString
+                    If Utilizar_fatwin = "S" Then Parametros_Faturamento(Val(.Fields("unid_id_fatwin").Value.ToString))
+                End With
 
                 IniciarHistorico()
                 rsLocalizar.Close()

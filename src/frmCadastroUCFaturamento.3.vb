@@ -409,34 +409,54 @@ Partial Public Class frmCadastroUCFaturamento
             "`demanda_contratada` AS `DemandaContratada`, `demanda_contratada_ponta` AS `DemandaPonta`, `demanda_contratada_fp` AS `DemandaFP`, `unid_id_fatwin` AS `UnidIdFatwin`, " &
             "`aparelho_saude` AS `AparelhoSaude`, `pagamento_governo` AS `PagamentoGoverno`, `vip_comercial` AS `VipComercial`, `vip_tecnico` AS `VipTecnico`, " &
             "`vencimento_prox_mes` AS `VencimentoProxMes`, `pagamento_duvidoso` AS `PagamentoDuvidoso`, `isento_iluminacao` AS `IsentoIluminacao`, `aliquota_diferente` AS `AliquotaDiferente` " &
-            "FROM `uc` WHERE `id` = " & Id
-        If Not classMySQL.Consultar(strSql, rs, True, True) OrElse rs.EOF Then Exit Sub
-        Dim Texto = Function(Campo As String) Convert.ToString(rs.Fields(Campo).Value)
-        ' A one-letter code is the index of its item: "AB" for Grupo A and Grupo B.
-        Dim Indice = Function(Letras As String, Campo As String) If(Texto(Campo) = "", -1, Letras.IndexOf(Texto(Campo)))
+            "FROM `uc` WHERE `id` = ?"
+        If Not classMySQL.ConsultarComando(strSql, rs, Id) OrElse rs.EOF Then Exit Sub
 
         LimparForm(Me)
-        LocalizarConsumidor(Val(Texto("id_consumidor")))
-        ' The person type sets the CPF/CNPJ mask before the number is written.
-        MostrarTipoPessoa(Texto("tipo"))
-        ' The class and the bank come before the boxes, whose values their handlers would replace.
-        cmbGrupo.SelectedIndex = Indice("AB", "grupo")
-        cmbClasse.SelectedIndex = cmbClasse.FindString(Format(Val(Texto("id_classe")), "0000") & " - ")
-        cmbBanco.SelectedIndex = cmbBanco.FindString(Format(Val(Texto("id_banco")), "00000") & " - ")
-        modPrincipal.PreencheCamposCadastro(Me, rs)
-        If Not IsDBNull(rs.Fields("data_cadastro").Value) Then dtpCadastro.Value = rs.Fields("data_cadastro").Value
-        If Not IsDBNull(rs.Fields("data_contrato_demanda").Value) Then dtpDataContrato.Value = rs.Fields("data_contrato_demanda").Value
-        cmbTipoLigacao.SelectedIndex = Indice("AS", "tipo_ligacao")
-        cmbTipoFase.SelectedIndex = Indice("MBT", "tipo_fase")
-        cmbRegiao.SelectedIndex = Indice("UR", "regiao")
-        cmbConjunto.SelectedIndex = cmbConjunto.FindStringExact(Texto("conjunto"))
-        cmbFaseLigacao.SelectedIndex = cmbFaseLigacao.FindStringExact(Texto("fase_ligacao"))
-        cmbTensao.SelectedIndex = cmbTensao.FindStringExact(Texto("tensao"))
-        cmbAgrupamento.SelectedIndex = cmbAgrupamento.FindString(Format(Val(Texto("id_agrupamento")), "00000") & " - ")
-        LocalizarUCAgrupamento(Val(Texto("id_uc_agrupamento")))
-        LocalizarMedidor(Val(Texto("id_medidor")))
+        With rs
+            LocalizarConsumidor(Val(.Fields("id_consumidor").Value.ToString))
+            ' The person type sets the CPF/CNPJ mask before the number is written.
+            MostrarTipoPessoa(.Fields("tipo").Value.ToString)
+            ' The class and the bank come before the boxes, whose values their handlers would replace.
+            If .Fields("grupo").Value.ToString = "A" Then
+                cmbGrupo.SelectedIndex = 0
+            ElseIf .Fields("grupo").Value.ToString = "B" Then
+                cmbGrupo.SelectedIndex = 1
+            End If
+            cmbClasse.SelectedIndex = cmbClasse.FindString(Format(Val(.Fields("id_classe").Value.ToString), "0000") & " - ")
+            cmbBanco.SelectedIndex = cmbBanco.FindString(Format(Val(.Fields("id_banco").Value.ToString), "00000") & " - ")
+            modPrincipal.PreencheCamposCadastro(Me, rs)
+            If Not IsDBNull(.Fields("data_cadastro").Value) Then dtpCadastro.Value = .Fields("data_cadastro").Value
+            If Not IsDBNull(.Fields("data_contrato_demanda").Value) Then dtpDataContrato.Value = .Fields("data_contrato_demanda").Value
+            If .Fields("tipo_ligacao").Value.ToString = "A" Then
+                cmbTipoLigacao.SelectedIndex = 0
+            ElseIf .Fields("tipo_ligacao").Value.ToString = "S" Then
+                cmbTipoLigacao.SelectedIndex = 1
+            End If
+            If .Fields("tipo_fase").Value.ToString = "M" Then
+                cmbTipoFase.SelectedIndex = 0
+            ElseIf .Fields("tipo_fase").Value.ToString = "B" Then
+                cmbTipoFase.SelectedIndex = 1
+            ElseIf .Fields("tipo_fase").Value.ToString = "T" Then
+                cmbTipoFase.SelectedIndex = 2
+            End If
+            If .Fields("regiao").Value.ToString = "U" Then
+                cmbRegiao.SelectedIndex = 0
+            ElseIf .Fields("regiao").Value.ToString = "R" Then
+                cmbRegiao.SelectedIndex = 1
+            End If
+            cmbConjunto.SelectedIndex = cmbConjunto.FindStringExact(.Fields("conjunto").Value.ToString)
+            cmbFaseLigacao.SelectedIndex = cmbFaseLigacao.FindStringExact(.Fields("fase_ligacao").Value.ToString)
+            cmbTensao.SelectedIndex = cmbTensao.FindStringExact(.Fields("tensao").Value.ToString)
+            cmbAgrupamento.SelectedIndex = cmbAgrupamento.FindString(Format(Val(.Fields("id_agrupamento").Value.ToString), "00000") & " - ")
+            LocalizarUCAgrupamento(Val(.Fields("id_uc_agrupamento").Value.ToString))
+            LocalizarMedidor(Val(.Fields("id_medidor").Value.ToString))
 
-        RegistroAnterior = Enumerable.Range(0, rs.Fields.Count).ToDictionary(Function(i) rs.Fields(i).Name, Function(i) Convert.ToString(rs.Fields(i).Value))
+            RegistroAnterior.Clear()
+            For i As Integer = 0 To .Fields.Count - 1
+                RegistroAnterior(.Fields(i).Name) = .Fields(i).Value.ToString
+            Next
+        End With
         ModoNovo(False)
     End Sub
 
@@ -460,7 +480,7 @@ Partial Public Class frmCadastroUCFaturamento
     Private Sub GravarHistorico(ByVal Id As Integer)
         Dim rs As New ADODB.Recordset
         Dim strAlteracoes As String = ""
-        If Not classMySQL.Consultar("SELECT * FROM `uc` WHERE `id` = " & Id, rs, True, True) OrElse rs.EOF Then Exit Sub
+        If Not classMySQL.ConsultarComando("SELECT * FROM `uc` WHERE `id` = ?", rs, Id) OrElse rs.EOF Then Exit Sub
         For i As Integer = 0 To rs.Fields.Count - 1
             Dim Campo As String = rs.Fields(i).Name, Valor As String = Convert.ToString(rs.Fields(i).Value)
             If Campo <> "data_hora_usuario" And Campo <> "historico" AndAlso RegistroAnterior.ContainsKey(Campo) AndAlso RegistroAnterior(Campo) <> Valor Then
@@ -469,7 +489,7 @@ Partial Public Class frmCadastroUCFaturamento
         Next
         If strAlteracoes = "" Then Exit Sub
         strAlteracoes = txtHistorico.Text & vbNewLine & "Alterado por: `" & Format(usuario.id, "000000") & " - " & usuario.nome & "` em: `" & Format(GetDataHoraMySQL, "dd/MM/yyyy HH:mm:ss") & "`" & vbNewLine & strAlteracoes
-        classMySQL.Executar("UPDATE `uc` SET `historico` = '" & SetStringMySql(strAlteracoes) & "' WHERE `id` = " & Id, True, True, 0)
+        classMySQL.ConsultarComando("UPDATE `uc` SET `historico` = ? WHERE `id` = ?", rs, strAlteracoes, Id)
     End Sub
 
     ''' <summary>
@@ -486,10 +506,10 @@ Partial Public Class frmCadastroUCFaturamento
         txtCodigoMedidor.ReadOnly = Not blnNovo
     End Sub
 
-    ''' <summary>Puts the row of strSql into the boxes named after its columns; False when there is none.</summary>
-    Private Function Preencher(ByVal strSql As String) As Boolean
+    ''' <summary>Puts the row of strSql (whose ? is the id) into the boxes named after its columns; False when there is none.</summary>
+    Private Function Preencher(ByVal strSql As String, ByVal Id As Double) As Boolean
         Dim rs As New ADODB.Recordset
-        If Not classMySQL.Consultar(strSql, rs, True, True) OrElse rs.EOF Then Return False
+        If Not classMySQL.ConsultarComando(strSql, rs, Id) OrElse rs.EOF Then Return False
         modPrincipal.PreencheCamposCadastro(Me, rs)
         Return True
     End Function
@@ -502,7 +522,7 @@ Partial Public Class frmCadastroUCFaturamento
             Me.Controls.Find("txt" & Campo & s, True)(0).Text = ""
         Next
         Preencher("SELECT `id` AS `CodigoEndereco" & s & "`, `id` AS `CodPrincipalEnd" & s & "`, `descricao` AS `Endereco" & s & "`, `descricao_municipio` AS `Municipio" & s & "`, " &
-                  "`descricao_bairro` AS `Bairro" & s & "`, `descricao_distrito` AS `Distrito" & s & "`, `descricao_uf` AS `Uf" & s & "`, `cep` AS `Cep" & s & "` FROM `logra_rua` WHERE `id` = " & Id)
+                  "`descricao_bairro` AS `Bairro" & s & "`, `descricao_distrito` AS `Distrito" & s & "`, `descricao_uf` AS `Uf" & s & "`, `cep` AS `Cep" & s & "` FROM `logra_rua` WHERE `id` = ?", Id)
     End Sub
 
     ''' <summary>Only the CNAE rows whose controle is 'Usuario'; another code leaves the boxes empty.</summary>
@@ -510,26 +530,26 @@ Partial Public Class frmCadastroUCFaturamento
         txtIdCnae.Clear()
         txtCodigoCnae.Clear()
         txtDescricaoCnae.Clear()
-        Preencher("SELECT `id` AS `IdCnae`, `codigo` AS `CodigoCnae`, `descricao` AS `DescricaoCnae` FROM `cnae` WHERE `controle` = 'Usuario' AND `id` = " & Id)
+        Preencher("SELECT `id` AS `IdCnae`, `codigo` AS `CodigoCnae`, `descricao` AS `DescricaoCnae` FROM `cnae` WHERE `controle` = 'Usuario' AND `id` = ?", Id)
     End Sub
 
     Public Sub LocalizarMedidor(ByVal Id As Integer)
         LimparForm(gbxMedidor)
         txtDataInstalacaoMedidor.Clear()
         Preencher("SELECT `id` AS `CodigoMedidor`, `numero` AS `NumeroMedidor`, `constante` AS `ConstanteMedidor`, `modelo` AS `ModeloMedidor`, " &
-                  "DATE_FORMAT(`data_instalacao`, '%d/%m/%Y') AS `DataInstalacaoMedidor`, `leitura_kwh` AS `LeiturakWh` FROM `medidor` WHERE `id` = " & Id)
+                  "DATE_FORMAT(`data_instalacao`, '%d/%m/%Y') AS `DataInstalacaoMedidor`, `leitura_kwh` AS `LeiturakWh` FROM `medidor` WHERE `id` = ?", Id)
     End Sub
 
     ''' <summary>The unit whose bill takes this one's; an unknown code leaves the boxes empty.</summary>
     Public Sub LocalizarUCAgrupamento(ByVal Id As Integer)
         LimparForm(gbxAgrupamento)
         Preencher("SELECT `id` AS `CodigoUCAgrupamento`, `id` AS `CodPrincipalAgrupa`, `nome` AS `NomeUCAgrupamento`, " &
-                  "IFNULL(`rota`, 0) AS `RotaUCAgrupamento`, IFNULL(`sequencia`, 0) AS `SequenciaUCAgrupamento` FROM `uc` WHERE `id` = " & Id)
+                  "IFNULL(`rota`, 0) AS `RotaUCAgrupamento`, IFNULL(`sequencia`, 0) AS `SequenciaUCAgrupamento` FROM `uc` WHERE `id` = ?", Id)
     End Sub
 
     ''' <summary>The route's unit whose place in the route this one takes.</summary>
     Public Sub LocalizarSequencia(ByVal Id As Double)
-        txtSequencia.Text = Convert.ToString(GetValorCampoTabela("`sequencia`", "`uc`", "`id` = " & Id, "", False, ""))
+        txtSequencia.Text = Convert.ToString(PrimeiroValor("SELECT `sequencia` FROM `uc` WHERE `id` = ?", Id))
     End Sub
 
     ''' <summary>Fills the combo with the first column of the rows of strSql.</summary>
