@@ -195,17 +195,22 @@ Public Module classPrincipal
         frm.Location = New Point(frmOwner.Left + (frmOwner.Width - frm.Width) \ 2, frmOwner.Top + (frmOwner.Height - frm.Height) \ 2)
     End Sub
 
-    ''' <summary>Fills the combo with "NNNNN - descrição" items (the id's width from strFormato); left empty on error.</summary>
-    Private Sub CarregarCombo(ByVal cmb As ComboBox, ByVal strFormato As String, ByVal strSql As String, ByVal ParamArray valores() As Object)
+    ''' <summary>
+    ''' Fills the combo with the rows of strSql: "NNNNN - descrição" items (the id's width from
+    ''' strFormato), or the first column as it is when strFormato is "".
+    ''' </summary>
+    Public Sub CarregarCombo(ByVal cmb As ComboBox, ByVal strFormato As String, ByVal strSql As String, ByVal ParamArray valores() As Object)
+        Dim rs As New ADODB.Recordset
         cmb.Items.Clear()
-        Try
-            Dim rs = ExecutarComando(strSql, valores)
-            Do While Not rs.EOF
+        If Not classMySQL.ConsultarComando(strSql, rs, valores) Then Exit Sub
+        Do While Not rs.EOF
+            If strFormato = "" Then
+                cmb.Items.Add(Convert.ToString(rs.Fields(0).Value))
+            Else
                 cmb.Items.Add(Format(rs.Fields(0).Value, strFormato) & " - " & Convert.ToString(rs.Fields(1).Value))
-                rs.MoveNext()
-            Loop
-        Catch ex As Exception
-        End Try
+            End If
+            rs.MoveNext()
+        Loop
     End Sub
 
     ''' <summary>The banks of that type ('C' crédito, 'D' débito) and those with none (the bank screen sets no type).</summary>

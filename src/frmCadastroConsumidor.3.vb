@@ -75,14 +75,31 @@ Partial Public Class frmCadastroConsumidor
     End Sub
 
     Private Sub btImprimirFichaMatricula_Click(sender As Object, e As EventArgs) Handles btImprimirFichaMatricula.Click
-        If String.IsNullOrEmpty(txtCodigo.Text) Then
-            MessageBox.Show(Me, "Por favor, selecione um consumidor antes de imprimir a ficha de matrícula!", "Aviso!!!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return
+
+        ' Declarando as variaveis local
+        Dim strMessage, strCaption As String
+        Dim bolConsumidorSelecionado As Boolean
+
+        ' Inicializa
+        strCaption = "Aviso!!!"
+        bolConsumidorSelecionado = IIf(String.IsNullOrEmpty(txtCodigo.Text), False, True)
+
+        If bolConsumidorSelecionado = True Then
+            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
+            AguardeForm.Show(Me)
+
+            Relatorio.UI.modImpressao.ImprimirFichaMatricula(Me, txtCodigo.Text)
+
+            AguardeForm.Close()
+
+
+        Else
+
+            strMessage = "Por favor, selecione um consumidor antes de imprimir a ficha de matrícula!"
+            MessageBox.Show(Me, strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
         End If
-        Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
-        AguardeForm.Show(Me)
-        Relatorio.UI.modImpressao.ImprimirFichaMatricula(Me, txtCodigo.Text)
-        AguardeForm.Close()
+
     End Sub
 
 

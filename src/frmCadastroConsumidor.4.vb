@@ -357,17 +357,9 @@ Partial Public Class frmCadastroConsumidor
     ''' Items are "00000 - descrição", as in the bank combo; a reload keeps the chosen one.
     ''' </summary>
     Private Sub CarregaNacionalidade()
-        Dim rs As New ADODB.Recordset
         Dim strSelecionada As String = cmbNacionalidade.Text
 
-        cmbNacionalidade.Items.Clear()
-        If Consultar("SELECT `id`, `descricao` FROM `nacionalidade` ORDER BY `descricao`", rs) Then
-            While Not rs.EOF
-                cmbNacionalidade.Items.Add(Format(rs.Fields("id").Value, "00000") & " - " & rs.Fields("descricao").Value.ToString)
-                rs.MoveNext()
-            End While
-            rs.Close()
-        End If
+        CarregarCombo(cmbNacionalidade, "00000", "SELECT `id`, `descricao` FROM `nacionalidade` ORDER BY `descricao`")
         cmbNacionalidade.SelectedIndex = cmbNacionalidade.FindStringExact(strSelecionada)
     End Sub
 

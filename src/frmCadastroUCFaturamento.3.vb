@@ -552,29 +552,18 @@ Partial Public Class frmCadastroUCFaturamento
         txtSequencia.Text = Convert.ToString(PrimeiroValor("SELECT `sequencia` FROM `uc` WHERE `id` = ?", Id))
     End Sub
 
-    ''' <summary>Fills the combo with the first column of the rows of strSql.</summary>
-    Private Sub CarregaLista(ByVal cmb As ComboBox, ByVal strSql As String)
-        Dim rs As New ADODB.Recordset
-        cmb.Items.Clear()
-        If Not classMySQL.Consultar(strSql, rs, True, True) Then Exit Sub
-        Do Until rs.EOF
-            cmb.Items.Add(Convert.ToString(rs.Fields(0).Value))
-            rs.MoveNext()
-        Loop
-    End Sub
-
     Private Sub CarregaComboConjunto()
-        CarregaLista(cmbConjunto, "SELECT `codigo` FROM `conjunto` ORDER BY `id`")
+        CarregarCombo(cmbConjunto, "", "SELECT `codigo` FROM `conjunto` ORDER BY `id`")
         If cmbConjunto.Items.Count > 0 Then cmbConjunto.SelectedIndex = 0
     End Sub
 
     Private Sub CarregaComboTensao()
-        CarregaLista(cmbTensao, "SELECT `tensao` FROM `tensao` ORDER BY `id`")
+        CarregarCombo(cmbTensao, "", "SELECT `tensao` FROM `tensao` ORDER BY `id`")
     End Sub
 
     ''' <summary>"NNNNN - descrição", as Salvar reads the grouping; none is chosen.</summary>
     Private Sub CarregaComboAgrupamento()
-        CarregaLista(cmbAgrupamento, "SELECT CONCAT(LPAD(`id`, 5, '0'), ' - ', IFNULL(`descricao`, '')) FROM `agrupamento` ORDER BY `id`")
+        CarregarCombo(cmbAgrupamento, "00000", "SELECT `id`, `descricao` FROM `agrupamento` ORDER BY `id`")
     End Sub
 
 End Class
