@@ -67,9 +67,16 @@ Public Class frmPesquisaSimples
 
     ''' <summary>Lists the rows that match the typed filter, by column position.</summary>
     Private Sub Pesquisar()
-        Dim rs As New ADODB.Recordset
+        Dim rs As ADODB.Recordset
+        Dim parametros As New List(Of Object)
+        Dim strSql As String = MontarSql(txtFiltro.Text.Trim, parametros)
         dgvResultado.Rows.Clear()
-        If Not classMySQL.Consultar(MontarSql(txtFiltro.Text.Trim), rs, True, True) Then Exit Sub
+        Try
+            rs = ExecutarComando(strSql, parametros.ToArray())
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Dim qtde As Integer = Math.Min(p6Colunas.GetLength(0), rs.Fields.Count)
         Do While Not rs.EOF
             Dim valores(qtde - 1) As Object
@@ -83,20 +90,25 @@ Public Class frmPesquisaSimples
         If dgvResultado.Rows.Count > 0 Then dgvResultado.Focus()
     End Sub
 
-    Protected Overridable Function MontarSql(ByVal pFiltro As String) As String
-        Dim strSql As String = MontarSelect(p7ColunasLista, p3Tabela, p4CriterioOpcional, p8ColunasFiltro, pFiltro)
+    ''' <summary>The SELECT with a ? per filter column; parametros gets the filter's pattern for each.</summary>
+    Protected Overridable Function MontarSql(ByVal pFiltro As String, ByVal parametros As List(Of Object)) As String
+        Dim strSql As String = MontarSelect(p7ColunasLista, p3Tabela, p4CriterioOpcional, p8ColunasFiltro, pFiltro, parametros)
         If p10GroupBy <> "" Then strSql &= " GROUP BY " & p10GroupBy
         If p5OrdemListagem <> "" Then strSql &= " ORDER BY " & p5OrdemListagem
         Return strSql
     End Function
 
-    ''' <summary>SELECT colunas FROM tabela [WHERE (criterio) AND (any filter column LIKE %filtro%)].</summary>
-    Protected Function MontarSelect(ByVal colunas As String(), ByVal tabela As String, ByVal criterio As String, ByVal colunasFiltro As String(), ByVal filtro As String) As String
+    ''' <summary>SELECT colunas FROM tabela [WHERE (criterio) AND (any filter column LIKE ?)], adding %filtro% to parametros per filter column.</summary>
+    Protected Function MontarSelect(ByVal colunas As String(), ByVal tabela As String, ByVal criterio As String, ByVal colunasFiltro As String(), ByVal filtro As String, ByVal parametros As List(Of Object)) As String
         Dim condicoes As New List(Of String)
         If criterio <> "" Then condicoes.Add("(" & criterio & ")")
         If filtro <> "" Then
-            Dim valor As String = "'%" & SetStringMySql(filtro) & "%'"
-            condicoes.Add("(" & String.Join(" OR ", colunasFiltro.Select(Function(c) c & " LIKE " & valor)) & ")")
+            Dim filtros As New List(Of String)
+            For Each coluna In colunasFiltro
+                filtros.Add(coluna & " LIKE ?")
+                parametros.Add("%" & filtro & "%")
+            Next
+            condicoes.Add("(" & String.Join(" OR ", filtros) & ")")
         End If
         Dim strSql As String = "SELECT " & String.Join(", ", colunas) & " FROM " & tabela
         If condicoes.Count > 0 Then strSql &= " WHERE " & String.Join(" AND ", condicoes)

@@ -12,9 +12,9 @@ Public Class frmPesquisaUnion
     Public p8ColunasFiltro1 As String()
     Public p8ColunasFiltro2 As String()
 
-    Protected Overrides Function MontarSql(ByVal pFiltro As String) As String
-        Dim strSql As String = "(" & MontarSelect(p7ColunasLista1, p3Tabela1, p4CriterioOpcional1, p8ColunasFiltro1, pFiltro) & ") UNION (" &
-                               MontarSelect(p7ColunasLista2, p3Tabela2, p4CriterioOpcional2, p8ColunasFiltro2, pFiltro) & ")"
+    Protected Overrides Function MontarSql(ByVal pFiltro As String, ByVal parametros As List(Of Object)) As String
+        Dim strSql As String = "(" & MontarSelect(p7ColunasLista1, p3Tabela1, p4CriterioOpcional1, p8ColunasFiltro1, pFiltro, parametros) & ") UNION (" &
+                               MontarSelect(p7ColunasLista2, p3Tabela2, p4CriterioOpcional2, p8ColunasFiltro2, pFiltro, parametros) & ")"
         If p5OrdemListagem <> "" Then strSql &= " ORDER BY " & p5OrdemListagem
         Return strSql
     End Function

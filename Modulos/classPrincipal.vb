@@ -77,7 +77,7 @@ Public Module classPrincipal
         Try
             Dim rs = ExecutarComando("SELECT DISTINCT `TABLE_NAME` FROM information_schema.`COLUMNS` WHERE `TABLE_SCHEMA` = DATABASE() AND `COLUMN_NAME` = ? AND `TABLE_NAME` <> ?", strCampo, strNome)
             Do While Not rs.EOF
-                If VerificaRegistroTabela("`" & strCampo & "`", "`" & rs.Fields(0).Value & "`", "`" & strCampo & "` = '" & SetStringMySql(strId) & "'") Then lista.Add(rs.Fields(0).Value)
+                If PrimeiroValor("SELECT 1 FROM `" & rs.Fields(0).Value & "` WHERE `" & strCampo & "` = ? LIMIT 1", strId) IsNot Nothing Then lista.Add(rs.Fields(0).Value)
                 rs.MoveNext()
             Loop
         Catch ex As Exception
@@ -121,7 +121,7 @@ Public Module classPrincipal
     End Function
 
     ''' <summary>Runs strSql on the shared session, each ? taking the next value; throws on error.</summary>
-    Friend Function ExecutarComando(ByVal strSql As String, ByVal ParamArray valores() As Object) As ADODB.Recordset
+    Public Function ExecutarComando(ByVal strSql As String, ByVal ParamArray valores() As Object) As ADODB.Recordset
         Dim cmd As New ADODB.Command
         cmd.ActiveConnection = classMySQL.dbConnection
         cmd.CommandText = strSql
@@ -132,7 +132,7 @@ Public Module classPrincipal
     End Function
 
     ''' <summary>The first value of ExecutarComando's first row; Nothing when there is no row.</summary>
-    Friend Function PrimeiroValor(ByVal strSql As String, ByVal ParamArray valores() As Object) As Object
+    Public Function PrimeiroValor(ByVal strSql As String, ByVal ParamArray valores() As Object) As Object
         Dim rs = ExecutarComando(strSql, valores)
         Return If(rs.EOF, Nothing, rs.Fields(0).Value)
     End Function

@@ -248,7 +248,7 @@ Public Class frmCadastroDanEleEqFamilia
         Try
             strChaveEstrangeira = VerificaResgistroChaveEstrangeira(Me.txtId.Text, istrTabela)
             If strChaveEstrangeira.Trim = "" Then 'não está sendo usado
-                dbConnection.Execute("DELETE FROM " & istrTabela & " WHERE `id` = " & CInt(Me.txtId.Text))
+                ExecutarComando("DELETE FROM " & istrTabela & " WHERE `id` = ?", CInt(Me.txtId.Text))
                 LimparForm(Me)
             Else
                 ' A family still in use is refused with the names of the places that use it.

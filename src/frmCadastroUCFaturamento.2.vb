@@ -182,7 +182,7 @@ Partial Public Class frmCadastroUCFaturamento
    Private Sub cmbClasse_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbClasse.SelectedIndexChanged, cmbClasse.LostFocus
       Dim IdTarifa As String = ""
       If cmbClasse.SelectedIndex >= 0 Then IdTarifa = GetIdClasseTarifaria(CInt(Strings.Left(cmbClasse.Text, 4)))
-      txtClasseTarifaria.Text = If(IdTarifa = "", "", IdTarifa & " - " & GetValorCampoTabela("`descricao`", "`classe_tarifaria`", "`id` = " & IdTarifa, "", False, ""))
+      txtClasseTarifaria.Text = If(IdTarifa = "", "", IdTarifa & " - " & PrimeiroValor("SELECT `descricao` FROM `classe_tarifaria` WHERE `id` = ?", IdTarifa))
    End Sub
 
    ''' <summary>
