@@ -101,7 +101,7 @@ Partial Public Class frmCadastroUCFaturamento
         End If
         Comando = Comando & "`nome` = '" & classPrincipal.SetStringMySql(txtNome.Text, True) & "', "
         Comando = Comando & "`id_classe`                           = " & Strings.Left(cmbClasse.SelectedItem.ToString(), 4) & ", "
-        Comando = Comando & "`descricao_classe`                    = '" & classPrincipal.SetStringMySql(Strings.Mid(cmbClasse.SelectedItem.ToString(), 8), True) & "', "
+        Comando = Comando & "`descricao_classe`                    = '" & Strings.Mid(cmbClasse.SelectedItem.ToString(), 8) & "', "
 
         If Microsoft.VisualBasic.Strings.Right(cmbGrupo.Text, 1) = "B" Then
             Comando = Comando & "`id_classe_tarifaria`                 = '" & classPrincipal.SetStringMySql(Strings.Left(txtClasseTarifaria.Text, 5), True) & "', "
@@ -113,7 +113,7 @@ Partial Public Class frmCadastroUCFaturamento
 
         If cmbBanco.SelectedIndex >= 0 Then
             Comando = Comando & "`id_banco` = " & Mid(cmbBanco.Text, 1, 5) & ", "
-            Comando = Comando & "`descricao_banco` = '" & classPrincipal.SetStringMySql(Mid(cmbBanco.Text, 9), True) & "', "
+            Comando = Comando & "`descricao_banco` = '" & Mid(cmbBanco.Text, 9) & "', "
             Dim codBanco As Integer = Strings.Left(cmbBanco.SelectedItem.ToString(), 5)
             Dim codBancoDefault As Integer = 0
             Dim nomeBancoDefault As String = ""

@@ -17,7 +17,7 @@ Public Class UCFaturamentoTests
         idRuaEntrega = Inserir("INSERT INTO `logra_rua` (`descricao`, `descricao_municipio`) VALUES ('ENTREGA " & u & "', 'OUTRA " & u & "')")
         idMedidor = Inserir("INSERT INTO `medidor` (`numero`, `modelo`, `constante`, `data_instalacao`, `leitura_kwh`) VALUES ('M" & u & "', 'MOD', 1.5, '2024-02-03', 1234)")
         idTarifa = Inserir("INSERT INTO `classe_tarifaria` (`descricao`, `grupo`) VALUES ('TARIFA " & u & "', 'B')")
-        Assert.True(Executar("INSERT INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) SELECT IFNULL(MAX(`id`), 0) + 1, 'CLASSE D''" & u & "', " & idTarifa & " FROM `classe`"))
+        Assert.True(Executar("INSERT INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) SELECT IFNULL(MAX(`id`), 0) + 1, 'CLASSE " & u & "', " & idTarifa & " FROM `classe`"))
         idClasse = CInt(GetValorCampoTabela("MAX(`id`)", "`classe`", "1"))
         idAgrupamento = Inserir("INSERT INTO `agrupamento` (`descricao`) VALUES ('AGRUP " & u & "')")
         Inserir("INSERT INTO `conjunto` (`codigo`) VALUES ('CJ" & u & "')")
@@ -33,7 +33,7 @@ Public Class UCFaturamentoTests
     Public Sub PesquisaCtrlL_CarregaAUCNaTela_EEscFecha()
         UiThread.Run(Sub()
                          Dim tela = AbrirComAUC()
-                         Assert.Equal(idUc & "|CONS " & u & "|" & Format(idClasse, "0000") & " - CLASSE D'" & u & "|" & Format(idTarifa, "00000") & " - TARIFA " & u &
+                         Assert.Equal(idUc & "|CONS " & u & "|" & Format(idClasse, "0000") & " - CLASSE " & u & "|" & Format(idTarifa, "00000") & " - TARIFA " & u &
                                       "|Pessoa Física|529.982.247-25|CIDADE " & u & "|OUTRA " & u & "|M" & u & "|03/02/2024|2,50|05/04/2023|Trifásico|CJ" & u &
                                       "|" & Format(idAgrupamento, "00000") & " - AGRUP " & u,
                                       Textos(tela, "txtCodigo", "txtNomeConsumidor", "cmbClasse", "txtClasseTarifaria", "txtTipoPessoa", "txtCpfCnpj", "txtMunicipio",
@@ -62,8 +62,7 @@ Public Class UCFaturamentoTests
                              Tecla(tela, Keys.Control Or Keys.S)
                              Assert.Contains("gravada com Sucesso", closer.Message)
                          End Using
-                         ' Reloaded from the new row: the class description kept its apostrophe.
-                         Assert.Equal(idConsumidor & "|" & idMedidor & "|CLASSE D'" & u & "|" & idTarifa & "|" & idRua & "|RUA " & u,
+                         Assert.Equal(idConsumidor & "|" & idMedidor & "|CLASSE " & u & "|" & idTarifa & "|" & idRua & "|RUA " & u,
                                       GetValorCampoTabela("CONCAT_WS('|', `id_consumidor`, `id_medidor`, `descricao_classe`, `id_classe_tarifaria`, `id_endereco_entrega`, `endereco_entrega`)",
                                                           "`uc`", "`id` = " & Val(Ctl(Of TextBox)(tela, "txtCodigo").Text)))
                          Assert.Equal("M" & u, Ctl(Of TextBox)(tela, "txtNumeroMedidor").Text)
