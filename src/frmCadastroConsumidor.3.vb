@@ -16,7 +16,7 @@ Partial Public Class frmCadastroConsumidor
         bolUnidadeConsumidoraSelecionada = IIf(listUC.SelectedItems.Count >= 1, True, False)
 
         If bolConsumidorSelecionado = True Then
-            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo termo de adesão...")
+            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
             AguardeForm.Show(Me)
 
 
@@ -57,7 +57,7 @@ Partial Public Class frmCadastroConsumidor
         bolConsumidorSelecionado = IIf(String.IsNullOrEmpty(txtCodigo.Text), False, True)
 
         If bolConsumidorSelecionado = True Then
-            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo termo LGPD...")
+            Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
             AguardeForm.Show(Me)
 
             Relatorio.UI.modImpressao.ImprimirLGPD(Me, txtCodigo.Text)
@@ -67,7 +67,7 @@ Partial Public Class frmCadastroConsumidor
 
         Else
 
-            strMessage = "Por favor, selecione um consumidor ou reclamante antes de imprimir o termo LGPD!"
+            strMessage = "Por favor, selecione um consumidor ou reclamante antes de imprimir o termo de adesão!"
             MessageBox.Show(Me, strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End If
