@@ -48,8 +48,9 @@ Partial Public Class frmCadastroUC
                 End If
             End If
 
-            ' A grouping method is required, with or without a grouping UC.
-            If Cmb_Agrupamento.SelectedIndex = -1 Then
+            ' A grouping method is required only when no grouping UC is given. Non-numeric text in
+            ' Txt_Id_Uc_Agrupamento counts as 0.
+            If IIf(IsNumeric(Txt_Id_Uc_Agrupamento.Text), Txt_Id_Uc_Agrupamento.Text, 0) = 0 And Cmb_Agrupamento.SelectedIndex = -1 Then
                 MessageBox.Show("Por favor, selecione a forma de agrupamento da fatura!", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Cmb_Agrupamento.Select()
                 Return
@@ -58,7 +59,7 @@ Partial Public Class frmCadastroUC
             ' The first five characters of the grouping item are read as an integer and compared
             ' with the configured e-mail grouping id. That grouping needs either the registered
             ' e-mail or the alternative e-mail filled.
-            If CInt(Strings.Left(Cmb_Agrupamento.SelectedItem.ToString, 5)) = GetConfig("id.agrupamento.email", Nothing, "", "") And EmailCadastro = "" And Txt_EmailAlternativo.Text.Trim = "" Then
+            If Cmb_Agrupamento.SelectedIndex >= 0 AndAlso CInt(Strings.Left(Cmb_Agrupamento.SelectedItem.ToString, 5)) = GetConfig("id.agrupamento.email", Nothing, "", "") And EmailCadastro = "" And Txt_EmailAlternativo.Text.Trim = "" Then
                 MessageBox.Show("É necessário que o consumidor tenha um e-mail cadastrado para o Agrupamento E-mail.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End If
@@ -69,7 +70,7 @@ Partial Public Class frmCadastroUC
             If Chk_Endereco_Entrega.Checked Then
                 ' The match is case-insensitive, so any item text containing "correio" is rejected
                 ' here.
-                If Cmb_Agrupamento.SelectedItem.ToString.ToLower.Contains("correio") Then
+                If Cmb_Agrupamento.Text.ToLower.Contains("correio") Then
                     MessageBox.Show("O agrupamento CORREIO não pode ser selecionado quando o endereço de entrega de faturas é igual ao endereço da unidade consumidora!" & vbCrLf & vbCrLf & "Por favor, selecione outra forma de agrupamento.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Cmb_Agrupamento.Select()
                     Return

@@ -190,7 +190,7 @@ Partial Public Class frmCadastroUC
             sSql = sSql & ", `fase_ligacao` = '" & SetStringMySql(Cmb_Fase_Ligacao.Text) & "'"
             sSql = sSql & ", `tensao` = '" & SetStringMySql(Cmb_Tensao.Text) & "'"
 
-            sSql = sSql & ", `id_agrupamento` = " & CLng(Microsoft.VisualBasic.Left(Cmb_Agrupamento.SelectedItem.ToString, 5)).ToString()
+            sSql = sSql & ", `id_agrupamento` = " & If(Cmb_Agrupamento.SelectedIndex = -1, "NULL", CLng(Microsoft.VisualBasic.Left(Cmb_Agrupamento.SelectedItem.ToString, 5)).ToString())
 
             ' Empty or "0" means no grouping unit. Other non-numeric text also ends up as NULL
             ' through ValorNumericoSql.

@@ -168,14 +168,18 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Salvar_UCExistente_GravaAMudancaNoHistoricoENaAuditoria()
-        Dim c As New Cenario, id = c.UC()
+        Dim c As New Cenario, id = c.UC(), idAgrupadora = c.UC()
         NaTela(Sub(frm)
             frm.LocalizarUC(id)
             Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
+            ' With a grouping UC the grouping method may be left empty.
+            DigitarEnter(frm, "Txt_Id_Uc_Agrupamento", idAgrupadora)
+            Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
+            Mostrar(Ctl(Of CheckBox)(frm, "Chk_Endereco_Entrega")).Checked = True
             Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, Salvar(frm))
             Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
         End Sub)
-        Assert.Equal("M" & c.d, GetValorCampoTabela("`nome`", "`uc`", "`id` = " & id))
+        Assert.Equal("M" & c.d & "|NULL|" & idAgrupadora, GetValorCampoTabela("CONCAT_WS('|', `nome`, IFNULL(`id_agrupamento`, 'NULL'), `id_uc_agrupamento`)", "`uc`", "`id` = " & id))
         Assert.Equal("OU", Auditoria(id))
     End Sub
 
@@ -188,7 +192,6 @@ Public Class FrmCadastroUCTests
             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
             Assert.StartsWith("O CPF digitado não é válido", Salvar(frm).Single())
             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
-            Ctl(Of TextBox)(frm, "Txt_Id_Uc_Agrupamento").Text = id
             Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
             Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm).Single())
         End Sub)
