@@ -51,10 +51,6 @@ Public Module classMySQL
 
     Private Sub MostrarErro(ByVal blnMostrar As Boolean, ByVal ex As Exception)
         If Not blnMostrar Then Exit Sub
-        Try
-            MessageBox.Show(ex.Message, classPrincipal.strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Catch
-            ' No display to show it on: the caller still gets False.
-        End Try
+        MessageBox.Show(ex.Message, classPrincipal.strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 End Module

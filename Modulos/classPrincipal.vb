@@ -52,12 +52,8 @@ Public Module classPrincipal
     ''' order) may come between the insert and this call.
     ''' </summary>
     Public Function GetLastInsertID(ByVal strTabela As String) As Long
-        Try
-            Dim valor = PrimeiroValor("SELECT MAX(`id`) FROM " & strTabela)
-            Return If(IsNumeric(valor), CLng(valor), 0)
-        Catch ex As Exception
-            Return 0
-        End Try
+        Dim valor = PrimeiroValor("SELECT MAX(`id`) FROM " & strTabela)
+        Return If(IsNumeric(valor), CLng(valor), 0)
     End Function
 
     ''' <summary>True when SELECT campo FROM tabela WHERE criterio gives a row; False on error too.</summary>
@@ -74,23 +70,16 @@ Public Module classPrincipal
         Dim strNome As String = strTabela.Replace("`", "").Split("."c).Last()
         Dim strCampo As String = "id_" & strNome
         Dim lista As New List(Of String)
-        Try
-            Dim rs = ExecutarComando("SELECT DISTINCT `TABLE_NAME` FROM information_schema.`COLUMNS` WHERE `TABLE_SCHEMA` = DATABASE() AND `COLUMN_NAME` = ? AND `TABLE_NAME` <> ?", strCampo, strNome)
-            Do While Not rs.EOF
-                If PrimeiroValor("SELECT 1 FROM `" & rs.Fields(0).Value & "` WHERE `" & strCampo & "` = ? LIMIT 1", strId) IsNot Nothing Then lista.Add(rs.Fields(0).Value)
-                rs.MoveNext()
-            Loop
-        Catch ex As Exception
-        End Try
+        Dim rs = ExecutarComando("SELECT DISTINCT `TABLE_NAME` FROM information_schema.`COLUMNS` WHERE `TABLE_SCHEMA` = DATABASE() AND `COLUMN_NAME` = ? AND `TABLE_NAME` <> ?", strCampo, strNome)
+        Do While Not rs.EOF
+            If PrimeiroValor("SELECT 1 FROM `" & rs.Fields(0).Value & "` WHERE `" & strCampo & "` = ? LIMIT 1", strId) IsNot Nothing Then lista.Add(rs.Fields(0).Value)
+            rs.MoveNext()
+        Loop
         Return String.Join(", ", lista)
     End Function
 
     Public Function VerificaSeExisteDabaBase(ByVal strBanco As String) As Boolean
-        Try
-            Return PrimeiroValor("SELECT `SCHEMA_NAME` FROM information_schema.`SCHEMATA` WHERE `SCHEMA_NAME` = ?", strBanco) IsNot Nothing
-        Catch ex As Exception
-            Return False
-        End Try
+        Return PrimeiroValor("SELECT `SCHEMA_NAME` FROM information_schema.`SCHEMATA` WHERE `SCHEMA_NAME` = ?", strBanco) IsNot Nothing
     End Function
 
     ''' <summary>
@@ -107,16 +96,12 @@ Public Module classPrincipal
     End Function
 
     ''' <summary>
-    ''' The setting of that key in the table config; strPadrao when it has none. Never throws: it
-    ''' runs in field initialisers. The 2nd and 4th arguments' use is not known: callers pass
-    ''' Nothing and "".
+    ''' The setting of that key in the table config; strPadrao when it has none. The 2nd and 4th
+    ''' arguments' use is not known: callers pass Nothing and "".
     ''' </summary>
     Public Function GetConfig(ByVal strChave As String, Optional ByVal objOpcao As Object = Nothing, Optional ByVal strPadrao As String = "", Optional ByVal strOpcao As String = "") As String
-        Try
-            Dim valor = PrimeiroValor("SELECT `valor` FROM `config` WHERE `chave` = ?", strChave)
-            If valor IsNot Nothing AndAlso Not IsDBNull(valor) Then Return CStr(valor)
-        Catch ex As Exception
-        End Try
+        Dim valor = PrimeiroValor("SELECT `valor` FROM `config` WHERE `chave` = ?", strChave)
+        If valor IsNot Nothing AndAlso Not IsDBNull(valor) Then Return CStr(valor)
         Return strPadrao
     End Function
 
@@ -195,17 +180,14 @@ Public Module classPrincipal
         frm.Location = New Point(frmOwner.Left + (frmOwner.Width - frm.Width) \ 2, frmOwner.Top + (frmOwner.Height - frm.Height) \ 2)
     End Sub
 
-    ''' <summary>Fills the combo with "NNNNN - descrição" items (the id's width from strFormato); left empty on error.</summary>
+    ''' <summary>Fills the combo with "NNNNN - descrição" items (the id's width from strFormato).</summary>
     Private Sub CarregarCombo(ByVal cmb As ComboBox, ByVal strFormato As String, ByVal strSql As String, ByVal ParamArray valores() As Object)
         cmb.Items.Clear()
-        Try
-            Dim rs = ExecutarComando(strSql, valores)
-            Do While Not rs.EOF
-                cmb.Items.Add(Format(rs.Fields(0).Value, strFormato) & " - " & Convert.ToString(rs.Fields(1).Value))
-                rs.MoveNext()
-            Loop
-        Catch ex As Exception
-        End Try
+        Dim rs = ExecutarComando(strSql, valores)
+        Do While Not rs.EOF
+            cmb.Items.Add(Format(rs.Fields(0).Value, strFormato) & " - " & Convert.ToString(rs.Fields(1).Value))
+            rs.MoveNext()
+        Loop
     End Sub
 
     ''' <summary>The banks of that type ('C' crédito, 'D' débito).</summary>
@@ -230,11 +212,8 @@ Public Module classPrincipal
 
     ''' <summary>The tariff class of a consumer class, as the 5-digit prefix of its combo item; "" when it has none.</summary>
     Public Function GetIdClasseTarifaria(ByVal intIdClasse As Integer) As String
-        Try
-            Dim valor = PrimeiroValor("SELECT `id_classe_tarifaria` FROM `classe` WHERE `id` = ?", intIdClasse)
-            If IsNumeric(valor) Then Return Format(valor, "00000")
-        Catch ex As Exception
-        End Try
+        Dim valor = PrimeiroValor("SELECT `id_classe_tarifaria` FROM `classe` WHERE `id` = ?", intIdClasse)
+        If IsNumeric(valor) Then Return Format(valor, "00000")
         Return ""
     End Function
 
@@ -242,13 +221,10 @@ Public Module classPrincipal
     Public Sub GetInfoBancoPadrao(ByRef intId As Integer, ByRef strDescricao As String, ByVal strTipo As String)
         intId = 0
         strDescricao = ""
-        Try
-            Dim rs = ExecutarComando("SELECT `id`, `descricao` FROM `banco` WHERE `conta_padrao` = 1 AND `tipo` = ? LIMIT 1", strTipo)
-            If rs.EOF Then Exit Sub
-            intId = CInt(rs.Fields(0).Value)
-            strDescricao = Convert.ToString(rs.Fields(1).Value)
-        Catch ex As Exception
-        End Try
+        Dim rs = ExecutarComando("SELECT `id`, `descricao` FROM `banco` WHERE `conta_padrao` = 1 AND `tipo` = ? LIMIT 1", strTipo)
+        If rs.EOF Then Exit Sub
+        intId = CInt(rs.Fields(0).Value)
+        strDescricao = Convert.ToString(rs.Fields(1).Value)
     End Sub
 
 #End Region
@@ -301,46 +277,36 @@ Public Module classPrincipal
 
     ''' <summary>
     ''' Opens a service order (a row of atendimento_comercial, the next sub-protocol of the
-    ''' protocol) and returns its id; 0 when it can't be written. The arguments the callers pass as
-    ''' blanks (7 to 13 and 16) have no known use and are not stored.
+    ''' protocol) and returns its id. The arguments the callers pass as blanks (7 to 13 and 16) have
+    ''' no known use and are not stored.
     ''' </summary>
     Public Function AbrirOS(ByVal dblProtocolo As Double, ByVal strIdConsumidor As String, ByVal strCodigoClassificacao As String, ByVal strNome As String, ByVal strObservacao As String, ByVal strIdUc As String, ByVal s7 As String, ByVal n8 As Integer, ByVal s9 As String, ByVal n10 As Integer, ByVal s11 As String, ByVal n12 As Integer, ByVal n13 As Integer, ByVal intIdPosto As Integer, ByVal strDsPosto As String, ByVal s16 As String) As Integer
-        Try
-            ExecutarComando("INSERT INTO `atendimento_comercial` (`protocolo`, `sub_protocolo`, `id_consumidor`, `codigo_classificacao_comercial`, `nome`, `observacao`, `id_uc`, `id_posto_atendimento`, `ds_posto_atendimento`, `situacao`, `id_usuario`, `data_hora_usuario`)" &
-                            " SELECT ?, IFNULL(MAX(`sub_protocolo`), 0) + 1, ?, ?, ?, ?, ?, ?, ?, 'Aberta', ?, NOW() FROM `atendimento_comercial` WHERE `protocolo` = ?",
-                            dblProtocolo, IIf(IsNumeric(strIdConsumidor), strIdConsumidor, DBNull.Value), strCodigoClassificacao, strNome, strObservacao,
-                            IIf(IsNumeric(strIdUc), strIdUc, DBNull.Value), intIdPosto, strDsPosto, usuario.id, dblProtocolo)
-            Return CInt(PrimeiroValor("SELECT LAST_INSERT_ID()"))
-        Catch ex As Exception
-            Return 0
-        End Try
+        ExecutarComando("INSERT INTO `atendimento_comercial` (`protocolo`, `sub_protocolo`, `id_consumidor`, `codigo_classificacao_comercial`, `nome`, `observacao`, `id_uc`, `id_posto_atendimento`, `ds_posto_atendimento`, `situacao`, `id_usuario`, `data_hora_usuario`)" &
+                        " SELECT ?, IFNULL(MAX(`sub_protocolo`), 0) + 1, ?, ?, ?, ?, ?, ?, ?, 'Aberta', ?, NOW() FROM `atendimento_comercial` WHERE `protocolo` = ?",
+                        dblProtocolo, IIf(IsNumeric(strIdConsumidor), strIdConsumidor, DBNull.Value), strCodigoClassificacao, strNome, strObservacao,
+                        IIf(IsNumeric(strIdUc), strIdUc, DBNull.Value), intIdPosto, strDsPosto, usuario.id, dblProtocolo)
+        Return CInt(PrimeiroValor("SELECT LAST_INSERT_ID()"))
     End Function
 
     ''' <summary>Closes the service order intIdOs of that protocol with its status and result.</summary>
     Public Sub ConcluirOS(ByVal dblProtocolo As Double, ByVal strSituacao As String, ByVal strParecer As String, ByVal intIdOs As Integer)
-        Try
-            ExecutarComando("UPDATE `atendimento_comercial` SET `situacao` = ?, `parecer` = ?, `data_hora_conclusao` = NOW() WHERE `id` = ? AND `protocolo` = ?",
-                            strSituacao, strParecer, intIdOs, dblProtocolo)
-        Catch ex As Exception
-        End Try
+        ExecutarComando("UPDATE `atendimento_comercial` SET `situacao` = ?, `parecer` = ?, `data_hora_conclusao` = NOW() WHERE `id` = ? AND `protocolo` = ?",
+                        strSituacao, strParecer, intIdOs, dblProtocolo)
     End Sub
 
     ''' <summary>
     ''' Records in auditoria the row id of tabela (in database strBanco; "" = the default one) as it
     ''' stands now, with the operation ("O" the row before a change, "I" insert, "U" update), the
-    ''' protocol, the user and the time. Failures are ignored.
+    ''' protocol, the user and the time.
     ''' </summary>
     Public Sub SalvarAuditoria(ByVal strTabela As String, ByVal strId As String, ByVal strTipo As String, ByVal dblProtocolo As Double, ByVal intSubProtocolo As Integer, ByVal strCodigoClassificacao As String, ByVal strBanco As String)
-        Try
-            Dim rs = ExecutarComando("SELECT * FROM " & If(strBanco = "", "", "`" & strBanco & "`.") & "`" & strTabela & "` WHERE `id` = ?", strId)
-            Dim dados As New List(Of String)
-            For i As Integer = 0 To If(rs.EOF, -1, rs.Fields.Count - 1)
-                dados.Add(rs.Fields(i).Name & "=" & Convert.ToString(rs.Fields(i).Value))
-            Next
-            ExecutarComando("INSERT INTO `auditoria` (`tabela`, `id_registro`, `tipo`, `protocolo`, `sub_protocolo`, `codigo_classificacao_comercial`, `banco_dados`, `dados`, `id_usuario`, `data_hora_usuario`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, NOW())",
-                            strTabela, strId, strTipo, dblProtocolo, intSubProtocolo, strCodigoClassificacao, strBanco, String.Join(vbLf, dados), usuario.id)
-        Catch ex As Exception
-        End Try
+        Dim rs = ExecutarComando("SELECT * FROM " & If(strBanco = "", "", "`" & strBanco & "`.") & "`" & strTabela & "` WHERE `id` = ?", strId)
+        Dim dados As New List(Of String)
+        For i As Integer = 0 To If(rs.EOF, -1, rs.Fields.Count - 1)
+            dados.Add(rs.Fields(i).Name & "=" & Convert.ToString(rs.Fields(i).Value))
+        Next
+        ExecutarComando("INSERT INTO `auditoria` (`tabela`, `id_registro`, `tipo`, `protocolo`, `sub_protocolo`, `codigo_classificacao_comercial`, `banco_dados`, `dados`, `id_usuario`, `data_hora_usuario`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, NOW())",
+                        strTabela, strId, strTipo, dblProtocolo, intSubProtocolo, strCodigoClassificacao, strBanco, String.Join(vbLf, dados), usuario.id)
     End Sub
 
 #End Region

@@ -20,15 +20,12 @@ Public Module modPrincipal
     ''' <summary>The controls of the table's columns that must have a value (NOT NULL, no default, not auto-numbered).</summary>
     Public Function GetCamposObrigatoriosCadastro(ByVal frm As Form, ByVal strTabela As String) As Control()
         Dim lista As New List(Of Control)
-        Try
-            Dim rs = ColunasTabela(strTabela)
-            Do While Not rs.EOF
-                Dim ctl = ControleDoCampo(frm, rs.Fields("COLUMN_NAME").Value)
-                If ctl IsNot Nothing AndAlso rs.Fields("IS_NULLABLE").Value = "NO" AndAlso IsDBNull(rs.Fields("COLUMN_DEFAULT").Value) AndAlso Not rs.Fields("EXTRA").Value.ToString.Contains("auto_increment") Then lista.Add(ctl)
-                rs.MoveNext()
-            Loop
-        Catch ex As Exception
-        End Try
+        Dim rs = ColunasTabela(strTabela)
+        Do While Not rs.EOF
+            Dim ctl = ControleDoCampo(frm, rs.Fields("COLUMN_NAME").Value)
+            If ctl IsNot Nothing AndAlso rs.Fields("IS_NULLABLE").Value = "NO" AndAlso IsDBNull(rs.Fields("COLUMN_DEFAULT").Value) AndAlso Not rs.Fields("EXTRA").Value.ToString.Contains("auto_increment") Then lista.Add(ctl)
+            rs.MoveNext()
+        Loop
         Return lista.ToArray()
     End Function
 

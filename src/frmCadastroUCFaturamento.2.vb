@@ -55,7 +55,7 @@ Partial Public Class frmCadastroUCFaturamento
    End Sub
 
    ''' <summary>
-   ''' Ctrl+N, S, E, P and L run the toolbar's buttons, Esc its Cancel (KeyPreview is on).
+   ''' Ctrl+N, S, P and L run the toolbar's buttons, Esc its Cancel (KeyPreview is on).
    ''' </summary>
    Private Sub frmCadastroUCFaturamento_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
       Dim Botao As ToolStripItem = Nothing
@@ -63,7 +63,6 @@ Partial Public Class frmCadastroUCFaturamento
          Select Case e.KeyCode
             Case Keys.N : Botao = tsbNovo
             Case Keys.S : Botao = tsbSalvar
-            Case Keys.E : Botao = tsbExcluir
             Case Keys.P : Botao = tsbImprimir
             Case Keys.L : Botao = tsbPesquisar
          End Select

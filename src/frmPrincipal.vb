@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main window: its Cadastros menu opens each registration screen that is in the build,
+''' The main window: its Cadastros menu opens each registration screen,
 ''' with this window as Owner (the screens bring it to the front when they close).
 ''' </summary>
 Public Class frmPrincipal
@@ -30,7 +30,6 @@ Public Class frmPrincipal
         Me.Text = classPrincipal.strTituloMensagem & " - " & classPrincipal.usuario.nome & " (" & classPrincipal.usuario.ds_posto_atendimento & ")"
         For i As Integer = 0 To telas.GetUpperBound(0)
             Dim tipo As Type = GetType(frmPrincipal).Assembly.GetType("Cadastro.UI." & telas(i, 1))
-            If tipo Is Nothing Then Continue For
             Dim item As New ToolStripMenuItem(telas(i, 0)) With {.Name = "mnu" & telas(i, 1), .Tag = tipo}
             AddHandler item.Click, AddressOf mnuTela_Click
             mnuCadastros.DropDownItems.Add(item)

@@ -39,7 +39,6 @@ Public Class ClassPrincipalTests
             Assert.Equal(id, GetLastInsertID(tabela))
         Next
         Assert.True(Executar("COMMIT"))
-        Assert.Equal(0L, GetLastInsertID("`tabela_que_nao_existe`"))
     End Sub
 
     <Fact>

@@ -4,7 +4,6 @@ Public Class InicioTests
     <Fact>
     Public Sub Iniciar_ConectaDefineBancosEUsuario_EJanelaPrincipalAbreTelas()
         Assert.True(Cadastro.UI.modInicio.Iniciar())
-        Assert.Equal(1, classMySQL.dbConnection.State)
         Assert.Equal("linkcenter", classPrincipal.strBD_LinkCenter)
         Assert.Equal(classPrincipal.strBD_LinkCenter, classPrincipal.strBD_MelreLia)
         Assert.Equal("fatwin", classPrincipal.strBD_FatWin)

@@ -126,6 +126,6 @@ End Class
 ''' <summary>The program's start, run once for the tests that need the database.</summary>
 Public Module BancoDeTeste
     Public Sub Conectar()
-        If classMySQL.dbConnection.State <> 1 Then Assert.True(Cadastro.UI.modInicio.Iniciar(), "the test database is not reachable")
+        If classMySQL.mySqlDataBase = "" Then Assert.True(Cadastro.UI.modInicio.Iniciar(), "the test database is not reachable")
     End Sub
 End Module

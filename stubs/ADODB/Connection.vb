@@ -7,12 +7,6 @@ Public Class Connection
     Friend Sessao As MySqlConnection
     Public ReadOnly Property Errors As New Errors
 
-    Public ReadOnly Property State As Integer
-        Get
-            Return If(Sessao IsNot Nothing AndAlso Sessao.State = ConnectionState.Open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
-        End Get
-    End Property
-
     Public Sub Open(ByVal ConnectionString As String)
         Close()
         Sessao = New MySqlConnection(ConnectionString)

@@ -27,12 +27,6 @@ Public Class Recordset
         End Get
     End Property
 
-    Public ReadOnly Property BOF As Boolean
-        Get
-            Return Posicao < 0 OrElse Linhas.Count = 0
-        End Get
-    End Property
-
     Public Sub Open(ByVal Source As String, ByVal ActiveConnection As Connection)
         ActiveConnection.Executando(Sub()
                                         Using cmd As New MySqlCommand(Source, ActiveConnection.Sessao)
@@ -64,10 +58,6 @@ Public Class Recordset
             Return Math.Max(leitor.RecordsAffected, 0)
         End Using
     End Function
-
-    Public Sub MoveFirst()
-        Posicao = 0
-    End Sub
 
     Public Sub MoveNext()
         If Posicao < Linhas.Count Then Posicao += 1
