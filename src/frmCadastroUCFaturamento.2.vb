@@ -108,26 +108,38 @@ Partial Public Class frmCadastroUCFaturamento
       If e.KeyCode = Keys.Enter Then
          e.SuppressKeyPress = True
          If Id <= 0 Then Exit Sub
-         Select Case True
-            Case sender Is txtCodigo : LocalizarUC(Id)
-            Case sender Is txtCodigoConsumidor : LocalizarConsumidor(Id)
-            Case sender Is txtCodigoEndereco : LocalizarEndereco(Id, TipoEndereco.Principal)
-            Case sender Is txtCodigoEnderecoEntrega : LocalizarEndereco(Id, TipoEndereco.Entrega)
-            Case sender Is txtCodigoMedidor : LocalizarMedidor(Id)
-            Case sender Is txtCodigoUCAgrupamento : LocalizarUCAgrupamento(Id)
-            Case sender Is txtIdCnae : LocalizarCnae(Id)
-         End Select
+         If sender Is txtCodigo Then
+            LocalizarUC(Id)
+         ElseIf sender Is txtCodigoConsumidor Then
+            LocalizarConsumidor(Id)
+         ElseIf sender Is txtCodigoEndereco Then
+            LocalizarEndereco(Id, TipoEndereco.Principal)
+         ElseIf sender Is txtCodigoEnderecoEntrega Then
+            LocalizarEndereco(Id, TipoEndereco.Entrega)
+         ElseIf sender Is txtCodigoMedidor Then
+            LocalizarMedidor(Id)
+         ElseIf sender Is txtCodigoUCAgrupamento Then
+            LocalizarUCAgrupamento(Id)
+         ElseIf sender Is txtIdCnae Then
+            LocalizarCnae(Id)
+         End If
       ElseIf e.KeyCode = Keys.F3 Then
          e.SuppressKeyPress = True
-         Select Case True
-            Case sender Is txtCodigo : tsbPesquisar.PerformClick()
-            Case sender Is txtCodigoConsumidor : btnPesquisarConsumidor.PerformClick()
-            Case sender Is txtCodigoEndereco : btnLocalizaEndereco.PerformClick()
-            Case sender Is txtCodigoEnderecoEntrega : btnLocalizaEnderecoEntrega.PerformClick()
-            Case sender Is txtCodigoMedidor : btnLocalizarMedidor.PerformClick()
-            Case sender Is txtCodigoUCAgrupamento : btnLocalizarUCAgrupamento.PerformClick()
-            Case sender Is txtIdCnae : btnPesquisarCnae.PerformClick()
-         End Select
+         If sender Is txtCodigo Then
+            tsbPesquisar.PerformClick()
+         ElseIf sender Is txtCodigoConsumidor Then
+            btnPesquisarConsumidor.PerformClick()
+         ElseIf sender Is txtCodigoEndereco Then
+            btnLocalizaEndereco.PerformClick()
+         ElseIf sender Is txtCodigoEnderecoEntrega Then
+            btnLocalizaEnderecoEntrega.PerformClick()
+         ElseIf sender Is txtCodigoMedidor Then
+            btnLocalizarMedidor.PerformClick()
+         ElseIf sender Is txtCodigoUCAgrupamento Then
+            btnLocalizarUCAgrupamento.PerformClick()
+         ElseIf sender Is txtIdCnae Then
+            btnPesquisarCnae.PerformClick()
+         End If
       End If
    End Sub
 
