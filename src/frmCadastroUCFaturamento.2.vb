@@ -55,7 +55,7 @@ Partial Public Class frmCadastroUCFaturamento
    End Sub
 
    ''' <summary>
-   ''' Ctrl+N, S, E, P and L run the toolbar's buttons, Esc its Cancel (KeyPreview is on).
+   ''' Ctrl+N, S, P and L run the toolbar's buttons, Esc its Cancel (KeyPreview is on).
    ''' </summary>
    Private Sub frmCadastroUCFaturamento_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
       Dim Botao As ToolStripItem = Nothing
@@ -63,7 +63,6 @@ Partial Public Class frmCadastroUCFaturamento
          Select Case e.KeyCode
             Case Keys.N : Botao = tsbNovo
             Case Keys.S : Botao = tsbSalvar
-            Case Keys.E : Botao = tsbExcluir
             Case Keys.P : Botao = tsbImprimir
             Case Keys.L : Botao = tsbPesquisar
          End Select
@@ -109,26 +108,38 @@ Partial Public Class frmCadastroUCFaturamento
       If e.KeyCode = Keys.Enter Then
          e.SuppressKeyPress = True
          If Id <= 0 Then Exit Sub
-         Select Case True
-            Case sender Is txtCodigo : LocalizarUC(Id)
-            Case sender Is txtCodigoConsumidor : LocalizarConsumidor(Id)
-            Case sender Is txtCodigoEndereco : LocalizarEndereco(Id, TipoEndereco.Principal)
-            Case sender Is txtCodigoEnderecoEntrega : LocalizarEndereco(Id, TipoEndereco.Entrega)
-            Case sender Is txtCodigoMedidor : LocalizarMedidor(Id)
-            Case sender Is txtCodigoUCAgrupamento : LocalizarUCAgrupamento(Id)
-            Case sender Is txtIdCnae : LocalizarCnae(Id)
-         End Select
+         If sender Is txtCodigo Then
+            LocalizarUC(Id)
+         ElseIf sender Is txtCodigoConsumidor Then
+            LocalizarConsumidor(Id)
+         ElseIf sender Is txtCodigoEndereco Then
+            LocalizarEndereco(Id, TipoEndereco.Principal)
+         ElseIf sender Is txtCodigoEnderecoEntrega Then
+            LocalizarEndereco(Id, TipoEndereco.Entrega)
+         ElseIf sender Is txtCodigoMedidor Then
+            LocalizarMedidor(Id)
+         ElseIf sender Is txtCodigoUCAgrupamento Then
+            LocalizarUCAgrupamento(Id)
+         ElseIf sender Is txtIdCnae Then
+            LocalizarCnae(Id)
+         End If
       ElseIf e.KeyCode = Keys.F3 Then
          e.SuppressKeyPress = True
-         Select Case True
-            Case sender Is txtCodigo : tsbPesquisar.PerformClick()
-            Case sender Is txtCodigoConsumidor : btnPesquisarConsumidor.PerformClick()
-            Case sender Is txtCodigoEndereco : btnLocalizaEndereco.PerformClick()
-            Case sender Is txtCodigoEnderecoEntrega : btnLocalizaEnderecoEntrega.PerformClick()
-            Case sender Is txtCodigoMedidor : btnLocalizarMedidor.PerformClick()
-            Case sender Is txtCodigoUCAgrupamento : btnLocalizarUCAgrupamento.PerformClick()
-            Case sender Is txtIdCnae : btnPesquisarCnae.PerformClick()
-         End Select
+         If sender Is txtCodigo Then
+            tsbPesquisar.PerformClick()
+         ElseIf sender Is txtCodigoConsumidor Then
+            btnPesquisarConsumidor.PerformClick()
+         ElseIf sender Is txtCodigoEndereco Then
+            btnLocalizaEndereco.PerformClick()
+         ElseIf sender Is txtCodigoEnderecoEntrega Then
+            btnLocalizaEnderecoEntrega.PerformClick()
+         ElseIf sender Is txtCodigoMedidor Then
+            btnLocalizarMedidor.PerformClick()
+         ElseIf sender Is txtCodigoUCAgrupamento Then
+            btnLocalizarUCAgrupamento.PerformClick()
+         ElseIf sender Is txtIdCnae Then
+            btnPesquisarCnae.PerformClick()
+         End If
       End If
    End Sub
 
@@ -182,7 +193,7 @@ Partial Public Class frmCadastroUCFaturamento
    Private Sub cmbClasse_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbClasse.SelectedIndexChanged, cmbClasse.LostFocus
       Dim IdTarifa As String = ""
       If cmbClasse.SelectedIndex >= 0 Then IdTarifa = GetIdClasseTarifaria(CInt(Strings.Left(cmbClasse.Text, 4)))
-      txtClasseTarifaria.Text = If(IdTarifa = "", "", IdTarifa & " - " & GetValorCampoTabela("`descricao`", "`classe_tarifaria`", "`id` = " & IdTarifa, "", False, ""))
+      txtClasseTarifaria.Text = If(IdTarifa = "", "", IdTarifa & " - " & PrimeiroValor("SELECT `descricao` FROM `classe_tarifaria` WHERE `id` = ?", IdTarifa))
    End Sub
 
    ''' <summary>
