@@ -65,7 +65,7 @@ Public Class frmCadastroLograRua
 
         ' Cleared first, so a code that matches no row leaves the neighbourhood empty.
         Btn_Limpar_Bairro.PerformClick()
-        If classMySQL.Consultar("SELECT * FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = " & CStr(Id), rsConsulta, True, True) Then
+        If classMySQL.ConsultarComando("SELECT * FROM " & strBD_MelreLia & ".`logra_bairro` WHERE `id` = ?", rsConsulta, Id) Then
             With rsConsulta
                 If .RecordCount > 0 Then
                     Txt_Id_Bairro.Text = .Fields("id").Value
