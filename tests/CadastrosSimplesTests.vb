@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives issue 6's screens as a user would, through TelasPeloMenu: opened from the main window's
 ''' Cadastros menu, clicks, typed text, keys and the search dialog's pick.
@@ -9,16 +7,6 @@ Public Module Tela
     Public Sub Abrir(Of T As Form)(ByVal corpo As Action(Of T, DialogCloser), Optional ByVal botao As String = "Yes")
         BancoDeTeste.Conectar()
         NaTela(corpo, botao)
-    End Sub
-
-    ''' <summary>A control or toolbar button of the form, by its designer name.</summary>
-    Public Function Item(Of T)(ByVal frm As Form, ByVal nome As String) As T
-        Return CType(frm.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(frm), T)
-    End Function
-
-    Public Sub Clicar(ByVal frm As Form, ByVal nome As String)
-        Item(Of Object)(frm, nome).PerformClick()
-        Pump(50)
     End Sub
 
     ''' <summary>Saving with the description empty: the message names the field and no row is written.</summary>
@@ -37,10 +25,10 @@ Public Module Tela
     ''' </summary>
     Public Sub Pesquisar(Of T As Form)(ByVal tabela As String, ByVal abrirPesquisa As Action(Of T), Optional ByVal excluir As String = Nothing, Optional ByVal campos As String = "")
         Dim nome = Unico(tabela)
-        Dim id = Inserir(tabela, "`descricao` = '" & nome & "'" & campos)
+        Dim id = Inserir("INSERT INTO `" & tabela & "` SET `descricao` = '" & nome & "'" & campos)
         Abrir(Of T)(Sub(frm, closer)
                         abrirPesquisa(frm)
-                        EscolherNaPesquisa(nome)
+                        Escolher(nome)
                         Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                         If excluir Is Nothing Then Exit Sub
                         Clicar(frm, excluir)
@@ -49,51 +37,18 @@ Public Module Tela
                     End Sub)
     End Sub
 
-    Public Sub Entrar(ByVal caixa As TextBox, ByVal texto As String)
-        caixa.Text = texto
-        Tecla(caixa, Keys.Enter)
-    End Sub
-
-    ''' <summary>Raises a control's KeyPress or LostFocus as the keyboard would.</summary>
-    Public Function Evento(ByVal ctl As Control, ByVal metodo As String, ByVal e As EventArgs) As EventArgs
-        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
-        Pump(50)
-        Return e
-    End Function
-
     ''' <summary>True when the control's KeyPress handler lets the character through.</summary>
     Public Function Aceita(ByVal ctl As Control, ByVal c As Char) As Boolean
         Dim e = CType(Evento(ctl, "OnKeyPress", New KeyPressEventArgs(c)), KeyPressEventArgs)
         Return Not e.Handled AndAlso e.KeyChar = c
     End Function
 
-    Public Function Valor(ByVal sql As String) As Object
-        BancoDeTeste.Conectar()
-        Dim rs As New ADODB.Recordset
-        Assert.True(Consultar(sql, rs, False, False), sql)
-        Return If(rs.EOF, Nothing, rs.Fields(0).Value)
-    End Function
-
-    Public Sub Sql(ByVal comando As String)
-        BancoDeTeste.Conectar()
-        Assert.True(Executar(comando, False, False, 0), comando)
-    End Sub
-
-    Public Function Inserir(ByVal tabela As String, ByVal campos As String) As Integer
-        Sql("INSERT INTO `" & tabela & "` SET " & campos)
-        Return CInt(Valor("SELECT LAST_INSERT_ID()"))
-    End Function
-
-    ''' <summary>A text no other test row holds.</summary>
-    Public Function Unico(ByVal prefixo As String) As String
-        Return prefixo & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
 End Module
 
 Public Class CadastroBancoTests
     <Fact>
     Public Sub NovoSalvar_InsereDepoisAtualizaAMesmaLinha_EPadraoFicaSoNele()
-        Dim outro = Inserir("banco", "`descricao` = 'outro padrão', `conta_padrao` = 1")
+        Dim outro = Inserir("INSERT INTO `banco` SET `descricao` = 'outro padrão', `conta_padrao` = 1")
         Dim nome = Unico("Banco")
         Tela.Abrir(Of Cadastro.UI.frmCadastroBanco)(
             Sub(frm, closer)
@@ -113,7 +68,7 @@ Public Class CadastroBancoTests
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `banco` WHERE `descricao` = '" & nome & "' AND `agencia` = '0099' AND `id` = " & id))
                 Assert.Contains("Banco gravado com sucesso!", closer.Message)
                 Clicar(frm, "btNovo")
-                Entrar(Item(Of TextBox)(frm, "txtCodigo"), CStr(id))
+                Digitar(frm, "txtCodigo", id)
                 Assert.Equal("C'1", Item(Of TextBox)(frm, "txtConvenio").Text)
                 Assert.True(Item(Of CheckBox)(frm, "chkParcelamento").Checked)
             End Sub)
@@ -183,7 +138,7 @@ Public Class CadastroDanEleEqFamiliaTests
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `fx_dan_ele_eq_familia` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
                 Assert.Contains("gravada com sucesso", closer.Message)
                 Clicar(frm, "tsbNovo")
-                Entrar(Item(Of TextBox)(frm, "txtId"), CStr(id))
+                Digitar(frm, "txtId", id)
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
             End Sub)
@@ -215,7 +170,7 @@ Public Class CadastroCausaPerturbacaoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `ocorrencia_causa` WHERE `descricao` = '" & nome & "' AND `ativo` = 0 AND `id` = " & id))
                 Clicar(frm, "btNovo")
-                Entrar(txtCodigo, CStr(id))
+                Digitar(frm, "txtCodigo", id)
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Assert.False(Item(Of CheckBox)(frm, "chkAtivo").Checked)
                 Assert.Contains("Causa de perturbação gravada com sucesso!", closer.Message)
@@ -237,7 +192,7 @@ Public Class CadastroEquipamentoTests
     <Fact>
     Public Sub NovoSalvar_InsereEAtualiza_EnterCarregaPeloCodigo()
         Dim nome = Unico("Equipamento")
-        Dim familia = Inserir("familia", "`descricao` = 'Motores'")
+        Dim familia = Inserir("INSERT INTO `familia` SET `descricao` = 'Motores'")
         Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
             Sub(frm, closer)
                 Clicar(frm, "btNovo")
@@ -253,7 +208,7 @@ Public Class CadastroEquipamentoTests
                 Assert.Equal(2000.5D, CDec(Valor("SELECT `potencia` FROM `carga_equipamento` WHERE `descricao` = '" & nome & "' AND `id_familia` = " & familia & " AND `id` = " & id)))
                 Assert.Contains("Equipamento atualizado com sucesso!", closer.Message)
                 Clicar(frm, "btNovo")
-                Entrar(txtCodigo, CStr(id))
+                Digitar(frm, "txtCodigo", id)
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Assert.Equal(Format(familia, "000000"), Item(Of TextBox)(frm, "txtCodigoFamilia").Text)
                 Assert.Equal("2000,50", Item(Of TextBox)(frm, "txtPotencia").Text)
@@ -263,22 +218,22 @@ Public Class CadastroEquipamentoTests
     <Fact>
     Public Sub F3PesquisaOEquipamento_EAFamiliaSeAchaPesquisaELimpa()
         Dim nome = Unico("Equipamento")
-        Dim id = Inserir("carga_equipamento", "`descricao` = '" & nome & "', `potencia` = 10")
+        Dim id = Inserir("INSERT INTO `carga_equipamento` SET `descricao` = '" & nome & "', `potencia` = 10")
         Dim familia = Unico("Família")
-        Dim idFamilia = Inserir("familia", "`descricao` = '" & familia & "'")
+        Dim idFamilia = Inserir("INSERT INTO `familia` SET `descricao` = '" & familia & "'")
         Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
             Sub(frm, closer)
                 Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                EscolherNaPesquisa(nome)
+                Escolher(nome)
                 Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Dim txtCodigoFamilia = Item(Of TextBox)(frm, "txtCodigoFamilia")
                 Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
-                Entrar(txtCodigoFamilia, CStr(idFamilia))
+                Digitar(frm, "txtCodigoFamilia", idFamilia)
                 Assert.Equal(familia, txtDescricaoFamilia.Text)
                 Clicar(frm, "btExcluirFamilia")
                 Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
                 Clicar(frm, "btLocalizarFamilia")
-                EscolherNaPesquisa(familia)
+                Escolher(familia)
                 Assert.Equal(Format(idFamilia, "00000"), txtCodigoFamilia.Text)
                 Assert.Equal(familia, txtDescricaoFamilia.Text)
             End Sub)
@@ -323,7 +278,7 @@ Public Class CadastroFamiliaTests
                 Dim id = CInt(txtCodigo.Text)
                 Assert.Equal(30, CInt(Valor("SELECT `prazo_perecivel` FROM `familia` WHERE `perecivel` = 1 AND `id` = " & id)))
                 Clicar(frm, "btNovo")
-                Entrar(txtCodigo, CStr(id))
+                Digitar(frm, "txtCodigo", id)
                 Assert.True(chkPerecivel.Checked)
                 Assert.Equal("30", txtPrazo.Text)
                 chkPerecivel.Checked = False
@@ -351,7 +306,7 @@ Public Class CadastroFeriadoTests
     <Fact>
     Public Sub NovoSalvar_PesquisaCarregaEAtualizaAMesmaLinha()
         Dim nome = Unico("Feriado")
-        Dim municipio = Inserir("logra_municipio", "`descricao` = 'Tubarão', `descricao_uf` = 'SC'")
+        Dim municipio = Inserir("INSERT INTO `logra_municipio` SET `descricao` = 'Tubarão', `descricao_uf` = 'SC'")
         Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
             Sub(frm, closer)
                 Clicar(frm, "btNovo")
@@ -362,7 +317,7 @@ Public Class CadastroFeriadoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal("", Item(Of TextBox)(frm, "txtDescricao").Text)
                 Clicar(frm, "btPesquisar")
-                EscolherNaPesquisa(nome)
+                Escolher(nome)
                 Assert.Equal(New Date(2031, 5, 27), Item(Of DateTimePicker)(frm, "dtpData").Value.Date)
                 Assert.Equal("MUNICIPAL", Item(Of ComboBox)(frm, "cbxTipo").Text)
                 Assert.Equal("Tubarão", Item(Of TextBox)(frm, "txtDescricaoMunicipio").Text)
@@ -376,7 +331,7 @@ Public Class CadastroFeriadoTests
     <Fact>
     Public Sub Municipio_SoDigitos_CodigoDesconhecidoAvisa_PesquisaELimpa()
         Dim municipio = Unico("Município")
-        Dim id = Inserir("logra_municipio", "`descricao` = '" & municipio & "', `descricao_uf` = 'SC'")
+        Dim id = Inserir("INSERT INTO `logra_municipio` SET `descricao` = '" & municipio & "', `descricao_uf` = 'SC'")
         Tela.Abrir(Of Cadastro.UI.frmCadastroFeriado)(
             Sub(frm, closer)
                 Dim txtIdMunicipio = Item(Of TextBox)(frm, "txtIdMunicipio")
@@ -388,7 +343,7 @@ Public Class CadastroFeriadoTests
                 Assert.Contains("Município não encontrado!", closer.Message)
                 Assert.Equal("", txtIdMunicipio.Text)
                 Tecla(txtIdMunicipio, Keys.F3)
-                EscolherNaPesquisa(municipio)
+                Escolher(municipio)
                 Assert.Equal(Format(id, "00000"), txtIdMunicipio.Text)
                 Assert.Equal(municipio, txtDescricaoMunicipio.Text)
                 Clicar(frm, "btExcluirMunicipio")

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Cadastro.UI
-
 ''' <summary>The consumer screen, opened as the main window opens it, on the real database.</summary>
 Public Class ConsumidorTests
 

@@ -1,5 +1,3 @@
-Imports Cadastro.UI
-
 ''' <summary>The consumer-unit screen (frmCadastroUC), opened from the main window, on the real database.</summary>
 Public Class FrmCadastroUCTests
 

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Cadastro.UI
-
 ''' <summary>
 ''' The city, district, neighbourhood, street, document-type and DEC/FEC and DIC/FIC limit screens,
 ''' opened from the main window's menu and driven through their controls on the real database.
@@ -187,8 +184,7 @@ Public Class LograDocumentoLimitesTests
                          Dim tela As New frmCadastroLograRua("LocalizarEndereco", dono, 1)
                          tela.Show(dono)
                          Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
-                         Ctl(Of TextBox)(tela, "Txt_Id_Bairro").Text = idBairro
-                         Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Bairro"), Keys.Enter)
+                         Digitar(tela, "Txt_Id_Bairro", idBairro)
                          Using New DialogCloser("OK")
                              Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
                          End Using
@@ -292,47 +288,14 @@ Public Class LograDocumentoLimitesTests
                      End Sub)
     End Sub
 
-    Private Shared Sub Clicar(ByVal tela As Form, ByVal nome As String)
-        tela.Controls.OfType(Of ToolStrip)().Select(Function(t) t.Items(nome)).First(Function(i) i IsNot Nothing).PerformClick()
-    End Sub
-
-    ''' <summary>A key pressed on the control (or on the form, for its KeyPreview handler).</summary>
-    Private Shared Sub Tecla(ByVal controle As Control, ByVal teclas As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {New KeyEventArgs(teclas)})
-    End Sub
-
-    ''' <summary>In the open search dialog: filters by the text, and picks the one row with Enter.</summary>
-    Private Shared Sub Escolher(ByVal filtro As String)
-        Dim dialogo = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
-        Ctl(Of TextBox)(dialogo, "txtFiltro").Text = filtro
-        Ctl(Of Button)(dialogo, "btPesquisar").PerformClick()
-        Dim grade = Ctl(Of DataGridView)(dialogo, "dgvResultado")
-        Assert.Equal(1, grade.Rows.Count)
-        dialogo.ActiveControl = grade
-        Tecla(dialogo, Keys.Enter)
-        Assert.True(dialogo.IsDisposed)
-    End Sub
-
-    Private Shared Function Valor(ByVal sql As String) As Object
-        Dim rs As New ADODB.Recordset
-        Assert.True(Consultar(sql, rs, True, True))
-        Return If(rs.EOF OrElse IsDBNull(rs.Fields(0).Value), Nothing, rs.Fields(0).Value)
-    End Function
-
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
-    End Function
-
     Private Shared Function NovoMunicipio(ByVal nome As String) As String
-        Assert.True(Executar("INSERT INTO `logra_municipio` (`descricao`, `descricao_uf`) VALUES ('" & nome & "', 'SP')"))
-        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+        Return Inserir("INSERT INTO `logra_municipio` (`descricao`, `descricao_uf`) VALUES ('" & nome & "', 'SP')")
     End Function
 
     ''' <summary>A neighbourhood "BAIRRO u" of district "DIST u" of municipality "MUN u" (SP).</summary>
     Private Shared Function NovoBairro(ByVal u As String) As String
         Dim idMunicipio = NovoMunicipio("MUN " & u)
         Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`, `descricao_municipio`, `descricao_uf`) VALUES ('DIST " & u & "', " & idMunicipio & ", 'MUN " & u & "', 'SP')"))
-        Assert.True(Executar("INSERT INTO `logra_bairro` (`descricao`, `id_municipio`, `descricao_municipio`, `id_distrito`, `descricao_distrito`, `descricao_uf`) SELECT 'BAIRRO " & u & "', " & idMunicipio & ", 'MUN " & u & "', LAST_INSERT_ID(), 'DIST " & u & "', 'SP'"))
-        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+        Return Inserir("INSERT INTO `logra_bairro` (`descricao`, `id_municipio`, `descricao_municipio`, `id_distrito`, `descricao_distrito`, `descricao_uf`) SELECT 'BAIRRO " & u & "', " & idMunicipio & ", 'MUN " & u & "', LAST_INSERT_ID(), 'DIST " & u & "', 'SP'")
     End Function
 End Class

@@ -1,48 +1,17 @@
-Imports System.Reflection
-
 ''' <summary>How the tests of the service-type and staff screens drive the program.</summary>
 Public Module TelasPeloMenu
     ''' <summary>
-    ''' Inside UiThread.Run: the main window, the screen of class T opened from its Cadastros menu
-    ''' (the newest of its class), the body, then both closed; a DialogCloser clicking resposta
-    ''' answers every message meanwhile.
+    ''' Inside UiThread.Run: the screen of class T opened from the main window's menu
+    ''' (UiThread.AbrirPeloMenu), then the body; a DialogCloser clicking resposta answers every
+    ''' message meanwhile.
     ''' </summary>
     Public Sub NaTela(Of T As Form)(ByVal corpo As Action(Of T, DialogCloser), Optional ByVal resposta As String = "OK")
         UiThread.Run(Sub()
                          Using closer As New DialogCloser(resposta)
-                             Dim principal As New Cadastro.UI.frmPrincipal()
-                             principal.Show()
-                             CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
-                             Dim frm = Application.OpenForms.OfType(Of T)().Last()
-                             corpo(frm, closer)
-                             If Not frm.IsDisposed Then frm.Close()
-                             principal.Close()
+                             corpo(AbrirPeloMenu(Of T)(), closer)
                          End Using
                      End Sub)
     End Sub
-
-    ''' <summary>The toolbar button of that name.</summary>
-    Public Function Botao(ByVal frm As Form, ByVal nome As String) As ToolStripItem
-        Return frm.Controls.OfType(Of ToolStrip)().Select(Function(b) b.Items(nome)).First(Function(i) i IsNot Nothing)
-    End Function
-
-    ''' <summary>A key pressed in the control, as Windows hands it on (the form sees it first when KeyPreview).</summary>
-    Public Sub Tecla(ByVal ctl As Control, ByVal tecla As Keys)
-        Dim m As Message = Message.Create(ctl.Handle, &H100, New IntPtr(CInt(tecla)), IntPtr.Zero)
-        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {m})
-    End Sub
-
-    ''' <summary>In the open search dialog: filters by the text, then Enter on the first row found.</summary>
-    Public Sub EscolherNaPesquisa(ByVal filtro As String)
-        Dim dlg = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
-        Ctl(Of TextBox)(dlg, "txtFiltro").Text = filtro
-        Ctl(Of Button)(dlg, "btPesquisar").PerformClick()
-        Tecla(Ctl(Of DataGridView)(dlg, "dgvResultado"), Keys.Enter)
-    End Sub
-
-    Public Function Ler(ByVal campo As String, ByVal tabela As String, ByVal criterio As String) As Object
-        Return GetValorCampoTabela(campo, tabela, criterio, Nothing, False, "")
-    End Function
 End Module
 
 ''' <summary>frmCadastroTipoAtendimento, opened from the main window, on the real database.</summary>
@@ -67,13 +36,13 @@ Public Class TipoAtendimentoTests
     Private Sub Carregar(ByVal frm As Form, ByVal id As String)
         Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
         tvw.SelectedNode = tvw.Nodes.Find(id, True).Single()
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tvw, New Object() {EventArgs.Empty})
+        Evento(tvw, "OnDoubleClick")
     End Sub
 
     <Fact>
     Public Sub Abrir_CarregaArvoreECombos_DuploCliqueCarregaClassificacao_EscFecha()
         Assert.True(Executar("INSERT INTO `setor_clas_comercial` (`descricao`) VALUES ('Setor " & g & "')", True, True, 0))
-        Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`setor_clas_comercial`", "`descricao` = 'Setor " & g & "'")), "00")
+        Dim setor As String = Format(CInt(Valor("SELECT MAX(`id`) FROM `setor_clas_comercial` WHERE `descricao` = 'Setor " & g & "'")), "00")
         Classificacoes("30|Serviços", "30." & g & "|OS " & g, "30." & g & ".01|OS filha " & g,
                        g & "|Tipo " & g & "|`abre_os_vinculada` = '30." & g & "', `id_setor` = " & setor & ", `empresa` = 1")
         NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
@@ -99,17 +68,17 @@ Public Class TipoAtendimentoTests
             Sub(frm, closer)
                 Dim tvw = Ctl(Of TreeView)(frm, "tvwTiposAnexoI")
                 tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
-                Botao(frm, "tsbNovo").PerformClick()
+                Clicar(frm, "tsbNovo")
                 Assert.Equal(g & ".01.01", Ctl(Of TextBox)(frm, "txtId").Text)
                 Ctl(Of TextBox)(frm, "txtDescricao").Text = "Primeiro"
-                Botao(frm, "tsbSalvar").PerformClick()
+                Clicar(frm, "tsbSalvar")
                 Ctl(Of TextBox)(frm, "txtDescricao").Text = "Alterado"
-                Botao(frm, "tsbSalvar").PerformClick()
+                Clicar(frm, "tsbSalvar")
                 Assert.Equal({"Registro adicionado com sucesso!", "Registro atualizado com sucesso!"}, closer.Messages)
-                Assert.Equal("Alterado", Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & ".01.01'"))
+                Assert.Equal("Alterado", Valor("SELECT `descricao` FROM `classificacao_comercial` WHERE `id` = '" & g & ".01.01'"))
                 ' The new code kept its sequence, so the next one under the subgroup is 02.
                 tvw.SelectedNode = tvw.Nodes.Find(g & ".01", True).Single()
-                Botao(frm, "tsbNovo").PerformClick()
+                Clicar(frm, "tsbNovo")
                 Assert.Equal(g & ".01.02", Ctl(Of TextBox)(frm, "txtId").Text)
             End Sub)
     End Sub
@@ -120,11 +89,11 @@ Public Class TipoAtendimentoTests
         NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
             Sub(frm, closer)
                 Carregar(frm, g)
-                Botao(frm, "tsbNovo").PerformClick()
+                Clicar(frm, "tsbNovo")
                 Ctl(Of TextBox)(frm, "txtDescricao").Text = ""
-                Botao(frm, "tsbSalvar").PerformClick()
+                Clicar(frm, "tsbSalvar")
                 Assert.Equal({"Você não pode cadastrar código com esse nível!", "Descrição da classificação comercial é um campo obrigatório, favor informar!"}, closer.Messages)
-                Assert.Equal("Grupo " & g, Ler("`descricao`", "`classificacao_comercial`", "`id` = '" & g & "'"))
+                Assert.Equal("Grupo " & g, Valor("SELECT `descricao` FROM `classificacao_comercial` WHERE `id` = '" & g & "'"))
             End Sub)
     End Sub
 
@@ -136,12 +105,12 @@ Public Class TipoAtendimentoTests
             Sub(frm, closer)
                 For Each n In {"01", "02", "03", "04"}
                     Carregar(frm, g & "." & n)
-                    Botao(frm, "tsbExcluir").PerformClick()
+                    Clicar(frm, "tsbExcluir")
                 Next
                 Assert.Equal({"Você não pode excluir este código de domínio da ANEEL!", "Você não pode excluir este código de domínio do sistema!",
                               "Não será possível excluir este código pois existe registros o utilizando!",
                               "Tem certeza de que deseja excluir este registro?", "Registro excluído com sucesso!"}, closer.Messages)
-                Assert.Equal(3L, CLng(Ler("COUNT(*)", "`classificacao_comercial`", "`id` LIKE '" & g & ".%'")))
+                Assert.Equal(3L, CLng(Valor("SELECT COUNT(*) FROM `classificacao_comercial` WHERE `id` LIKE '" & g & ".%'")))
                 Assert.Empty(Ctl(Of TreeView)(frm, "tvwTiposAnexoI").Nodes.Find(g & ".04", True))
             End Sub, "Yes")
     End Sub
@@ -154,7 +123,7 @@ Public Class TipoAtendimentoTests
             Sub(frm, closer)
                 For Each taxa In {"Monofasico", "Bifasico", "Trifasico", "Grupo_A"}
                     Ctl(Of Button)(frm, "btnLocaliza_Id_Taxa_" & taxa).PerformClick()
-                    EscolherNaPesquisa(codigo)
+                    Escolher(codigo)
                     Assert.Equal(codigo, Ctl(Of TextBox)(frm, "txtId_Taxa_" & taxa).Text)
                     Assert.Equal("Taxa " & g, Ctl(Of TextBox)(frm, "txtDescricao_Taxa_" & taxa).Text)
                     Assert.Equal(12.5, CDbl(Ctl(Of TextBox)(frm, "txtValor_" & taxa).Text))
@@ -166,7 +135,7 @@ End Class
 
 ''' <summary>frmCadastroColaborador, opened from the main window, on the real database.</summary>
 Public Class ColaboradorTests
-    Private ReadOnly nome As String = "Colaborador " & Guid.NewGuid().ToString("N").Substring(0, 10)
+    Private ReadOnly nome As String = Unico("Colaborador")
 
     Public Sub New()
         BancoDeTeste.Conectar()
@@ -175,33 +144,30 @@ Public Class ColaboradorTests
     ''' <summary>A staff row of this test, with no sector; its code typed in and Enter pressed when the screen is given.</summary>
     Private Function NovoColaborador(Optional ByVal frm As Form = Nothing) As Integer
         If frm Is Nothing Then Assert.True(Executar("INSERT INTO `veiculos`.`colaborador` (`nome`, `cpf`) VALUES ('" & nome & "', '123')", True, True, 0))
-        Dim id = CInt(Ler("MAX(`id`)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "'"))
-        If frm IsNot Nothing Then
-            Ctl(Of TextBox)(frm, "txtCodigo").Text = CStr(id)
-            Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.Enter)
-        End If
+        Dim id = CInt(Valor("SELECT MAX(`id`) FROM `veiculos`.`colaborador` WHERE `nome` = '" & nome & "'"))
+        If frm IsNot Nothing Then Digitar(frm, "txtCodigo", id)
         Return id
     End Function
 
     <Fact>
     Public Sub Abrir_Novo_SalvarInsereEAtualizaAMesmaLinha_EnterCarregaPeloCodigo()
         Assert.True(Executar("INSERT INTO `almox`.`setor` (`descricao`) VALUES ('" & nome & "')", True, True, 0))
-        Dim setor As String = Format(CInt(Ler("MAX(`id`)", "`almox`.`setor`", "`descricao` = '" & nome & "'")), "000") & " - " & nome
+        Dim setor As String = Format(CInt(Valor("SELECT MAX(`id`) FROM `almox`.`setor` WHERE `descricao` = '" & nome & "'")), "000") & " - " & nome
         NaTela(Of Cadastro.UI.frmCadastroColaborador)(
             Sub(frm, closer)
                 Dim cmbSetor = Ctl(Of ComboBox)(frm, "cmbSetor")
                 Assert.Contains(setor, cmbSetor.Items.Cast(Of String)())
-                Botao(frm, "btNovo").PerformClick()
+                Clicar(frm, "btNovo")
                 Ctl(Of TextBox)(frm, "txtNome").Text = nome
-                Botao(frm, "btSalvar").PerformClick()
+                Clicar(frm, "btSalvar")
                 Dim id As String = Ctl(Of TextBox)(frm, "txtCodigo").Text
-                Assert.Equal(nome, Ler("`nome`", "`veiculos`.`colaborador`", "`id` = " & id))
+                Assert.Equal(nome, Valor("SELECT `nome` FROM `veiculos`.`colaborador` WHERE `id` = " & id))
                 cmbSetor.SelectedItem = setor
                 Ctl(Of TextBox)(frm, "txtProfissão").Text = "Eletricista"
-                Botao(frm, "btSalvar").PerformClick()
+                Clicar(frm, "btSalvar")
                 Assert.Equal({"Colaborador gravado com sucesso!", "Colaborador gravado com sucesso!"}, closer.Messages)
-                Assert.Equal(1L, CLng(Ler("COUNT(*)", "`veiculos`.`colaborador`", "`nome` = '" & nome & "' AND `profissao` = 'Eletricista' AND `descricao_setor` = '" & nome & "'")))
-                Botao(frm, "btNovo").PerformClick()
+                Assert.Equal(1L, CLng(Valor("SELECT COUNT(*) FROM `veiculos`.`colaborador` WHERE `nome` = '" & nome & "' AND `profissao` = 'Eletricista' AND `descricao_setor` = '" & nome & "'")))
+                Clicar(frm, "btNovo")
                 NovoColaborador(frm)
                 Assert.Equal(id, Ctl(Of TextBox)(frm, "txtCodigo").Text)
                 Assert.Equal("Eletricista", Ctl(Of TextBox)(frm, "txtProfissão").Text)
@@ -215,7 +181,7 @@ Public Class ColaboradorTests
         NaTela(Of Cadastro.UI.frmCadastroColaborador)(
             Sub(frm, closer)
                 Tecla(Ctl(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                EscolherNaPesquisa(nome)
+                Escolher(nome)
                 Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(frm, "txtCodigo").Text)
                 Assert.Equal(nome, Ctl(Of TextBox)(frm, "txtNome").Text)
             End Sub)
@@ -227,9 +193,9 @@ Public Class ColaboradorTests
         NaTela(Of Cadastro.UI.frmCadastroColaborador)(
             Sub(frm, closer)
                 Dim id = NovoColaborador(frm)
-                Botao(frm, "btExcluir").PerformClick()
+                Clicar(frm, "btExcluir")
                 Assert.Equal({"Deseja excluir o registro selecionado?", "Colaborador excluído com sucesso!"}, closer.Messages)
-                Assert.Null(Ler("`id`", "`veiculos`.`colaborador`", "`id` = " & id))
+                Assert.Null(Valor("SELECT `id` FROM `veiculos`.`colaborador` WHERE `id` = " & id))
                 Assert.Equal("", Ctl(Of TextBox)(frm, "txtNome").Text)
             End Sub, "Yes")
     End Sub
@@ -241,7 +207,7 @@ Public Class ColaboradorTests
             classPrincipal.strBD_Almox = "almox_inexistente"
             NaTela(Of Cadastro.UI.frmCadastroColaborador)(
                 Sub(frm, closer)
-                    Assert.True(frm.IsDisposed)
+                    Assert.Null(frm)
                     Assert.StartsWith("Não existe o banco de dados almox_inexistente!", closer.Message)
                 End Sub)
         Finally

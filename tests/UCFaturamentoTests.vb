@@ -1,12 +1,9 @@
-Imports System.Reflection
-Imports Cadastro.UI
-
 ''' <summary>
 ''' The consumer-unit screen with billing parameters, opened from the main window's menu and
 ''' driven through its controls, on rows each test makes.
 ''' </summary>
 Public Class UCFaturamentoTests
-    Private ReadOnly u As String = Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    Private ReadOnly u As String = Unico()
     Private ReadOnly idConsumidor, idRua, idRuaEntrega, idMedidor, idTarifa, idClasse, idAgrupamento, idCnae, idUc As Integer
 
     ''' <summary>A consumer, two streets, a meter, a group-B class, a grouping, a set, a CNAE and a unit using them.</summary>
@@ -93,12 +90,18 @@ Public Class UCFaturamentoTests
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
                          Clicar(tela, "tsbNovo")
-                         Pesquisar(tela, "tpgDados", "btnPesquisarConsumidor", "CONS " & u)
-                         Pesquisar(tela, "tpgEnderecos", "btnLocalizaEndereco", "RUA " & u)
-                         Pesquisar(tela, "tpgEnderecos", "btnLocalizaEnderecoEntrega", "ENTREGA " & u)
-                         Pesquisar(tela, "tpgMedicao", "btnLocalizarMedidor", "M" & u)
-                         Pesquisar(tela, "tpbInformacoes", "btnPesquisarCnae", "CNAE " & u)
-                         Pesquisar(tela, "tpgAgrupamento", "btnLocalizarUCAgrupamento", "UC " & u)
+                         Clicar(tela, "btnPesquisarConsumidor")
+                         Escolher("CONS " & u)
+                         Clicar(tela, "btnLocalizaEndereco")
+                         Escolher("RUA " & u)
+                         Clicar(tela, "btnLocalizaEnderecoEntrega")
+                         Escolher("ENTREGA " & u)
+                         Clicar(tela, "btnLocalizarMedidor")
+                         Escolher("M" & u)
+                         Clicar(tela, "btnPesquisarCnae")
+                         Escolher("CNAE " & u)
+                         Clicar(tela, "btnLocalizarUCAgrupamento")
+                         Escolher("UC " & u)
                          Assert.Equal(idConsumidor & "|CIDADE " & u & "|OUTRA " & u & "|1234|C" & u & "|" & idUc & "|UC " & u,
                                       Textos(tela, "txtCodigoConsumidor", "txtMunicipio", "txtMunicipioEntrega", "txtLeiturakWh", "txtCodigoCnae", "txtCodigoUCAgrupamento", "txtNomeUCAgrupamento"))
                          ' Checked, the delivery block takes the unit's own street and is locked.
@@ -160,54 +163,5 @@ Public Class UCFaturamentoTests
         Tecla(tela, Keys.Control Or Keys.L)
         Escolher("UC " & u)
         Return tela
-    End Function
-
-    Private Shared Sub Clicar(ByVal tela As Form, ByVal nome As String)
-        CType(tela.Controls.Find("tsMenuPrincipal", True).Single(), ToolStrip).Items(nome).PerformClick()
-    End Sub
-
-    Private Shared Sub Tecla(ByVal controle As Control, ByVal teclas As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {New KeyEventArgs(teclas)})
-    End Sub
-
-    ''' <summary>Types the code into the box and presses Enter.</summary>
-    Private Shared Sub Digitar(ByVal tela As Form, ByVal nome As String, ByVal codigo As Integer)
-        Dim caixa = Ctl(Of TextBox)(tela, nome)
-        caixa.Text = CStr(codigo)
-        Tecla(caixa, Keys.Enter)
-    End Sub
-
-    Private Shared Sub Selecionar(ByVal tela As Form, ByVal combo As String, ByVal inicio As String)
-        Dim cmb = Ctl(Of ComboBox)(tela, combo)
-        cmb.SelectedIndex = cmb.FindString(inicio)
-        Assert.NotEqual(-1, cmb.SelectedIndex)
-    End Sub
-
-    ''' <summary>On the tab, clicks the search button and picks the one row the filter leaves.</summary>
-    Private Shared Sub Pesquisar(ByVal tela As Form, ByVal aba As String, ByVal botao As String, ByVal filtro As String)
-        Ctl(Of TabControl)(tela, "tclDadosUC").SelectedTab = Ctl(Of TabPage)(tela, aba)
-        Ctl(Of Button)(tela, botao).PerformClick()
-        Escolher(filtro)
-    End Sub
-
-    ''' <summary>In the open search dialog: filters by the text, and picks the one row with Enter.</summary>
-    Private Shared Sub Escolher(ByVal filtro As String)
-        Dim dialogo = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
-        Ctl(Of TextBox)(dialogo, "txtFiltro").Text = filtro
-        Ctl(Of Button)(dialogo, "btPesquisar").PerformClick()
-        dialogo.ActiveControl = Ctl(Of DataGridView)(dialogo, "dgvResultado")
-        Assert.Equal(1, CType(dialogo.ActiveControl, DataGridView).Rows.Count)
-        Tecla(dialogo, Keys.Enter)
-        Assert.True(dialogo.IsDisposed)
-    End Sub
-
-    ''' <summary>The texts of the named controls, joined by "|".</summary>
-    Private Shared Function Textos(ByVal tela As Form, ByVal ParamArray nomes() As String) As String
-        Return String.Join("|", nomes.Select(Function(n) tela.Controls.Find(n, True).Single().Text))
-    End Function
-
-    Private Shared Function Inserir(ByVal sql As String) As Integer
-        Assert.True(Executar(sql))
-        Return CInt(GetValorCampoTabela("LAST_INSERT_ID()", "DUAL", "1"))
     End Function
 End Class

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs WinForms test code on a fresh STA thread and rethrows its exception. A watchdog timer on
 ''' that thread closes any window still open after timeoutMs, so a forgotten MsgBox fails the
@@ -9,7 +7,7 @@ Public Module UiThread
     Public Sub Run(ByVal body As Action, Optional ByVal timeoutMs As Integer = 20000)
         Dim err As Exception = Nothing
         Dim timedOut As Boolean = False
-        Dim t As New Thread(Sub()
+        Dim t As New Threading.Thread(Sub()
                                 Dim watchdog As New Windows.Forms.Timer() With {.Interval = timeoutMs}
                                 AddHandler watchdog.Tick, Sub()
                                                               timedOut = True
@@ -30,7 +28,7 @@ Public Module UiThread
                                     Next
                                 End Try
                             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
+        t.SetApartmentState(Threading.ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         If Not t.Join(timeoutMs + 10000) Then Throw New TimeoutException("UI thread hung for " & (timeoutMs + 10000) & " ms")
@@ -38,26 +36,109 @@ Public Module UiThread
         If err IsNot Nothing Then Throw New Exception("UI thread failed: " & err.ToString(), err)
     End Sub
 
-    ''' <summary>Pumps the message loop for a while (lets forms paint and timers fire).</summary>
-    Public Sub Pump(ByVal ms As Integer)
-        Dim sw = Diagnostics.Stopwatch.StartNew()
-        While sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
-
-    ''' <summary>A new main window, shown, and the screen of class T opened from its Cadastros menu, owned by it.</summary>
+    ''' <summary>
+    ''' A new main window, shown, and the screen of class T opened from its Cadastros menu, owned by
+    ''' it; Nothing when the screen closed itself as it opened.
+    ''' </summary>
     Public Function AbrirPeloMenu(Of T As Form)() As T
         Dim principal As New Cadastro.UI.frmPrincipal()
         principal.Show()
         CType(principal.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem).DropDownItems("mnu" & GetType(T).Name).PerformClick()
-        Return principal.OwnedForms.OfType(Of T)().Single()
+        Return principal.OwnedForms.OfType(Of T)().SingleOrDefault()
     End Function
 
     ''' <summary>The control of that name anywhere on the form.</summary>
     Public Function Ctl(Of T As Control)(ByVal frm As Control, ByVal nome As String) As T
         Return CType(frm.Controls.Find(nome, True).Single(), T)
+    End Function
+
+    ''' <summary>A control, toolbar item or component of the form, by its designer name.</summary>
+    Public Function Item(Of T)(ByVal frm As Form, ByVal nome As String) As T
+        Return CType(frm.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(frm), T)
+    End Function
+
+    ''' <summary>The texts of the named controls, joined by "|".</summary>
+    Public Function Textos(ByVal frm As Control, ByVal ParamArray nomes() As String) As String
+        Return String.Join("|", nomes.Select(Function(n) Ctl(Of Control)(frm, n).Text))
+    End Function
+
+    ''' <summary>Brings forward the tabs the control is on, as the user does before using it.</summary>
+    Public Function Mostrar(Of T As Control)(ByVal ctl As T) As T
+        Dim pai As Control = ctl
+        Do Until pai Is Nothing
+            If TypeOf pai Is TabPage Then CType(pai.Parent, TabControl).SelectedTab = CType(pai, TabPage)
+            pai = pai.Parent
+        Loop
+        Return ctl
+    End Function
+
+    ''' <summary>Clicks the button or toolbar item of that designer name, a button's tabs first brought forward.</summary>
+    Public Sub Clicar(ByVal frm As Form, ByVal nome As String)
+        Dim alvo = Item(Of Object)(frm, nome)
+        If TypeOf alvo Is Control Then Mostrar(CType(alvo, Control))
+        alvo.PerformClick()
+    End Sub
+
+    ''' <summary>Raises the control's event through its protected On… method, as the window system does; gives e back.</summary>
+    Public Function Evento(ByVal ctl As Control, ByVal metodo As String, Optional ByVal e As EventArgs = Nothing) As EventArgs
+        e = If(e, EventArgs.Empty)
+        ctl.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+        Return e
+    End Function
+
+    ''' <summary>A key pressed in the control as Windows hands it on: to the form first when it has KeyPreview, then to the control.</summary>
+    Public Sub Tecla(ByVal ctl As Control, ByVal tecla As Keys)
+        Dim m As Message = Message.Create(ctl.Handle, &H100, New IntPtr(CInt(tecla)), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {m})
+    End Sub
+
+    ''' <summary>Types the text into the box of that name and presses Enter.</summary>
+    Public Sub Digitar(ByVal frm As Control, ByVal nome As String, ByVal texto As String)
+        Dim caixa = Ctl(Of TextBox)(frm, nome)
+        caixa.Text = texto
+        Tecla(caixa, Keys.Enter)
+    End Sub
+
+    ''' <summary>Selects the combo's first item that starts with the text.</summary>
+    Public Sub Selecionar(ByVal frm As Control, ByVal nome As String, ByVal inicio As String)
+        Dim cmb = Ctl(Of ComboBox)(frm, nome)
+        cmb.SelectedIndex = cmb.FindString(inicio)
+        Assert.NotEqual(-1, cmb.SelectedIndex)
+    End Sub
+
+    ''' <summary>In the open search dialog: types the filter, clicks Pesquisar and picks the one row found with Enter, which closes the dialog.</summary>
+    Public Sub Escolher(ByVal filtro As String)
+        Dim dlg = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
+        Ctl(Of TextBox)(dlg, "txtFiltro").Text = filtro
+        Ctl(Of Button)(dlg, "btPesquisar").PerformClick()
+        Dim grade = Ctl(Of DataGridView)(dlg, "dgvResultado")
+        Assert.Equal(1, grade.Rows.Count)
+        Tecla(grade, Keys.Enter)
+        Assert.True(dlg.IsDisposed)
+    End Sub
+
+    ''' <summary>The first value of the query's first row; Nothing when there is no row.</summary>
+    Public Function Valor(ByVal sql As String) As Object
+        BancoDeTeste.Conectar()
+        Dim rs As New ADODB.Recordset
+        Assert.True(Consultar(sql, rs, False, False), sql)
+        Return If(rs.EOF, Nothing, rs.Fields(0).Value)
+    End Function
+
+    Public Sub Sql(ByVal comando As String)
+        BancoDeTeste.Conectar()
+        Assert.True(Executar(comando, False, False, 0), comando)
+    End Sub
+
+    ''' <summary>Runs the INSERT and gives the id it made.</summary>
+    Public Function Inserir(ByVal comando As String) As Integer
+        Sql(comando)
+        Return CInt(Valor("SELECT LAST_INSERT_ID()"))
+    End Function
+
+    ''' <summary>A text no other test row holds: the prefix and eight capital hex digits.</summary>
+    Public Function Unico(Optional ByVal prefixo As String = "") As String
+        Return If(prefixo = "", "", prefixo & " ") & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
     End Function
 End Module
 
