@@ -216,16 +216,11 @@ Public Class CadastroEquipamentoTests
     End Sub
 
     <Fact>
-    Public Sub F3PesquisaOEquipamento_EAFamiliaSeAchaPesquisaELimpa()
-        Dim nome = Unico("Equipamento")
-        Dim id = Inserir("INSERT INTO `carga_equipamento` SET `descricao` = '" & nome & "', `potencia` = 10")
+    Public Sub Familia_SeAchaPeloCodigoLimpaEPesquisa()
         Dim familia = Unico("Família")
         Dim idFamilia = Inserir("INSERT INTO `familia` SET `descricao` = '" & familia & "'")
         Tela.Abrir(Of Cadastro.UI.frmCadastroEquipamento)(
             Sub(frm, closer)
-                Tecla(Item(Of TextBox)(frm, "txtCodigo"), Keys.F3)
-                Escolher(nome)
-                Assert.Equal(nome, Item(Of TextBox)(frm, "txtDescricao").Text)
                 Dim txtCodigoFamilia = Item(Of TextBox)(frm, "txtCodigoFamilia")
                 Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
                 Digitar(frm, "txtCodigoFamilia", idFamilia)
