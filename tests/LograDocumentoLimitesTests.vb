@@ -8,15 +8,6 @@ Public Class LograDocumentoLimitesTests
         BancoDeTeste.Conectar()
     End Sub
 
-    ''' <summary>A screen that asks for a new street and gets it back, as frmCadastroUC does.</summary>
-    Public Class TelaQuePedeRua
-        Inherits Form
-        Public Recebido As Object()
-        Public Sub LocalizarEndereco(ByVal Id_Endereco As Integer, ByVal Tipo_Endereco As Integer)
-            Recebido = {Id_Endereco, Tipo_Endereco}
-        End Sub
-    End Class
-
     <Fact>
     Public Sub Cidade_SalvaLocalizaPesquisaRecusaDuplicadaEEmUsoEExclui()
         Dim nome = "CIDADE " & Unico()
@@ -176,20 +167,21 @@ Public Class LograDocumentoLimitesTests
     End Sub
 
     <Fact>
-    Public Sub Rua_PedidaPorOutraTela_DevolveIdEParametroEFecha()
+    Public Sub Rua_PedidaPeloBotaoDaTelaDoConsumidor_VoltaComoSeuEnderecoEFecha()
         Dim u = Unico(), idBairro = NovoBairro(u)
         UiThread.Run(Sub()
-                         Dim dono As New TelaQuePedeRua()
-                         dono.Show()
-                         Dim tela As New frmCadastroLograRua("LocalizarEndereco", dono, 1)
-                         tela.Show(dono)
+                         Dim consumidor = AbrirPeloMenu(Of frmCadastroConsumidor)()
+                         Clicar(consumidor, "btAddLogra")
+                         Dim tela = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
+                         Assert.Same(consumidor, tela.Owner)
                          Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
                          Digitar(tela, "Txt_Id_Bairro", idBairro)
                          Using New DialogCloser("OK")
                              Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
                          End Using
                          Assert.True(tela.IsDisposed)
-                         Assert.Equal(New Object() {CInt(Valor("SELECT `id` FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "'")), 1}, dono.Recebido)
+                         Assert.Equal(Valor("SELECT `id` FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "'") & "|RUA " & u & "|BAIRRO " & u & "|MUN " & u,
+                                      Textos(consumidor, "txtCodigoEndereco", "txtEndereco", "txtBairro", "txtMunicipio"))
                      End Sub)
     End Sub
 
