@@ -5,49 +5,9 @@ Public Class ConsumidorTests
         BancoDeTeste.Conectar()
     End Sub
 
-    ''' <summary>Runs the statement and gives the id it inserted.</summary>
-    Private Shared Function Inserir(ByVal strSql As String) As Integer
-        Dim rs As New ADODB.Recordset
-        Assert.True(Executar(strSql))
-        Consultar("SELECT LAST_INSERT_ID()", rs)
-        Return CInt(rs.Fields(0).Value)
-    End Function
-
     Private Shared Function NovaRua() As Integer
         Return Inserir("INSERT INTO `logra_rua` SET `descricao` = 'RUA TESTE " & Now.Ticks & "', `cep` = '88000000', `descricao_bairro` = 'CENTRO', `descricao_distrito` = 'SEDE', `descricao_municipio` = 'LAGUNA', `descricao_uf` = 'SC'")
     End Function
-
-    Private Shared Function Botao(ByVal tela As Form, ByVal nome As String) As ToolStripItem
-        Return Ctl(Of ToolStrip)(tela, "tsMenuPrincipal").Items(nome)
-    End Function
-
-    ''' <summary>Clicks a print button; gives the preview's document, after checking the screen owns it.</summary>
-    Private Shared Function Previa(ByVal tela As Form, ByVal strBotao As String) As Relatorio.UI.Documento
-        Dim dlg As PrintPreviewDialog = Nothing
-        Dim dono As Form = Nothing
-        Using relogio As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler relogio.Tick, Sub()
-                                         dlg = Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault()
-                                         If dlg Is Nothing Then Exit Sub
-                                         relogio.Stop()
-                                         dono = dlg.Owner
-                                         dlg.Close()
-                                     End Sub
-            relogio.Start()
-            Botao(tela, strBotao).PerformClick()
-        End Using
-        Assert.Same(tela, dono)
-        Return CType(dlg.Document, Relatorio.UI.Documento)
-    End Function
-
-    ''' <summary>Raises an event of the control as the user would (OnKeyDown, OnLostFocus, OnClick...).</summary>
-    Private Shared Sub Evento(ByVal c As Control, ByVal metodo As String, Optional ByVal args As EventArgs = Nothing)
-        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(args, EventArgs.Empty)})
-    End Sub
-
-    Private Shared Sub Tecla(ByVal c As Control, ByVal k As Keys)
-        Evento(c, "OnKeyDown", New KeyEventArgs(k))
-    End Sub
 
     <Fact>
     Public Sub Codigo_ComEnter_CarregaConsumidorEListaSuasUCs()
@@ -58,8 +18,7 @@ Public Class ConsumidorTests
         Dim uc2 = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `descricao_classe` = 'COMERCIAL', `endereco` = 'RUA B'")
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
-                         Ctl(Of TextBox)(tela, "txtCodigo").Text = id
-                         Tecla(Ctl(Of TextBox)(tela, "txtCodigo"), Keys.Enter)
+                         Digitar(tela, "txtCodigo", id)
 
                          Assert.Equal(Format(id, "00000"), Ctl(Of TextBox)(tela, "txtCodigo").Text)
                          Assert.Equal("EMPRESA TESTE", Ctl(Of TextBox)(tela, "txtNome").Text)
@@ -90,7 +49,7 @@ Public Class ConsumidorTests
         Dim nome = "CONSUMIDOR " & Now.Ticks
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
-                         Botao(tela, "btNovo").PerformClick()
+                         Clicar(tela, "btNovo")
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome
                          Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
                          Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
@@ -101,10 +60,9 @@ Public Class ConsumidorTests
                          Dim matricula = CInt(GetValorCampoTabela("IFNULL(MAX(`matricula`), 0) + 1", "`consumidor`", "1", 1))
                          Evento(Ctl(Of Button)(tela, "btGerarMatricula"), "OnClick")
                          Assert.Equal(CStr(matricula), Ctl(Of TextBox)(tela, "txtMatricula").Text)
-                         Ctl(Of TextBox)(tela, "txtCodigoEndereco").Text = rua
-                         Tecla(Ctl(Of TextBox)(tela, "txtCodigoEndereco"), Keys.Enter)
+                         Digitar(tela, "txtCodigoEndereco", rua)
                          Using closer As New DialogCloser("OK")
-                             Botao(tela, "btSalvar").PerformClick()
+                             Clicar(tela, "btSalvar")
                              Assert.Contains("gravado com sucesso", closer.Message)
                          End Using
                          Dim id = CInt(Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
@@ -115,7 +73,7 @@ Public Class ConsumidorTests
 
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome & " ALTERADO"
                          Using closer As New DialogCloser("OK")
-                             Botao(tela, "btSalvar").PerformClick()
+                             Clicar(tela, "btSalvar")
                          End Using
                          Assert.Equal(CStr(id), Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
                          Assert.Equal(1, CInt(GetValorCampoTabela("COUNT(*)", "`consumidor`", "`nome` LIKE '" & nome & "%'", 0)))
@@ -137,13 +95,13 @@ Public Class ConsumidorTests
                              Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
                              Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224724"
                              tela.LocalizarEndereco(rua)
-                             Botao(tela, "btSalvar").PerformClick()
+                             Clicar(tela, "btSalvar")
                              Assert.Contains("O CPF digitado não é válido!", closer.Messages.Last())
 
                              ' A company is checked as a CNPJ: a valid CPF is not one.
                              Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 1
                              Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
-                             Botao(tela, "btSalvar").PerformClick()
+                             Clicar(tela, "btSalvar")
                              Assert.Contains("O CNPJ digitado não é válido!", closer.Messages.Last())
                              Assert.Equal(3, closer.Messages.Count)
                          End Using
@@ -178,10 +136,10 @@ Public Class ConsumidorTests
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Using closer As New DialogCloser("OK")
-                             Botao(tela, "btDocumentos").PerformClick()
+                             Clicar(tela, "btDocumentos")
                              Assert.Contains("Selecione um consumidor", closer.Message)
                              tela.Localizar(id)
-                             Botao(tela, "btDocumentos").PerformClick()
+                             Clicar(tela, "btDocumentos")
                          End Using
                      End Sub)
         Assert.True(IO.Directory.Exists(pasta))
@@ -190,58 +148,42 @@ Public Class ConsumidorTests
 
     <Fact>
     Public Sub Impressoes_FichaTermoELGPD_MostramOsDocumentosDoConsumidor()
-        Dim nome = "FICHA " & Now.Ticks
+        Dim nome = Unico("FICHA")
         Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = '" & nome & "', `matricula` = 77, `tipo` = 'F', `estado_civil` = 'Casado', `conjuge` = 'ANA', `municipio` = 'LAGUNA'")
-        Dim uc = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `email_alternativo` = 'ficha@teste.br'")
+        Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `email_alternativo` = 'ficha@teste.br'")
         UiThread.Run(Sub()
-                         Dim principal As New frmPrincipal()
-                         principal.Show()
-                         Dim tela As New frmCadastroConsumidor(id, uc)
-                         tela.Show(principal)
-                         Dim ficha = Previa(tela, "btImprimirFichaMatricula")
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
+                         Digitar(tela, "txtCodigo", id)
+                         Ctl(Of ListView)(tela, "listUC").Items(0).Selected = True
+                         Dim aguarde As String = ""
+                         Dim ficha = Previa(tela, Sub() Clicar(tela, "btImprimirFichaMatricula"),
+                                            Sub() aguarde = Ctl(Of Label)(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)().Single(Function(f) f.Visible), "lblMensagem").Text)
+                         Assert.Equal("Aguarde! Imprimindo ficha de matrícula...", aguarde)
+                         Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
                          Assert.Equal("Ficha de Matrícula", ficha.DocumentName)
                          Assert.Contains("Matrícula: 77    Código: " & Format(id, "00000") & "    Data do cadastro: ", ficha.Linhas)
                          Assert.Contains("Consumidor: " & nome, ficha.Linhas)
                          Assert.Contains("Estado civil: Casado    Cônjuge: ANA", ficha.Linhas)
                          Assert.Contains("LAGUNA, " & Format(Today, "dd/MM/yyyy"), ficha.Linhas)
-                         Assert.Contains("E-mail: ficha@teste.br", Previa(tela, "btImprimirTermoAdesao").Linhas)
-                         Assert.Contains("Titular dos dados: " & nome, Previa(tela, "btImprimirLGPD").Linhas)
+                         Assert.Contains("E-mail: ficha@teste.br", Previa(tela, Sub() Clicar(tela, "btImprimirTermoAdesao")).Linhas)
+                         Assert.Contains("Titular dos dados: " & nome, Previa(tela, Sub() Clicar(tela, "btImprimirLGPD")).Linhas)
 
-                         Botao(tela, "btNovo").PerformClick()
+                         Clicar(tela, "btNovo")
                          Using closer As New DialogCloser("OK")
-                             Botao(tela, "btImprimirFichaMatricula").PerformClick()
+                             Clicar(tela, "btImprimirFichaMatricula")
                              Assert.Contains("selecione um consumidor antes de imprimir a ficha", closer.Message)
                          End Using
-                         principal.Close()
                      End Sub)
     End Sub
 
     <Fact>
-    Public Sub EditarUC_AbreATelaDaUCCarregadaESemSelecaoAvisa()
-        Dim id = Inserir("INSERT INTO `consumidor` SET `nome` = 'DONO DA UC', `tipo` = 'F'")
-        Dim uc = Inserir("INSERT INTO `uc` SET `id_consumidor` = " & id & ", `nome` = 'UC PARA EDITAR', `id_classe` = 1")
+    Public Sub EditarUC_SemUCSelecionadaAvisa()
         UiThread.Run(Sub()
-                         Dim principal As New frmPrincipal()
-                         principal.Show()
-                         ' Opened for a consumer and one of its UCs, as another screen opens it.
-                         Dim tela As New frmCadastroConsumidor(id, uc)
-                         tela.Show(principal)
-                         Dim lista = Ctl(Of ListView)(tela, "listUC")
-                         Assert.Equal(CStr(uc), lista.SelectedItems(0).Text)
-
-                         Ctl(Of Button)(tela, "btEditaUC").PerformClick()
-                         Dim telaUC = Application.OpenForms.OfType(Of frmCadastroUC)().Single()
-                         Assert.Same(tela, telaUC.Owner)
-                         Assert.Same(tela, telaUC.FormQueChamou)
-                         Assert.Equal("UC PARA EDITAR", Ctl(Of TextBox)(telaUC, "Txt_Nome").Text)
-                         telaUC.Close()
-
-                         lista.SelectedItems.Clear()
+                         Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Using closer As New DialogCloser("OK")
-                             lista.ContextMenuStrip.Items("EditarToolStripMenuItem").PerformClick()
+                             Ctl(Of ListView)(tela, "listUC").ContextMenuStrip.Items("EditarToolStripMenuItem").PerformClick()
                              Assert.Equal("Selecione uma UC para editar", closer.Message)
                          End Using
-                         principal.Close()
                      End Sub)
     End Sub
 End Class

@@ -7,93 +7,34 @@ Public Class FrmCadastroUCTests
 
     ''' <summary>The rows a unit points at, each with unique texts; made before the screen loads its combos.</summary>
     Private Class Cenario
-        Public d As String = "U" & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper()
+        Public d As String = "U" & Unico()
         Public idConsumidor, idRua, idRua2, idTarifa, idBanco, idAgrupamento, idCnae As Long
         Public idClasse As Integer = New Random().Next(1000, 6399)
 
         Public Sub New()
-            idConsumidor = Inserir("consumidor", "`nome`", "'C" & d & "'")
-            idRua = Inserir("logra_rua", "`descricao`, `cep`, `descricao_bairro`, `descricao_municipio`, `descricao_uf`", "'R" & d & "', '88000-000', 'B" & d & "', 'M" & d & "', 'SC'")
-            idRua2 = Inserir("logra_rua", "`descricao`, `descricao_municipio`", "'E" & d & "', 'N" & d & "'")
-            idTarifa = Inserir("classe_tarifaria", "`descricao`, `grupo`", "'T" & d & "', 'B'")
+            idConsumidor = Inserir("INSERT INTO `consumidor` (`nome`) VALUES ('C" & d & "')")
+            idRua = Inserir("INSERT INTO `logra_rua` (`descricao`, `cep`, `descricao_bairro`, `descricao_municipio`, `descricao_uf`) VALUES ('R" & d & "', '88000-000', 'B" & d & "', 'M" & d & "', 'SC')")
+            idRua2 = Inserir("INSERT INTO `logra_rua` (`descricao`, `descricao_municipio`) VALUES ('E" & d & "', 'N" & d & "')")
+            idTarifa = Inserir("INSERT INTO `classe_tarifaria` (`descricao`, `grupo`) VALUES ('T" & d & "', 'B')")
             Executar("REPLACE INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) VALUES (" & idClasse & ", 'K" & d & "', " & idTarifa & ")")
-            idBanco = Inserir("banco", "`descricao`, `tipo`, `usa_cad_cons_uc`", "'" & d & "', 'C', 1")
-            idAgrupamento = Inserir("agrupamento", "`descricao`", "'A" & d & "'")
-            Inserir("conjunto", "`codigo`", "'J" & d & "'")
-            Inserir("tensao", "`tensao`", "'V" & d & "'")
+            idBanco = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `usa_cad_cons_uc`) VALUES ('" & d & "', 'C', 1)")
+            idAgrupamento = Inserir("INSERT INTO `agrupamento` (`descricao`) VALUES ('A" & d & "')")
+            Inserir("INSERT INTO `conjunto` (`codigo`) VALUES ('J" & d & "')")
+            Inserir("INSERT INTO `tensao` (`tensao`) VALUES ('V" & d & "')")
             Executar("INSERT IGNORE INTO `tipo_medicao_aparelho` (`id`, `descricao`) VALUES (1, 'Um'), (2, 'Dois')")
-            idCnae = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'" & d & "', 'D" & d & "', 'Usuario'")
+            idCnae = Inserir("INSERT INTO `cnae` (`codigo`, `descricao`, `controle`) VALUES ('" & d & "', 'D" & d & "', 'Usuario')")
         End Sub
 
         ''' <summary>A unit as Salvar writes it, plus the columns only other systems write.</summary>
         Public Function UC(Optional ByVal colunas As String = "", Optional ByVal valores As String = "") As Long
-            Return Inserir("uc", "`id_consumidor`, `nome`, `grupo`, `id_classe`, `descricao_classe`, `id_classe_tarifaria`, `descricao_classe_tar`, `id_banco`, `agencia`, `conta_corrente`, `tipo`, `cpf_cnpj`, `id_cnae`, `codigo_cnae`, `descricao_cnae`, `id_endereco`, `endereco`, `numero`, `id_endereco_entrega`, `endereco_entrega`, `tipo_fase`, `regiao`, `tipo_ligacao`, `conjunto`, `fase_ligacao`, `tensao`, `id_agrupamento`, `qh`, `sorteio_aneel`, `id_tipo_medicao_aparelho`, `email_alternativo`, `historico`, `situacao`, `id_medidor`, `unid_id_fatwin`" & colunas,
-                           idConsumidor & ", 'N" & d & "', 'B', " & idClasse & ", 'K" & d & "', " & idTarifa & ", 'T" & d & "', " & idBanco & ", '1234', '99-1', 'F', '529.982.247-25', " & idCnae & ", '" & d & "', 'D" & d & "', " & idRua & ", 'R" & d & "', '10', " & idRua2 & ", 'E" & d & "', 'B', 'R', 'S', 'J" & d & "', 'ABN', 'V" & d & "', " & idAgrupamento & ", 1, 1, 2, 'x@" & d & "', 'H" & d & "', 'LIGADA', 77, " & idTarifa & valores)
+            Return Inserir("INSERT INTO `uc` (`id_consumidor`, `nome`, `grupo`, `id_classe`, `descricao_classe`, `id_classe_tarifaria`, `descricao_classe_tar`, `id_banco`, `agencia`, `conta_corrente`, `tipo`, `cpf_cnpj`, `id_cnae`, `codigo_cnae`, `descricao_cnae`, `id_endereco`, `endereco`, `numero`, `id_endereco_entrega`, `endereco_entrega`, `tipo_fase`, `regiao`, `tipo_ligacao`, `conjunto`, `fase_ligacao`, `tensao`, `id_agrupamento`, `qh`, `sorteio_aneel`, `id_tipo_medicao_aparelho`, `email_alternativo`, `historico`, `situacao`, `id_medidor`, `unid_id_fatwin`" & colunas & ") VALUES (" &
+                           idConsumidor & ", 'N" & d & "', 'B', " & idClasse & ", 'K" & d & "', " & idTarifa & ", 'T" & d & "', " & idBanco & ", '1234', '99-1', 'F', '529.982.247-25', " & idCnae & ", '" & d & "', 'D" & d & "', " & idRua & ", 'R" & d & "', '10', " & idRua2 & ", 'E" & d & "', 'B', 'R', 'S', 'J" & d & "', 'ABN', 'V" & d & "', " & idAgrupamento & ", 1, 1, 2, 'x@" & d & "', 'H" & d & "', 'LIGADA', 77, " & idTarifa & valores & ")")
         End Function
     End Class
-
-    Private Shared Function Inserir(ByVal tabela As String, ByVal colunas As String, ByVal valores As String) As Long
-        Assert.True(Executar("INSERT INTO `" & tabela & "` (" & colunas & ") VALUES (" & valores & ")"))
-        Return GetLastInsertID("`" & tabela & "`")
-    End Function
 
     ''' <summary>Runs the body on the UI thread with the screen opened from the main window.</summary>
     Private Shared Sub NaTela(ByVal corpo As Action(Of frmCadastroUC))
         UiThread.Run(Sub() corpo(AbrirPeloMenu(Of frmCadastroUC)()))
-    End Sub
-
-    ''' <summary>The texts of the named controls, joined by "|".</summary>
-    Private Shared Function Textos(ByVal frm As Control, ByVal ParamArray nomes() As String) As String
-        Return String.Join("|", nomes.Select(Function(n) Ctl(Of Control)(frm, n).Text))
-    End Function
-
-    ''' <summary>Raises the control's event through its protected On… method, as the window system does.</summary>
-    Private Shared Sub Evento(ByVal ctl As Control, ByVal metodo As String, ByVal e As EventArgs)
-        ctl.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
-    End Sub
-
-    Private Shared Sub Tecla(ByVal ctl As Control, ByVal tecla As Keys)
-        Evento(ctl, "OnKeyDown", New KeyEventArgs(tecla))
-    End Sub
-
-    ''' <summary>Types the text into the box and presses Enter.</summary>
-    Private Shared Sub DigitarEnter(ByVal frm As Form, ByVal nome As String, ByVal texto As String)
-        Dim txt = Ctl(Of TextBox)(frm, nome)
-        txt.Text = texto
-        Tecla(txt, Keys.Enter)
-    End Sub
-
-    ''' <summary>Clicks the toolbar item or the button of that name, first showing the tab the button is on.</summary>
-    Private Shared Sub Botao(ByVal frm As Form, ByVal nome As String)
-        Dim item = CType(frm.Controls.Find("Tsp_Barra_Opcoes", True).Single(), ToolStrip).Items(nome)
-        If item IsNot Nothing Then
-            item.PerformClick()
-            Return
-        End If
-        Mostrar(Ctl(Of Button)(frm, nome)).PerformClick()
-    End Sub
-
-    ''' <summary>Brings forward the tabs the control is on, as the user does before using it.</summary>
-    Private Shared Function Mostrar(Of T As Control)(ByVal ctl As T) As T
-        Dim pai As Control = ctl
-        Do Until pai Is Nothing
-            If TypeOf pai Is TabPage Then CType(pai.Parent, TabControl).SelectedTab = CType(pai, TabPage)
-            pai = pai.Parent
-        Loop
-        Return ctl
-    End Function
-
-    Private Shared Sub Selecionar(ByVal frm As Form, ByVal nome As String, ByVal prefixo As String)
-        Dim cmb = Ctl(Of ComboBox)(frm, nome)
-        cmb.SelectedIndex = cmb.FindString(prefixo)
-    End Sub
-
-    ''' <summary>In the search dialog now open: filters by the text (Enter) and double-clicks the first row.</summary>
-    Private Shared Sub Escolher(ByVal filtro As String)
-        Dim f = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Last()
-        Ctl(Of TextBox)(f, "txtFiltro").Text = filtro
-        Tecla(f, Keys.Enter)
-        Evento(Ctl(Of DataGridView)(f, "dgvResultado"), "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
     End Sub
 
     ''' <summary>The audit records of the unit, in order: "OU" is the row before and after an update.</summary>
@@ -104,7 +45,7 @@ Public Class FrmCadastroUCTests
     ''' <summary>Clicks Save, answering each message with the button named; gives the messages.</summary>
     Private Shared Function Salvar(ByVal frm As Form, Optional ByVal resposta As String = "OK") As List(Of String)
         Using closer As New DialogCloser(resposta)
-            Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
+            Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
             Return closer.Messages
         End Using
     End Function
@@ -132,49 +73,50 @@ Public Class FrmCadastroUCTests
     End Sub
 
     <Fact>
-    Public Sub Salvar_UCNovaPelaTelaDoConsumidor_GravaAbreEConcluiAOSAuditaEImprimeAAutorizacaoDeDebito()
-        Dim c As New Cenario, protocolo As Double = CDbl(DateTime.Now.Ticks Mod 1000000000000L)
+    Public Sub Salvar_UCNova_GravaComAEntregaNoEnderecoDaUnidadeEAuditaAInclusao()
+        Dim c As New Cenario
         Dim classe64 = 6400 + New Random().Next(0, 99)
         Executar("REPLACE INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) VALUES (" & classe64 & ", 'K" & c.d & "', " & c.idTarifa & ")")
-        UiThread.Run(Sub()
-                         Dim consumidor As New Form With {.Name = "frmCadastroConsumidor"}
-                         consumidor.Show()
-                         Dim frm As New frmCadastroUC(protocolo)
-                         frm.FormQueChamou = consumidor
-                         frm.Show(consumidor)
-                         frm.LocalizarConsumidor(c.idConsumidor)
-                         Ctl(Of TextBox)(frm, "Txt_Nome").Text = "N" & c.d
-                         Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
-                         Selecionar(frm, "Cmb_Classe", classe64 & " - ")
-                         Selecionar(frm, "Cmb_Agrupamento", Format(c.idAgrupamento, "00000"))
-                         Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
-                         Ctl(Of TextBox)(frm, "Txt_Agencia").Text = "1234"
-                         Ctl(Of TextBox)(frm, "Txt_Conta_Corrente").Text = "99-1"
-                         DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
-                         Using closer As New DialogCloser("Yes")
-                             Botao(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Equal({"Unidade Consumidora gravada com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?", ""}, closer.Messages)
-                             Assert.Equal("Autorização para Débito em Conta Corrente", closer.Captions.Last())
-                         End Using
-                     End Sub)
+        NaTela(Sub(frm)
+            frm.LocalizarConsumidor(c.idConsumidor)
+            Ctl(Of TextBox)(frm, "Txt_Nome").Text = "N" & c.d
+            Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
+            Selecionar(frm, "Cmb_Classe", classe64 & " - ")
+            Selecionar(frm, "Cmb_Agrupamento", Format(c.idAgrupamento, "00000"))
+            Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
+            Ctl(Of TextBox)(frm, "Txt_Agencia").Text = "1234"
+            Ctl(Of TextBox)(frm, "Txt_Conta_Corrente").Text = "99-1"
+            Digitar(frm, "Txt_Id_Endereco", c.idRua)
+            Assert.Equal({"Unidade Consumidora gravada com Sucesso!"}, Salvar(frm))
+        End Sub)
         Dim id = GetValorCampoTabela("`id`", "`uc`", "`nome` = 'N" & c.d & "'", 0)
         Assert.Equal(c.idConsumidor & "|R" & c.d & "|T" & c.d & "|" & c.idBanco & "|1234",
                      GetValorCampoTabela("CONCAT_WS('|', `id_consumidor`, `endereco_entrega`, `descricao_classe_tar`, `id_banco`, `agencia`)", "`uc`", "`id` = " & id))
-        Assert.Equal("Concluída Aprovada", GetValorCampoTabela("CONCAT_WS(' ', `situacao`, `parecer`)", "`atendimento_comercial`", "`protocolo` = " & protocolo))
         Assert.Equal("I", Auditoria(id))
     End Sub
 
     <Fact>
-    Public Sub Salvar_UCExistente_GravaAMudancaNoHistoricoENaAuditoria()
+    Public Sub Salvar_UCAbertaPelaTelaDoConsumidor_GravaHistoricoAuditoriaEOSEImprimeAAutorizacaoDeDebito()
         Dim c As New Cenario, id = c.UC()
-        NaTela(Sub(frm)
-            frm.LocalizarUC(id)
-            Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
-            Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!"}, Salvar(frm))
-            Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
-        End Sub)
+        UiThread.Run(Sub()
+                         Dim consumidor = AbrirPeloMenu(Of frmCadastroConsumidor)()
+                         Digitar(consumidor, "txtCodigo", c.idConsumidor)
+                         Ctl(Of ListView)(consumidor, "listUC").Items(0).Selected = True
+                         Clicar(consumidor, "btEditaUC")
+                         Dim frm = consumidor.OwnedForms.OfType(Of frmCadastroUC)().Single()
+                         Ctl(Of TextBox)(frm, "Txt_Nome").Text = "M" & c.d
+                         Dim mensagens As List(Of String) = Nothing
+                         Dim autorizacao = Previa(frm, Sub() mensagens = Salvar(frm, "Yes"))
+                         Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?"}, mensagens)
+                         Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
+                         Assert.Equal("Autorização para Débito em Conta Corrente", autorizacao.DocumentName)
+                         Assert.Contains("Titular: M" & c.d, autorizacao.Linhas)
+                         Assert.Contains("Banco: " & c.idBanco & " - " & c.d, autorizacao.Linhas)
+                         Assert.Contains("Agência: 1234    Conta corrente: 99-1", autorizacao.Linhas)
+                     End Sub)
         Assert.Equal("M" & c.d, GetValorCampoTabela("`nome`", "`uc`", "`id` = " & id))
         Assert.Equal("OU", Auditoria(id))
+        Assert.Equal("Concluída Aprovada", GetValorCampoTabela("CONCAT_WS(' ', `situacao`, `parecer`)", "`atendimento_comercial`", "`id_uc` = " & id))
     End Sub
 
     <Fact>
@@ -197,9 +139,9 @@ Public Class FrmCadastroUCTests
     Public Sub Enderecos_PorCodigoPorPesquisaIgualAoDaUnidadeELimpar()
         Dim c As New Cenario
         NaTela(Sub(frm)
-            DigitarEnter(frm, "Txt_Id_Endereco", c.idRua)
+            Digitar(frm, "Txt_Id_Endereco", c.idRua)
             Assert.Equal(c.idRua & "|R" & c.d & "|M" & c.d & "|B" & c.d & "|SC|88000-000", Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro", "Txt_Uf", "Txt_Cep"))
-            Botao(frm, "Btn_Localiza_Endereco_Entrega")
+            Clicar(frm, "Btn_Localiza_Endereco_Entrega")
             Escolher("E" & c.d)
             Assert.Equal(c.idRua2 & "|E" & c.d & "|N" & c.d, Textos(frm, "Txt_Principal_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Cidade_Entrega"))
             Ctl(Of TextBox)(frm, "Txt_Numero").Text = "10"
@@ -207,7 +149,7 @@ Public Class FrmCadastroUCTests
             igual.Checked = True
             Assert.Equal(c.idRua & "|R" & c.d & "|10|False", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Numero_Entrega") & "|" & Ctl(Of TextBox)(frm, "Txt_Endereco_Entrega").Enabled)
             igual.Checked = False
-            Botao(frm, "Btn_Limpar_Campos_Endereco")
+            Clicar(frm, "Btn_Limpar_Campos_Endereco")
             Assert.Equal("||||", Textos(frm, "Txt_Id_Endereco_Entrega", "Txt_Endereco_Entrega", "Txt_Id_Endereco", "Txt_Endereco", "Txt_Numero"))
         End Sub)
     End Sub
@@ -215,12 +157,12 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub NovaRua_CadastradaVoltaComoEnderecoDaUnidade()
         Dim c As New Cenario
-        Dim idBairro = Inserir("logra_bairro", "`descricao`, `descricao_municipio`, `descricao_uf`", "'B" & c.d & "', 'M" & c.d & "', 'SC'")
+        Dim idBairro = Inserir("INSERT INTO `logra_bairro` (`descricao`, `descricao_municipio`, `descricao_uf`) VALUES ('B" & c.d & "', 'M" & c.d & "', 'SC')")
         NaTela(Sub(frm)
-            Botao(frm, "Btn_Cadastro_Endereco")
+            Clicar(frm, "Btn_Cadastro_Endereco")
             Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
             Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "S" & c.d
-            DigitarEnter(rua, "Txt_Id_Bairro", idBairro)
+            Digitar(rua, "Txt_Id_Bairro", idBairro)
             Salvar(rua)
             Assert.Equal(GetLastInsertID("`logra_rua`") & "|S" & c.d & "|M" & c.d & "|B" & c.d, Textos(frm, "Txt_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro"))
         End Sub)
@@ -228,11 +170,11 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Cnae_PorCodigoEPorPesquisa()
-        Dim c As New Cenario, idCnae2 = Inserir("cnae", "`codigo`, `descricao`, `controle`", "'X" & c.d & "', 'Y" & c.d & "', 'Usuario'")
+        Dim c As New Cenario, idCnae2 = Inserir("INSERT INTO `cnae` (`codigo`, `descricao`, `controle`) VALUES ('X" & c.d & "', 'Y" & c.d & "', 'Usuario')")
         NaTela(Sub(frm)
-            DigitarEnter(frm, "Txt_Id_Cnae", c.idCnae)
+            Digitar(frm, "Txt_Id_Cnae", c.idCnae)
             Assert.Equal(c.idCnae & "|" & c.d & "|D" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
-            Botao(frm, "Btn_Pesquisar_Cnae")
+            Clicar(frm, "Btn_Pesquisar_Cnae")
             Escolher("Y" & c.d)
             Assert.Equal(idCnae2 & "|X" & c.d & "|Y" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
         End Sub)
@@ -242,11 +184,11 @@ Public Class FrmCadastroUCTests
     Public Sub UCDeAgrupamento_PorCodigoPorPesquisaELimpar()
         Dim c As New Cenario, id = c.UC(", `rota`, `sequencia`", ", 5, 12")
         NaTela(Sub(frm)
-            DigitarEnter(frm, "Txt_Id_Uc_Agrupamento", id)
+            Digitar(frm, "Txt_Id_Uc_Agrupamento", id)
             Assert.Equal(id & "|N" & c.d & "|5|12", Textos(frm, "Txt_Principal_Id_Agrupa", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
-            Botao(frm, "Btn_Limpa_Uc_Agrupamento")
+            Clicar(frm, "Btn_Limpa_Uc_Agrupamento")
             Assert.Equal("|||", Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
-            Botao(frm, "Btn_Localizar_Uc_Agrupamento")
+            Clicar(frm, "Btn_Localizar_Uc_Agrupamento")
             Escolher("N" & c.d)
             Assert.Equal(id & "|N" & c.d, Textos(frm, "Txt_Id_Uc_Agrupamento", "Txt_Nome_UC_Agrupamento"))
         End Sub)
@@ -259,7 +201,7 @@ Public Class FrmCadastroUCTests
             nota.Text = "PRIMEIRA"
             Tecla(nota, Keys.Enter)
             nota.Text = "SEGUNDA"
-            Botao(frm, "Btn_Adiciona_Historico")
+            Clicar(frm, "Btn_Adiciona_Historico")
             Assert.Equal(vbCrLf & "PRIMEIRA" & vbCrLf & "SEGUNDA|", Textos(frm, "Txt_Historico", "Txt_Descricao_Historico"))
         End Sub)
     End Sub
@@ -270,7 +212,7 @@ Public Class FrmCadastroUCTests
         Executar("INSERT INTO " & strBD_FatWin & ".`uc_faturamento` (`id`, `historico`) VALUES (" & c.idTarifa & ", 'F" & c.d & "')")
         NaTela(Sub(frm)
             frm.LocalizarUC(id)
-            Botao(frm, "Btn_Historico_Fatwin")
+            Clicar(frm, "Btn_Historico_Fatwin")
             Dim resultado = Application.OpenForms.OfType(Of Apoio.UI.frmResultado)().Single()
             Assert.Equal("F" & c.d, Ctl(Of TabControl)(resultado, "tabConsultas").TabPages(0).Controls.OfType(Of DataGridView)().Single().Rows(0).Cells(0).Value)
         End Sub)
@@ -280,7 +222,7 @@ Public Class FrmCadastroUCTests
     Public Sub BancoEGrupoClasseTarifa_TravamEEscolhemComoAClasseManda()
         Dim c As New Cenario, idPadrao As Integer, descricao As String = ""
         GetInfoBancoPadrao(idPadrao, descricao, "C")
-        If idPadrao = 0 Then idPadrao = Inserir("banco", "`descricao`, `tipo`, `conta_padrao`", "'P" & c.d & "', 'C', 1")
+        If idPadrao = 0 Then idPadrao = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `conta_padrao`) VALUES ('P" & c.d & "', 'C', 1)")
         Executar("UPDATE `banco` SET `usa_cad_cons_uc` = 1 WHERE `id` = " & idPadrao)
         NaTela(Sub(frm)
             Dim agencia = Ctl(Of TextBox)(frm, "Txt_Agencia")
@@ -331,16 +273,30 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Imprimir_ContratoDeLigacaoECargaInstaladaDaUCCarregada()
-        Dim id = New Cenario().UC()
+        Dim c As New Cenario, id = c.UC()
+        Dim chuveiro = Inserir("INSERT INTO `carga_equipamento` (`descricao`, `potencia`) VALUES ('Chuveiro " & c.d & "', 5500)")
+        Dim lampada = Inserir("INSERT INTO `carga_equipamento` (`descricao`, `potencia`) VALUES ('Lâmpada " & c.d & "', 15)")
+        Dim antigo = Inserir("INSERT INTO `carga` (`id_uc`, `data`, `responsavel`) VALUES (" & id & ", '2020-01-01', 'Antigo')")
+        Inserir("INSERT INTO `carga_item` (`id_carga`, `id_carga_equipamento`, `quantidade`) VALUES (" & antigo & ", " & chuveiro & ", 9)")
+        Dim atual = Inserir("INSERT INTO `carga` (`id_uc`, `data`, `responsavel`) VALUES (" & id & ", '2024-03-05', 'Fiscal " & c.d & "')")
+        Inserir("INSERT INTO `carga_item` (`id_carga`, `id_carga_equipamento`, `quantidade`) VALUES (" & atual & ", " & chuveiro & ", 1), (" & atual & ", " & lampada & ", 4)")
         NaTela(Sub(frm)
             Using closer As New DialogCloser()
-                Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
-                frm.LocalizarUC(id)
-                Botao(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
-                Botao(frm, "btnImprimeCarga")
-                Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Messages(0))
-                Assert.Equal({strTituloMensagem, "Contrato de Ligação", "Consulta de Carga"}, closer.Captions)
+                Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+                Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Message)
             End Using
+            frm.LocalizarUC(id)
+            Dim contrato = Previa(frm, Sub() Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir"))
+            Assert.Equal("Contrato de Ligação", contrato.DocumentName)
+            Assert.Contains("Consumidor: C" & c.d, contrato.Linhas)
+            Assert.Contains("Unidade consumidora: " & Format(id, "00000"), contrato.Linhas)
+            Assert.Contains("Endereço da ligação: R" & c.d & ", 10", contrato.Linhas)
+            Dim carga = Previa(frm, Sub() Clicar(frm, "btnImprimeCarga"))
+            Assert.Equal("Consulta de Carga", carga.DocumentName)
+            Assert.Contains("Levantamento de carga: 05/03/2024    Responsável: Fiscal " & c.d, carga.Linhas)
+            Assert.Contains("Chuveiro " & c.d & vbTab & "1" & vbTab & Format(5500, "#,##0.00") & vbTab & Format(5500, "#,##0.00"), carga.Linhas)
+            Assert.Contains("Lâmpada " & c.d & vbTab & "4" & vbTab & Format(15, "#,##0.00") & vbTab & Format(60, "#,##0.00"), carga.Linhas)
+            Assert.Contains("Carga instalada (W): " & Format(5560, "#,##0.00"), carga.Linhas)
         End Sub)
     End Sub
 

@@ -134,12 +134,12 @@ Public Class UCFaturamentoTests
     Public Sub Imprimir_MostraOContratoDaUC_SemUCAvisa()
         UiThread.Run(Sub()
                          Dim tela = AbrirComAUC()
+                         Assert.Equal("Contrato de Ligação", Previa(tela, Sub() Tecla(tela, Keys.Control Or Keys.P)).DocumentName)
                          Using closer As New DialogCloser("OK")
-                             Tecla(tela, Keys.Control Or Keys.P)
                              Clicar(tela, "tsbNovo")
                              Clicar(tela, "tsbImprimir")
-                             Assert.Equal({"Contrato de Ligação", strTituloMensagem}, closer.Captions)
-                             Assert.Contains("Selecione uma UC", closer.Messages(1))
+                             Assert.Equal({strTituloMensagem}, closer.Captions)
+                             Assert.Contains("Selecione uma UC", closer.Message)
                          End Using
                      End Sub)
     End Sub

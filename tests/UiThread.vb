@@ -117,6 +117,35 @@ Public Module UiThread
         Assert.True(dlg.IsDisposed)
     End Sub
 
+    ''' <summary>
+    ''' Runs imprimir and catches the print preview it opens: checks the preview is owned by dono,
+    ''' runs durante while it is open, closes it, lays the document's pages out as a print does and
+    ''' gives the document.
+    ''' </summary>
+    Public Function Previa(ByVal dono As Form, ByVal imprimir As Action, Optional ByVal durante As Action = Nothing) As Relatorio.UI.Documento
+        Dim dlg As PrintPreviewDialog = Nothing
+        Dim donoVisto As Form = Nothing
+        Using relogio As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler relogio.Tick, Sub()
+                                         dlg = Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault(Function(f) f.Visible)
+                                         If dlg Is Nothing Then Exit Sub
+                                         relogio.Stop()
+                                         donoVisto = dlg.Owner
+                                         If durante IsNot Nothing Then durante()
+                                         dlg.Close()
+                                     End Sub
+            relogio.Start()
+            imprimir()
+        End Using
+        Assert.Same(dono, donoVisto)
+        Dim doc = CType(dlg.Document, Relatorio.UI.Documento)
+        Dim paginas As New Printing.PreviewPrintController
+        doc.PrintController = paginas
+        doc.Print()
+        Assert.NotEmpty(paginas.GetPreviewPageInfo())
+        Return doc
+    End Function
+
     ''' <summary>The first value of the query's first row; Nothing when there is no row.</summary>
     Public Function Valor(ByVal sql As String) As Object
         BancoDeTeste.Conectar()
@@ -174,7 +203,8 @@ Public Class DialogCloser
 
     Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse f.InvokeRequired Then Continue For
+            ' Print previews are Previa's.
+            If Not f.Modal OrElse Not f.Visible OrElse f.InvokeRequired OrElse TypeOf f Is PrintPreviewDialog Then Continue For
             Captions.Add(f.Text)
             ' Mono's MessageBoxForm paints its text itself and keeps it in the field msgbox_text.
             Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
