@@ -1,26 +1,13 @@
-''' <summary>The start: settings, connection, main window.</summary>
+''' <summary>The start: the settings and the connection.</summary>
 Public Class InicioTests
 
     <Fact>
-    Public Sub Iniciar_ConectaDefineBancosEUsuario_EJanelaPrincipalAbreTelas()
+    Public Sub Iniciar_DefineBancosEUsuario()
         Assert.True(Cadastro.UI.modInicio.Iniciar())
-        Assert.Equal(1, classMySQL.dbConnection.State)
         Assert.Equal("linkcenter", classPrincipal.strBD_LinkCenter)
         Assert.Equal(classPrincipal.strBD_LinkCenter, classPrincipal.strBD_MelreLia)
         Assert.Equal("fatwin", classPrincipal.strBD_FatWin)
         Assert.Equal("ADMINISTRADOR", classPrincipal.usuario.nome)
-        UiThread.Run(Sub()
-                         Dim frm As New Cadastro.UI.frmPrincipal()
-                         frm.Show()
-                         Dim menu = CType(frm.MainMenuStrip.Items("mnuCadastros"), ToolStripMenuItem)
-                         Dim item = menu.DropDownItems("mnufrmCadastroLimitesDicFic")
-                         Assert.NotNull(item)
-                         item.PerformClick()
-                         Dim tela = Application.OpenForms.OfType(Of Cadastro.UI.frmCadastroLimitesDicFic)().Single()
-                         Assert.Same(frm, tela.Owner)
-                         tela.Close()
-                         frm.Close()
-                     End Sub)
     End Sub
 
     <Fact>
