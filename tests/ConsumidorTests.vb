@@ -51,8 +51,8 @@ Public Class ConsumidorTests
                          Dim tela = AbrirPeloMenu(Of frmCadastroConsumidor)()
                          Clicar(tela, "btNovo")
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome
-                         Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
-                         Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224725"
+                         Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 1
+                         Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "11222333000181"
                          Ctl(Of ComboBox)(tela, "cmbEstadoCivil").SelectedIndex = 1
                          Ctl(Of TextBox)(tela, "txtTelefone").Text = "33334444"
                          Evento(Ctl(Of TextBox)(tela, "txtTelefone"), "OnLostFocus")
@@ -68,7 +68,7 @@ Public Class ConsumidorTests
                          Dim id = CInt(Ctl(Of TextBox)(tela, "txtCodigoPrincipal").Text)
                          Assert.Equal(nome, GetValorCampoTabela("`nome`", "`consumidor`", "`id` = " & id, ""))
                          Assert.Equal("LAGUNA", GetValorCampoTabela("`municipio`", "`consumidor`", "`id` = " & id, ""))
-                         Assert.Equal("Casado", GetValorCampoTabela("`estado_civil`", "`consumidor`", "`id` = " & id, ""))
+                         Assert.Equal("Casado|J|11.222.333/0001-81", GetValorCampoTabela("CONCAT_WS('|', `estado_civil`, `tipo`, `cpf_cnpj`)", "`consumidor`", "`id` = " & id, ""))
                          Assert.Equal(matricula, CInt(GetValorCampoTabela("`matricula`", "`consumidor`", "`id` = " & id, 0)))
 
                          Ctl(Of TextBox)(tela, "txtNome").Text = nome & " ALTERADO"
@@ -93,7 +93,8 @@ Public Class ConsumidorTests
 
                              Ctl(Of TextBox)(tela, "txtNome").Text = "CPF INVALIDO"
                              Ctl(Of ComboBox)(tela, "cmbTipo").SelectedIndex = 0
-                             Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "52998224724"
+                             ' Right check digits, but one digit repeated.
+                             Ctl(Of MaskedTextBox)(tela, "txtCpf_cnpj").Text = "11111111111"
                              tela.LocalizarEndereco(rua)
                              Clicar(tela, "btSalvar")
                              Assert.Contains("O CPF digitado não é válido!", closer.Messages.Last())

@@ -224,7 +224,10 @@ Public Class FrmCadastroUCTests
         GetInfoBancoPadrao(idPadrao, descricao, "C")
         If idPadrao = 0 Then idPadrao = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `conta_padrao`) VALUES ('P" & c.d & "', 'C', 1)")
         Executar("UPDATE `banco` SET `usa_cad_cons_uc` = 1 WHERE `id` = " & idPadrao)
+        Dim idForaDoCadastro = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `usa_cad_cons_uc`) VALUES ('F" & c.d & "', 'C', 0)")
         NaTela(Sub(frm)
+            ' Only the banks marked for the consumer and UC registry are offered.
+            Assert.Equal(-1, Ctl(Of ComboBox)(frm, "Cmb_Banco").FindString(Format(idForaDoCadastro, "00000")))
             Dim agencia = Ctl(Of TextBox)(frm, "Txt_Agencia")
             agencia.Text = "1234"
             Selecionar(frm, "Cmb_Banco", Format(idPadrao, "00000"))

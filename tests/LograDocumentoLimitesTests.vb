@@ -10,7 +10,8 @@ Public Class LograDocumentoLimitesTests
 
     <Fact>
     Public Sub Cidade_SalvaLocalizaPesquisaRecusaDuplicadaEEmUsoEExclui()
-        Dim nome = "CIDADE " & Unico()
+        ' The apostrophe and the backslash are written and compared as typed.
+        Dim u = Unico(), nome = "CIDADE D'ÁVILA \ " & u
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroLograCidade)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDescricao = Ctl(Of TextBox)(tela, "Txt_Descricao")
@@ -33,7 +34,7 @@ Public Class LograDocumentoLimitesTests
                          Assert.Equal(nome, txtDescricao.Text)
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
-                         Escolher(nome)
+                         Escolher(u)
                          Assert.Equal(id, txtId.Text)
                          ' Saving the unchanged name finds it registered.
                          Using closer As New DialogCloser("OK")
