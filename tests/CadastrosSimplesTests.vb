@@ -1,6 +1,8 @@
 ''' <summary>
-''' Drives issue 6's screens as a user would, through TelasPeloMenu: opened from the main window's
-''' Cadastros menu, clicks, typed text, keys and the search dialog's pick.
+''' Drives the screens of banks, HTML paths of the commercial classifications, electrical-damage
+''' equipment families, disturbance causes, equipment, families and holidays as a user would:
+''' opened from the main window's Cadastros menu (TelasPeloMenu.NaTela), clicks, typed text, keys
+''' and the search dialog's pick.
 ''' </summary>
 Public Module Tela
     ''' <summary>TelasPeloMenu.NaTela on the test database, every message answered by botao.</summary>

@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds everything and runs the VB tests under Mono, with the project's own MariaDB (a fresh
-# data folder) and an Xvfb display; ends with the line "N passed, N failed".
+# data folder), an Xvfb display and the printer (as root: cupsd, lpadmin); ends with the line
+# "N passed, N failed, N skipped". Arguments go to the xunit runner.
 set -uo pipefail
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 cd "$ROOT"
