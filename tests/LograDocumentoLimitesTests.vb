@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Cadastro.UI
-
 ''' <summary>
 ''' The city, district, neighbourhood, street, document-type and DEC/FEC and DIC/FIC limit screens,
 ''' opened from the main window's menu and driven through their controls on the real database.
@@ -11,18 +8,10 @@ Public Class LograDocumentoLimitesTests
         BancoDeTeste.Conectar()
     End Sub
 
-    ''' <summary>A screen that asks for a new street and gets it back, as frmCadastroUC does.</summary>
-    Public Class TelaQuePedeRua
-        Inherits Form
-        Public Recebido As Object()
-        Public Sub LocalizarEndereco(ByVal Id_Endereco As Integer, ByVal Tipo_Endereco As Integer)
-            Recebido = {Id_Endereco, Tipo_Endereco}
-        End Sub
-    End Class
-
     <Fact>
     Public Sub Cidade_SalvaLocalizaPesquisaRecusaDuplicadaEEmUsoEExclui()
-        Dim nome = "CIDADE " & Unico()
+        ' The apostrophe and the backslash are written and compared as typed.
+        Dim u = Unico(), nome = "CIDADE D'ÁVILA \ " & u
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroLograCidade)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtDescricao = Ctl(Of TextBox)(tela, "Txt_Descricao")
@@ -45,7 +34,7 @@ Public Class LograDocumentoLimitesTests
                          Assert.Equal(nome, txtDescricao.Text)
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
-                         Escolher(nome)
+                         Escolher(u)
                          Assert.Equal(id, txtId.Text)
                          ' Saving the unchanged name finds it registered.
                          Using closer As New DialogCloser("OK")
@@ -150,22 +139,34 @@ Public Class LograDocumentoLimitesTests
     End Sub
 
     <Fact>
-    Public Sub Rua_PedidaPorOutraTela_DevolveIdEParametroEFecha()
+    Public Sub Rua_PedidaPeloBotaoDaTelaDoConsumidor_SoComOBairroAchadoGravaEVoltaComoSeuEndereco()
         Dim u = Unico(), idBairro = NovoBairro(u)
         UiThread.Run(Sub()
-                         Dim dono As New TelaQuePedeRua()
-                         dono.Show()
-                         Dim tela As New frmCadastroLograRua("LocalizarEndereco", dono, 1)
-                         tela.Show(dono)
+                         Dim consumidor = AbrirPeloMenu(Of frmCadastroConsumidor)()
+                         Clicar(consumidor, "btAddLogra")
+                         Dim tela = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
+                         Assert.Same(consumidor, tela.Owner)
                          Ctl(Of TextBox)(tela, "Txt_Descricao").Text = "RUA " & u
-                         Ctl(Of TextBox)(tela, "Txt_Id_Bairro").Text = idBairro
-                         Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Bairro"), Keys.Enter)
-                         Using New DialogCloser("OK")
+                         Ctl(Of TextBox)(tela, "Txt_Cep").Text = "35500-000"
+                         Tecla(Ctl(Of TextBox)(tela, "Txt_Id_Bairro"), Keys.F3)
+                         Escolher("BAIRRO " & u)
+                         Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
+                         ' Another code, not looked up: the neighbourhood is asked for and nothing is written.
+                         Ctl(Of TextBox)(tela, "Txt_Id_Bairro").Text = idBairro & "9"
+                         Using closer As New DialogCloser("OK")
                              Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Equal("Preencha os campos obrigatórios:" & vbCrLf & "- Bairro", closer.Message)
+                         End Using
+                         Digitar(tela, "Txt_Id_Bairro", idBairro)
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Equal("Rua salva com sucesso! Código: " & Ctl(Of TextBox)(consumidor, "txtCodigoEndereco").Text, closer.Message)
                          End Using
                          Assert.True(tela.IsDisposed)
-                         Assert.Equal(New Object() {CInt(Valor("SELECT `id` FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "'")), 1}, dono.Recebido)
+                         Assert.Equal(Valor("SELECT `id` FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "'") & "|RUA " & u & "|BAIRRO " & u & "|MUN " & u,
+                                      Textos(consumidor, "txtCodigoEndereco", "txtEndereco", "txtBairro", "txtMunicipio"))
                      End Sub)
+        Assert.Equal("35500-000|BAIRRO " & u & "|DIST " & u & "|MUN " & u & "|SP", Valor("SELECT CONCAT_WS('|', `cep`, `descricao_bairro`, `descricao_distrito`, `descricao_municipio`, `descricao_uf`) FROM `logra_rua` WHERE `descricao` = 'RUA " & u & "' AND `id_bairro` = " & idBairro & " AND `id_distrito` > 0 AND `id_municipio` > 0"))
     End Sub
 
     <Fact>
@@ -263,47 +264,14 @@ Public Class LograDocumentoLimitesTests
                      End Sub)
     End Sub
 
-    Private Shared Sub Clicar(ByVal tela As Form, ByVal nome As String)
-        tela.Controls.OfType(Of ToolStrip)().Select(Function(t) t.Items(nome)).First(Function(i) i IsNot Nothing).PerformClick()
-    End Sub
-
-    ''' <summary>A key pressed on the control (or on the form, for its KeyPreview handler).</summary>
-    Private Shared Sub Tecla(ByVal controle As Control, ByVal teclas As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {New KeyEventArgs(teclas)})
-    End Sub
-
-    ''' <summary>In the open search dialog: filters by the text, and picks the one row with Enter.</summary>
-    Private Shared Sub Escolher(ByVal filtro As String)
-        Dim dialogo = Application.OpenForms.OfType(Of Apoio.UI.frmPesquisaSimples)().Single()
-        Ctl(Of TextBox)(dialogo, "txtFiltro").Text = filtro
-        Ctl(Of Button)(dialogo, "btPesquisar").PerformClick()
-        Dim grade = Ctl(Of DataGridView)(dialogo, "dgvResultado")
-        Assert.Equal(1, grade.Rows.Count)
-        dialogo.ActiveControl = grade
-        Tecla(dialogo, Keys.Enter)
-        Assert.True(dialogo.IsDisposed)
-    End Sub
-
-    Private Shared Function Valor(ByVal sql As String) As Object
-        Dim rs As New ADODB.Recordset
-        Assert.True(Consultar(sql, rs, True, True))
-        Return If(rs.EOF OrElse IsDBNull(rs.Fields(0).Value), Nothing, rs.Fields(0).Value)
-    End Function
-
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
-    End Function
-
     Private Shared Function NovoMunicipio(ByVal nome As String) As String
-        Assert.True(Executar("INSERT INTO `logra_municipio` (`descricao`, `descricao_uf`) VALUES ('" & nome & "', 'SP')"))
-        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+        Return Inserir("INSERT INTO `logra_municipio` (`descricao`, `descricao_uf`) VALUES ('" & nome & "', 'SP')")
     End Function
 
     ''' <summary>A neighbourhood "BAIRRO u" of district "DIST u" of municipality "MUN u" (SP).</summary>
     Private Shared Function NovoBairro(ByVal u As String) As String
         Dim idMunicipio = NovoMunicipio("MUN " & u)
         Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`, `descricao_municipio`, `descricao_uf`) VALUES ('DIST " & u & "', " & idMunicipio & ", 'MUN " & u & "', 'SP')"))
-        Assert.True(Executar("INSERT INTO `logra_bairro` (`descricao`, `id_municipio`, `descricao_municipio`, `id_distrito`, `descricao_distrito`, `descricao_uf`) SELECT 'BAIRRO " & u & "', " & idMunicipio & ", 'MUN " & u & "', LAST_INSERT_ID(), 'DIST " & u & "', 'SP'"))
-        Return CStr(Valor("SELECT LAST_INSERT_ID()"))
+        Return Inserir("INSERT INTO `logra_bairro` (`descricao`, `id_municipio`, `descricao_municipio`, `id_distrito`, `descricao_distrito`, `descricao_uf`) SELECT 'BAIRRO " & u & "', " & idMunicipio & ", 'MUN " & u & "', LAST_INSERT_ID(), 'DIST " & u & "', 'SP'")
     End Function
 End Class
