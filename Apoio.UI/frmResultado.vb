@@ -22,7 +22,11 @@ Public Class frmResultado
                 grade.Columns.Add("c" & c, rs.Fields(c).Name)
             Next
             Do While Not rs.EOF
-                grade.Rows.Add(Enumerable.Range(0, rs.Fields.Count).Select(Function(c) rs.Fields(c).Value).ToArray())
+                Dim valores(rs.Fields.Count - 1) As Object
+                For c As Integer = 0 To rs.Fields.Count - 1
+                    valores(c) = rs.Fields(c).Value
+                Next
+                grade.Rows.Add(valores)
                 rs.MoveNext()
             Loop
             rs.Close()

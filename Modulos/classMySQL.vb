@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's one MySQL session and the two calls the screens run their SQL through. Both
+''' The program's one MySQL session and the three calls the screens run their SQL through. All
 ''' return False instead of throwing, since many callers have no Try.
 ''' </summary>
 Public Module classMySQL

@@ -37,13 +37,9 @@ Public Module classPrincipal
         Return Format(dtData, "yyyy-MM-dd")
     End Function
 
-    ''' <summary>The server's clock; the workstation's when the server can't be asked.</summary>
+    ''' <summary>The server's clock.</summary>
     Public Function GetDataHoraMySQL() As Date
-        Try
-            Return CDate(PrimeiroValor("SELECT NOW()"))
-        Catch ex As Exception
-            Return Now
-        End Try
+        Return CDate(PrimeiroValor("SELECT NOW()"))
     End Function
 
     ''' <summary>
@@ -67,7 +63,8 @@ Public Module classPrincipal
     ''' ", "; "" when none does.
     ''' </summary>
     Public Function VerificaResgistroChaveEstrangeira(ByVal strId As String, ByVal strTabela As String) As String
-        Dim strNome As String = strTabela.Replace("`", "").Split("."c).Last()
+        Dim partes() As String = strTabela.Replace("`", "").Split("."c)
+        Dim strNome As String = partes(partes.Length - 1)
         Dim strCampo As String = "id_" & strNome
         Dim lista As New List(Of String)
         Dim rs = ExecutarComando("SELECT DISTINCT `TABLE_NAME` FROM information_schema.`COLUMNS` WHERE `TABLE_SCHEMA` = DATABASE() AND `COLUMN_NAME` = ? AND `TABLE_NAME` <> ?", strCampo, strNome)
@@ -240,7 +237,11 @@ Public Module classPrincipal
 #Region "Textos"
 
     Public Function GetNumericFromString(ByVal strTexto As String) As String
-        Return New String((If(strTexto, "")).Where(Function(c) Char.IsDigit(c)).ToArray())
+        Dim strDigitos As String = ""
+        For Each c As Char In If(strTexto, "")
+            If Char.IsDigit(c) Then strDigitos &= c
+        Next
+        Return strDigitos
     End Function
 
     ''' <summary>A number in a mask of '#'s; blnZeros fills the mask's width with leading zeros. Text that is no number comes back as it is.</summary>
@@ -267,7 +268,7 @@ Public Module classPrincipal
 
     ''' <summary>Checks the two modulo-11 check digits of a CPF/CNPJ; a number of one repeated digit is refused.</summary>
     Private Function DigitosConferem(ByVal strNumero As String, ByVal intTamanho As Integer, ByVal pesos1() As Integer, ByVal pesos2() As Integer) As Boolean
-        If strNumero.Length <> intTamanho OrElse strNumero.Distinct().Count() = 1 Then Return False
+        If strNumero.Length <> intTamanho OrElse strNumero = New String(strNumero(0), intTamanho) Then Return False
         For Each pesos In {pesos1, pesos2}
             Dim intSoma As Integer = 0
             For i As Integer = 0 To pesos.Length - 1

@@ -65,7 +65,7 @@ Public Module modPrincipal
         Dim partes = strTabela.Replace("`", "").Split("."c)
         Return ExecutarComando("SELECT `COLUMN_NAME`, `IS_NULLABLE`, `COLUMN_DEFAULT`, `COLUMN_KEY`, `EXTRA` FROM information_schema.`COLUMNS`" &
                                " WHERE `TABLE_SCHEMA` = " & If(partes.Length > 1, "?", "DATABASE()") & " AND `TABLE_NAME` = ? ORDER BY `ORDINAL_POSITION`",
-                               partes.Cast(Of Object).ToArray())
+                               partes)
     End Function
 
     Private Function ControleDoCampo(ByVal frm As Form, ByVal strCampo As String) As Control

@@ -85,7 +85,7 @@ Partial Public Class frmCadastroUC
             End If
 
         Catch ex As Exception
-            ' Consultar reports the database's errors itself: what lands here comes from filling the screen.
+            ' ConsultarComando reports the database's errors itself: what lands here comes from filling the screen.
             MessageBox.Show("Erro: " & ex.Message, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

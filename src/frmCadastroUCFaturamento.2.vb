@@ -235,7 +235,7 @@ Partial Public Class frmCadastroUCFaturamento
    ''' </summary>
    Private Sub chkIsento_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPisIsento.CheckedChanged, chkCofinsIsento.CheckedChanged, chkIcmsIsento.CheckedChanged
       Dim Tributo As String = sender.Name.Replace("Isento", "")
-      For Each chk As CheckBox In gbxTritubos.Controls.OfType(Of CheckBox)()
+      For Each chk As CheckBox In gbxTritubos.Controls
          If chk IsNot sender AndAlso chk.Name.StartsWith(Tributo) Then
             chk.Enabled = Not sender.Checked
             If sender.Checked Then chk.Checked = False

@@ -1,6 +1,7 @@
 ''' <summary>
-''' The main window: its Cadastros menu opens each registration screen,
+''' The main window: its Cadastros menu opens each registration screen but the street one,
 ''' with this window as Owner (the screens bring it to the front when they close).
+''' The street screen opens from the add-street buttons of the consumer, UC and UC billing screens.
 ''' </summary>
 Public Class frmPrincipal
 
@@ -40,16 +41,17 @@ Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Opens a screen as the code allows: an optional argument takes its default, a required
-    ''' one its type's zero (New frmCadastroUC(0)).
+    ''' Opens a screen: an optional argument takes its default, a required one 0 (New frmCadastroUC(0)).
     ''' </summary>
-    Public Function AbrirTela(ByVal tipo As Type) As Form
-        Dim construtor = tipo.GetConstructors().OrderBy(Function(c) c.GetParameters().Count(Function(p) Not p.IsOptional)).First()
-        Dim argumentos = construtor.GetParameters().Select(Function(p) If(p.IsOptional, p.DefaultValue, If(p.ParameterType.IsValueType, Activator.CreateInstance(p.ParameterType), Nothing))).ToArray()
-        Dim frm As Form = CType(construtor.Invoke(argumentos), Form)
-        frm.Show(Me)
-        Return frm
-    End Function
+    Public Sub AbrirTela(ByVal tipo As Type)
+        Dim construtor As Reflection.ConstructorInfo = tipo.GetConstructors()(0)
+        Dim parametros As Reflection.ParameterInfo() = construtor.GetParameters()
+        Dim argumentos(parametros.Length - 1) As Object
+        For i As Integer = 0 To parametros.Length - 1
+            If parametros(i).IsOptional Then argumentos(i) = parametros(i).DefaultValue Else argumentos(i) = 0
+        Next
+        CType(construtor.Invoke(argumentos), Form).Show(Me)
+    End Sub
 
     Private Sub mnuSair_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuSair.Click
         Me.Close()

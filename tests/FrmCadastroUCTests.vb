@@ -32,22 +32,16 @@ Public Class FrmCadastroUCTests
         End Function
     End Class
 
-    ''' <summary>Runs the body on the UI thread with the screen opened from the main window.</summary>
-    Private Shared Sub NaTela(ByVal corpo As Action(Of frmCadastroUC))
-        UiThread.Run(Sub() corpo(AbrirPeloMenu(Of frmCadastroUC)()))
-    End Sub
-
     ''' <summary>The audit records of the unit, in order: "OU" is the row before and after an update.</summary>
     Private Shared Function Auditoria(ByVal id As Object) As String
         Return GetValorCampoTabela("GROUP_CONCAT(`tipo` ORDER BY `id` SEPARATOR '')", "`auditoria`", "`tabela` = 'uc' AND `id_registro` = '" & id & "'", "")
     End Function
 
-    ''' <summary>Clicks Save, answering each message with the button named; gives the messages.</summary>
-    Private Shared Function Salvar(ByVal frm As Form, Optional ByVal resposta As String = "OK") As List(Of String)
-        Using closer As New DialogCloser(resposta)
-            Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
-            Return closer.Messages
-        End Using
+    ''' <summary>Clicks Save; gives the messages it raised, answered by the screen's closer.</summary>
+    Private Shared Function Salvar(ByVal frm As Form, ByVal closer As DialogCloser) As List(Of String)
+        closer.Messages.Clear()
+        Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Salvar")
+        Return closer.Messages
     End Function
 
     <Fact>
@@ -55,7 +49,7 @@ Public Class FrmCadastroUCTests
         Dim c As New Cenario
         Dim id = c.UC()
         Executar("INSERT INTO " & strBD_FatWin & ".`uc_faturamento` (`id`, `micro_geracao`) VALUES (" & c.idTarifa & ", 1)")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Tecla(frm, Keys.Control Or Keys.L)
             Escolher("N" & c.d)
             Assert.Equal(id & "|C" & c.d & "|N" & c.d & "|LIGADA|Grupo B|" & Format(c.idClasse, "0000") & " - K" & c.d & "|" & Format(c.idTarifa, "00000") & " - T" & c.d,
@@ -77,7 +71,7 @@ Public Class FrmCadastroUCTests
         Dim c As New Cenario
         Dim classe64 = 6400 + New Random().Next(0, 99)
         Executar("REPLACE INTO `classe` (`id`, `descricao`, `id_classe_tarifaria`) VALUES (" & classe64 & ", 'K" & c.d & "', " & c.idTarifa & ")")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             frm.LocalizarConsumidor(c.idConsumidor)
             Ctl(Of TextBox)(frm, "Txt_Nome").Text = "N" & c.d
             Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
@@ -87,7 +81,7 @@ Public Class FrmCadastroUCTests
             Ctl(Of TextBox)(frm, "Txt_Agencia").Text = "1234"
             Ctl(Of TextBox)(frm, "Txt_Conta_Corrente").Text = "99-1"
             Digitar(frm, "Txt_Id_Endereco", c.idRua)
-            Assert.Equal({"Unidade Consumidora gravada com Sucesso!"}, Salvar(frm))
+            Assert.Equal({"Unidade Consumidora gravada com Sucesso!"}, Salvar(frm, closer))
         End Sub)
         Dim id = GetValorCampoTabela("`id`", "`uc`", "`nome` = 'N" & c.d & "'", 0)
         Assert.Equal(c.idConsumidor & "|R" & c.d & "|T" & c.d & "|" & c.idBanco & "|1234",
@@ -98,8 +92,7 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Salvar_UCAbertaPelaTelaDoConsumidor_GravaHistoricoAuditoriaEOSEImprimeAAutorizacaoDeDebito()
         Dim c As New Cenario, id = c.UC(), idAgrupadora = c.UC()
-        UiThread.Run(Sub()
-                         Dim consumidor = AbrirPeloMenu(Of frmCadastroConsumidor)()
+        NaTela(Of frmCadastroConsumidor)(Sub(consumidor, closer)
                          Digitar(consumidor, "txtCodigo", c.idConsumidor)
                          Ctl(Of ListView)(consumidor, "listUC").Items(0).Selected = True
                          Clicar(consumidor, "btEditaUC")
@@ -110,14 +103,14 @@ Public Class FrmCadastroUCTests
                          Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
                          Mostrar(Ctl(Of CheckBox)(frm, "Chk_Endereco_Entrega")).Checked = True
                          Dim mensagens As List(Of String) = Nothing
-                         Dim autorizacao = Previa(frm, Sub() mensagens = Salvar(frm, "Yes"))
+                         Dim autorizacao = Previa(frm, Sub() mensagens = Salvar(frm, closer))
                          Assert.Equal({"Unidade Consumidora Atualizado com Sucesso!", "Deseja imprimir a autorização para débito em conta corrente?"}, mensagens)
                          Assert.Contains("`nome` de: `N" & c.d & "` para: `M" & c.d & "`|", Textos(frm, "Txt_Historico"))
                          Assert.Equal("Autorização para Débito em Conta Corrente", autorizacao.DocumentName)
                          Assert.Contains("Titular: M" & c.d, autorizacao.Linhas)
                          Assert.Contains("Banco: " & c.idBanco & " - " & c.d, autorizacao.Linhas)
                          Assert.Contains("Agência: 1234    Conta corrente: 99-1", autorizacao.Linhas)
-                     End Sub)
+                     End Sub, "Yes")
         Assert.Equal("M" & c.d & "|NULL|" & idAgrupadora, GetValorCampoTabela("CONCAT_WS('|', `nome`, IFNULL(`id_agrupamento`, 'NULL'), `id_uc_agrupamento`)", "`uc`", "`id` = " & id))
         Assert.Equal("OU", Auditoria(id))
         Assert.Equal("Concluída Aprovada", GetValorCampoTabela("CONCAT_WS(' ', `situacao`, `parecer`)", "`atendimento_comercial`", "`id_uc` = " & id))
@@ -126,14 +119,14 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Salvar_ErrosDoUsuario_AvisamENaoGravam()
         Dim id = New Cenario().UC()
-        NaTela(Sub(frm)
-            Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm).Single())
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
+            Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm, closer).Single())
             frm.LocalizarUC(id)
             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-24"
-            Assert.StartsWith("O CPF digitado não é válido", Salvar(frm).Single())
+            Assert.StartsWith("O CPF digitado não é válido", Salvar(frm, closer).Single())
             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
             Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
-            Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm).Single())
+            Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm, closer).Single())
         End Sub)
         Assert.Equal("", Auditoria(id))
     End Sub
@@ -141,7 +134,7 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Enderecos_PorCodigoPorPesquisaIgualAoDaUnidadeELimpar()
         Dim c As New Cenario
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Digitar(frm, "Txt_Id_Endereco", c.idRua)
             Assert.Equal(c.idRua & "|R" & c.d & "|M" & c.d & "|B" & c.d & "|SC|88000-000", Textos(frm, "Txt_Principal_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro", "Txt_Uf", "Txt_Cep"))
             Clicar(frm, "Btn_Localiza_Endereco_Entrega")
@@ -161,12 +154,12 @@ Public Class FrmCadastroUCTests
     Public Sub NovaRua_CadastradaVoltaComoEnderecoDaUnidade()
         Dim c As New Cenario
         Dim idBairro = Inserir("INSERT INTO `logra_bairro` (`descricao`, `descricao_municipio`, `descricao_uf`) VALUES ('B" & c.d & "', 'M" & c.d & "', 'SC')")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Clicar(frm, "Btn_Cadastro_Endereco")
             Dim rua = Application.OpenForms.OfType(Of frmCadastroLograRua)().Single()
             Ctl(Of TextBox)(rua, "Txt_Descricao").Text = "S" & c.d
             Digitar(rua, "Txt_Id_Bairro", idBairro)
-            Salvar(rua)
+            Salvar(rua, closer)
             Assert.Equal(GetLastInsertID("`logra_rua`") & "|S" & c.d & "|M" & c.d & "|B" & c.d, Textos(frm, "Txt_Id_Endereco", "Txt_Endereco", "Txt_Cidade", "Txt_Bairro"))
         End Sub)
     End Sub
@@ -174,7 +167,7 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub Cnae_PorCodigoEPorPesquisa()
         Dim c As New Cenario, idCnae2 = Inserir("INSERT INTO `cnae` (`codigo`, `descricao`, `controle`) VALUES ('X" & c.d & "', 'Y" & c.d & "', 'Usuario')")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Digitar(frm, "Txt_Id_Cnae", c.idCnae)
             Assert.Equal(c.idCnae & "|" & c.d & "|D" & c.d, Textos(frm, "Txt_Id_Cnae", "Txt_Codigo_Cnae", "Txt_Descricao_Cnae"))
             Clicar(frm, "Btn_Pesquisar_Cnae")
@@ -186,7 +179,7 @@ Public Class FrmCadastroUCTests
     <Fact>
     Public Sub UCDeAgrupamento_PorCodigoPorPesquisaELimpar()
         Dim c As New Cenario, id = c.UC(", `rota`, `sequencia`", ", 5, 12")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Digitar(frm, "Txt_Id_Uc_Agrupamento", id)
             Assert.Equal(id & "|N" & c.d & "|5|12", Textos(frm, "Txt_Principal_Id_Agrupa", "Txt_Nome_UC_Agrupamento", "Txt_Rota_Uc_Agrupamento", "Txt_Sequencia_Uc_Agrupamento"))
             Clicar(frm, "Btn_Limpa_Uc_Agrupamento")
@@ -199,7 +192,7 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Historico_AnotacaoPorEnterEPeloBotao()
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Dim nota = Mostrar(Ctl(Of TextBox)(frm, "Txt_Descricao_Historico"))
             nota.Text = "PRIMEIRA"
             Tecla(nota, Keys.Enter)
@@ -213,7 +206,7 @@ Public Class FrmCadastroUCTests
     Public Sub HistoricoFatwin_MostraOHistoricoDoFaturamentoDaUC()
         Dim c As New Cenario, id = c.UC()
         Executar("INSERT INTO " & strBD_FatWin & ".`uc_faturamento` (`id`, `historico`) VALUES (" & c.idTarifa & ", 'F" & c.d & "')")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             frm.LocalizarUC(id)
             Clicar(frm, "Btn_Historico_Fatwin")
             Dim resultado = Application.OpenForms.OfType(Of Apoio.UI.frmResultado)().Single()
@@ -228,7 +221,7 @@ Public Class FrmCadastroUCTests
         If idPadrao = 0 Then idPadrao = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `conta_padrao`) VALUES ('P" & c.d & "', 'C', 1)")
         Executar("UPDATE `banco` SET `usa_cad_cons_uc` = 1 WHERE `id` = " & idPadrao)
         Dim idForaDoCadastro = Inserir("INSERT INTO `banco` (`descricao`, `tipo`, `usa_cad_cons_uc`) VALUES ('F" & c.d & "', 'C', 0)")
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             ' Only the banks marked for the consumer and UC registry are offered.
             Assert.Equal(-1, Ctl(Of ComboBox)(frm, "Cmb_Banco").FindString(Format(idForaDoCadastro, "00000")))
             Dim agencia = Ctl(Of TextBox)(frm, "Txt_Agencia")
@@ -246,7 +239,7 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub SorteioAneelEEmailAlternativo_LiberamELimpamSeusCampos()
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Dim sorteio = Ctl(Of CheckBox)(frm, "chkSorteioAneel"), medicao = Ctl(Of ComboBox)(frm, "Cmb_TipoMedicao")
             Dim email = Ctl(Of CheckBox)(frm, "chkEmailAlternativo"), txtEmail = Ctl(Of TextBox)(frm, "Txt_EmailAlternativo")
             Assert.Equal("False|False", medicao.Enabled & "|" & txtEmail.Enabled)
@@ -263,7 +256,7 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Telefones_SoDigitosNaEdicaoEFormatadosAoSair()
-        NaTela(Sub(frm)
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Dim fone = Ctl(Of TextBox)(frm, "Txt_Celular")
             fone.Text = "(48) 99999-1234"
             Evento(fone, "OnGotFocus", EventArgs.Empty)
@@ -286,11 +279,9 @@ Public Class FrmCadastroUCTests
         Inserir("INSERT INTO `carga_item` (`id_carga`, `id_carga_equipamento`, `quantidade`) VALUES (" & antigo & ", " & chuveiro & ", 9)")
         Dim atual = Inserir("INSERT INTO `carga` (`id_uc`, `data`, `responsavel`) VALUES (" & id & ", '2024-03-05', 'Fiscal " & c.d & "')")
         Inserir("INSERT INTO `carga_item` (`id_carga`, `id_carga_equipamento`, `quantidade`) VALUES (" & atual & ", " & chuveiro & ", 1), (" & atual & ", " & lampada & ", 4)")
-        NaTela(Sub(frm)
-            Using closer As New DialogCloser()
-                Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
-                Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Message)
-            End Using
+        NaTela(Of frmCadastroUC)(Sub(frm, closer)
+            Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+            Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Message)
             frm.LocalizarUC(id)
             Assert.Equal(Format(5560, "#,##0.00"), Textos(frm, "lblCargaValor"))
             Dim contrato = Previa(frm, Sub() Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir"))

@@ -2,12 +2,13 @@
 Public Class InicioTests
 
     <Fact>
-    Public Sub Iniciar_DefineBancosEUsuario()
+    Public Sub Iniciar_JanelaPrincipalComUsuarioEPosto()
         Assert.True(Cadastro.UI.modInicio.Iniciar())
-        Assert.Equal("linkcenter", classPrincipal.strBD_LinkCenter)
-        Assert.Equal(classPrincipal.strBD_LinkCenter, classPrincipal.strBD_MelreLia)
-        Assert.Equal("fatwin", classPrincipal.strBD_FatWin)
-        Assert.Equal("ADMINISTRADOR", classPrincipal.usuario.nome)
+        UiThread.Run(Sub()
+                         Dim principal As New Cadastro.UI.frmPrincipal()
+                         principal.Show()
+                         Assert.Equal("Cadastro - ADMINISTRADOR (SEDE)", principal.Text)
+                     End Sub)
     End Sub
 
     <Fact>

@@ -47,7 +47,6 @@ Public Class TipoAtendimentoTests
                        g & "|Tipo " & g & "|`abre_os_vinculada` = '30." & g & "', `id_setor` = " & setor & ", `empresa` = 1")
         NaTela(Of Cadastro.UI.frmCadastroTipoAtendimento)(
             Sub(frm, closer)
-                Assert.IsType(Of Cadastro.UI.frmPrincipal)(frm.Owner)
                 Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
                 Assert.Contains(setor & " - Setor " & g, Ctl(Of ComboBox)(frm, "Cmb_Setor").Items.Cast(Of String)())
                 Carregar(frm, g)

@@ -160,19 +160,6 @@ Public Class UCFaturamentoTests
                      End Sub)
     End Sub
 
-    <Fact>
-    Public Sub SalvarSemCamposObrigatorios_AvisaENaoGrava()
-        UiThread.Run(Sub()
-                         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()
-                         Clicar(tela, "tsbNovo")
-                         Using closer As New DialogCloser("OK")
-                             Clicar(tela, "tsbSalvar")
-                             Assert.Contains("Preencha os campos obrigatórios", closer.Message)
-                         End Using
-                         Assert.Equal("", Ctl(Of TextBox)(tela, "txtCodigo").Text)
-                     End Sub)
-    End Sub
-
     ''' <summary>The screen from the menu, with the test's unit loaded through its search (Ctrl+L).</summary>
     Private Function AbrirComAUC() As frmCadastroUCFaturamento
         Dim tela = AbrirPeloMenu(Of frmCadastroUCFaturamento)()

@@ -183,8 +183,6 @@ Public Class DialogCloser
     Private ReadOnly _buttonText As String
     Public ReadOnly Property Captions As New List(Of String)
     Public ReadOnly Property Messages As New List(Of String)
-    ''' <summary>Text put into the dialog's first TextBox (InputBox) before the button is clicked.</summary>
-    Public Property TypeText As String
 
     ''' <summary>buttonText: "Yes", "No", "OK", "Cancel" (ignoring '&amp;'); Nothing just closes.</summary>
     Public Sub New(Optional ByVal buttonText As String = Nothing, Optional ByVal intervalMs As Integer = 50)
@@ -209,10 +207,6 @@ Public Class DialogCloser
             ' Mono's MessageBoxForm paints its text itself and keeps it in the field msgbox_text.
             Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Messages.Add(If(fi IsNot Nothing, CStr(fi.GetValue(f)), ""))
-            If TypeText IsNot Nothing Then
-                Dim tb = AllControls(f).OfType(Of TextBox)().FirstOrDefault()
-                If tb IsNot Nothing Then tb.Text = TypeText
-            End If
             Dim target = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) _buttonText IsNot Nothing AndAlso String.Equals(b.Text.Replace("&", ""), _buttonText, StringComparison.OrdinalIgnoreCase))
             If target IsNot Nothing Then target.PerformClick() Else f.Close()
             Return
