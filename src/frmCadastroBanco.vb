@@ -54,8 +54,15 @@ Public Class frmCadastroBanco
                 txtConvenio.Text = rsBanco.Fields("convenio").Value.ToString
                 chkCadastroConsumidor.Checked = CBool(rsBanco.Fields("usa_cad_cons_uc").Value)
                 chkParcelamento.Checked = CBool(rsBanco.Fields("baixa_parcelamento").Value)
+                For Each itemTipo As Object In cbxTipo.Items
+                    If (Microsoft.VisualBasic.Left(itemTipo.ToString, 1) = rsBanco.Fields("tipo").Value.ToString) Then
+                        cbxTipo.SelectedItem = itemTipo
+                        Exit For
+                    End If
+                Next
             End If
         End If
+        If (rsBanco.State = ObjectStateEnum.adStateOpen) Then rsBanco.Close()
         txtCodigo.Select()
         txtCodigo.SelectAll()
     End Sub
