@@ -48,6 +48,8 @@ Public Class frmCadastroCaminhoHtmlInformacao
                 Rst.MoveNext()
             Loop
 
+            Rst.Close()
+
         End If
 
     End Sub
