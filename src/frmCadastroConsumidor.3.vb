@@ -19,22 +19,24 @@ Partial Public Class frmCadastroConsumidor
             Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
             AguardeForm.Show(Me)
 
+            Try
+                If bolUnidadeConsumidoraSelecionada = True Then
+                    ' With several units selected, only the first selected item is printed, using the
+                    ' text of its first column as the unit code.
+                    Dim strCodUC As String = listUC.SelectedItems(0).SubItems(0).Text
+                    Relatorio.UI.modImpressao.ImprimirTermoAdesaoRecebimentoDocumentoMeioEletronico(Me, txtCodigo.Text, strCodUC)
+                Else
+                    strMessage = "Por favor, selecione uma "
+                    strMessage += """Unidade Consumidora"""
+                    strMessage += " antes de imprimir o termo de adesão!."
+                    MessageBox.Show(Me, strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
 
-            If bolUnidadeConsumidoraSelecionada = True Then
-                ' With several units selected, only the first selected item is printed, using the
-                ' text of its first column as the unit code.
-                Dim strCodUC As String = listUC.SelectedItems(0).SubItems(0).Text
-                Relatorio.UI.modImpressao.ImprimirTermoAdesaoRecebimentoDocumentoMeioEletronico(Me, txtCodigo.Text, strCodUC)
-            Else
-                strMessage = "Por favor, selecione uma "
-                strMessage += """Unidade Consumidora"""
-                strMessage += " antes de imprimir o termo de adesão!."
-                MessageBox.Show(Me, strMessage, strCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
-
-            ' This runs after both branches, so the wait form closes whether or not a unit was
-            ' selected.
-            AguardeForm.Close()
+            Finally
+                ' This runs after both branches, so the wait form closes whether or not a unit was
+                ' selected.
+                AguardeForm.Close()
+            End Try
 
 
         Else
@@ -60,9 +62,11 @@ Partial Public Class frmCadastroConsumidor
             Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
             AguardeForm.Show(Me)
 
-            Relatorio.UI.modImpressao.ImprimirLGPD(Me, txtCodigo.Text)
-
-            AguardeForm.Close()
+            Try
+                Relatorio.UI.modImpressao.ImprimirLGPD(Me, txtCodigo.Text)
+            Finally
+                AguardeForm.Close()
+            End Try
 
 
         Else
@@ -88,9 +92,11 @@ Partial Public Class frmCadastroConsumidor
             Dim AguardeForm = New Apoio.UI.frmAguarde("Aguarde! Imprimindo ficha de matrícula...")
             AguardeForm.Show(Me)
 
-            Relatorio.UI.modImpressao.ImprimirFichaMatricula(Me, txtCodigo.Text)
-
-            AguardeForm.Close()
+            Try
+                Relatorio.UI.modImpressao.ImprimirFichaMatricula(Me, txtCodigo.Text)
+            Finally
+                AguardeForm.Close()
+            End Try
 
 
         Else
