@@ -215,6 +215,9 @@ Public Class frmCadastroEquipamento
             If rs.RecordCount > 0 Then
                 txtCodigoFamilia.Text = Format(pIdFamilia, "00000")
                 txtDescricaoFamilia.Text = rs.Fields("descricao").Value.ToString
+            Else
+                txtCodigoFamilia.Clear()
+                txtDescricaoFamilia.Clear()
             End If
         End If
     End Sub
