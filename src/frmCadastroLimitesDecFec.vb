@@ -331,9 +331,10 @@ Public Class frmCadastroLimitesDecFec
 
             e.SuppressKeyPress = True
 
-            If sender.Text <> "" Then
+            Dim iConjunto As Integer
+            If Integer.TryParse(CStr(sender.Text), iConjunto) Then
 
-                LocalizarConjunto(CInt(sender.Text))
+                LocalizarConjunto(iConjunto)
 
             End If
 
