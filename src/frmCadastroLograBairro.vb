@@ -82,7 +82,7 @@ Public Class frmCadastroLograBairro
             ' Districts are looked up within a municipality, so Enter does nothing useful until a
             ' positive municipality code is present.
             If (IIf(IsNumeric(Txt_Id_Municipio.Text), Txt_Id_Municipio.Text, 0) > 0) Then
-                LocalizarDistrito(sender.Text)
+                If IsNumeric(sender.Text) Then LocalizarDistrito(sender.Text)
             Else
                 MessageBox.Show("Informe o município antes de continuar.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
@@ -144,6 +144,7 @@ Public Class frmCadastroLograBairro
             ' Clears the municipality group first, so an id that matches no row leaves it empty
             ' instead of showing the previous municipality.
             Btn_Limpar_Municipio.PerformClick()
+            Btn_Limpar_Distrito.PerformClick()
 
             If classMySQL.Consultar(strSql, rsConsulta, True, True) Then
                 With rsConsulta
@@ -259,6 +260,10 @@ Public Class frmCadastroLograBairro
     End Sub
 
     Private Sub Salvar()
+        ' The typed codes are looked up again, so the copies saved with them are their own.
+        Dim strIdDistrito As String = Txt_Id_Distrito.Text
+        If IsNumeric(Txt_Id_Municipio.Text) Then LocalizarMunicipio(CDbl(Txt_Id_Municipio.Text))
+        If IsNumeric(strIdDistrito) Then LocalizarDistrito(CDbl(strIdDistrito))
         Dim ctrls() As Control = {Txt_Descricao, Txt_Id_Municipio, Txt_Id_Distrito}
         Dim msgErro As String = TestarCampos(ctrls)
         Dim existeRegistro As Boolean = False
@@ -273,17 +278,17 @@ Public Class frmCadastroLograBairro
                 MessageBox.Show(msgErro, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
 
-                ' The duplicate check and the street-reference check run only for updates. Inserts
-                ' skip both.
-                If dblId > 0 Then
-                    'verifica se já foi cadastrado 
-                    If VerificaRegistroTabela("`id`", strBD_MelreLia & ".`logra_bairro`", "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `id_municipio` = " & CStr(Val(Txt_Id_Municipio.Text)) & " AND `id_distrito` =" & CStr(Val(Txt_Id_Distrito.Text))) Then
-                        msgErro = "O bairro " & Txt_Descricao.Text & " já está cadastrado!"
-                    Else
-                        'Verificar se o registro já está sendo utilizado
-                        If Registro_Em_Uso(dblId) Then msgErro = "O bairro está em uso, não pode ser alterado!" & vbCrLf & "Cadastre um novo bairro e depois faça a transferência."
-                    End If
+                ' Both updates and inserts run the duplicate check, which leaves out the row
+                ' itself. The street-reference check runs only for updates.
+                'verifica se já foi cadastrado 
+                If VerificaRegistroTabela("`id`", strBD_MelreLia & ".`logra_bairro`", "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `id_municipio` = " & CStr(Val(Txt_Id_Municipio.Text)) & " AND `id_distrito` =" & CStr(Val(Txt_Id_Distrito.Text)) & " AND `id` <> " & dblId) Then
+                    msgErro = "O bairro " & Txt_Descricao.Text & " já está cadastrado!"
+                ElseIf dblId > 0 AndAlso Registro_Em_Uso(dblId) Then
+                    'Verificar se o registro já está sendo utilizado
+                    msgErro = "O bairro está em uso, não pode ser alterado!" & vbCrLf & "Cadastre um novo bairro e depois faça a transferência."
+                End If
 
+                If dblId > 0 Then
                     ' Only the verb differs between update and insert. Both continue with the same
                     ' SET clause built at 739.
                     strSql = "UPDATE "
