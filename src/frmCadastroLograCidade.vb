@@ -155,18 +155,18 @@ Public Class frmCadastroLograCidade
 
             Else
 
-                ' On update, the change is refused if a row with the same name and state exists,
-                ' or if streets, neighbourhoods or districts reference this id.
-                If Id > 0 Then
+                ' The save is refused if another row with the same name and state exists, or, on
+                ' update, if streets, neighbourhoods or districts reference this id.
+                If VerificaRegistroTabela("`id`", _
+                strBD_MelreLia & ".`logra_municipio`", _
+                "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `descricao_uf` = '" & SetStringMySql(Txt_Descricao_Uf.Text, False) & "' AND `id` <> " & Id) Then
+                    strMensagem = "O municipio " & Txt_Descricao.Text & " já está cadastrado!"
+                ElseIf Id > 0 AndAlso Registro_Em_Uso(Id) Then
+                    strMensagem = "O municipio está em uso, não pode ser alterado!" & vbNewLine & _
+                    "Cadastre um novo endereço e depois faça a transferência."
+                End If
 
-                    If VerificaRegistroTabela("`id`", _
-                    strBD_MelreLia & ".`logra_municipio`", _
-                    "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `descricao_uf` = '" & SetStringMySql(Txt_Descricao_Uf.Text, False) & "'") Then
-                        strMensagem = "O municipio " & Txt_Descricao.Text & " já está cadastrado!"
-                    ElseIf Registro_Em_Uso(Id) Then
-                        strMensagem = "O municipio está em uso, não pode ser alterado!" & vbNewLine & _
-                        "Cadastre um novo endereço e depois faça a transferência."
-                    End If
+                If Id > 0 Then
 
                     ' Only the verb differs here. Both INSERT and UPDATE use the MySQL SET form
                     ' built below.
