@@ -175,6 +175,8 @@ Public Class frmCadastroLograDistrito
 
 #Region " Salvar "
     Private Sub Salvar()
+        ' The typed code is looked up again, so the copies saved with it are its own.
+        If IsNumeric(Txt_Id_Municipio.Text) Then LocalizarMunicipio(CDbl(Txt_Id_Municipio.Text))
         ' Description and municipality code must be filled. TestarCampos returns a non-empty
         ' message when they are not, and that blocks the save.
         Dim arrControles() As Control = {Txt_Descricao, Txt_Id_Municipio}
@@ -190,17 +192,15 @@ Public Class frmCadastroLograDistrito
             If strMensagem.Trim.Length > 0 Then
                 MessageBox.Show(strMensagem, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                If (Id > 0) Then
-                    ' The duplicate and in-use checks run only when Id > 0. A duplicate means the
-                    ' same description in the same municipality.
-                    If VerificaRegistroTabela("`id`", strBD_MelreLia & ".`logra_distrito`", "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `id_municipio` = " & SetDoubleMySql(Val(Txt_Id_Municipio.Text))) = True Then
-                        strMensagem = "O distrito " & Txt_Descricao.Text & " já está cadastrado!"
-                    Else
-                        If Registro_Em_Uso(Id) Then
-                            strMensagem = "O distrito está em uso, não pode ser alterado!" & vbNewLine & "Cadastre um novo distrito e depois faça a transferência."
-                        End If
-                    End If
+                ' The in-use check runs only when Id > 0. A duplicate means the
+                ' same description in the same municipality.
+                If VerificaRegistroTabela("`id`", strBD_MelreLia & ".`logra_distrito`", "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `id_municipio` = " & SetDoubleMySql(Val(Txt_Id_Municipio.Text)) & " AND `id` <> " & Id) = True Then
+                    strMensagem = "O distrito " & Txt_Descricao.Text & " já está cadastrado!"
+                ElseIf (Id > 0) AndAlso Registro_Em_Uso(Id) Then
+                    strMensagem = "O distrito está em uso, não pode ser alterado!" & vbNewLine & "Cadastre um novo distrito e depois faça a transferência."
+                End If
 
+                If (Id > 0) Then
                     strSQL = "UPDATE "
                 Else
                     strSQL = "INSERT INTO "
