@@ -65,6 +65,7 @@ Partial Public Class frmCadastroTipoAtendimento
         Catch ex As Exception
             MsgBox("Erro: " & ex.Message, MsgBoxStyle.Exclamation, strTituloMensagem)
         Finally
+            If (rstDados IsNot Nothing AndAlso rstDados.State = ADODB.ObjectStateEnum.adStateOpen) Then rstDados.Close()
             rstDados = Nothing
         End Try
 
