@@ -132,8 +132,10 @@ Partial Public Class frmCadastroTipoAtendimento
             Return bResultado
 
         Catch ex As Exception
-            Return False
+            MsgBox("Erro: " & ex.Message, MsgBoxStyle.Exclamation, strTituloMensagem)
+            Return True
         Finally
+            If rst.State = 1 Then rst.Close()
             rst1 = Nothing : rst = Nothing
         End Try
     End Function
