@@ -160,7 +160,7 @@ Partial Public Class frmCadastroTipoAtendimento
             ' When the ADODB connection reports provider errors, those are shown instead of the
             ' .NET exception message.
             If dbConnection.Errors.Count > 0 Then
-                MsgBox("Erro: " & dbConnection.Errors.ToString, vbExclamation, strTituloMensagem)
+                MsgBox("Erro: " & dbConnection.Errors(0).Description, vbExclamation, strTituloMensagem)
             Else
                 MsgBox("Erro: " & ex.Message, vbExclamation, strTituloMensagem)
             End If
