@@ -228,7 +228,7 @@ Partial Public Class frmCadastroTipoAtendimento
             ' ADODB collects provider errors in Errors. When it holds any, they are shown;
             ' otherwise the .NET exception message is shown.
             If dbConnection.Errors.Count > 0 Then
-                MsgBox("Erro: " & dbConnection.Errors.ToString, vbExclamation, strTituloMensagem)
+                MsgBox("Erro: " & dbConnection.Errors(0).Description, vbExclamation, strTituloMensagem)
             Else
                 MsgBox("Erro: " & ex.Message, vbExclamation, strTituloMensagem)
             End If
