@@ -256,6 +256,10 @@ Partial Public Class frmCadastroUC
 
                 Tsp_Barra_Opcoes_Tsb_Cancelar.Text = "Fechar"
 
+            Else
+
+                Exit Sub
+
             End If
 
             If bPrimeiroItem = True Then
