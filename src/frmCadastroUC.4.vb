@@ -6,7 +6,7 @@ Partial Public Class frmCadastroUC
 #Region "   METODOS DE ATUALIZACAO    "
 
     Private Sub cmbClasse_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Classe.SelectedIndexChanged
-        ' Any error, such as no group selected or a class item not starting with a number, skips
+        ' Any error, such as a class item not starting with a number, skips
         ' only that statement and the handler carries on.
         On Error Resume Next
 
@@ -15,7 +15,7 @@ Partial Public Class frmCadastroUC
         Else
             ' Groups whose text ends in "B" get a locked tariff class derived from the first 4
             ' characters of the class item, e.g. "0101 - ..." gives 101.
-            If Microsoft.VisualBasic.Right(Cmb_Grupo.SelectedItem.ToString, 1) = "B" Then
+            If Cmb_Grupo.SelectedItem IsNot Nothing AndAlso Microsoft.VisualBasic.Right(Cmb_Grupo.SelectedItem.ToString, 1) = "B" Then
                 cmb_Classe_Tarifaria.Enabled = False
                 ' FindString gives -1 when no item starts with the id, leaving nothing selected.
                 cmb_Classe_Tarifaria.SelectedIndex = cmb_Classe_Tarifaria.FindString(classPrincipal.GetIdClasseTarifaria(CInt(Microsoft.VisualBasic.Left(Cmb_Classe.SelectedItem.ToString, 4))) & " - ")
