@@ -273,8 +273,13 @@ Partial Public Class frmCadastroUC
         objAguarde.Show(Me)
         ' Txt_Id must hold a whole number; CInt raises otherwise. The wait form stays up until
         ' this call returns.
-        modImpressao.ImprimeCargaInstalada("0", CInt(Txt_Id.Text), "Consulta", "Consulta de Carga", Me, False, "0", "", "uc")
-        objAguarde.Close()
+        Try
+            modImpressao.ImprimeCargaInstalada("0", CInt(Txt_Id.Text), "Consulta", "Consulta de Carga", Me, False, "0", "", "uc")
+        Catch ex As Exception
+            MessageBox.Show("Erro: " & ex.Message, classPrincipal.strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            objAguarde.Close()
+        End Try
     End Sub
 
     Private Sub Cmb_Grupo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmb_Grupo.SelectedIndexChanged
