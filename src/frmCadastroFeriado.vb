@@ -276,10 +276,10 @@ Public Class frmCadastroFeriado
                 End With
             End If
 
-            _frm.Close()
-
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Modulos.classPrincipal.strTituloMensagem)
+        Finally
+            _frm.Close()
         End Try
 
     End Sub
