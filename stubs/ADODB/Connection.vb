@@ -74,8 +74,4 @@ Public Class Errors
     Friend Sub Add(ByVal erro As [Error])
         lista.Add(erro)
     End Sub
-
-    Public Overrides Function ToString() As String
-        Return String.Join(vbNewLine, lista.Select(Function(e) e.Description))
-    End Function
 End Class
