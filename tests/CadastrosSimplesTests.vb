@@ -69,10 +69,14 @@ Public Class CadastroBancoTests
                 Clicar(frm, "btSalvar")
                 Assert.Equal(1L, Valor("SELECT COUNT(*) FROM `banco` WHERE `descricao` = '" & nome & "' AND `agencia` = '0099' AND `id` = " & id))
                 Assert.Contains("Banco gravado com sucesso!", closer.Message)
+                Assert.True(Executar("UPDATE `banco` SET `tipo` = 'D' WHERE `id` = " & id))
                 Clicar(frm, "btNovo")
                 Digitar(frm, "txtCodigo", id)
                 Assert.Equal("C'1", Item(Of TextBox)(frm, "txtConvenio").Text)
                 Assert.True(Item(Of CheckBox)(frm, "chkParcelamento").Checked)
+                ' The type, which the screen shows but does not let the user change, is saved as loaded.
+                Clicar(frm, "btSalvar")
+                Assert.Equal("D", Valor("SELECT `tipo` FROM `banco` WHERE `id` = " & id))
             End Sub)
     End Sub
 
@@ -245,6 +249,9 @@ Public Class CadastroEquipamentoTests
                 Dim txtDescricaoFamilia = Item(Of TextBox)(frm, "txtDescricaoFamilia")
                 Digitar(frm, "txtCodigoFamilia", idFamilia)
                 Assert.Equal(familia, txtDescricaoFamilia.Text)
+                Digitar(frm, "txtCodigoFamilia", idFamilia & "9")
+                Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
+                Digitar(frm, "txtCodigoFamilia", idFamilia)
                 Clicar(frm, "btExcluirFamilia")
                 Assert.Equal("", txtCodigoFamilia.Text & txtDescricaoFamilia.Text)
                 Clicar(frm, "btLocalizarFamilia")

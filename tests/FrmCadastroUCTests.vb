@@ -230,9 +230,14 @@ Public Class FrmCadastroUCTests
             Assert.Equal("False|", agencia.Enabled & "|" & agencia.Text)
             Selecionar(frm, "Cmb_Banco", Format(c.idBanco, "00000"))
             Assert.True(agencia.Enabled)
-            Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
+            ' With no group chosen, the class leaves the tariff class free.
+            Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = -1
             Selecionar(frm, "Cmb_Classe", Format(c.idClasse, "0000"))
             Dim tarifa = Ctl(Of ComboBox)(frm, "cmb_Classe_Tarifaria")
+            Assert.True(tarifa.Enabled)
+            Ctl(Of ComboBox)(frm, "Cmb_Classe").SelectedIndex = -1
+            Ctl(Of ComboBox)(frm, "Cmb_Grupo").SelectedIndex = 1
+            Selecionar(frm, "Cmb_Classe", Format(c.idClasse, "0000"))
             Assert.Equal(Format(c.idTarifa, "00000") & " - T" & c.d & "|False", tarifa.Text & "|" & tarifa.Enabled)
         End Sub)
     End Sub
@@ -282,6 +287,11 @@ Public Class FrmCadastroUCTests
         NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir")
             Assert.Equal("Selecione uma UC para imprimir o Contrato de Ligação!", closer.Message)
+            ' The installed load of no unit: the error is said and the wait window closes.
+            closer.Messages.Clear()
+            Clicar(frm, "btnImprimeCarga")
+            Assert.StartsWith("Erro: ", closer.Message)
+            Assert.Empty(Application.OpenForms.OfType(Of Apoio.UI.frmAguarde)())
             frm.LocalizarUC(id)
             Assert.Equal(Format(5560, "#,##0.00"), Textos(frm, "lblCargaValor"))
             Dim contrato = Previa(frm, Sub() Clicar(frm, "Tsp_Barra_Opcoes_Tsb_Imprimir"))

@@ -29,6 +29,13 @@ Public Class LograDocumentoLimitesTests
                          Assert.Equal(nome, Valor("SELECT `descricao` FROM `logra_municipio` WHERE `id` = " & id))
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
                          Assert.Equal("", txtDescricao.Text)
+                         ' A second city of the same name and state is refused.
+                         txtDescricao.Text = nome
+                         Ctl(Of TextBox)(tela, "Txt_Descricao_Uf").Text = "MG"
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("já está cadastrado", closer.Message)
+                         End Using
                          txtId.Text = id
                          Tecla(txtId, Keys.Enter)
                          Assert.Equal(nome, txtDescricao.Text)
@@ -36,10 +43,10 @@ Public Class LograDocumentoLimitesTests
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
                          Escolher(u)
                          Assert.Equal(id, txtId.Text)
-                         ' Saving the unchanged name finds it registered.
+                         ' The city is no copy of itself: saved unchanged, it is saved again.
                          Using closer As New DialogCloser("OK")
                              Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
-                             Assert.Contains("já está cadastrado", closer.Message)
+                             Assert.Contains("salvo com sucesso", closer.Message)
                          End Using
                          Assert.True(Executar("INSERT INTO `logra_distrito` (`descricao`, `id_municipio`) VALUES ('D', " & id & ")"))
                          txtDescricao.Text = nome & " B"
@@ -60,7 +67,7 @@ Public Class LograDocumentoLimitesTests
 
     <Fact>
     Public Sub Distrito_AchaMunicipioSalvaLocalizaPesquisaExcluiEAbreCidade()
-        Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u)
+        Dim u = Unico(), idMunicipio = NovoMunicipio("MUN " & u), idOutro = NovoMunicipio("MUN2 " & u)
         UiThread.Run(Sub()
                          Dim tela = AbrirPeloMenu(Of frmCadastroLograDistrito)()
                          Dim txtId = Ctl(Of TextBox)(tela, "Txt_Id"), txtMunicipio = Ctl(Of TextBox)(tela, "Txt_Id_Municipio")
@@ -86,6 +93,13 @@ Public Class LograDocumentoLimitesTests
                          txtId.Text = id
                          Tecla(txtId, Keys.Enter)
                          Assert.Equal("MUN " & u, Ctl(Of TextBox)(tela, "Txt_Descricao_Municipio").Text)
+                         ' A municipality code typed without Enter is saved with its own name.
+                         txtMunicipio.Text = idOutro
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salvo com sucesso", closer.Message)
+                         End Using
+                         Assert.Equal("MUN2 " & u, Valor("SELECT `descricao_municipio` FROM `logra_distrito` WHERE `id` = " & id))
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Novo")
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
                          Escolher("DIST " & u)
@@ -113,6 +127,8 @@ Public Class LograDocumentoLimitesTests
                          Ctl(Of Button)(tela, "Btn_Pesq_Muncipio").PerformClick()
                          Escolher("MUN " & u)
                          Assert.Equal("DIST " & u, txtDistrito.Text)
+                         ' Enter in the emptied district box looks nothing up.
+                         Digitar(tela, "Txt_Id_Distrito", "")
                          Ctl(Of Button)(tela, "Btn_Pesq_Distrito").PerformClick()
                          Escolher("DIST2 " & u)
                          Assert.Equal("DIST2 " & u, txtDistrito.Text)
@@ -131,6 +147,11 @@ Public Class LograDocumentoLimitesTests
                          Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Pesquisar")
                          Escolher("BAIRRO " & u)
                          Assert.Equal("DIST2 " & u, txtDistrito.Text)
+                         ' The neighbourhood is no copy of itself: saved unchanged, it is saved again.
+                         Using closer As New DialogCloser("OK")
+                             Clicar(tela, "Tsp_Barra_Opcoes_Tsb_Salvar")
+                             Assert.Contains("salvo com sucesso", closer.Message)
+                         End Using
                          Ctl(Of Button)(tela, "Btn_Chama_Cidade").PerformClick()
                          Ctl(Of Button)(tela, "Btn_Chama_Distrito").PerformClick()
                          Assert.Same(tela, Application.OpenForms.OfType(Of frmCadastroLograCidade)().Single().Owner)
@@ -221,6 +242,8 @@ Public Class LograDocumentoLimitesTests
                              Clicar(tela, "btSalvar")
                              Assert.Contains("digite o conjunto", closer.Message)
                          End Using
+                         Digitar(tela, "txtcodconjunto", "A" & idConjunto)
+                         Assert.Equal("", txtNome.Text)
                          txtConjunto.Text = idConjunto
                          Tecla(txtConjunto, Keys.Enter)
                          Assert.Equal("CONJ " & u, txtNome.Text)
