@@ -1,4 +1,0 @@
-Partial Class frmCadastroTipoAtendimento
-    Inherits System.Windows.Forms.Form
-
-End Class

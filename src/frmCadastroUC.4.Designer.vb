@@ -1,4 +1,0 @@
-Partial Class frmCadastroUC
-    Inherits System.Windows.Forms.Form
-
-End Class
