@@ -77,13 +77,13 @@ Public Class frmCadastroDanEleEqFamilia
 #Region "Id Registro"
 
     Private Sub txtId_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtId.KeyDown
-        If e.KeyCode = 13 Then 'enter
+        If e.KeyCode = Keys.Enter Then
             If sender.Text.Length > 0 Then
                 e.SuppressKeyPress = True
                 Me.Localizar(sender.Text)
             End If
         End If
-        If e.KeyCode = 114 Then 'F3
+        If e.KeyCode = Keys.F3 Then
             e.SuppressKeyPress = True
             Me.tsbPesquisar.PerformClick()
         End If
