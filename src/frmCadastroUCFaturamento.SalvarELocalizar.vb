@@ -367,7 +367,7 @@ Partial Public Class frmCadastroUCFaturamento
         Pesquisa.p7ColunasLista = p7_logra_rua_colunasLista
         Pesquisa.p8ColunasFiltro = p8_logra_rua_colunasFiltro
         Pesquisa.p9RetornarResultado = True
-        Pesquisa.p12ParamOpcional = 0
+        Pesquisa.p12ParamOpcional = TipoEndereco.Principal
         Pesquisa.Show(Me)
 
     End Sub
@@ -384,7 +384,7 @@ Partial Public Class frmCadastroUCFaturamento
         Pesquisa.p7ColunasLista = p7_logra_rua_colunasLista
         Pesquisa.p8ColunasFiltro = p8_logra_rua_colunasFiltro
         Pesquisa.p9RetornarResultado = True
-        Pesquisa.p12ParamOpcional = 1
+        Pesquisa.p12ParamOpcional = TipoEndereco.Entrega
         Pesquisa.Show(Me)
 
     End Sub
