@@ -321,8 +321,8 @@ Partial Public Class frmCadastroUC
             .p8ColunasFiltro = p8_logra_rua_colunasFiltro
             .p9RetornarResultado = True
 
-            ' This value is the only difference from the delivery-address search, which passes 1.
-            .p12ParamOpcional = 0
+            ' This value is the only difference from the delivery-address search, which passes Entrega.
+            .p12ParamOpcional = TipoEndereco.Principal
 
             .Show(Me)
         End With
@@ -342,7 +342,7 @@ Partial Public Class frmCadastroUC
             .p8ColunasFiltro = p8_logra_rua_colunasFiltro
             .p9RetornarResultado = True
 
-            .p12ParamOpcional = 1
+            .p12ParamOpcional = TipoEndereco.Entrega
 
             .Show(Me)
         End With
@@ -445,9 +445,9 @@ Partial Public Class frmCadastroUC
     End Sub
 
     Private Sub Btn_Cadastro_Endereco_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Cadastro_Endereco.Click
-        ' The new street form calls back LocalizarEndereco on this form, passing 0 as the third
+        ' The new street form calls back LocalizarEndereco on this form, passing its third
         ' argument.
-        Dim frm = New Cadastro.UI.frmCadastroLograRua("LocalizarEndereco", Me, 0)
+        Dim frm = New Cadastro.UI.frmCadastroLograRua("LocalizarEndereco", Me, TipoEndereco.Principal)
         frm.Show(Me)
     End Sub
 #End Region
