@@ -245,7 +245,7 @@ Public Class frmCadastroFeriado
             sSQL = "SELECT * FROM " & strBD_FatWin & ".`feriados` "
             If Modulos.classMySQL.Consultar(sSQL, rs, True, True) Then
                 With rs
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do While Not .EOF
 

@@ -148,7 +148,7 @@ Public Class frmCadastroLograBairro
 
             If classMySQL.Consultar(strSql, rsConsulta, True, True) Then
                 With rsConsulta
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Id_Municipio.Text = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
                             Txt_Descricao_Municipio.Text = IIf(IsDBNull(.Fields("descricao").Value), "", .Fields("descricao").Value)
@@ -188,7 +188,7 @@ Public Class frmCadastroLograBairro
 
             If classMySQL.Consultar(strSql, rsConsulta, True, True) Then
                 With rsConsulta
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Id_Distrito.Text = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
                             Txt_Descricao_Distrito.Text = IIf(IsDBNull(.Fields("descricao").Value), "", .Fields("descricao").Value)
@@ -222,7 +222,7 @@ Public Class frmCadastroLograBairro
 
             If classMySQL.Consultar(strSql, rsConsulta, True, True) Then
                 With rsConsulta
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Id.Text = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
                             ' Salvar and Excluir act on Txt_Principal_Id, not Txt_Id. Editing the
@@ -388,7 +388,7 @@ Public Class frmCadastroLograBairro
 
         If classMySQL.Consultar(strSql, rsConsulta, True, True) Then
             With rsConsulta
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
                         ' A NULL count is read as 0. The function returns False when the query
                         ' fails or returns no row.

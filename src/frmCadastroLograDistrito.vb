@@ -105,7 +105,7 @@ Public Class frmCadastroLograDistrito
             Btn_Limpar_Municipio.PerformClick()
             If Consultar(strSQL, rst, True, True) Then
                 With rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Id_Municipio.Text = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
                             Txt_Descricao_Municipio.Text = IIf(IsDBNull(.Fields("descricao").Value), "", .Fields("descricao").Value)
@@ -143,7 +143,7 @@ Public Class frmCadastroLograDistrito
             LimparForm(Me)
             If Consultar(strSQL, rst, True, True) Then
                 With rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
 
                             Txt_Id.Text = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
@@ -304,7 +304,7 @@ Public Class frmCadastroLograDistrito
 
         If Consultar(strSQL, rst, True, True) Then
             With rst
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
                         Do While Not .EOF
                             ' The district counts as in use if any table has at least one

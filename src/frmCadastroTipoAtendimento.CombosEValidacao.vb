@@ -23,8 +23,8 @@ Partial Public Class frmCadastroTipoAtendimento
 
             If Consultar(mCmd, rst, True, True) Then
                 With rst
-                    ' A State of 1 means the recordset is open; Close is only called in that case.
-                    If .State = 1 Then
+                    ' Close is only called when the recordset is open.
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do While Not .EOF
                                 Cmb_Abre_Os_Vinculada.Items.Add( _
@@ -59,7 +59,7 @@ Partial Public Class frmCadastroTipoAtendimento
 
             If Consultar(mCmd, rst, True, True) Then
                 With rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do While Not .EOF
                                 ' The id is zero-padded to two digits so entries line up with the
@@ -102,7 +102,7 @@ Partial Public Class frmCadastroTipoAtendimento
 
             If Consultar(mCmd, rst, True, True) Then
                 With rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do While Not .EOF
                                 mTabela = IIf(IsDBNull(.Fields("TABLE_NAME").Value), "", .Fields("TABLE_NAME").Value)
@@ -135,7 +135,7 @@ Partial Public Class frmCadastroTipoAtendimento
             MsgBox("Erro: " & ex.Message, MsgBoxStyle.Exclamation, strTituloMensagem)
             Return True
         Finally
-            If rst.State = 1 Then rst.Close()
+            If rst.State = ADODB.ObjectStateEnum.adStateOpen Then rst.Close()
             rst1 = Nothing : rst = Nothing
         End Try
     End Function
@@ -166,7 +166,7 @@ Partial Public Class frmCadastroTipoAtendimento
 
             If Consultar(mCmd, rst, True, True) Then
                 With rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             ' iintIdTaxa decides which fee row is filled: 1 single-phase, 2
                             ' two-phase, 3 three-phase, 4 group A. Any other value leaves every

@@ -54,7 +54,7 @@ Partial Public Class frmCadastroTipoAtendimento
 
                         ' 1 is the ADODB open state; the recordset is read and closed only when it
                         ' is open.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             If .RecordCount > 0 Then
 

@@ -45,7 +45,7 @@ Public Class frmCadastroTipoDocumento
 
         If Consultar(strSQL, rstTipoDocumento, True, True) Then
             With rstTipoDocumento
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
                         ' The id is shown zero-padded, so 7 shows as 00007. CInt reads it back as
                         ' 7 on the next Enter.

@@ -24,16 +24,15 @@ Partial Public Class frmCadastroUC
         Try
 
             If classMySQL.Consultar(strSQL, rstUc, True, True) Then
-                ' A State of 1 means the recordset is open. Closing is only attempted in that
-                ' case.
-                If rstUc.State = 1 Then
+                ' Closing is only attempted when the recordset is open.
+                If rstUc.State = ADODB.ObjectStateEnum.adStateOpen Then
                     If rstUc.RecordCount > 0 Then
                         ' The header names the user with a six-digit id, for example id 42 becomes
                         ' "000042", followed by the server time.
                         strHistorio = "Alterado por: `" & Format(classPrincipal.usuario.id, "000000") & " - " & classPrincipal.usuario.nome & "` em: `" & Format(dataHoraUsuario, "dd/MM/yyyy HH:mm:ss") & "`" & vbNewLine
 
                         If classMySQL.Consultar("SELECT * FROM " & classPrincipal.strBD_MelreLia & ".`uc_temp`", rstTemp, True, True) Then
-                            If rstTemp.State = 1 Then
+                            If rstTemp.State = ADODB.ObjectStateEnum.adStateOpen Then
                                 If rstTemp.RecordCount > 0 Then
                                     Dim intContacoesTemp As Integer = rstTemp.Fields.Count - 1
                                     For intContadorTemp As Integer = 0 To intContacoesTemp
@@ -106,7 +105,7 @@ Partial Public Class frmCadastroUC
 
             If classMySQL.Consultar(strSQL, rstRecordSet, True, True) Then
                 With rstRecordSet
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 ' A NULL id shows as "00" and a NULL description as an empty text.
@@ -162,7 +161,7 @@ Partial Public Class frmCadastroUC
 
             If classMySQL.Consultar(strSQL, rstRecordSet, True, True) Then
                 With rstRecordSet
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 ' The id is padded to five digits, for example 7 gives "00007 -
@@ -201,7 +200,7 @@ Partial Public Class frmCadastroUC
 
             If classMySQL.Consultar(strSQL, rstRecordSet, True, True) Then
                 With rstRecordSet
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 Me.Cmb_Tensao.Items.Add(IIf(IsDBNull(.Fields("tensao").Value), "", .Fields("tensao").Value))
@@ -238,7 +237,7 @@ Partial Public Class frmCadastroUC
 
             If classMySQL.Consultar(strSQL, rstRecordSet, True, True) Then
                 With rstRecordSet
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 ' A NULL code is listed as an empty item.

@@ -97,8 +97,8 @@ Partial Public Class frmCadastroUC
         Try
             If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`logra_rua` WHERE `id` = " & Id_Endereco, rsLocalizar, True, True) Then
                 With rsLocalizar
-                    ' A State of 1 means the recordset is open; it is closed only on this path.
-                    If .State = 1 Then
+                    ' The recordset is closed only on this path, when it is open.
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             ' If no address row is found, the existing fields are left as they
                             ' were rather than cleared.
@@ -166,7 +166,7 @@ Partial Public Class frmCadastroUC
 
             If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`cnae` WHERE `id` = " & Id_Cnae & " AND `controle` = 'Usuario' ", rsLocalizar, True, True) Then
                 With rsLocalizar
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Id_Cnae.Text = Id_Cnae
                             Txt_Codigo_Cnae.Text = IIf(IsDBNull(.Fields("codigo").Value) = True, "", .Fields("codigo").Value)
@@ -209,7 +209,7 @@ Partial Public Class frmCadastroUC
 
             If Consultar("SELECT * FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = " & Id_Uc_Agrupamento, rsLocalizar, True, True) Then
                 With rsLocalizar
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Txt_Principal_Id_Agrupa.Text = Id_Uc_Agrupamento
                             Txt_Id_Uc_Agrupamento.Text = Txt_Principal_Id_Agrupa.Text
@@ -259,7 +259,7 @@ Partial Public Class frmCadastroUC
                        " "
             If Consultar(strSQL, rsVerifica, True, True) Then
                 With rsVerifica
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
 
                             ' Opens the slot by moving this unit and every later unit on the route
@@ -305,7 +305,7 @@ Partial Public Class frmCadastroUC
 
             If Consultar("SELECT `id`,`sequencia`,`nome` FROM " & strBD_LinkCenter & ".`uc` WHERE `id` = " & Id_Uc, rsLocalizar, True, True) Then
                 With rsLocalizar
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
 
                             ' The dialog defaults to No, so an accidental Enter leaves the
@@ -391,7 +391,7 @@ Partial Public Class frmCadastroUC
         Try
             If Consultar(strSQL, rsLocal, True, True) Then
                 With rsLocal
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
 
                             ' Null counts as 0, and only the value 1 ticks a box; if no billing
