@@ -516,13 +516,13 @@ Partial Public Class frmCadastroUCFaturamento
 
     ''' <summary>The street of the unit's address (0) or of the bills' (1), as the searches hand it back.</summary>
     Public Sub LocalizarEndereco(ByVal Id As Integer, ByVal Tipo As TipoEndereco)
-        Dim s As String = If(Tipo = TipoEndereco.Entrega, "Entrega", "")
+        Dim strSufixo As String = If(Tipo = TipoEndereco.Entrega, "Entrega", "")
         ' An unknown code leaves the street's boxes empty, so Salvar asks for it.
         For Each Campo As String In {"CodigoEndereco", "CodPrincipalEnd", "Endereco", "Municipio", "Bairro", "Distrito", "Uf", "Cep"}
-            Me.Controls.Find("txt" & Campo & s, True)(0).Text = ""
+            Me.Controls.Find("txt" & Campo & strSufixo, True)(0).Text = ""
         Next
-        Preencher("SELECT `id` AS `CodigoEndereco" & s & "`, `id` AS `CodPrincipalEnd" & s & "`, `descricao` AS `Endereco" & s & "`, `descricao_municipio` AS `Municipio" & s & "`, " &
-                  "`descricao_bairro` AS `Bairro" & s & "`, `descricao_distrito` AS `Distrito" & s & "`, `descricao_uf` AS `Uf" & s & "`, `cep` AS `Cep" & s & "` FROM `logra_rua` WHERE `id` = ?", Id)
+        Preencher("SELECT `id` AS `CodigoEndereco" & strSufixo & "`, `id` AS `CodPrincipalEnd" & strSufixo & "`, `descricao` AS `Endereco" & strSufixo & "`, `descricao_municipio` AS `Municipio" & strSufixo & "`, " &
+                  "`descricao_bairro` AS `Bairro" & strSufixo & "`, `descricao_distrito` AS `Distrito" & strSufixo & "`, `descricao_uf` AS `Uf" & strSufixo & "`, `cep` AS `Cep" & strSufixo & "` FROM `logra_rua` WHERE `id` = ?", Id)
     End Sub
 
     ''' <summary>Only the CNAE rows whose controle is 'Usuario'; another code leaves the boxes empty.</summary>
