@@ -112,6 +112,9 @@ Public Class frmCadastroEquipamento
                 Exit Sub
             End If
 
+            ' The typed family code is looked up again, so the name saved with it is its own.
+            If txtCodigoFamilia.Text <> "" Then LocalizarFamilia(CInt(txtCodigoFamilia.Text))
+
             Dim sSQL As String = ""
             Dim rs As New ADODB.Recordset
 
