@@ -192,8 +192,9 @@ Public Class frmCadastroLograDistrito
             If strMensagem.Trim.Length > 0 Then
                 MessageBox.Show(strMensagem, strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                ' The in-use check runs only when Id > 0. A duplicate means the
-                ' same description in the same municipality.
+                ' Both updates and inserts run the duplicate check (the same description in the
+                ' same municipality), which leaves out the row itself. The in-use check runs only
+                ' for updates.
                 If VerificaRegistroTabela("`id`", strBD_MelreLia & ".`logra_distrito`", "`descricao` = '" & SetStringMySql(Txt_Descricao.Text, False) & "' AND `id_municipio` = " & SetDoubleMySql(Val(Txt_Id_Municipio.Text)) & " AND `id` <> " & Id) = True Then
                     strMensagem = "O distrito " & Txt_Descricao.Text & " já está cadastrado!"
                 ElseIf (Id > 0) AndAlso Registro_Em_Uso(Id) Then

@@ -445,8 +445,8 @@ Partial Public Class frmCadastroUC
     End Sub
 
     Private Sub Btn_Cadastro_Endereco_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Cadastro_Endereco.Click
-        ' The new street form calls back LocalizarEndereco on this form, passing its third
-        ' argument.
+        ' The new street form calls back LocalizarEndereco on this form, passing back the address
+        ' type given as its third argument.
         Dim frm = New Cadastro.UI.frmCadastroLograRua("LocalizarEndereco", Me, TipoEndereco.Principal)
         frm.Show(Me)
     End Sub

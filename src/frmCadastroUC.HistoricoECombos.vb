@@ -270,8 +270,8 @@ Partial Public Class frmCadastroUC
     Private Sub btnImprimeCarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimeCarga.Click
         Dim objAguarde As New frmAguarde
         objAguarde.Show(Me)
-        ' Txt_Id must hold a whole number; CInt raises otherwise. The wait form stays up until
-        ' this call returns.
+        ' Txt_Id must hold a whole number; otherwise, or when the print fails, the error is shown.
+        ' The wait form stays up until this call returns.
         Try
             modImpressao.ImprimeCargaInstalada("0", CInt(Txt_Id.Text), "Consulta", "Consulta de Carga", Me, False, "0", "", "uc")
         Catch ex As Exception
