@@ -64,9 +64,8 @@ Partial Public Class frmCadastroUC
                 Return
             End If
 
-            ' Only one branch of this chain runs. When the delivery address equals the unit
-            ' address, neither number is checked. The delivery number is checked only when the
-            ' unit number is empty.
+            ' The unit number is always checked; the delivery number only when the delivery
+            ' address is not the unit's own.
             If Chk_Endereco_Entrega.Checked Then
                 ' The match is case-insensitive, so any item text containing "correio" is rejected
                 ' here.
@@ -75,14 +74,16 @@ Partial Public Class frmCadastroUC
                     Cmb_Agrupamento.Select()
                     Return
                 End If
-            ElseIf Txt_Numero.Text <> "" Then
+            End If
+            If Txt_Numero.Text <> "" Then
                 If Not IsNumeric(Txt_Numero.Text) Then
                     MessageBox.Show("O campo 'Número' do endereço deve ser numérico!" & vbCrLf & vbCrLf & "Outros caracteres devem ser digitados no campo 'Complemento'.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Txt_Numero.Select()
                     Txt_Numero.SelectAll()
                     Return
                 End If
-            ElseIf Txt_Numero_Entrega.Text <> "" Then
+            End If
+            If Not Chk_Endereco_Entrega.Checked AndAlso Txt_Numero_Entrega.Text <> "" Then
                 If Not IsNumeric(Txt_Numero_Entrega.Text) Then
                     MessageBox.Show("O campo 'Número' do endereço de entrega deve ser numérico!" & vbCrLf & vbCrLf & "Outros caracteres devem ser digitados no campo 'Complemento'.", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Txt_Numero_Entrega.Select()
@@ -120,7 +121,7 @@ Partial Public Class frmCadastroUC
         If IIf(IsNumeric(Txt_Principal_Id.Text), Txt_Principal_Id.Text, 0) <= 0 Then
             MessageBox.Show("Selecione uma UC para imprimir o Contrato de Ligação!", strTituloMensagem, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            modImpressao.ImprimirContratoNovaLigacao(Me, False, CInt(Txt_Id.Text), "uc", "consumidor")
+            modImpressao.ImprimirContratoNovaLigacao(Me, False, CInt(Txt_Principal_Id.Text), "uc", "consumidor")
         End If
     End Sub
 #End Region

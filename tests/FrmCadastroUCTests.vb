@@ -118,7 +118,7 @@ Public Class FrmCadastroUCTests
 
     <Fact>
     Public Sub Salvar_ErrosDoUsuario_AvisamENaoGravam()
-        Dim id = New Cenario().UC()
+        Dim c As New Cenario, id = c.UC()
         NaTela(Of frmCadastroUC)(Sub(frm, closer)
             Assert.StartsWith("Preencha os campos obrigatórios", Salvar(frm, closer).Single())
             frm.LocalizarUC(id)
@@ -127,6 +127,14 @@ Public Class FrmCadastroUCTests
             Ctl(Of MaskedTextBox)(frm, "Txt_Cpf_Cnpj").Text = "529.982.247-25"
             Ctl(Of ComboBox)(frm, "Cmb_Agrupamento").SelectedIndex = -1
             Assert.StartsWith("Por favor, selecione a forma de agrupamento", Salvar(frm, closer).Single())
+            ' A numeric unit number does not spare the delivery number its check, nor a delivery
+            ' address equal to the unit's the unit number its own.
+            Selecionar(frm, "Cmb_Agrupamento", Format(c.idAgrupamento, "00000"))
+            Ctl(Of TextBox)(frm, "Txt_Numero_Entrega").Text = "1A"
+            Assert.StartsWith("O campo 'Número' do endereço de entrega deve ser numérico!", Salvar(frm, closer).Single())
+            Mostrar(Ctl(Of CheckBox)(frm, "Chk_Endereco_Entrega")).Checked = True
+            Ctl(Of TextBox)(frm, "Txt_Numero").Text = "1A"
+            Assert.StartsWith("O campo 'Número' do endereço deve ser numérico!", Salvar(frm, closer).Single())
         End Sub)
         Assert.Equal("", Auditoria(id))
     End Sub
